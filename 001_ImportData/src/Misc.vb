@@ -1,0 +1,170 @@
+Imports FlexCel.Core
+Imports FlexCel.XlsAdapter
+Imports System.Collections.Specialized
+
+Public Class Misc
+
+    ''' <summary>
+    ''' Gets the OrderedDictionary of field name:colNum pairs
+    ''' </summary>
+    Public Shared Function GetColDictionary(ByVal xls As XlsFile, ByVal SheetNumber As Integer, ByVal headerRowNumber As Integer) As OrderedDictionary
+        'Add the elements to the list if any
+        Dim rtnOrderedDictionary As New OrderedDictionary
+        ' FlexCel numbers sheets from 1. A SheetNumber beyond SheetCount returns an empty
+        ' dictionary. Otherwise the workbook's active sheet is changed and left changed.
+        If xls.SheetCount >= SheetNumber Then
+            xls.ActiveSheet = SheetNumber
+            ' Only columns 1 to 26 (A to Z) of the header row are scanned, so headers further
+            ' right are never mapped.
+            For colNum = 1 To 26
+                Dim fieldName As String = Nothing
+                ' Blank cells are skipped. Headers are trimmed and lower-cased, so each match is a
+                ' case-insensitive prefix test.
+                If xls.GetCellValue(headerRowNumber, colNum) IsNot Nothing Then
+                    fieldName = LCase(Trim(xls.GetStringFromCell(headerRowNumber, colNum).ToString))
+                    ' Each key keeps the first column that matches it. The tests are not
+                    ' exclusive, so one header can fill several keys. For example, "handicapnotes"
+                    ' in column 3 before "handicap" in column 5 maps both Handicap and
+                    ' HandicapNotes to column 3. "Handicap Notes", with its space, only ever
+                    ' matches Handicap. "Boat type" maps to Name, not Type.
+                    If Not rtnOrderedDictionary.Contains("Name") Then
+                        If fieldName.StartsWith("boat") Or fieldName.StartsWith("name") Then
+                            rtnOrderedDictionary.Add("Name", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("BowNumber") Then
+                        If fieldName.StartsWith("bow") Or fieldName.StartsWith("hull") Then
+                            rtnOrderedDictionary.Add("BowNumber", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Club") Then
+                        If fieldName.StartsWith("club") Then
+                            rtnOrderedDictionary.Add("Club", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Config") Then
+                        If fieldName.StartsWith("config") Then
+                            rtnOrderedDictionary.Add("Config", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Phone") Then
+                        If fieldName.StartsWith("phone") Then
+                            rtnOrderedDictionary.Add("Phone", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Category") Then
+                        If fieldName.StartsWith("categ") Then
+                            rtnOrderedDictionary.Add("Category", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Engine") Then
+                        If fieldName.StartsWith("eng") Then
+                            rtnOrderedDictionary.Add("Engine", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Rig") Then
+                        If fieldName.StartsWith("rig") Then
+                            rtnOrderedDictionary.Add("Rig", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Persons") Then
+                        If fieldName.StartsWith("pers") Then
+                            rtnOrderedDictionary.Add("Persons", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Spinnaker") Then
+                        If fieldName.StartsWith("spi") Then
+                            rtnOrderedDictionary.Add("Spinnaker", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Keel") Then
+                        If fieldName.StartsWith("kee") Then
+                            rtnOrderedDictionary.Add("Keel", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Crew") Then
+                        If fieldName.StartsWith("crew") Then
+                            rtnOrderedDictionary.Add("Crew", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Email") Then
+                        If fieldName.StartsWith("email") Then
+                            rtnOrderedDictionary.Add("Email", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Flags") Then
+                        If fieldName.StartsWith("flag") Or fieldName.StartsWith("select") Then
+                            rtnOrderedDictionary.Add("Flags", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Helm") Then
+                        If fieldName.StartsWith("helm") Then
+                            rtnOrderedDictionary.Add("Helm", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Notes") Then
+                        If fieldName.StartsWith("note") Then
+                            rtnOrderedDictionary.Add("Notes", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Owner") Then
+                        If fieldName.StartsWith("owner") Then
+                            rtnOrderedDictionary.Add("Owner", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("SailText") Then
+                        If fieldName.StartsWith("sail") Then
+                            rtnOrderedDictionary.Add("SailText", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Type") Then
+                        If fieldName.StartsWith("type") Then
+                            rtnOrderedDictionary.Add("Type", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Class") Then
+                        If fieldName.StartsWith("class") Then
+                            rtnOrderedDictionary.Add("Class", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Handicap") Then
+                        If fieldName.StartsWith("handicap") Or fieldName.StartsWith("hcap") Then
+                            rtnOrderedDictionary.Add("Handicap", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("HandicapNotes") Then
+                        If fieldName.StartsWith("handicapnotes") Or fieldName.StartsWith("hcapnotes") Then
+                            rtnOrderedDictionary.Add("HandicapNotes", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Elapsed") Then
+                        If fieldName.StartsWith("elapse") Then
+                            rtnOrderedDictionary.Add("Elapsed", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Finish") Then
+                        ' A header starting "time" maps to Finish, so "Time elapsed" becomes
+                        ' Finish rather than Elapsed.
+                        If fieldName.StartsWith("finish") Or fieldName.StartsWith("time") Then
+                            rtnOrderedDictionary.Add("Finish", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Status") Then
+                        If fieldName.StartsWith("status") Then
+                            rtnOrderedDictionary.Add("Status", colNum)
+                        End If
+                    End If
+                    If Not rtnOrderedDictionary.Contains("Laps") Then
+                        If fieldName.StartsWith("lap") Then
+                            rtnOrderedDictionary.Add("Laps", colNum)
+                        End If
+                    End If
+                End If
+            Next
+        End If
+        ' Keys appear in the order their columns were found, and the values are the column numbers
+        ' as Integers. A field with no matching header has no key.
+        Return rtnOrderedDictionary
+    End Function
+
+End Class

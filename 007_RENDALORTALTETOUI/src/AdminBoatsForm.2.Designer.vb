@@ -1,0 +1,55 @@
+Partial Class AdminBoatsForm
+    Inherits MDIChildBaseForm
+
+    Friend WithEvents msBoats As System.Windows.Forms.MenuStrip
+    Friend WithEvents miBoats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiNewBoat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiDeleteBoat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiCloseBoatRegister As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlpOuter As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents labSailNo As System.Windows.Forms.Label
+    Friend WithEvents txtSailNumber As System.Windows.Forms.TextBox
+    Friend WithEvents labBowNumber As System.Windows.Forms.Label
+    Friend WithEvents labHeader As Label
+    Friend WithEvents bsBoats As BindingSource
+    Friend WithEvents dgvClasses As DataGridView
+    Friend WithEvents bnBoats As BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents txtOwner As TextBox
+    Friend WithEvents labOwner As Label
+    Friend WithEvents txtName As TextBox
+    Friend WithEvents labName As Label
+    Friend WithEvents txtHelm As TextBox
+    Friend WithEvents labHelm As Label
+    Friend WithEvents txtCrew As TextBox
+    Friend WithEvents labCrew As Label
+    Friend WithEvents labClub As Label
+    Friend WithEvents txtClub As TextBox
+    Friend WithEvents labEmail As Label
+    Friend WithEvents txtEmail As TextBox
+    Friend WithEvents labSelFlags As Label
+    Friend WithEvents labNotes As System.Windows.Forms.Label
+    Friend WithEvents txtFlags As System.Windows.Forms.TextBox
+    Friend WithEvents btnSelFlagMeanings As System.Windows.Forms.Button
+    Friend WithEvents txtNotes As System.Windows.Forms.TextBox
+    Friend WithEvents miSort As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiSortBySailNumber As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiSortByBowNumber As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiSortByBoatName As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiSortByHelm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miFind As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiFindBySailNumber As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiFindByBowNumber As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiFindByBoatName As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiFindByHelm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents labType As System.Windows.Forms.Label
+    Friend WithEvents msiNewBoatInSameClasses As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiNewBoatOfSameType As System.Windows.Forms.ToolStripMenuItem
+End Class

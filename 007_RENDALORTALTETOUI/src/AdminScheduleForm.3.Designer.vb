@@ -1,0 +1,55 @@
+Partial Class AdminScheduleForm
+    Inherits MDIChildBaseForm
+
+    Friend WithEvents DataGridViewCheckBoxColumn2 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents panSeparatorLeft As System.Windows.Forms.Panel
+    Friend WithEvents panSeparatorRight As System.Windows.Forms.Panel
+    Friend WithEvents cmsRaces As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmsiRace_NewRace As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiRace_NewRace1Day As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiRace_NewRace1Week As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiRace_NewRaceXHours As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsSeries As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmsiSeries_NewSeries As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmsiSeries_DeleteSeries As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_ChangeClassOfSeries As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_CopyToAnotherClass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmsiSeries_NewRace As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_NewRaceXHours As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_NewRace1Day As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_NewRace1Week As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsiSeries_ChangeSeriesName As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bsRefRaceStatus As System.Windows.Forms.BindingSource
+    Friend WithEvents panSeparator As System.Windows.Forms.Panel
+    Friend WithEvents labRacesLeft As System.Windows.Forms.Label
+    Friend WithEvents panVertical As System.Windows.Forms.Panel
+    Friend WithEvents mssiPrintAllRaces As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mssiWebAllRaces As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mssiExcelAllRaces As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mssiPrintracesByClass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mssiWebRacesByClass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mssiExcelRacesByClass As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bnSeries As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bnSeriesLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtTrophy As RENDALOR.UserControls.RENDALORCaptionedTextBox_Top
+    Friend WithEvents txtNotes As RENDALOR.UserControls.RENDALORCaptionedTextBox_Top
+    Friend WithEvents colResultStatus As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents colScoreBase As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents colAdd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents miFind As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiFindByTrophy As System.Windows.Forms.ToolStripMenuItem
+End Class

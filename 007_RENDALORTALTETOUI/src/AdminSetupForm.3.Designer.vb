@@ -1,0 +1,4 @@
+Partial Class AdminSetupForm
+    Inherits MDIChildBaseForm
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class MDIform
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents msiHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents msiAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents msiExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents msiSave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents labRO As System.Windows.Forms.Label
+    Friend WithEvents labInternet As System.Windows.Forms.Label
+    Friend WithEvents tlpLeft As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents msiRecentFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiCloseFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miDebug As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiDebug_ShowHRRDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents labAnalysis As System.Windows.Forms.Label
+    Friend WithEvents msiDebug_ShowMDICallStack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAdminBoatRegister As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnROChooseRaces As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnAdminClassRegister As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnAdminRaceSchedule As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnAdminTandemSeries As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnAdminReviewSeries As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnAdminReviewDate As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnAdminSetup As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnUploadToCRS As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnUploadToSailracer As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents btnAnalyseHandicaps As RENDALOR.UserControls.RENDALORButton
+    Friend WithEvents msiDebug_ShowTempTables As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bgwLookForUpdates As System.ComponentModel.BackgroundWorker
+    Friend WithEvents msiOpenDemo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ofdRENDALORFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents msiDebug_ShowFilePath As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiDebug_ClearRecentFiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialogMk1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveFileDialogMk2 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents msiDebug_Reports As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents panSeparator1 As System.Windows.Forms.Panel
+    Friend WithEvents panSeparator2 As System.Windows.Forms.Panel
+    Friend WithEvents panSeparator3 As System.Windows.Forms.Panel
+    Friend WithEvents btnAdminLogin As System.Windows.Forms.Button
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+End Class
