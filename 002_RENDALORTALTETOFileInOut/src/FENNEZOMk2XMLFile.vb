@@ -52,26 +52,26 @@ Public Class FENNEZOMk2XMLFile
         For p = 0 To oHRRDB.tblSeries.Rows.Count - 1
             Dim oSeriesFromFile = oHRRDB.tblSeries(p)
 
-            ' Only series with no Counts row get one, so opening an already migrated file adds
+            ' Only series with no UFD row get one, so opening an already migrated file adds
             ' nothing.
             If oSeriesFromFile.GettblScoreBasisRows.Where(
-                 Function(sb) sb.Status_Typed = ResultStatus.Counts).
+                 Function(sb) sb.Status_Typed = RENDALORBase.ResultStatus.UFD).
                  Select(Function(sb) sb).Count <= 0 Then
                 Dim oCountsScoreBasisRow = oHRRDB.tblScoreBasis.NewtblScoreBasisRow
                 oCountsScoreBasisRow.SeriesKey = oSeriesFromFile.SeriesKey
-                oCountsScoreBasisRow.StatusKey = ResultStatus.Counts
+                oCountsScoreBasisRow.StatusKey = RENDALORBase.ResultStatus.UFD
 
                 Dim query = oSeriesFromFile.GettblScoreBasisRows.
-                 Where(Function(sb) sb.Status_Typed = ResultStatus.Discard).
+                 Where(Function(sb) sb.Status_Typed = RENDALORBase.ResultStatus.BFD).
                  Select(Function(sb) sb)
-                ' Discard settings are copied only when there is exactly one Discard row. With
-                ' none or several, the default is OneDNS_Class plus 1000 millipoints, which is one
+                ' BFD settings are copied only when there is exactly one BFD row. With
+                ' none or several, the default is InClass plus 1000 millipoints, which is one
                 ' point.
                 If query.Count = 1 Then
                     oCountsScoreBasisRow.ScoreBase = query(0).ScoreBase
                     oCountsScoreBasisRow.MilliPointsToAdd = query(0).MilliPointsToAdd
                 Else
-                    oCountsScoreBasisRow.ScoreBase = ScoreBasisType.OneDNS_Class
+                    oCountsScoreBasisRow.ScoreBase = RENDALORBase.ScoreBase.InClass
                     oCountsScoreBasisRow.MilliPointsToAdd = 1 * 1000
                 End If
 
@@ -86,7 +86,7 @@ Public Class FENNEZOMk2XMLFile
         '--- Get BowNumberSort from BowNumber
         For Each oBoatFromFile As DataRow In oHRRDB.tblBoats.Rows
             ' Recomputed for every boat, replacing any stored value.
-            CType(oBoatFromFile, HRRDB.tblBoatsRow).BowNumberSort = GenerateBowNumberSort(CType(oBoatFromFile, HRRDB.tblBoatsRow).BowNumber)
+            CType(oBoatFromFile, HRRDB.tblBoatsRow).BowNumberSort = RENDALORBase.GenerateBowNumberSort(CType(oBoatFromFile, HRRDB.tblBoatsRow).BowNumber)
         Next
     End Sub
 

@@ -94,7 +94,7 @@ Public Class SharedFileOps
             End Using
             Dim decAppVersion As Decimal = 0
             If bIsMk1file Then
-                decAppVersion = halbase.ExtractDecimalNumber(sVersion)
+                decAppVersion = RENDALORBase.ExtractDecimalNumber(sVersion)
                 ' An unversioned file is given 8.11, so it passes the minimum check below.
                 If decAppVersion < 0.1 Then
                     'Only the very first release, 5.10 (0.51) was unversioned
@@ -102,7 +102,7 @@ Public Class SharedFileOps
                 End If
                 ' 5.109 lets 5.11 and later through and rejects 5.10.
                 If decAppVersion < 5.109D Then
-                    Throw New halexception("Version number of RENDALOR's Race Results inadequate (minimum 5.11)")
+                    Throw New RendalorException("Version number of RENDALOR's Race Results inadequate (minimum 5.11)")
                 End If
             End If
 
@@ -133,9 +133,9 @@ Public Class SharedFileOps
             If Not oFileInfo Is Nothing Then
                 For Each oSeries In oHRRDB.tblSeries
                     ' Series that include DNC boats in neither races nor series get the exclude
-                    ' switch set.
+                    ' switch set. BL has no such bit: having neither include switch is the exclusion.
                     If Not oSeries.IncludeDNCBoats AndAlso Not oSeries.IncludeDNCBoatsInSeries Then
-                        oSeries.SeriesSwitches = CType(oSeries.SeriesSwitches Or FENNEZOSeriesSwitches.ExcludeDNCBoatsInSeriesAndRaces, Integer)
+                        oSeries.SeriesSwitches = CType(oSeries.SeriesSwitches Or RENDALORBase.SeriesSwitches.None, Integer)
                     End If
                 Next
 

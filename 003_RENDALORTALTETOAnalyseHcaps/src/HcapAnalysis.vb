@@ -444,8 +444,8 @@ Public Class HcapAnalysis
 
         For Each rowHcapTypesDB As BL.RefTables.refHcapTypesRow In oRefTables.refHcapTypes.Rows
 
-            ' handicap type code has to be valid and not 11 (Pursuit) or 10 (number only - purely for grading) - may think about using more
-            If (rowHcapTypesDB.HcapType_Typed = Nothing) OrElse (rowHcapTypesDB.HcapType_Typed = CType(11, BL.RENDALORBase.HcapTypes)) OrElse (rowHcapTypesDB.HcapType_Typed = CType(10, BL.RENDALORBase.HcapTypes)) Then
+            ' handicap type code has to be valid (not Level); 10 and 11 are now NHC_Reg and NHC, which are analysed
+            If (rowHcapTypesDB.HcapType_Typed = Nothing) Then
                 Continue For
             End If
 
@@ -555,11 +555,15 @@ Public Class HcapAnalysis
                 rowTypeDB.NumberOfBoats += 1
                 ' Uses the counts from before the additions below, so this line has to stay
                 ' above them.
-                rowTypeDB.AvTCCGoodPerformances = ((rowTypeDB.AvTCCGoodPerformances*rowTypeDB.NumberGoodPerformances) + _
-                                                   (rowBoatDB.AvTCCGoodPerformances*rowBoatDB.NumberGoodPerformances))/ _
-                                                  (rowTypeDB.NumberGoodPerformances + rowBoatDB.NumberGoodPerformances)
+                If (rowTypeDB.NumberGoodPerformances + rowBoatDB.NumberGoodPerformances) > 0 Then
+                    rowTypeDB.AvTCCGoodPerformances = ((rowTypeDB.AvTCCGoodPerformances*rowTypeDB.NumberGoodPerformances) + _
+                                                       (rowBoatDB.AvTCCGoodPerformances*rowBoatDB.NumberGoodPerformances))/ _
+                                                      (rowTypeDB.NumberGoodPerformances + rowBoatDB.NumberGoodPerformances)
+                End If
                 rowTypeDB.NumberGoodPerformances += rowBoatDB.NumberGoodPerformances
                 rowTypeDB.NumberPoorPerformances += rowBoatDB.NumberPoorPerformances
+                rowTypeDB.MinTCCUsed = Min(rowTypeDB.MinTCCUsed, rowBoatDB.MinTCCUsed)
+                rowTypeDB.MaxTCCUsed = Max(rowTypeDB.MaxTCCUsed, rowBoatDB.MaxTCCUsed)
 
                 rowTypeDB.AvHcapAll = RENDALOR.TALTETO.BL.RENDALORBase.DisplayHcapString(rowTypeDB.AvTCCAchieved, CType(rowBoatDB.HcapTypeKey, RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes))
                 rowTypeDB.AvHcapGoodPerformances = If((rowTypeDB.NumberGoodPerformances >= 1), RENDALOR.TALTETO.BL.RENDALORBase.DisplayHcapString(rowTypeDB.AvTCCGoodPerformances, CType(rowBoatDB.HcapTypeKey, RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes)), "-")

@@ -412,7 +412,7 @@ Partial Class MainForm
         '
         Me.sfdSaveAs.DefaultExt = "xml"
         Me.sfdSaveAs.FileName = "LocalTypes.xml"
-        Me.sfdSaveAs.Filter = """XML files|*.xml"""
+        Me.sfdSaveAs.Filter = "XML files|*.xml"
         '
         'ofdImportTypes
         '

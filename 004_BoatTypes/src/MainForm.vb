@@ -57,6 +57,9 @@ Public Class MainForm
         ' source could not add columns of its own. The grid is filled by hand in
         ' FillGridFromDictionary.
         dgvBoatTypes.AutoGenerateColumns = False
+        ' Mono shows only the grid's own ContextMenuStrip, not the handicap columns' one; cmsMain_Opening
+        ' closes it outside the handicap columns, as before.
+        dgvBoatTypes.ContextMenuStrip = cmsMain
     End Sub
 #End Region
 
@@ -128,8 +131,8 @@ Public Class MainForm
             lastRightClickedCell.ColumnIndex <= indexLastHcapColumn Then
                 ' Delete only those handicaps that are defined by the user, i.e. local, whether additions or overrides of standard ones
                 Dim BTH As BoatTypeHandicap = CType(lastRightClickedCell.Value, BoatTypeHandicap)
-                If BTH.Status = RENDALORBase.TypedHcapStatus.Local_NA_added OrElse _
-                BTH.Status = RENDALORBase.TypedHcapStatus.Local_NA_overriding Then
+                If BTH.Status = RENDALORBase.TypedHcapStatus.Local OrElse _
+                BTH.Status = RENDALORBase.TypedHcapStatus.StandardPlusLocal Then
                     ' The handicap is changed in place and the cell Value is not reassigned, so
                     ' the cell must be invalidated for CellFormatting to recolour it. For an
                     ' overriding handicap, the menu shows this item as "Revert to standard
@@ -243,26 +246,26 @@ Public Class MainForm
         Dim theHType As String = BTH.HcapType.ToString
         ' NHC and NHC_Progressive both read "NHC" in the menu text, matching the single NHC
         ' column.
-        If BTH.HcapType = RENDALORBase.HcapTypes.NHC_Progressive OrElse BTH.HcapType = RENDALORBase.HcapTypes.NHC Then theHType = "NHC"
+        If BTH.HcapType = RENDALORBase.HcapTypes.NHC OrElse BTH.HcapType = RENDALORBase.HcapTypes.NHC Then theHType = "NHC"
         cmsiNewHandicap.Text = _
             String.Format("New {0} handicap for {1}", theHType, BT.NameWithoutConfiguration)
 
         ' New handicap option
-        If BTH.Status = RENDALORBase.TypedHcapStatus.Local_NA_added OrElse _
-        BTH.Status = RENDALORBase.TypedHcapStatus.Local_NA_overriding Then
+        If BTH.Status = RENDALORBase.TypedHcapStatus.Local OrElse _
+        BTH.Status = RENDALORBase.TypedHcapStatus.StandardPlusLocal Then
             cmsiNewHandicap.Visible = False
             cmsiEditHandicap.Visible = True
             cmsiDeleteHcap.Visible = True
             ' Delete handicap text varies depending on status
-            If BTH.Status = RENDALORBase.TypedHcapStatus.Local_NA_added Then
+            If BTH.Status = RENDALORBase.TypedHcapStatus.Local Then
                 cmsiDeleteHcap.Text = "Delete this local handicap"
             Else
                 cmsiDeleteHcap.Text = "Revert to standard handicap"
             End If
         Else
             ' An empty (None_NA) cell offers only New, and a standard cell offers only Edit.
-            cmsiNewHandicap.Visible = BTH.Status = RENDALORBase.TypedHcapStatus.None_NA
-            cmsiEditHandicap.Visible = Not BTH.Status = RENDALORBase.TypedHcapStatus.None_NA
+            cmsiNewHandicap.Visible = BTH.Status = RENDALORBase.TypedHcapStatus.None
+            cmsiEditHandicap.Visible = Not BTH.Status = RENDALORBase.TypedHcapStatus.None
             cmsiDeleteHcap.Visible = False
         End If
 
@@ -460,7 +463,7 @@ Public Class MainForm
                                 ' alone. The comparison reads the Tag, so it is always against the
                                 ' standard value, never a previous local edit.
                                 If Math.Abs(Decimal.Subtract(CDec(BTH.StandardHandicap), thisNHC)) > 0.0005D Then
-                                    Dim newBTH As New BoatTypeHandicap(RENDALORBase.HcapTypes.NHC_Progressive, BTH.StandardHandicap.ToString, _
+                                    Dim newBTH As New BoatTypeHandicap(RENDALORBase.HcapTypes.NHC, BTH.StandardHandicap.ToString, _
                                         thisNHC.ToString("0.000"))
                                     ncell.Value = newBTH
                                     ' Counts changed types only. New types are counted by
@@ -477,7 +480,7 @@ Public Class MainForm
                         ' whatever a new BoatConfiguration holds.
                         If Not typeExists Then
                             Dim handicaps As New List(Of BoatTypeHandicap)
-                            Dim newNHC As New BoatTypeHandicap(RENDALORBase.HcapTypes.NHC_Progressive, Nothing, thisNHC.ToString("0.000"))
+                            Dim newNHC As New BoatTypeHandicap(RENDALORBase.HcapTypes.NHC, NoData, thisNHC.ToString("0.000"))
                             handicaps.Add(newNHC)
                             Dim config As New BoatConfiguration
                             config.Category = "Cruiser"
@@ -828,7 +831,7 @@ Public Class MainForm
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "RYAPY", thisDOM))
                 Case RENDALORBase.HcapTypes.IRC
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "IRC", thisDOM))
-                Case RENDALORBase.HcapTypes.SCHRS
+                Case RENDALORBase.HcapTypes.SmallCat
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "SCHRS", thisDOM))
                 Case RENDALORBase.HcapTypes.ECHO
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "ECHO", thisDOM))
@@ -838,13 +841,13 @@ Public Class MainForm
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "TCF", thisDOM))
                 Case RENDALORBase.HcapTypes.IHS
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "IHS", thisDOM))
-                Case RENDALORBase.HcapTypes.VYC
+                Case RENDALORBase.HcapTypes.ASY
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "ASY", thisDOM))
                 Case RENDALORBase.HcapTypes.NHC
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "NHC", thisDOM))
                 Case RENDALORBase.HcapTypes.Level
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "Level", thisDOM))
-                Case RENDALORBase.HcapTypes.NHC_Progressive
+                Case RENDALORBase.HcapTypes.NHC
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "NHC", thisDOM))
                 Case RENDALORBase.HcapTypes.DH
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "DH", thisDOM))
@@ -880,9 +883,9 @@ Public Class MainForm
                     Dim handicaps As List(Of BoatTypeHandicap) = New List(Of BoatTypeHandicap)
                     For col As Integer = indexFirstHcapColumn To indexLastHcapColumn
                         Dim thisHandicap As BoatTypeHandicap = CType(Row.Cells(col).Value, BoatTypeHandicap)
-                        If thisHandicap.Status = RENDALORBase.TypedHcapStatus.Local_NA_added OrElse _
-                        thisHandicap.Status = RENDALORBase.TypedHcapStatus.Local_NA_overriding OrElse _
-                        (includeStandardHandicaps AndAlso thisHandicap.Status = RENDALORBase.TypedHcapStatus.Standard_NA) _
+                        If thisHandicap.Status = RENDALORBase.TypedHcapStatus.Local OrElse _
+                        thisHandicap.Status = RENDALORBase.TypedHcapStatus.StandardPlusLocal OrElse _
+                        (includeStandardHandicaps AndAlso thisHandicap.Status = RENDALORBase.TypedHcapStatus.Standard) _
                         Then handicaps.Add(thisHandicap)
                     Next
                     thisBoatType.Handicaps = handicaps
@@ -913,9 +916,9 @@ Public Class MainForm
                 Dim handicaps As List(Of BoatTypeHandicap) = New List(Of BoatTypeHandicap)
                 For col As Integer = indexFirstHcapColumn To indexLastHcapColumn
                     Dim thisHandicap As BoatTypeHandicap = CType(Row.Cells(col).Value, BoatTypeHandicap)
-                    If thisHandicap.Status = RENDALORBase.TypedHcapStatus.Local_NA_added OrElse _
-                        thisHandicap.Status = RENDALORBase.TypedHcapStatus.Local_NA_overriding OrElse _
-                        thisHandicap.Status = RENDALORBase.TypedHcapStatus.Standard_NA Then
+                    If thisHandicap.Status = RENDALORBase.TypedHcapStatus.Local OrElse _
+                        thisHandicap.Status = RENDALORBase.TypedHcapStatus.StandardPlusLocal OrElse _
+                        thisHandicap.Status = RENDALORBase.TypedHcapStatus.Standard Then
                         ' For example, a cruiser with RYA_PY and NHC is written with NHC only,
                         ' while a dinghy keeps its RYA_PY.
                         If String.Compare(thisBoatType.Config.Category, "Cruiser", True) <> 0 OrElse _
@@ -950,13 +953,13 @@ Public Class MainForm
         result.deleted = dgvBoatTypes.Rows(iRow).Cells(0).Style.Font Is strikeoutFont
         For c As Integer = indexFirstHcapColumn To indexLastHcapColumn
             Select Case CType(dgvBoatTypes.Rows(iRow).Cells(c).Value, BoatTypeHandicap).Status
-                Case RENDALORBase.TypedHcapStatus.None_NA
+                Case RENDALORBase.TypedHcapStatus.None
                     ' Not relevant
-                Case RENDALORBase.TypedHcapStatus.Local_NA_added
+                Case RENDALORBase.TypedHcapStatus.Local
                     result.allStandard = False : result.someLocal = True : result.nodata = False
-                Case RENDALORBase.TypedHcapStatus.Standard_NA
+                Case RENDALORBase.TypedHcapStatus.Standard
                     result.allLocal = False : result.someStandard = True : result.nodata = False
-                Case RENDALORBase.TypedHcapStatus.Local_NA_overriding
+                Case RENDALORBase.TypedHcapStatus.StandardPlusLocal
                     result.someLocal = True : result.someStandard = True : result.nodata = False
                 Case Else
             End Select
@@ -994,7 +997,7 @@ Public Class MainForm
                     Case "colRYAPY"
                         thisColumn.Tag = RENDALORBase.HcapTypes.RYA_PY
                     Case "colSCHRS"
-                        thisColumn.Tag = RENDALORBase.HcapTypes.SCHRS
+                        thisColumn.Tag = RENDALORBase.HcapTypes.SmallCat
                     Case "colCYCA"
                         thisColumn.Tag = RENDALORBase.HcapTypes.CYCA
                     Case "colECHO"
@@ -1004,7 +1007,7 @@ Public Class MainForm
                     Case "colIHS"
                         thisColumn.Tag = RENDALORBase.HcapTypes.IHS
                     Case "colVYC"
-                        thisColumn.Tag = RENDALORBase.HcapTypes.VYC
+                        thisColumn.Tag = RENDALORBase.HcapTypes.ASY
                     Case "colIRC"
                         thisColumn.Tag = RENDALORBase.HcapTypes.IRC
                     Case "colTCF"
@@ -1207,7 +1210,7 @@ Public Class MainForm
             ' the new colour.
             Using thisCell As DataGridViewCell = dgvBoatTypes.Rows(e.RowIndex).Cells(e.ColumnIndex)
                 Select Case CType(thisCell.Value, BoatTypeHandicap).Status
-                    Case RENDALORBase.TypedHcapStatus.Local_NA_added, RENDALORBase.TypedHcapStatus.Local_NA_overriding
+                    Case RENDALORBase.TypedHcapStatus.Local, RENDALORBase.TypedHcapStatus.StandardPlusLocal
                         ' A local handicap
                         thisCell.Style.BackColor = localDataCellColour
                     Case Else

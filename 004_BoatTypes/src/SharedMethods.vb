@@ -82,7 +82,7 @@ Public Class SharedMethods
     'Set the main processing instuction so it looks like XML
     Dim pi as XmlProcessingInstruction
     ' The processing instruction must be appended before the root so it stays in the prolog.
-    pi = b.CreateProcessingInstruction("xml-stylesheet","href='BoatTypes.xslt' type='text.xsl'")  
+    pi = b.CreateProcessingInstruction("xml-stylesheet","href='BoatTypes.xslt' type='text/xsl'")  
     b.AppendChild(pi)
 
     'Create a root temporary node that will be used as the 'parent' for the renamed node.

@@ -116,9 +116,9 @@ Public Class RENDALORButton
 
 #Region "Methods"
     ''' <summary>
-    ''' The triangle sits 3 pixels in from the clip rectangle edges and is 8 pixels deep. For a 75
-    ''' by 23 clip, Right gives a tip at (72,11) and a base at x 64 from y 3 to 20. Coordinates
-    ''' follow the repainted area, not the whole button.
+    ''' The triangle sits 3 pixels in from the button's edges and is 8 pixels deep. For a 75
+    ''' by 23 button, Right gives a tip at (72,11) and a base at x 64 from y 3 to 20. Coordinates
+    ''' follow the whole button (ClientRectangle), whatever part of it is being repainted.
     ''' </summary>
     Private Sub DrawArrow(ByVal e As PaintEventArgs)
         Dim ArrowPoints(2) As Point
@@ -128,25 +128,25 @@ Public Class RENDALORButton
 
             Case ArrowDir.Right
 
-                ArrowPoints(0).X = e.ClipRectangle.Width - 3
-                ArrowPoints(0).Y = e.ClipRectangle.Height \ 2
+                ArrowPoints(0).X = Me.ClientRectangle.Width - 3
+                ArrowPoints(0).Y = Me.ClientRectangle.Height \ 2
                 ArrowPoints(1).X = ArrowPoints(0).X - 8
                 ArrowPoints(1).Y = 3
                 ArrowPoints(2).X = ArrowPoints(1).X
-                ArrowPoints(2).Y = e.ClipRectangle.Height - 3
+                ArrowPoints(2).Y = Me.ClientRectangle.Height - 3
 
             Case ArrowDir.Left
 
                 ArrowPoints(0).X = 3
-                ArrowPoints(0).Y = e.ClipRectangle.Height \ 2
+                ArrowPoints(0).Y = Me.ClientRectangle.Height \ 2
                 ArrowPoints(1).X = ArrowPoints(0).X + 8
                 ArrowPoints(1).Y = 3
                 ArrowPoints(2).X = ArrowPoints(1).X
-                ArrowPoints(2).Y = e.ClipRectangle.Height - 3
+                ArrowPoints(2).Y = Me.ClientRectangle.Height - 3
 
             Case ArrowDir.Up
 
-                ArrowPoints(0).X = e.ClipRectangle.Width \ 2
+                ArrowPoints(0).X = Me.ClientRectangle.Width \ 2
                 ArrowPoints(0).Y = 3
                 ArrowPoints(1).X = ArrowPoints(0).X - 4
                 ArrowPoints(1).Y = 11
@@ -155,8 +155,8 @@ Public Class RENDALORButton
 
             Case ArrowDir.Down
 
-                ArrowPoints(0).X = e.ClipRectangle.Width \ 2
-                ArrowPoints(0).Y = e.ClipRectangle.Height - 3
+                ArrowPoints(0).X = Me.ClientRectangle.Width \ 2
+                ArrowPoints(0).Y = Me.ClientRectangle.Height - 3
                 ArrowPoints(1).X = ArrowPoints(0).X - 4
                 ArrowPoints(1).Y = ArrowPoints(0).Y - 8
                 ArrowPoints(2).X = ArrowPoints(1).X + 8
@@ -178,19 +178,19 @@ Public Class RENDALORButton
     End Sub
 
     ''' <summary>
-    ''' Lines run corner to corner, 5 pixels in from the clip rectangle; Off draws nothing.
+    ''' Lines run corner to corner, 5 pixels in from the button's edges; Off draws nothing.
     ''' </summary>
     Private Sub DrawWatermark(ByVal WMType As WatermarkType, ByVal e As PaintEventArgs)
         ' Using disposes the pen on every paint so no GDI handle is kept.
         Using WatermarkPen As New Pen(WaterMarkColour)
             Select Case WMType
                 Case WatermarkType.SlopeDown
-                    e.Graphics.DrawLine(WatermarkPen, 5, 5, e.ClipRectangle.Width - 5, e.ClipRectangle.Height - 5)
+                    e.Graphics.DrawLine(WatermarkPen, 5, 5, Me.ClientRectangle.Width - 5, Me.ClientRectangle.Height - 5)
                 Case WatermarkType.SlopeUp
-                    e.Graphics.DrawLine(WatermarkPen, 5, e.ClipRectangle.Height - 5, e.ClipRectangle.Width - 5, 5)
+                    e.Graphics.DrawLine(WatermarkPen, 5, Me.ClientRectangle.Height - 5, Me.ClientRectangle.Width - 5, 5)
                 Case WatermarkType.Cross
-                    e.Graphics.DrawLine(WatermarkPen, 5, 5, e.ClipRectangle.Width - 5, e.ClipRectangle.Height - 5)
-                    e.Graphics.DrawLine(WatermarkPen, 5, e.ClipRectangle.Height - 5, e.ClipRectangle.Width - 5, 5)
+                    e.Graphics.DrawLine(WatermarkPen, 5, 5, Me.ClientRectangle.Width - 5, Me.ClientRectangle.Height - 5)
+                    e.Graphics.DrawLine(WatermarkPen, 5, Me.ClientRectangle.Height - 5, Me.ClientRectangle.Width - 5, 5)
             End Select
         End Using
     End Sub

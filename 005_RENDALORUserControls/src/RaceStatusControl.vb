@@ -81,7 +81,7 @@ Public Class RaceStatusControl
             ElseIf rbAbandoned.Checked Then
                 result = RENDALORBase.RaceStatus.Abandoned
             ElseIf rbNoResults.Checked Then
-                result = RENDALORBase.RaceStatus.NoResults
+                result = RENDALORBase.RaceStatus.NoResultsYet
             ElseIf rbProvisional.Checked Then
                 result = RENDALORBase.RaceStatus.Provisional
             ElseIf rbValidated.Checked Then
@@ -107,7 +107,7 @@ Public Class RaceStatusControl
                     rbCancelled.Checked = True
                 Case RENDALORBase.RaceStatus.Abandoned
                     rbAbandoned.Checked = True
-                Case RENDALORBase.RaceStatus.NoResults
+                Case RENDALORBase.RaceStatus.NoResultsYet
                     rbNoResults.Checked = True
                 Case RENDALORBase.RaceStatus.Provisional
                     rbProvisional.Checked = True

@@ -18,47 +18,47 @@ Public Class SeriesSwitchesControl
         Get
             Dim Retval As RENDALORBase.SeriesSwitches = 0
 
-            If Tandem Then Retval = Retval Or RENDALORBase.SeriesSwitches.Tandem_scoring
-            If CheckedOut Then Retval = Retval Or RENDALORBase.SeriesSwitches.Series_checked_out
-            If ShowSailNumber Then Retval = Retval Or RENDALORBase.SeriesSwitches.SailNoPartOfRaceNo
-            If cbALR.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.Average_lap_results
-            If cbHcapCanVary.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.HandicapsCanVaryAtClubs
+            If Tandem Then Retval = Retval Or RENDALORBase.SeriesSwitches.Tandem
+            If CheckedOut Then Retval = Retval Or RENDALORBase.SeriesSwitches.CheckedOut
+            If ShowSailNumber Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowSailNumber
+            If cbALR.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.AvLapRacing
+            If cbHcapCanVary.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.HcapCanVary
             If cbShowBoatName.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowBoatName
             If cbShowType.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowBoatType
             If cbShowClub.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowClubName
-            If cbShowCrew.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowCrewNames
-            If cbShowFullText.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowFullText
+            If cbShowCrew.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowCrewName
+            If cbShowFullText.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowFullSailText
             If cbShowHelm.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowHelmName
             If cbShowBow.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowBowNumber
             If cbShowOwner.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowOwnerName
-            If cbShowSelFlags.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowSelectionLetters
-            If cbMarkProvisional.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.mark_provisional_until_validated
-            If rbDNCInSeries.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowDNCBoatsInSeries
+            If cbShowSelFlags.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowSelFlags
+            If cbMarkProvisional.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.MarkProvisional
+            If rbDNCInSeries.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.IncludeDNCBoatsInSeries
             ' The class choice also sets the series bit, so a stored value that has the class bit
             ' always has the series bit as well.
-            If rbDNCInClass.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.ShowDNCBoatsInClass Or RENDALORBase.SeriesSwitches.ShowDNCBoatsInSeries
+            If rbDNCInClass.Checked Then Retval = Retval Or RENDALORBase.SeriesSwitches.IncludeDNCBoats Or RENDALORBase.SeriesSwitches.IncludeDNCBoatsInSeries
             Return Retval
         End Get
         Set(ByVal value As Integer)
-            Tandem = (value And RENDALORBase.SeriesSwitches.Tandem_scoring) = RENDALORBase.SeriesSwitches.Tandem_scoring
-            CheckedOut = (value And RENDALORBase.SeriesSwitches.Series_checked_out) = RENDALORBase.SeriesSwitches.Series_checked_out
-            ShowSailNumber = (value And RENDALORBase.SeriesSwitches.SailNoPartOfRaceNo) = RENDALORBase.SeriesSwitches.SailNoPartOfRaceNo
-            cbALR.Checked = (value And RENDALORBase.SeriesSwitches.Average_lap_results) = RENDALORBase.SeriesSwitches.Average_lap_results
-            cbHcapCanVary.Checked = (value And RENDALORBase.SeriesSwitches.HandicapsCanVaryAtClubs) = RENDALORBase.SeriesSwitches.HandicapsCanVaryAtClubs
+            Tandem = (value And RENDALORBase.SeriesSwitches.Tandem) = RENDALORBase.SeriesSwitches.Tandem
+            CheckedOut = (value And RENDALORBase.SeriesSwitches.CheckedOut) = RENDALORBase.SeriesSwitches.CheckedOut
+            ShowSailNumber = (value And RENDALORBase.SeriesSwitches.ShowSailNumber) = RENDALORBase.SeriesSwitches.ShowSailNumber
+            cbALR.Checked = (value And RENDALORBase.SeriesSwitches.AvLapRacing) = RENDALORBase.SeriesSwitches.AvLapRacing
+            cbHcapCanVary.Checked = (value And RENDALORBase.SeriesSwitches.HcapCanVary) = RENDALORBase.SeriesSwitches.HcapCanVary
             cbShowBoatName.Checked = (value And RENDALORBase.SeriesSwitches.ShowBoatName) = RENDALORBase.SeriesSwitches.ShowBoatName
             cbShowType.Checked = (value And RENDALORBase.SeriesSwitches.ShowBoatType) = RENDALORBase.SeriesSwitches.ShowBoatType
             cbShowClub.Checked = (value And RENDALORBase.SeriesSwitches.ShowClubName) = RENDALORBase.SeriesSwitches.ShowClubName
-            cbShowCrew.Checked = (value And RENDALORBase.SeriesSwitches.ShowCrewNames) = RENDALORBase.SeriesSwitches.ShowCrewNames
-            cbShowFullText.Checked = (value And RENDALORBase.SeriesSwitches.ShowFullText) = RENDALORBase.SeriesSwitches.ShowFullText
+            cbShowCrew.Checked = (value And RENDALORBase.SeriesSwitches.ShowCrewName) = RENDALORBase.SeriesSwitches.ShowCrewName
+            cbShowFullText.Checked = (value And RENDALORBase.SeriesSwitches.ShowFullSailText) = RENDALORBase.SeriesSwitches.ShowFullSailText
             cbShowHelm.Checked = (value And RENDALORBase.SeriesSwitches.ShowHelmName) = RENDALORBase.SeriesSwitches.ShowHelmName
             cbShowBow.Checked = (value And RENDALORBase.SeriesSwitches.ShowBowNumber) = RENDALORBase.SeriesSwitches.ShowBowNumber
             cbShowOwner.Checked = (value And RENDALORBase.SeriesSwitches.ShowOwnerName) = RENDALORBase.SeriesSwitches.ShowOwnerName
-            cbShowSelFlags.Checked = (value And RENDALORBase.SeriesSwitches.ShowSelectionLetters) = RENDALORBase.SeriesSwitches.ShowSelectionLetters
-            cbMarkProvisional.Checked = (value And RENDALORBase.SeriesSwitches.mark_provisional_until_validated) = RENDALORBase.SeriesSwitches.mark_provisional_until_validated
+            cbShowSelFlags.Checked = (value And RENDALORBase.SeriesSwitches.ShowSelFlags) = RENDALORBase.SeriesSwitches.ShowSelFlags
+            cbMarkProvisional.Checked = (value And RENDALORBase.SeriesSwitches.MarkProvisional) = RENDALORBase.SeriesSwitches.MarkProvisional
             ' Series is chosen only when the series bit is set and the class bit is not. If
             ' neither bit is set, neither button ends up checked, and Get then writes neither bit.
-            rbDNCInSeries.Checked = (((value And RENDALORBase.SeriesSwitches.ShowDNCBoatsInSeries) = RENDALORBase.SeriesSwitches.ShowDNCBoatsInSeries) And Not ((value And RENDALORBase.SeriesSwitches.ShowDNCBoatsInClass) = RENDALORBase.SeriesSwitches.ShowDNCBoatsInClass))
-            rbDNCInClass.Checked = (value And RENDALORBase.SeriesSwitches.ShowDNCBoatsInClass) = RENDALORBase.SeriesSwitches.ShowDNCBoatsInClass
+            rbDNCInSeries.Checked = (((value And RENDALORBase.SeriesSwitches.IncludeDNCBoatsInSeries) = RENDALORBase.SeriesSwitches.IncludeDNCBoatsInSeries) And Not ((value And RENDALORBase.SeriesSwitches.IncludeDNCBoats) = RENDALORBase.SeriesSwitches.IncludeDNCBoats))
+            rbDNCInClass.Checked = (value And RENDALORBase.SeriesSwitches.IncludeDNCBoats) = RENDALORBase.SeriesSwitches.IncludeDNCBoats
         End Set
     End Property
     ''' <summary>

@@ -1,5 +1,5 @@
-Imports RENDALOR.TALTETO.DAL
-Imports RENDALOR.TALTETO.DAL.HRRDBTableAdapters
+Imports RENDALOR.TALTETO.BL.HRRDB
+' Imports RENDALOR.TALTETO.DAL.HRRDBTableAdapters (no table adapters: the data lives in the HRRDB DataSet)
 
 ''' <summary>
 ''' Pairs a handicap row with its pursuit start and start number. All three are fixed at

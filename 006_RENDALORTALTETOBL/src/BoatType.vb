@@ -57,7 +57,7 @@ Public Class BoatType
         ' Checks whether thisHandicapValue is current std local handicap from boat type string for this hcap type
         Dim ReturnVal As StandardHcapAgreement = StandardHcapAgreement.NoStandardExists
 
-        If thisHcapType = RENDALORBase.HcapTypes.NONE Then Return ReturnVal
+        If thisHcapType = RENDALORBase.HcapTypes.Level Then Return ReturnVal
 
         For i = 0 To Handicaps.Count - 1
             Dim HcapType As RENDALORBase.HcapTypes = Handicaps(i).HcapType

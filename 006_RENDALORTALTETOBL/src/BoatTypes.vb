@@ -260,7 +260,7 @@ Public Class BoatTypeDictionary
     sdRet.HcapType = HcapTypes.Level
     sdRet.Value = "-"
     ' Every Scheme node needs a Name attribute. Matching is case-sensitive.
-    Select Case ndScheme.Attributes.Item("Name").Value
+    Select Case ndScheme.Attributes.ItemOf("Name").Value
       Case "RYAPY" : sdRet.HcapType = HcapTypes.RYA_PY
       Case "CYCA" : sdRet.HcapType = HcapTypes.CYCA
       Case "ECHO" : sdRet.HcapType = HcapTypes.ECHO

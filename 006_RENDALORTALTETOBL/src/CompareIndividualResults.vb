@@ -2,7 +2,7 @@ Option Explicit On
 
 Imports System.Collections.Generic
 
-Imports RENDALOR.TALTETO.DAL
+Imports RENDALOR.TALTETO.BL.HRRDB
 
 
 ''' <summary>

@@ -2,13 +2,13 @@
 ''' Sort race starts for reporting in start time order, with tandems last, then by class name, series name and race key.
 ''' </summary>
 Public Class CompareRaceStarts
-  Implements IComparer(Of DAL.HRRDB.tblRacesRow)
+  Implements IComparer(Of HRRDB.tblRacesRow)
 
   ''' <summary>
   ''' Nothing sorts after any race. Races compare by start time, then tandem flag, then class name,
   ''' series name and race key, and return 0 only when all of these match.
   ''' </summary>
-  Public Function Compare(ByVal x As DAL.HRRDB.tblRacesRow, ByVal y As DAL.HRRDB.tblRacesRow) As Integer Implements IComparer(Of DAL.HRRDB.tblRacesRow).Compare
+  Public Function Compare(ByVal x As HRRDB.tblRacesRow, ByVal y As HRRDB.tblRacesRow) As Integer Implements IComparer(Of HRRDB.tblRacesRow).Compare
     If x Is Nothing AndAlso y Is Nothing Then     ' both races are nothing - a coding error?
       Return 0
     ElseIf x Is Nothing Then

@@ -1,6 +1,6 @@
 Option Strict On
 Imports System.Data.SqlClient
-Imports RENDALOR.Web.Uls
+' Imports RENDALOR.Web.Uls (unused; no such namespace)
 
 Partial Public Class HRRDB
   Inherits System.Data.DataSet
@@ -102,7 +102,7 @@ Partial Public Class HRRDB
                 Dim iTotalMillipoints As Integer = 0
                 Dim iTotalRaces As Integer = 0
                 Dim iThisDNC As Integer = 0
-                Dim iNumRacesAlreadyProcessed As Integer = rowResult.tblRacesRow.tblSeriesRow(RENDALORBase.RaceStatus.Provisional) + rowResult.tblRacesRow.tblSeriesRow(RENDALORBase.RaceStatus.Validated)
+                Dim iNumRacesAlreadyProcessed As Integer = rowResult.tblRacesRow.tblSeriesRow.CountRaces(RENDALORBase.RaceStatus.Provisional) + rowResult.tblRacesRow.tblSeriesRow.CountRaces(RENDALORBase.RaceStatus.Validated)
                 Dim iNumRacesToCount = rowResult.tblRacesRow.tblSeriesRow.RacesToCount
                 ' Any DNC beyond the allowance below is averaged in. With 8 races provisional or
                 ' validated and 6 to count, the first 2 DNC results met in list order are left out

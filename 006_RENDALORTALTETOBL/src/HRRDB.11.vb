@@ -7,15 +7,15 @@ Partial Public Class HRRDB
             Dim RDGType As RDG.RDGTypeList
 
             Select Case Status_Typed
-                Case RENDALOR.RENDALORBase.ResultStatus.SCP
+                Case RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.SCP
                     ReturnValue &= String.Format("_{0}%", StatusSupplement)
-                Case RENDALOR.RENDALORBase.ResultStatus.XPA
+                Case RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.XPA
                     ReturnValue &= String.Format("_{0}%", StatusSupplement)
-                Case RENDALOR.RENDALORBase.ResultStatus.PTP
+                Case RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTP
                     ReturnValue &= String.Format("_{0}%", TimePenaltyPercent)
-                Case RENDALOR.RENDALORBase.ResultStatus.PTA
+                Case RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTA
                     ReturnValue &= String.Format("_{0}s", TimePenaltyAbsolute)
-                Case RENDALOR.RENDALORBase.ResultStatus.RDG
+                Case RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.RDG
                     RDGType = Me.RDGType
                     ' RDG types not listed here get no numeric suffix.
                     Select Case RDGType
@@ -192,7 +192,7 @@ Partial Public Class HRRDB
             End Get
         End Property
 
-        Public ReadOnly Property ElapsedSeconds(ByVal IgnoreTimePenalties As Boolean) As Integer
+        Public ReadOnly Property ElapsedSeconds(Optional ByVal IgnoreTimePenalties As Boolean = False) As Integer
             Get
                 Dim Return_Value As Integer = 0
                 ' Without a parent race row the elapsed time is 0.
@@ -201,9 +201,9 @@ Partial Public Class HRRDB
                     If IgnoreTimePenalties OrElse HasTimePanalty = False Then
                         Return_Value = RaceTime.TotalSeconds
                     Else
-                        If Me.Status_Typed = RENDALOR.RENDALORBase.ResultStatus.PTA Then
+                        If Me.Status_Typed = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTA Then
                             Return_Value = CInt(RaceTime.TotalSeconds) + TimePenaltyAbsolute
-                        ElseIf Me.Status_Typed = RENDALOR.RENDALORBase.ResultStatus.PTP Then
+                        ElseIf Me.Status_Typed = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTP Then
                             ' VB "/" is floating division, so a 5% penalty is 0.05. Example: 3600
                             ' s becomes 3780 s.
                             Return_Value = RaceTime.TotalSeconds * (1 + TimePenaltyPercent / 100)
@@ -316,9 +316,9 @@ Partial Public Class HRRDB
         Public ReadOnly Property HasTimePanalty As Boolean
             Get
                 Dim ReturnValue As Boolean = False
-                If Me.Status_Typed = RENDALOR.RENDALORBase.ResultStatus.PTA Then
+                If Me.Status_Typed = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTA Then
                     ReturnValue = True
-                ElseIf Me.Status_Typed = RENDALOR.RENDALORBase.ResultStatus.PTP Then
+                ElseIf Me.Status_Typed = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTP Then
                     ReturnValue = True
                 End If
                 Return ReturnValue
@@ -401,7 +401,7 @@ Partial Public Class HRRDB
             End Get
         End Property
 
-        Public ReadOnly Property PointsString(ByVal IncludeStatus As Boolean) As String
+        Public ReadOnly Property PointsString(Optional ByVal IncludeStatus As Boolean = False) As String
             Get
                 Dim ReturnValue As String
                 If MilliPoints Mod 1000 = 0 Then

@@ -1,5 +1,5 @@
 Imports System.Text
-Imports RENDALOR.Tools
+' Imports RENDALOR.Tools (unused; no such namespace)
 
 Partial Public Class HRRDB
     Inherits DataSet

@@ -917,6 +917,17 @@ Partial Public Class HRRDB
             End Set
         End Property
 
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property RacesToCount() As Integer
+            Get
+                Return CType(Me(Me.tabletblDefaultDiscards.RacesToCountColumn), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tabletblDefaultDiscards.RacesToCountColumn) = value
+            End Set
+        End Property
+
     End Class
 
 End Class

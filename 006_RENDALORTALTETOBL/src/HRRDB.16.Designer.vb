@@ -340,7 +340,7 @@ Partial Public Class HRRDB
         ''' Get the finish time for a boat in a given place for level or pursuit races.
         ''' </summary>
         ''' <remarks>Place 0 is same as start time for each.</remarks>
-        Default Public ReadOnly Property FinishTimeForLevelPlace(ByVal Place As Integer) As Date
+        Public ReadOnly Property FinishTimeForLevelPlace(ByVal Place As Integer) As Date
             Get
                 If Place <= 0 Then
                     Return Me.StartTimeDate

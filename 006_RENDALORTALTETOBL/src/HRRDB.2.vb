@@ -423,7 +423,7 @@ Partial Public Class HRRDB
                 Dim RaceDate As DateTime = rowResult.tblRacesRow.HcapDate
                 If rowResult.tblRacesRow.tblSeriesRow.tblClassesRow.ClassKey = rowClass.ClassKey Then
                     'This result is in rowClass
-                    For Each rowHcap As tblHcapsRow In rowsHcap
+                    For Each rowHcap As tblHcapsRow In Enumerable.Reverse(rowsHcap) ' newest first: the newest handicap valid before the race (oldest first always took the first one)
                         If rowHcap.ValidDateTime < RaceDate Then
                             rowResult.HcapKey = rowHcap.HcapKey
                             Exit For

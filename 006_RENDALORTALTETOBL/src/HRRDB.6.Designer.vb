@@ -229,7 +229,7 @@ Partial Public Class HRRDB
                 If e.Row.RowState = Global.System.Data.DataRowState.Modified OrElse e.Row.RowState = Global.System.Data.DataRowState.Unchanged Then
                     If e.Row.Status_Typed <> RENDALORBase.ResultStatus.DNC Then
                         If e.Action = Global.System.Data.DataRowAction.Change OrElse e.Action = Global.System.Data.DataRowAction.Add Then
-                            If e.Row.tblRacesRow.Status_Typed <= RENDALORBase.RaceStatus.NotRaced Then
+                            If e.Row.tblRacesRow.Status_Typed <= RENDALORBase.RaceStatus.NoResultsYet Then
                                 e.Row.tblRacesRow.Status_Typed = RENDALORBase.RaceStatus.Provisional
                             End If
                         End If

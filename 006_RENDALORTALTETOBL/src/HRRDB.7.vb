@@ -32,7 +32,7 @@ Partial Public Class HRRDB
     Public Function GetHcapsForBoat(thisBoat As tblBoatsRow) As List(Of tblHcapsRow)
       Dim result As New List(Of tblHcapsRow)
       ' When no race is provisional or validated, an empty list is returned.
-      If Me(RaceStatus.Provisional) + Me(RaceStatus.Validated) > 0 Then
+      If CountRaces(RaceStatus.Provisional) + CountRaces(RaceStatus.Validated) > 0 Then
         If HcapCanVary Then
           For Each race As tblRacesRow In GettblRacesRows()
             Dim thisHcap As tblHcapsRow = thisBoat.GetHcapForRace(race)
@@ -141,7 +141,7 @@ Partial Public Class HRRDB
       Dim result As New List(Of String)
       If Not String.IsNullOrEmpty(Notes) Then result.Add(Notes)
       ' The discard note appears only when more races have been sailed than are counted.
-      If IncludeDiscardNote AndAlso Me(RaceStatus.Provisional) + Me(RaceStatus.Validated) > RacesToCount Then
+      If IncludeDiscardNote AndAlso CountRaces(RaceStatus.Provisional) + CountRaces(RaceStatus.Validated) > RacesToCount Then
         result.Add("Races in brackets () are discards.")
       End If
       result.Add(String.Format("There are {0} races scheduled in this series.", GettblRacesRows.Length))
@@ -601,7 +601,7 @@ Partial Public Class HRRDB
     ''' <summary>
     '''   Returns the number of races in this Series of this Status
     ''' </summary>
-    Default Public ReadOnly Property CountRaces(ByVal RaceStatus As RaceStatus) As Integer
+    Public ReadOnly Property CountRaces(ByVal RaceStatus As RaceStatus) As Integer
       Get
         Dim cnt As Integer = 0
         For Each r As tblRacesRow In GettblRacesRows()
@@ -624,7 +624,7 @@ Partial Public Class HRRDB
       End Get
     End Property
 
-    Public ReadOnly Property HasResults(IncludeTandemResults As Boolean) As Boolean
+    Public ReadOnly Property HasResults(Optional IncludeTandemResults As Boolean = False) As Boolean
       Get
         Dim anyResults As Boolean = False
         If Me IsNot Nothing Then
@@ -756,7 +756,7 @@ Partial Public Class HRRDB
 
     Public ReadOnly Property RacesToCount() As Integer
       Get
-        Dim NumProvValidated As Integer = Me(RaceStatus.Provisional) + Me(RaceStatus.Validated)
+        Dim NumProvValidated As Integer = CountRaces(RaceStatus.Provisional) + CountRaces(RaceStatus.Validated)
         If NumProvValidated > 0 Then
           ' A tblDiscardsBySeries row must exist for this series and the current number of sailed
           ' races.

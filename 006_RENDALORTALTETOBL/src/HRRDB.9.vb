@@ -16,7 +16,7 @@ Partial Public Class HRRDB
             e.AppendChild(GetXMLElement(dom, "clubname", ClubName))
 
             ' eventid uses the raceKey in case race moves to a different event in the future
-            e.AppendChild(GetXMLElement(dom, "eventid", String.Format("rendalor{1:yyMMddHHss}_{0:00000}", RaceKey, Now)))
+            e.AppendChild(GetXMLElement(dom, "eventid", String.Format("rendalor{1:yyMMddHHmmss}_{0:00000}", RaceKey, Now)))
             ' The event name is class, series and race name joined by slashes.
             e.AppendChild(GetXMLElement(dom, "eventname", String.Format("{0}/{1}/{2}", tblSeriesRow.tblClassesRow.Name, tblSeriesRow.Name, Name)))
             Return e

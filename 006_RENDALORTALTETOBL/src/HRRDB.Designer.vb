@@ -317,6 +317,11 @@ Partial Public Class HRRDB
         Return type
     End Function
     
+    Public Enum Enum_Alignment
+        Left
+        Center
+    End Enum
+
     Public Shared Function GetColumnWithAlignment( ByVal ColName As String ,  ByVal Align As HRRDB.Enum_Alignment, ByVal DecimalPlaces As Integer) As DataColumn
 
         Dim col As DataColumn = New DataColumn(ColName, GetType(String))

@@ -1,5 +1,5 @@
 Option Strict On
-Imports RENDALOR.RENDALORBase
+Imports RENDALOR.TALTETO.BL.RENDALORBase
 
 Partial Class HRRDB
 

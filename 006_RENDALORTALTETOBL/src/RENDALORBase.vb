@@ -694,11 +694,11 @@ Public Class RENDALORBase
                 Case HcapTypes.PHRF
                     Dim Hcap As Integer = 0
                     If Integer.TryParse(HcapString, Hcap) Then
-                        If Hcap <> 0 Then
+                        If Hcap + PHRF_FactorB <> 0 Then ' a rating of 0 is valid (650 / 550 = 1.182)
                             ' Example: PHRF 100 gives 650 / (100 + 550) = 1.0, and PHRF 200 gives
                             ' 650 / 750 = 0.867. Only whole numbers parse, so "100.5" stays 1.0.
                             HcapNum = PHRF_FactorA / (Hcap + PHRF_FactorB)
-                        End If 'if 0 then leave at 1.0
+                        End If 'if -550 then leave at 1.0
                     End If
             End Select
         End If

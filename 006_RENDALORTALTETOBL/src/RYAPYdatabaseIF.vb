@@ -31,7 +31,7 @@ Public Class RYAPYdatabaseIF
 
             ' Before posting to the SOAP client, check it is there
             Dim responseArray As Byte()
-            responseArray = SoapClient.UploadValues("https://www.pyonline.org.uk/pys_xml_interface.php", "POST", parameters)
+            responseArray = SoapClient.UploadValues(My.Settings.RYAPYURL, "POST", parameters)
 
             ' Decode and display the response.
             Dim TextResponse As String = Encoding.ASCII.GetString(responseArray)
@@ -65,7 +65,7 @@ Public Class RYAPYdatabaseIF
         Dim DataSet = rowRace.GetRyaXmlDom(Me.RYA_ClubID, Me.RYA_ClubPassword, Me.ClubName)
         Dim SafeFileName As String = RemoveBadCharacters(String.Format("{0}-{1}-{2}", rowRace.tblSeriesRow.tblClassesRow.Name, rowRace.tblSeriesRow.Name, rowRace.Name))
         ' Form the file name
-        Dim FileName = String.Format("{0}_{1}_{2:yyMMddHHss}_{3}.xml", applicationName, Me.RYA_ClubID, Now(), SafeFileName)
+        Dim FileName = String.Format("{0}_{1}_{2:yyMMddHHmmss}_{3}.xml", applicationName, Me.RYA_ClubID, Now(), SafeFileName)
         UploadToSOAPsite(DataSet.OuterXml, FileName)
         Return FileName
     End Function

@@ -485,7 +485,7 @@ Partial Public Class RefTables
         Next
 
         Dim resultStatiList As List(Of EnumItem) = _
-            ResultStatus.GetResultStati(EnumItem.PublicFaceEnum.NameAndDescription)
+            ResultStatusList.GetResultStati(EnumItem.PublicFaceEnum.NameAndDescription)
 
         Dim aResultStaus As EnumItem
         Dim aResultStausRow As RefTables.refResultStatusRow
@@ -537,8 +537,8 @@ Partial Public Class RefTables
             Me.refRaceStatus.Rows.Add(raceStatusRow)
         Next
 
-        t1 = GetType(RENDALOR.TALTETO.RDG.RDGTypeList)
-        values = [Enum].GetValues(GetType(RENDALOR.TALTETO.RDG.RDGTypeList))
+        t1 = GetType(RENDALOR.TALTETO.BL.RDG.RDGTypeList)
+        values = [Enum].GetValues(GetType(RENDALOR.TALTETO.BL.RDG.RDGTypeList))
 
         Dim keyRDGType As Byte
         Dim rdgRow As RefTables.refRDGTypesRow

@@ -1,4 +1,4 @@
-Public Class ResultStatus
+Public Class ResultStatusList ' (was ResultStatus: that name is the enum RENDALORBase.ResultStatus)
 
     Public Shared Function GetResultStati(ByVal FaceToShow As EnumItem.PublicFaceEnum) As List(Of EnumItem)
         Dim lst As New List(Of EnumItem) ' This will be the list returned
@@ -10,7 +10,7 @@ Public Class ResultStatus
             Dim RsCode As Integer = [Enum].Parse(RsType, ResultStati(i))
             lst.Add(New EnumItem(RsCode, _
                                  ResultStati(i), _
-                                 ResultStatus.FullStatus(CType(RsCode, RENDALORBase.ResultStatus)), _
+                                 ResultStatusList.FullStatus(CType(RsCode, RENDALORBase.ResultStatus)), _
                                  FaceToShow))
         Next
         Return lst
@@ -27,7 +27,7 @@ Public Class ResultStatus
             Case RENDALORBase.ResultStatus.DPI : StatusText = "Discretionary Penalty Imposed"
             Case RENDALORBase.ResultStatus.DNS : StatusText = "Did not start"
             Case RENDALORBase.ResultStatus.OCS : StatusText = "On course side (over line)"
-            Case RENDALORBase.ResultStatus.BFD : StatusText = "Disqualified (rule 30.3)"
+            Case RENDALORBase.ResultStatus.BFD : StatusText = "Disqualified (rule 30.4)"
             Case RENDALORBase.ResultStatus.UFD : StatusText = "Disqualified (rule 30.3)"
             Case RENDALORBase.ResultStatus.DNF : StatusText = "Did not finish"
             Case RENDALORBase.ResultStatus.RET : StatusText = "Retired"

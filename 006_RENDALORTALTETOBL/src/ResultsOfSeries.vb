@@ -1,5 +1,5 @@
 Imports System.Xml.Schema
-Imports RENDALOR.TALTETO.HRRDB
+Imports RENDALOR.TALTETO.BL.HRRDB
 
 Public Class ResultsOfSeries
     Implements IDisposable
@@ -1031,7 +1031,7 @@ Public Class ResultsOfSeries
             Dim discardsElement As Xml.XmlElement = doc.CreateElement("Discards")
             If Series.GettblRacesRows.Length > 0 Then
                 For Each rowDiscard As tblDiscardsBySeriesRow In Series.GetDiscardsForSeriesSorted
-                    Dim disElement As Xml.XmlElement = doc.CreateElement("Disard")
+                    Dim disElement As Xml.XmlElement = doc.CreateElement("Discard")
                     disElement.SetAttribute("RacesSailed", String.Format("{0}", rowDiscard.RacesSailed))
                     disElement.SetAttribute("RacesToCount", String.Format("{0}", rowDiscard.RacesToCount))
                     discardsElement.AppendChild(disElement)
@@ -1104,10 +1104,10 @@ Public Class ResultsOfSeries
                         If Series.ShowClubName Then sbRes.Append(row("Club").ToString & ",")
                         If Not Series.tblClassesRow.IsLevel Then sbRes.Append(row("Hcap").ToString & ",")
                         For Each race In listRaces
-                            ' Race values are looked up by race name with underscores turned
-                            ' into spaces. A name with no matching column throws, and the
-                            ' catch below returns an empty string.
-                            sbRes.Append(row(race.Name.Replace("_", " ")))
+                            ' Race values are looked up as FillCRStblSeriesResults wrote them,
+                            ' "Race n" by position in listRaces (not by RaceNumber, which also
+                            ' counts races without results).
+                            sbRes.Append(row(String.Format("Race {0}", listRaces.IndexOf(race) + 1)))
                             sbRes.Append(",")
                         Next
                         sbRes.Append(row("Nt Pts").ToString)

@@ -38,7 +38,7 @@ Public Class SailRacerIF
 
     Private Shared Function GetRequestForEventsXML(ByVal SRlogin As String, ByVal SRpassword As String) As Net.WebRequest
         Net.ServicePointManager.SecurityProtocol = Net.ServicePointManager.SecurityProtocol Or Net.SecurityProtocolType.Tls12
-        Dim strRequest As String = String.Format("https://events.sailracer.org/eventsites/tools/rendalor/?func=listEvents&org={0}&pw={1}", Uri.EscapeDataString(SRlogin), Uri.EscapeDataString(SRpassword))
+        Dim strRequest As String = String.Format("{0}?func=listEvents&org={1}&pw={2}", My.Settings.SailRacerURL, Uri.EscapeDataString(SRlogin), Uri.EscapeDataString(SRpassword))
         Return Net.WebRequest.Create(strRequest)
     End Function
     Private Shared Function GetClassOptionTags(ByVal thisSREvent As BL.SailRacerEvent, ByVal RENDALORClass As String) As String
@@ -76,6 +76,7 @@ Public Class SailRacerIF
             strBuffer = strBuffer.Replace("[EventID]", thisSREvent.EventID.ToString)
             strBuffer = strBuffer.Replace("<!-- Classes -->", BL.SailRacerIF.GetClassOptionTags(thisSREvent, rowSeries.tblClassesRow.Name))
         End If
+        strBuffer = strBuffer.Replace("[SailRacerURL]", My.Settings.SailRacerURL) ' the form posts to the SailRacer address of the settings
 
         ' Now get data for result section....
         Dim SRoutput = rowSeries.GetSeriesResults(Date.MaxValue, False, False).GetSailWaveTextArea()
@@ -131,7 +132,7 @@ Public Class SailRacerIF
 
         ' Write out the year
         buffer.AppendLine(String.Format("<select id='{0}' name='{0}'>", selectNameYear))
-        For y As Integer = 2012 To 2020
+        For y As Integer = 2012 To Math.Max(Today.Year, thisDate.Year) ' was 2012 To 2020: later years could not be chosen
             If y = thisDate.Year Then
                 buffer.AppendLine(String.Format("<option selected='selected'>{0}</option>", y))
             Else

@@ -1,5 +1,5 @@
 Imports System.Drawing
-Imports RENDALOR.RENDALORBase
+Imports RENDALOR.TALTETO.BL.RENDALORBase
 
 ''' <summary>
 ''' A few of my own routines to supplement the default dataset code

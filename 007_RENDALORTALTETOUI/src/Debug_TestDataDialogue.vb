@@ -39,7 +39,7 @@ Public Class Debug_TestDataDialogue
 			If classr IsNot Nothing Then
 				' Boats cannot be fewer than the class already has; raising Minimum also lifts
 				' Value, so 12 boats in class turns the default 10 into 12.
-				nudBoats.Minimum = classr.GetBoatsInClass(HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.SailNumber).Count
+				nudBoats.Minimum = classr.GetBoatsInClass(HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.SailNo).Count
 			End If
 		End If
 	End Sub

@@ -5,7 +5,7 @@ Option Strict On
 Imports RENDALOR.TALTETO.BL
 Imports RENDALOR.TALTETO.UI.Misc
 Imports RENDALOR.TALTETO.AnalyseHcaps
-Imports RENDALOR.TALTETO.BL.State
+Imports RENDALOR.TALTETO.UI.State
 Imports System.ComponentModel
 
 Partial Friend Class MDIform
@@ -18,7 +18,7 @@ Partial Friend Class MDIform
          ' Settings are checked before State is built from them.
          VerifySettings()
 
-         MyState = New State(CType(Me, Form))
+         MyState = New State(Me)
 
          ' This is set before any file is opened below.
          State.AskBeforeSaving = False
@@ -113,12 +113,12 @@ Partial Friend Class MDIform
       Try
          Dim MyRENDALORInfo As New RENDALORInfoIF
 
-         MyState.LatestVersionOnServerMajor = MyRENDALORInfo.MajorVersion(RENDALORInfoIF.Enum_RENDALORPrograms.FENNEZO)
+         MyState.LatestVersionOnServerMajor = MyRENDALORInfo.MajorVersion(RENDALORInfoIF.Enum_RENDALORPrograms.FENNEZOMk2)
          ' Set only after the first server call has returned. If that call throws, the Catch
          ' leaves the flag False.
          MyState.IsConnectedToInternet = True
-         MyState.LatestVersionOnServerMinor = MyRENDALORInfo.MinorVersion(RENDALORInfoIF.Enum_RENDALORPrograms.FENNEZO)
-         DownloadURL = MyRENDALORInfo.DownloadURL(RENDALORInfoIF.Enum_RENDALORPrograms.FENNEZO)
+         MyState.LatestVersionOnServerMinor = MyRENDALORInfo.MinorVersion(RENDALORInfoIF.Enum_RENDALORPrograms.FENNEZOMk2)
+         DownloadURL = MyRENDALORInfo.DownloadURL(RENDALORInfoIF.Enum_RENDALORPrograms.FENNEZOMk2)
 
          MyState.RYAPY_FTPAddress = MyRENDALORInfo.RYAPYFTPAddress
          MyState.RYAPY_FTPLogin = MyRENDALORInfo.RYAPYLoginName
@@ -703,7 +703,7 @@ Partial Friend Class MDIform
       ' Every arrow is cleared first, so a screen that has since been closed loses its arrow.
       For Each c As Control In tlpLeft.Controls
          If TypeOf c Is UserControls.RENDALORButton Then
-            DirectCast(c, UserControls.RENDALORButton).ArrowWeight = UserControls.RENDALORButton.ArrowWt.none
+            DirectCast(c, UserControls.RENDALORButton).ArrowWeight = UserControls.RENDALORButton.ArrowWt.Off
          End If
       Next
 
@@ -711,31 +711,31 @@ Partial Friend Class MDIform
 
          'Set the arrow for the currently active form to Look Bold
          If NowActiveForm Is frmROChooseRaces Then
-            btnROChooseRaces.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnROChooseRaces.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAdminClassRegister Then
-            btnAdminClassRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAdminClassRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAdminBoatRegister Then
-            btnAdminBoatRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAdminBoatRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAdminRaceSchedule Then
-            btnAdminRaceSchedule.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAdminRaceSchedule.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAdminTandemSeries Then
-            btnAdminTandemSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAdminTandemSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAdminReviewBySeries Then
-            btnAdminReviewSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAdminReviewSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAdminReviewByDate Then
-            btnAdminReviewDate.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAdminReviewDate.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAdminSetup Then
-            btnAdminSetup.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAdminSetup.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmCRSSeriesForm Then
-            btnUploadToCRS.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnUploadToCRS.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmWeb_MakeWebSite Then
-            btnMakeWebSite.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnMakeWebSite.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmUploadSailRacer Then
-            btnUploadToSailracer.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnUploadToSailracer.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAnalyseTurnouts Then
-            btnAnalyseTurnouts.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAnalyseTurnouts.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          ElseIf NowActiveForm Is frmAnalyseHandicaps Then
-            btnAnalyseHandicaps.ArrowWeight = UserControls.RENDALORButton.ArrowWt.bold
+            btnAnalyseHandicaps.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Filled
          End If
 
          ' With a single child, that child is the active one, so it is already bold and nothing is
@@ -761,43 +761,43 @@ Partial Friend Class MDIform
 
             'Set them all to plain
             If listplain.Contains(frmROChooseRaces) Then
-               btnROChooseRaces.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnROChooseRaces.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAdminClassRegister) Then
-               btnAdminClassRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAdminClassRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAdminBoatRegister) Then
-               btnAdminBoatRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAdminBoatRegister.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAdminRaceSchedule) Then
-               btnAdminRaceSchedule.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAdminRaceSchedule.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAdminTandemSeries) Then
-               btnAdminTandemSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAdminTandemSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAdminReviewBySeries) Then
-               btnAdminReviewSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAdminReviewSeries.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAdminReviewByDate) Then
-               btnAdminReviewDate.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAdminReviewDate.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAdminSetup) Then
-               btnAdminSetup.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAdminSetup.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmCRSSeriesForm) Then
-               btnUploadToCRS.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnUploadToCRS.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmWeb_MakeWebSite) Then
-               btnMakeWebSite.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnMakeWebSite.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmUploadSailRacer) Then
-               btnUploadToSailracer.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnUploadToSailracer.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAnalyseTurnouts) Then
-               btnAnalyseTurnouts.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAnalyseTurnouts.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
             If listplain.Contains(frmAnalyseHandicaps) Then
-               btnAnalyseHandicaps.ArrowWeight = UserControls.RENDALORButton.ArrowWt.normal
+               btnAnalyseHandicaps.ArrowWeight = UserControls.RENDALORButton.ArrowWt.Outline
             End If
 
          End If

@@ -298,7 +298,7 @@ Partial Class MDIform
                     Dim key As String = TestDataDialogue.ClassKey
                     Dim MyClassesRow = MyState.MyHRRDB.tblClasses.FindByClassKey(key)
                     'add rows of boats that do not exist
-                    For i As Integer = 0 To TestDataDialogue.NumberOfBoats - MyClassesRow.GetBoatsInClass.Count - 1
+                    For i As Integer = 0 To TestDataDialogue.NumberOfBoats - MyClassesRow.GetBoatsInClass(tblBoatsDataTable.Enum_SortBoatsBy.None).Count - 1
                         Dim MyBoatRow As tblBoatsRow = MyState.MyHRRDB.tblBoats.NewtblBoatsRow
                         With MyBoatRow
                             ' Sail numbers start again at 10001 on every run.

@@ -183,7 +183,7 @@ Partial Friend Class MDIform
                         ' Appending "x" turns the name into a Mk.2 one, e.g. "club.fennezo" becomes
                         ' "club.hrrx", and the recursive call with IsArchive True writes it and
                         ' marks it read-only without making it the current file.
-                        SaveInFile(String.Format("{0}x", FilePath), True)
+                        SaveInFile(System.IO.Path.ChangeExtension(FilePath, "hrrx"), True)
                     End If
                 Else
                     ' A normal save to a .fennezo name writes nothing.

@@ -572,7 +572,7 @@ Partial Class MDIform
         '
         Me.btnAdminBoatRegister.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAdminBoatRegister.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAdminBoatRegister.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAdminBoatRegister.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAdminBoatRegister.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAdminBoatRegister.Enabled = False
         Me.btnAdminBoatRegister.Location = New System.Drawing.Point(1, 163)
@@ -584,14 +584,14 @@ Partial Class MDIform
         Me.btnAdminBoatRegister.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAdminBoatRegister.UseVisualStyleBackColor = True
         Me.btnAdminBoatRegister.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAdminBoatRegister.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAdminBoatRegister.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAdminBoatRegister.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAdminBoatRegister.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnROChooseRaces
         '
         Me.btnROChooseRaces.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnROChooseRaces.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnROChooseRaces.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnROChooseRaces.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnROChooseRaces.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnROChooseRaces.Enabled = False
         Me.btnROChooseRaces.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -603,14 +603,14 @@ Partial Class MDIform
         Me.btnROChooseRaces.Text = "Enter Results"
         Me.btnROChooseRaces.UseVisualStyleBackColor = True
         Me.btnROChooseRaces.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnROChooseRaces.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnROChooseRaces.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnROChooseRaces.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnROChooseRaces.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAdminClassRegister
         '
         Me.btnAdminClassRegister.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAdminClassRegister.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAdminClassRegister.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAdminClassRegister.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAdminClassRegister.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAdminClassRegister.Enabled = False
         Me.btnAdminClassRegister.Location = New System.Drawing.Point(1, 124)
@@ -622,14 +622,14 @@ Partial Class MDIform
         Me.btnAdminClassRegister.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAdminClassRegister.UseVisualStyleBackColor = True
         Me.btnAdminClassRegister.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAdminClassRegister.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAdminClassRegister.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAdminClassRegister.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAdminClassRegister.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAdminRaceSchedule
         '
         Me.btnAdminRaceSchedule.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAdminRaceSchedule.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAdminRaceSchedule.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAdminRaceSchedule.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAdminRaceSchedule.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAdminRaceSchedule.Enabled = False
         Me.btnAdminRaceSchedule.Location = New System.Drawing.Point(1, 202)
@@ -641,14 +641,14 @@ Partial Class MDIform
         Me.btnAdminRaceSchedule.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAdminRaceSchedule.UseVisualStyleBackColor = True
         Me.btnAdminRaceSchedule.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAdminRaceSchedule.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAdminRaceSchedule.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAdminRaceSchedule.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAdminRaceSchedule.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAdminTandemSeries
         '
         Me.btnAdminTandemSeries.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAdminTandemSeries.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAdminTandemSeries.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAdminTandemSeries.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAdminTandemSeries.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAdminTandemSeries.Enabled = False
         Me.btnAdminTandemSeries.Location = New System.Drawing.Point(1, 241)
@@ -660,14 +660,14 @@ Partial Class MDIform
         Me.btnAdminTandemSeries.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAdminTandemSeries.UseVisualStyleBackColor = True
         Me.btnAdminTandemSeries.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAdminTandemSeries.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAdminTandemSeries.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAdminTandemSeries.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAdminTandemSeries.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAdminReviewSeries
         '
         Me.btnAdminReviewSeries.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAdminReviewSeries.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAdminReviewSeries.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAdminReviewSeries.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAdminReviewSeries.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAdminReviewSeries.Enabled = False
         Me.btnAdminReviewSeries.Location = New System.Drawing.Point(1, 280)
@@ -679,14 +679,14 @@ Partial Class MDIform
         Me.btnAdminReviewSeries.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAdminReviewSeries.UseVisualStyleBackColor = True
         Me.btnAdminReviewSeries.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAdminReviewSeries.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAdminReviewSeries.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAdminReviewSeries.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAdminReviewSeries.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAdminReviewDate
         '
         Me.btnAdminReviewDate.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAdminReviewDate.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAdminReviewDate.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAdminReviewDate.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAdminReviewDate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAdminReviewDate.Enabled = False
         Me.btnAdminReviewDate.Location = New System.Drawing.Point(1, 319)
@@ -698,14 +698,14 @@ Partial Class MDIform
         Me.btnAdminReviewDate.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAdminReviewDate.UseVisualStyleBackColor = True
         Me.btnAdminReviewDate.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAdminReviewDate.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAdminReviewDate.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAdminReviewDate.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAdminReviewDate.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAdminSetup
         '
         Me.btnAdminSetup.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAdminSetup.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAdminSetup.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAdminSetup.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAdminSetup.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAdminSetup.Enabled = False
         Me.btnAdminSetup.Location = New System.Drawing.Point(1, 358)
@@ -717,14 +717,14 @@ Partial Class MDIform
         Me.btnAdminSetup.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAdminSetup.UseVisualStyleBackColor = True
         Me.btnAdminSetup.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAdminSetup.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAdminSetup.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAdminSetup.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAdminSetup.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnUploadToCRS
         '
         Me.btnUploadToCRS.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnUploadToCRS.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnUploadToCRS.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnUploadToCRS.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnUploadToCRS.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.btnUploadToCRS.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnUploadToCRS.Enabled = False
@@ -737,14 +737,14 @@ Partial Class MDIform
         Me.btnUploadToCRS.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnUploadToCRS.UseVisualStyleBackColor = True
         Me.btnUploadToCRS.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnUploadToCRS.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnUploadToCRS.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnUploadToCRS.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnUploadToCRS.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnUploadToSailracer
         '
         Me.btnUploadToSailracer.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnUploadToSailracer.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnUploadToSailracer.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnUploadToSailracer.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnUploadToSailracer.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnUploadToSailracer.Enabled = False
         Me.btnUploadToSailracer.Location = New System.Drawing.Point(1, 499)
@@ -756,14 +756,14 @@ Partial Class MDIform
         Me.btnUploadToSailracer.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnUploadToSailracer.UseVisualStyleBackColor = True
         Me.btnUploadToSailracer.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnUploadToSailracer.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnUploadToSailracer.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnUploadToSailracer.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnUploadToSailracer.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAnalyseHandicaps
         '
         Me.btnAnalyseHandicaps.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAnalyseHandicaps.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAnalyseHandicaps.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAnalyseHandicaps.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAnalyseHandicaps.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAnalyseHandicaps.Enabled = False
         Me.btnAnalyseHandicaps.Location = New System.Drawing.Point(1, 599)
@@ -775,8 +775,8 @@ Partial Class MDIform
         Me.btnAnalyseHandicaps.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAnalyseHandicaps.UseVisualStyleBackColor = True
         Me.btnAnalyseHandicaps.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAnalyseHandicaps.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAnalyseHandicaps.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAnalyseHandicaps.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAnalyseHandicaps.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'panSeparator1
         '
@@ -822,7 +822,7 @@ Partial Class MDIform
         '
         Me.btnMakeWebSite.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnMakeWebSite.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnMakeWebSite.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnMakeWebSite.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnMakeWebSite.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnMakeWebSite.Enabled = False
         Me.btnMakeWebSite.Location = New System.Drawing.Point(1, 460)
@@ -834,14 +834,14 @@ Partial Class MDIform
         Me.btnMakeWebSite.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnMakeWebSite.UseVisualStyleBackColor = True
         Me.btnMakeWebSite.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnMakeWebSite.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnMakeWebSite.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnMakeWebSite.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnMakeWebSite.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'btnAnalyseTurnouts
         '
         Me.btnAnalyseTurnouts.ArrowColour = System.Drawing.SystemColors.Highlight
         Me.btnAnalyseTurnouts.ArrowDirection = RENDALOR.UserControls.RENDALORButton.ArrowDir.Left
-        Me.btnAnalyseTurnouts.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.SemiBold
+        Me.btnAnalyseTurnouts.ArrowWeight = RENDALOR.UserControls.RENDALORButton.ArrowWt.Outline
         Me.btnAnalyseTurnouts.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnAnalyseTurnouts.Location = New System.Drawing.Point(1, 561)
         Me.btnAnalyseTurnouts.Margin = New System.Windows.Forms.Padding(1)
@@ -852,8 +852,8 @@ Partial Class MDIform
         Me.btnAnalyseTurnouts.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnAnalyseTurnouts.UseVisualStyleBackColor = True
         Me.btnAnalyseTurnouts.WaterMarkColour = System.Drawing.SystemColors.ButtonShadow
-        Me.btnAnalyseTurnouts.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Image
-        Me.btnAnalyseTurnouts.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Text
+        Me.btnAnalyseTurnouts.WatermarkIfDisabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Cross
+        Me.btnAnalyseTurnouts.WatermarkIfEnabled = RENDALOR.UserControls.RENDALORButton.WatermarkType.Off
         '
         'ToolStripMenuItem1
         '

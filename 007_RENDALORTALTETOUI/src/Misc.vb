@@ -224,7 +224,7 @@ Friend Class Misc
                     State.RENDALORPrinterSettings(Enum_DocType.BoatsInClasses) = New RENDALORPrinterSettings(MostRecentSettings.PrintSetting_BoatsInClasses)
                     State.RENDALORPrinterSettings(Enum_DocType.ClassList) = New RENDALORPrinterSettings(MostRecentSettings.PrintSetting_ClassList)
                     ' HcapAnalysis takes its value from the ByBoat setting.
-                    State.RENDALORPrinterSettings(Enum_DocType.HcapAnalysis) = New RENDALORPrinterSettings(MostRecentSettings.PrintSetting_HcapAnalysisByBoat)
+                    State.RENDALORPrinterSettings(Enum_DocType.HcapAnalysisByBoat) = New RENDALORPrinterSettings(MostRecentSettings.PrintSetting_HcapAnalysisByBoat)
                     State.RENDALORPrinterSettings(Enum_DocType.HcapAnalysisByType) = New RENDALORPrinterSettings(MostRecentSettings.PrintSetting_HcapAnalysisByType)
                     State.RENDALORPrinterSettings(Enum_DocType.HcapAnalysisOfRace) = New RENDALORPrinterSettings(MostRecentSettings.PrintSetting_HcapAnalysisOfRace)
                     State.RENDALORPrinterSettings(Enum_DocType.HcapHistory) = New RENDALORPrinterSettings(MostRecentSettings.PrintSetting_HcapHistory)

@@ -238,22 +238,22 @@ Public Class SettingsXML
 
     Friend ReadOnly Property PursuitStartTimeOutputType() As Enum_PursuitStartTimeOutputType
         Get
-            Dim ret As Enum_PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.DoNotPrint
+            Dim ret As Enum_PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly
             ' The file key differs from the property name. The file must keep the name
             ' "PrintBoatsInPursuitStartLists" for this setting to be found.
             Dim node As Xml.XmlNode = GetSettingValueNode("PrintBoatsInPursuitStartLists")
             If node IsNot Nothing Then
                 Dim i As Int32 = 0
-                ' A failed parse leaves i at 0, so non-numeric text maps to DoNotPrint, the same
+                ' A failed parse leaves i at 0, so non-numeric text maps to HandicapRangeOnly, the same
                 ' result as a missing entry.
                 Int32.TryParse(node.InnerText, i)
                 Select Case i
-                    Case 0 : ret = Enum_PursuitStartTimeOutputType.DoNotPrint
-                    Case 1 : ret = Enum_PursuitStartTimeOutputType.PrintAllBoats
-                    Case 2 : ret = Enum_PursuitStartTimeOutputType.PrintSelectedBoatsOnly
+                    Case 0 : ret = Enum_PursuitStartTimeOutputType.HandicapRangeOnly
+                    Case 1 : ret = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange
+                    Case 2 : ret = Enum_PursuitStartTimeOutputType.StartTimeForEachBoat
                     ' Any number other than 0, 1 or 2 (for example 7 or -1) also falls back to
-                    ' DoNotPrint.
-                    Case Else : ret = Enum_PursuitStartTimeOutputType.DoNotPrint
+                    ' HandicapRangeOnly.
+                    Case Else : ret = Enum_PursuitStartTimeOutputType.HandicapRangeOnly
                 End Select
             End If
             Return ret

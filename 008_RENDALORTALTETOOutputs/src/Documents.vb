@@ -33,41 +33,41 @@ Public Class Documents
         Dim NewRow As OutputRow
         With theseOutputLines
             NewRow = New OutputRow
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.SailNo) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowSailNumber) Then
                 NewRow.Add(New OutputItem("Sail No", True, OutputItem.PrintAlignment.left, Nothing, "sailno"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.BowNumber) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBowNumber) Then
                 NewRow.Add(New OutputItem("Bow", True, OutputItem.PrintAlignment.left, Nothing, "bowno"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.SelectionFlags) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowSelFlags) Then
                 NewRow.Add(New OutputItem("Flags", True, OutputItem.PrintAlignment.left, Nothing, "flags"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.BoatName) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBoatName) Then
                 NewRow.Add(New OutputItem("Name", False, OutputItem.PrintAlignment.left, Nothing, "boatname"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.Type) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBoatType) Then
                 NewRow.Add(New OutputItem("Type", False, OutputItem.PrintAlignment.left, Nothing, "boattype"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.Config) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowConfig) Then
                 NewRow.Add(New OutputItem("Config", False, OutputItem.PrintAlignment.left, Nothing, "config"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.Owner) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowOwnerName) Then
                 NewRow.Add(New OutputItem("Owner", False, OutputItem.PrintAlignment.left, Nothing, "owner"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.Helm) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowHelmName) Then
                 NewRow.Add(New OutputItem("Helm", True, OutputItem.PrintAlignment.left, Nothing, "helm"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.Crew) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowCrewName) Then
                 NewRow.Add(New OutputItem("Crew", True, OutputItem.PrintAlignment.left, Nothing, "crew"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.Club) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowClubName) Then
                 NewRow.Add(New OutputItem("Club", True, OutputItem.PrintAlignment.left, Nothing, "club"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.EmailAndContact) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowEmail) Then
                 NewRow.Add(New OutputItem("Email", True, OutputItem.PrintAlignment.left, Nothing, "email"))
                 NewRow.Add(New OutputItem("Phone", True, OutputItem.PrintAlignment.left, Nothing, "contact"))
             End If
-            If SwitchSet(switches, RENDALORBase.SeriesSwitches.BoatNotes) Then
+            If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBoatNotes) Then
                 NewRow.Add(New OutputItem("Notes", True, OutputItem.PrintAlignment.left, Nothing, "boatnotes"))
             End If
 
@@ -79,41 +79,41 @@ Public Class Documents
                 Dim NewGroup As OutputGroup = New OutputGroup
                 NewRow = New OutputRow
                 With BoatList.Item(Counter)
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.SailNo) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowSailNumber) Then
                         NewRow.Add(New OutputItem(.SailText, False, OutputItem.PrintAlignment.left, Nothing, "sailno"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.BowNumber) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBowNumber) Then
                         NewRow.Add(New OutputItem(.BowNumber, False, OutputItem.PrintAlignment.left, Nothing, "bowno"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.SelectionFlags) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowSelFlags) Then
                         NewRow.Add(New OutputItem(.SelectionFlags, False, OutputItem.PrintAlignment.left, Nothing, "flags"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.BoatName) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBoatName) Then
                         NewRow.Add(New OutputItem(.Name, False, OutputItem.PrintAlignment.left, Nothing, "boatname"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.Type) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBoatType) Then
                         NewRow.Add(New OutputItem(.Type, False, OutputItem.PrintAlignment.left, Nothing, "boattype"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.Config) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowConfig) Then
                         NewRow.Add(New OutputItem(.ConfigSummary, False, OutputItem.PrintAlignment.left, Nothing, "config"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.Owner) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowOwnerName) Then
                         NewRow.Add(New OutputItem(.Owner, False, OutputItem.PrintAlignment.left, Nothing, "owner"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.Helm) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowHelmName) Then
                         NewRow.Add(New OutputItem(.Helm, False, OutputItem.PrintAlignment.left, Nothing, "helm"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.Crew) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowCrewName) Then
                         NewRow.Add(New OutputItem(.Crew, False, OutputItem.PrintAlignment.left, Nothing, "crew"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.Club) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowClubName) Then
                         NewRow.Add(New OutputItem(.Club, False, OutputItem.PrintAlignment.left, Nothing, "club"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.EmailAndContact) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowEmail) Then
                         NewRow.Add(New OutputItem(.Email, False, OutputItem.PrintAlignment.left, Nothing, "email"))
                         NewRow.Add(New OutputItem(.Phone, False, OutputItem.PrintAlignment.left, Nothing, "contact"))
                     End If
-                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.BoatNotes) Then
+                    If SwitchSet(switches, RENDALORBase.SeriesSwitches.ShowBoatNotes) Then
                         NewRow.Add(New OutputItem(.Notes, False, OutputItem.PrintAlignment.left, Nothing, "boatnotes"))
                     End If
                 End With
@@ -158,7 +158,7 @@ Public Class Documents
 
         ' Category None adds no suffix, so the banner is just "Standard Handicaps".
         Select Case thisCategory
-            Case RENDALORBase.BoatTypeCategory.CruiserRacer
+            Case RENDALORBase.BoatTypeCategory.Cruiser
                 CategoryString &= " for Cruisers"
             Case RENDALORBase.BoatTypeCategory.Dinghy
                 CategoryString &= " for Dinghies"
@@ -166,7 +166,7 @@ Public Class Documents
                 CategoryString &= " for Keelboats"
             Case RENDALORBase.BoatTypeCategory.multihull
                 CategoryString &= " for Multihulls"
-            Case RENDALORBase.BoatTypeCategory.None
+            Case RENDALORBase.BoatTypeCategory.Unknown
         End Select
 
         theseOutputLines.AddBanner(CategoryString)
@@ -177,22 +177,22 @@ Public Class Documents
         ' Cruiser-racer tables leave out persons, rig and spinnaker. Keel is shown only for
         ' cruiser-racers and for the all-category table, so category None gets all four
         ' columns. The data loop below repeats these tests.
-        If thisCategory <> RENDALORBase.BoatTypeCategory.CruiserRacer Then
+        If thisCategory <> RENDALORBase.BoatTypeCategory.Cruiser Then
             NewRow.Add(New OutputItem("Persons", False, OutputItem.PrintAlignment.centre, Nothing, "persons"))
             NewRow.Add(New OutputItem("Rig", False, OutputItem.PrintAlignment.left, Nothing, "rig"))
             NewRow.Add(New OutputItem("Spinnaker", False, OutputItem.PrintAlignment.left, Nothing, "spinnaker"))
         End If
-        If (thisCategory = RENDALORBase.BoatTypeCategory.None) OrElse (thisCategory = RENDALORBase.BoatTypeCategory.CruiserRacer) Then
+        If (thisCategory = RENDALORBase.BoatTypeCategory.Unknown) OrElse (thisCategory = RENDALORBase.BoatTypeCategory.Cruiser) Then
             NewRow.Add(New OutputItem("Keel", False, OutputItem.PrintAlignment.left, Nothing, "keel"))
         End If
         Dim NHCShown As Boolean = False
         For Each thisType As RENDALORBase.HcapTypes In theseHcapTypes
             Select Case thisType
-                Case RENDALORBase.HcapTypes.Clyde
+                Case RENDALORBase.HcapTypes.CYCA
                     NewRow.Add(New OutputItem("CYCA", True, OutputItem.PrintAlignment.centre, Nothing, "Clyde"))
                 Case RENDALORBase.HcapTypes.SmallCat
                     NewRow.Add(New OutputItem("Small Cat", True, OutputItem.PrintAlignment.centre, Nothing, "smallcat"))
-                Case RENDALORBase.HcapTypes.pyn
+                Case RENDALORBase.HcapTypes.RYA_PY
                     NewRow.Add(New OutputItem("RYA_PY", True, OutputItem.PrintAlignment.centre, Nothing, "pyn"))
                 Case RENDALORBase.HcapTypes.IRC
                     NewRow.Add(New OutputItem("IRC", True, OutputItem.PrintAlignment.centre, Nothing, "IRC"))
@@ -206,7 +206,7 @@ Public Class Documents
                     NewRow.Add(New OutputItem("IHS", True, OutputItem.PrintAlignment.centre, Nothing, "IHS"))
                 Case RENDALORBase.HcapTypes.ASY
                     NewRow.Add(New OutputItem("ASY", True, OutputItem.PrintAlignment.centre, Nothing, "ASY"))
-                Case RENDALORBase.HcapTypes.Town_NHC
+                Case RENDALORBase.HcapTypes.NHC_Reg
                     ' Town_NHC and Yard_NHC share a single "NHC" column. Whichever comes first
                     ' in theseHcapTypes creates it, and the other adds nothing, so the header
                     ' has one NHC cell even when both types are present.
@@ -214,7 +214,7 @@ Public Class Documents
                         NewRow.Add(New OutputItem("NHC", True, OutputItem.PrintAlignment.centre, Nothing, "NHC"))
                         NHCShown = True
                     End If
-                Case RENDALORBase.HcapTypes.Yard_NHC
+                Case RENDALORBase.HcapTypes.NHC
                     If Not NHCShown Then
                         NewRow.Add(New OutputItem("NHC", True, OutputItem.PrintAlignment.centre, Nothing, "NHC"))
                         NHCShown = True
@@ -239,16 +239,16 @@ Public Class Documents
             For Each Typ As BL.BoatType In theseTypes
                 ' With category None every boat type is listed; otherwise only types whose
                 ' configuration category matches are listed.
-                If (thisCategory = RENDALORBase.BoatTypeCategory.None) OrElse ((Typ.Config.Category_Typed) = thisCategory) Then
+                If (thisCategory = RENDALORBase.BoatTypeCategory.Unknown) OrElse ((Typ.Config.Category_Typed) = thisCategory) Then
                     Dim NewGroup As OutputGroup = New OutputGroup
                     Dim NewRow1 As OutputRow = New OutputRow
                     NewRow1.Add(New OutputItem(Typ.NameWithoutConfiguration, False, OutputItem.PrintAlignment.left, Nothing, "boattype"))
-                    If thisCategory <> RENDALORBase.BoatTypeCategory.CruiserRacer Then
+                    If thisCategory <> RENDALORBase.BoatTypeCategory.Cruiser Then
                         NewRow1.Add(New OutputItem((Typ.Config.Persons).ToString, False, OutputItem.PrintAlignment.centre, Nothing, "persons"))
                         NewRow1.Add(New OutputItem(Typ.Config.Rig, False, OutputItem.PrintAlignment.left, Nothing, "rig"))
                         NewRow1.Add(New OutputItem(Typ.Config.Spinnaker, False, OutputItem.PrintAlignment.left, Nothing, "spinnaker"))
                     End If
-                    If (thisCategory = RENDALORBase.BoatTypeCategory.None) OrElse (thisCategory = RENDALORBase.BoatTypeCategory.CruiserRacer) Then
+                    If (thisCategory = RENDALORBase.BoatTypeCategory.Unknown) OrElse (thisCategory = RENDALORBase.BoatTypeCategory.Cruiser) Then
                         NewRow1.Add(New OutputItem(Typ.Config.Keel, False, OutputItem.PrintAlignment.left, Nothing, "keel"))
                     End If
                     ' NHCShown is reset for each boat type, so every data row also gets
@@ -258,9 +258,9 @@ Public Class Documents
                     ' shift left.
                     NHCShown = False
                     For Each thisType As RENDALORBase.HcapTypes In theseHcapTypes
-                        If thisType = RENDALORBase.HcapTypes.Yard_NHC Then
+                        If thisType = RENDALORBase.HcapTypes.NHC Then
                             If Not NHCShown Then
-                                If (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.LocalAutomatic) OrElse (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.LocalDataNotManual) Then
+                                If (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.Local) OrElse (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.StandardPlusLocal) Then
                                     NewRow1.Add(New OutputItem(Typ.HandicapString(thisType), True, OutputItem.PrintAlignment.centre, Nothing, String.Empty, String.Empty, Color.Pink, "Local"))
                                     localDatafound = True
                                 Else
@@ -268,9 +268,9 @@ Public Class Documents
                                 End If
                                 NHCShown = True
                             End If
-                        ElseIf thisType = RENDALORBase.HcapTypes.Town_NHC Then
+                        ElseIf thisType = RENDALORBase.HcapTypes.NHC_Reg Then
                             If Not NHCShown Then
-                                If (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.LocalAutomatic) OrElse (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.LocalDataNotManual) Then
+                                If (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.Local) OrElse (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.StandardPlusLocal) Then
                                     NewRow1.Add(New OutputItem(Typ.HandicapString(thisType), True, OutputItem.PrintAlignment.centre, Nothing, String.Empty, String.Empty, Color.Pink, "Local"))
                                     localDatafound = True
                                 Else
@@ -282,7 +282,7 @@ Public Class Documents
                             ' A handicap from local data, whether automatic or not manually
                             ' set, is shaded pink with the "Local" tag, and localDatafound
                             ' switches on the footer note that explains the colour.
-                            If (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.LocalAutomatic) OrElse (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.LocalDataNotManual) Then
+                            If (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.Local) OrElse (Typ.HcapStatus(thisType) = RENDALORBase.TypedHcapStatus.StandardPlusLocal) Then
                                 NewRow1.Add(New OutputItem(Typ.HandicapString(thisType), True, OutputItem.PrintAlignment.centre, Nothing, String.Empty, String.Empty, Color.Pink, "Local"))
                                 localDatafound = True
                             Else
@@ -325,31 +325,31 @@ Public Class Documents
                                                   ByVal rowClass As BL.HRRDB.tblClassesRow, _
                                                   ByVal rowBoat As BL.HRRDB.tblBoatsRow) As OutputRow
         Dim NewRow As New OutputRow
-        If (Switches And BL.RENDALORBase.SeriesSwitches.SailNo) = BL.RENDALORBase.SeriesSwitches.SailNo Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowSailNumber) = BL.RENDALORBase.SeriesSwitches.ShowSailNumber Then
             NewRow.Add(New OutputItem(rowBoat.SailText, False, OutputItem.PrintAlignment.left, Nothing, "sailno"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.BowNumber) = BL.RENDALORBase.SeriesSwitches.BowNumber Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowBowNumber) = BL.RENDALORBase.SeriesSwitches.ShowBowNumber Then
             NewRow.Add(New OutputItem(rowBoat.BowNumber, False, OutputItem.PrintAlignment.left, Nothing, "bowno"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.SelectionFlags) = BL.RENDALORBase.SeriesSwitches.SelectionFlags Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowSelFlags) = BL.RENDALORBase.SeriesSwitches.ShowSelFlags Then
             NewRow.Add(New OutputItem(rowBoat.SelectionFlags, False, OutputItem.PrintAlignment.left, Nothing, "selflags"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.BoatName) = BL.RENDALORBase.SeriesSwitches.BoatName Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowBoatName) = BL.RENDALORBase.SeriesSwitches.ShowBoatName Then
             NewRow.Add(New OutputItem(rowBoat.Name, False, OutputItem.PrintAlignment.left, Nothing, "boatname"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Type) = BL.RENDALORBase.SeriesSwitches.Type Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowBoatType) = BL.RENDALORBase.SeriesSwitches.ShowBoatType Then
             NewRow.Add(New OutputItem(rowBoat.Type, False, OutputItem.PrintAlignment.left, Nothing, "boattype"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Helm) = BL.RENDALORBase.SeriesSwitches.Helm Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowHelmName) = BL.RENDALORBase.SeriesSwitches.ShowHelmName Then
             NewRow.Add(New OutputItem(rowBoat.Helm, False, OutputItem.PrintAlignment.left, Nothing, "helm"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Crew) = BL.RENDALORBase.SeriesSwitches.Crew Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowCrewName) = BL.RENDALORBase.SeriesSwitches.ShowCrewName Then
             NewRow.Add(New OutputItem(rowBoat.Crew, False, OutputItem.PrintAlignment.left, Nothing, "crew"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Owner) = BL.RENDALORBase.SeriesSwitches.Owner Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowOwnerName) = BL.RENDALORBase.SeriesSwitches.ShowOwnerName Then
             NewRow.Add(New OutputItem(rowBoat.Owner, False, OutputItem.PrintAlignment.left, Nothing, "owner"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Club) = BL.RENDALORBase.SeriesSwitches.Club Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowClubName) = BL.RENDALORBase.SeriesSwitches.ShowClubName Then
             NewRow.Add(New OutputItem(rowBoat.Club, False, OutputItem.PrintAlignment.left, Nothing, "club"))
         End If
         ' Level classes have no handicap or date columns. GetHeaderRow applies the same test.
@@ -367,31 +367,31 @@ Public Class Documents
     Private Shared Function GetHeaderRow(ByVal Switches As Integer, _
                                          ByVal rowClass As BL.HRRDB.tblClassesRow) As OutputRow
         Dim NewRow As New OutputRow
-        If (Switches And BL.RENDALORBase.SeriesSwitches.SailNo) = BL.RENDALORBase.SeriesSwitches.SailNo Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowSailNumber) = BL.RENDALORBase.SeriesSwitches.ShowSailNumber Then
             NewRow.Add(New OutputItem("Sail No", True, OutputItem.PrintAlignment.left, Nothing, "sailno"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.BowNumber) = BL.RENDALORBase.SeriesSwitches.BowNumber Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowBowNumber) = BL.RENDALORBase.SeriesSwitches.ShowBowNumber Then
             NewRow.Add(New OutputItem("Bow", True, OutputItem.PrintAlignment.left, Nothing, "bowno"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.SelectionFlags) = BL.RENDALORBase.SeriesSwitches.SelectionFlags Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowSelFlags) = BL.RENDALORBase.SeriesSwitches.ShowSelFlags Then
             NewRow.Add(New OutputItem("Flags", True, OutputItem.PrintAlignment.left, Nothing, "selflags"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.BoatName) = BL.RENDALORBase.SeriesSwitches.BoatName Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowBoatName) = BL.RENDALORBase.SeriesSwitches.ShowBoatName Then
             NewRow.Add(New OutputItem("Name", True, OutputItem.PrintAlignment.left, Nothing, "boatname"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Type) = BL.RENDALORBase.SeriesSwitches.Type Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowBoatType) = BL.RENDALORBase.SeriesSwitches.ShowBoatType Then
             NewRow.Add(New OutputItem("Type", True, OutputItem.PrintAlignment.left, Nothing, "boattype"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Helm) = BL.RENDALORBase.SeriesSwitches.Helm Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowHelmName) = BL.RENDALORBase.SeriesSwitches.ShowHelmName Then
             NewRow.Add(New OutputItem("Helm", True, OutputItem.PrintAlignment.left, Nothing, "helm"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Crew) = BL.RENDALORBase.SeriesSwitches.Crew Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowCrewName) = BL.RENDALORBase.SeriesSwitches.ShowCrewName Then
             NewRow.Add(New OutputItem("Crew", True, OutputItem.PrintAlignment.left, Nothing, "crew"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Owner) = BL.RENDALORBase.SeriesSwitches.Owner Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowOwnerName) = BL.RENDALORBase.SeriesSwitches.ShowOwnerName Then
             NewRow.Add(New OutputItem("Owner", True, OutputItem.PrintAlignment.left, Nothing, "owner"))
         End If
-        If (Switches And BL.RENDALORBase.SeriesSwitches.Club) = BL.RENDALORBase.SeriesSwitches.Club Then
+        If (Switches And BL.RENDALORBase.SeriesSwitches.ShowClubName) = BL.RENDALORBase.SeriesSwitches.ShowClubName Then
             NewRow.Add(New OutputItem("Club", True, OutputItem.PrintAlignment.left, Nothing, "club"))
         End If
         If Not rowClass.IsLevel Then
@@ -408,7 +408,7 @@ Public Class Documents
     ''' sail number only.
     ''' </summary>
     Private Shared Function GetShowSwitches(ByVal theseClasses As List(Of BL.HRRDB.tblClassesRow)) As Integer
-        Dim Answer As Integer = BL.RENDALORBase.SeriesSwitches.SailNo
+        Dim Answer As Integer = BL.RENDALORBase.SeriesSwitches.ShowSailNumber
         For Each thisClass As BL.HRRDB.tblClassesRow In theseClasses
             For Each thisSeries As BL.HRRDB.tblSeriesRow In thisClass.GettblSeriesRows
                 Answer = Answer Or thisSeries.SeriesSwitches
@@ -462,7 +462,7 @@ Public Class Documents
 
             Else
                 ' do multiple classes
-                Dim TheseSwitches As BL.RENDALORBase.SeriesSwitches = BL.RENDALORBase.SeriesSwitches.SelectionFlags Or BL.RENDALORBase.SeriesSwitches.BoatName Or BL.RENDALORBase.SeriesSwitches.Type Or CType(64, BL.RENDALORBase.SeriesSwitches)
+                Dim TheseSwitches As BL.RENDALORBase.SeriesSwitches = BL.RENDALORBase.SeriesSwitches.ShowSelFlags Or BL.RENDALORBase.SeriesSwitches.ShowBoatName Or BL.RENDALORBase.SeriesSwitches.ShowBoatType Or CType(64, BL.RENDALORBase.SeriesSwitches)
                 ' The DataTable is disposed when the block ends. Each cell is copied out with
                 ' ToString, so the document keeps no reference to the table.
                 Using thisDT As DataTable = MyHRRDB.tblClasses.GetCrossTab(TheseSwitches, SelectedClasses)
@@ -1091,7 +1091,7 @@ Public Class Documents
             End If
         End If
 
-        If oResultsOfSeries.Series.tblClassesRow.HcapType_Typed = BL.RENDALORBase.HcapTypes.Yard_NHC Then
+        If oResultsOfSeries.Series.tblClassesRow.HcapType_Typed = BL.RENDALORBase.HcapTypes.NHC Then
             ' Shown only for Yard_NHC classes. The ratio is formatted to four decimals, so
             ' 0.98765 prints as "0.9877".
             theseOutputLines.AddBottomRight(String.Format("The handicap realignment ratio at the end of the series is {0:0.0000}", oResultsOfSeries.realignmentRatio))
@@ -1932,7 +1932,7 @@ Public Class Documents
 
         End With
         ' If this is a level rating race, add a line with the race length.
-        If rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.RYALvl Then
+        If rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.Level Then
             ' Race length is added only for RYALvl classes, with one decimal place in nautical
             ' miles.
             theseOutputLines.AddBottomLeft(String.Format("Race length {0:0.0} nm.", rowRace.Miles))
@@ -2079,9 +2079,9 @@ Public Class Documents
             If theRace.StartTimeDate < firstDate Then firstDate = theRace.StartTimeDate
             If theRace.StartTimeDate > lastDate Then lastDate = theRace.StartTimeDate
             For Each theResult As BL.HRRDB.tblResultsRow In theRace.GettblResultsRows
-                ' Excluded results are dropped completely. They are not counted as finishers
+                ' DNC (did not compete) results are dropped completely. They are not counted as finishers
                 ' or non-finishers and are not listed.
-                If theResult.Status_Typed <> BL.RENDALORBase.ResultStatus.Excluded Then
+                If theResult.Status_Typed <> BL.RENDALORBase.ResultStatus.DNC Then
                     theseResults.Add(theResult)
                     If theResult.IsFinisher Then
                         ' The level/handicap split is counted only for finishers. The footer

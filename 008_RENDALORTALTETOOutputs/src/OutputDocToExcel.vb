@@ -209,7 +209,7 @@ Public Class OutputDocToExcel
 
                 For i As Integer = 0 To Me.NumberOfColumns - 1
 
-                    Using iItem As OutputItem = dataline.Item(i)
+                    Dim iItem As OutputItem = dataline.Item(i)
 
                         Format.Borders.Left.Style = If(i = 0, TFlxBorderStyle.Double, TFlxBorderStyle.None)
                         Format.Borders.Right.Style = If(i = Me.NumberOfColumns - 1, TFlxBorderStyle.Double, TFlxBorderStyle.None)
@@ -256,7 +256,6 @@ Public Class OutputDocToExcel
                             Me.xls.SetCellFormat(Me.iRow, i + 1, Me.xls.AddFormat(Format))
                         End If
 
-                    End Using
 
                 Next
 
@@ -330,7 +329,7 @@ Public Class OutputDocToExcel
                         Case OutputItem.PrintAlignment.right
                             Format.HAlignment = THFlxAlignment.right
                     End Select
-                    Me.xls.SetCellValue(Me.iRow, j + 1, oItem)
+                    Me.xls.SetCellValue(Me.iRow, j + 1, oItem.ToString)
                     Me.xls.SetCellFormat(Me.iRow, j + 1, Me.xls.AddFormat(Format))
 
                 Next
@@ -357,7 +356,7 @@ Public Class OutputDocToExcel
 
             For j As Integer = 0 To Me.NumberOfColumns - 1
 
-                Using iItem As OutputItem = Me.oDocument.DataHeaderLines.Item(i).Item(j)
+                Dim iItem As OutputItem = Me.oDocument.DataHeaderLines.Item(i).Item(j)
 
                     Format.Borders.Left.Style = If(j = 0, TFlxBorderStyle.Double, TFlxBorderStyle.None)
                     Format.Borders.Right.Style = If(j = Me.NumberOfColumns - 1, TFlxBorderStyle.Double, TFlxBorderStyle.None)
@@ -373,7 +372,6 @@ Public Class OutputDocToExcel
 
                     Me.xls.SetCellValue(Me.iRow, j + 1, iItem.ToString)
 
-                End Using
 
                 Me.xls.SetCellFormat(Me.iRow, j + 1, Me.xls.AddFormat(Format))
 

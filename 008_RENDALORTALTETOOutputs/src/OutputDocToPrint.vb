@@ -56,11 +56,11 @@ Public Class OutputDocToPrint
         SetFonts()
         NumberOfColumns = 0
         oPrintDocument.DocumentName = thisContents.Title
-        ' Data must exist in the first group, and then at least one header row is required.
+        ' Data must exist in some group, and then at least one header row is required.
         ' The column count is taken from the first header row, so every row must hold at least
         ' that many items.
         If thisOutputDocument.DataGroups.Count > 0 Then
-            If thisOutputDocument.DataGroups(0).Count > 0 Then
+            If thisOutputDocument.DataGroups.Exists(Function(g) g.Count > 0) Then
                 If thisOutputDocument.DataHeaderLines.Count <= 0 Then
                     Throw New RendalorException("No headings for the table")
                 End If
@@ -173,7 +173,7 @@ Public Class OutputDocToPrint
                         If PageThisLap = 0 Then
                             If thisOutputDocument.BottomLeftandRightPrinted = False Then
                                 If MorePage Then
-                                    If (yPos + GetBottomLeftandRightHeight(e) < (e.MarginBounds.Height - GetPageFooterDimensions(e).Height)) _
+                                    If (yPos + GetBottomLeftandRightHeight(e) < (e.MarginBounds.Bottom - GetPageFooterDimensions(e).Height)) _
                                     OrElse (yPos < (e.MarginBounds.Bottom * 0.2)) Then
                                         'if there is room for the bottom left & right lines OR yPos is less than 20% down the page
                                         PrintBottomLeftAndRight(e, yPos)
@@ -425,7 +425,7 @@ Public Class OutputDocToPrint
                 currentYPos, _
                 CellSizes(iRec, iCol + FromColumn).Width, _
                 CellSizes(iRec, iCol + FromColumn).Height)
-                Using thisItem As RENDALOR.TALTETO.Outputs.OutputItem = g.Item(iRec).Item(iCol + FromColumn)
+                Dim thisItem As RENDALOR.TALTETO.Outputs.OutputItem = g.Item(iRec).Item(iCol + FromColumn)
                     Dim CurrBorders As Enum_CellBorders = theseBorders
                     'don't print outside borders if it's not column 0 or col max
                     If iCol <> 0 Then CurrBorders = CurrBorders And (Enum_CellBorders.Top Or Enum_CellBorders.Bottom Or Enum_CellBorders.Right)
@@ -436,7 +436,6 @@ Public Class OutputDocToPrint
                     Else
                         PrintCell(thisItem.ToString, thisItem.Picture, thisFont, thisCell, thisItem.MyAlignment, e.Graphics, thisBGColour, CurrBorders)
                     End If
-                End Using
                 currentXPos += thisCell.Width
                 If thisCell.Height > largestYIncrement Then largestYIncrement = thisCell.Height
                 If currentXPos > rightHand Then rightHand = currentXPos

@@ -674,14 +674,23 @@ Public Class OutputDocument
             Dim MyBuilder As String = String.Empty
             For n As Integer = 0 To BottomLeft.Count - 1
                 If (n = BottomLeft.Count - 1) Then
-                    MyBuilder = MyBuilder + System.Web.HttpUtility.HtmlEncode(BottomLeft.Item(n))
+                    MyBuilder = MyBuilder + EncodeKeepingLinks(BottomLeft.Item(n))
                 Else
-                    MyBuilder = MyBuilder + String.Format("{0}<br/>{1}", System.Web.HttpUtility.HtmlEncode(BottomLeft.Item(n)), ControlChars.NewLine)
+                    MyBuilder = MyBuilder + String.Format("{0}<br/>{1}", EncodeKeepingLinks(BottomLeft.Item(n)), ControlChars.NewLine)
                 End If
             Next
             Return MyBuilder
         End Get
     End Property
+
+    ''' <summary>
+    ''' Encodes a line, but the anchors Documents puts in the notes for the web site, such as
+    ''' "Back to &lt;a href=""S1.htm""&gt;series results&lt;/a&gt;.", stay links.
+    ''' </summary>
+    Private Shared Function EncodeKeepingLinks(ByVal s As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(System.Web.HttpUtility.HtmlEncode(s), _
+            "&lt;a href=&quot;([^&]*)&quot;&gt;(.*?)&lt;/a&gt;", "<a href=""$1"">$2</a>")
+    End Function
 #End Region
 
 #End Region
