@@ -164,9 +164,9 @@ Public Class ISAF
                 Dim rowClass As tblClassesRow
                 rowClass = oHRRDB.tblClasses.NewtblClassesRow
                 rowClass.Name = Trim(EventName.Split("-"c)(0))
-                ' Imported classes use personal handicaps, and every boat gets a 1.0 handicap in
-                ' LoadHandicapTable.
-                rowClass.HcapType_Typed = RENDALORBase.HcapTypes.Personal
+                ' Imported classes use a plain time-correction factor, and every boat gets a 1.0
+                ' handicap in LoadHandicapTable, so the finish order stays the rank order.
+                rowClass.HcapType_Typed = RENDALORBase.HcapTypes.TCF
                 oHRRDB.tblClasses.AddtblClassesRow(rowClass)
                 'create and add a new series.
                 rtnSeries = rowClass.GetNewSeries
@@ -199,7 +199,7 @@ Public Class ISAF
                 rowRace = oHRRDB.tblRaces.NewtblRacesRow
                 rowRace.SeriesKey = rowSeries.SeriesKey
                 rowRace.ISAF_RaceID = node.Attributes("RaceID").Value
-                rowRace.Status_Typed = RENDALORBase.RaceStatus.Closed
+                rowRace.Status_Typed = RENDALORBase.RaceStatus.Validated
                 rowRace.StartTimeDate = GetTimeDateFromISAFformat(node.Attributes("RaceStartDate").Value, node.Attributes("RaceStartTime").Value)
                 oHRRDB.tblRaces.Rows.Add(rowRace)
                 rtnList.Add(rowRace)
@@ -263,58 +263,58 @@ Public Class ISAF
                 'get the status
                 Try
                     If nodeResult.Attributes("ScoreCode") Is Nothing Then
-                        rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.Finished
+                        rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.OK
                     Else
                         Dim TheCode = nodeResult.Attributes("ScoreCode").Value
                         If String.IsNullOrEmpty(TheCode) Then
-                            rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.Finished
+                            rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.OK
                         Else
                             Select Case UCase(TheCode)
                                 Case "ZFP"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.FinishedWithPenalty
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.ZFP
                                 Case "SCP"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.SummaryScore
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.SCP
                                 Case "XPA"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.ExcludedForPerformance
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.XPA
                                 Case "PTP"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.AveragePointsPreviously
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTP
                                 Case "PTA"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.AveragePointsForAllButThis
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.PTA
                                 Case "DPI"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.DiscretionaryPointsAssigned
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.DPI
                                 Case "DNS" ' dns
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.DidNotStartStatus.DNS
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.DNS
                                 Case "OCS"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.DidNotStartStatus.OCS
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.OCS
                                 Case "BFD"    ' BFD start
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.DidNotStartStatus.BFD
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.BFD
                                 Case "UFD"  ' UFD start
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.DidNotStartStatus.UFD
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.UFD
                                 Case "DNF" 'dnf
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.DidNotFinishStatus.DNF
-                                Case "RAF"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.DidNotFinishStatus.RAF
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.DNF
+                                Case "RET", "RAF"
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.RET
                                 Case "DSQ"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.DidNotFinishStatus.DSQ
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.DSQ
                                 Case "DNE"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.NotScoredStatus.DNE
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.DNE
                                 Case "FNE"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.NotScoredStatus.FNE
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.FNE
                                 Case "DGM"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.NotScoredStatus.DGM
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.DGM
                                 Case "RDA"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.NotScoredStatus.RDA
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.RDA
                                 Case "RDG"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.NotScoredStatus.RDG
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.RDG
                                 Case "DNC"
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.NotScoredStatus.DNC
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.DNC
                                 Case Else
-                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.Finished
+                                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.OK
                             End Select
                         End If
                     End If
                 Catch ex As Exception
-                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.FinishedStatus.Finished
+                    rowResult.Status64 = RENDALOR.TALTETO.BL.RENDALORBase.ResultStatus.OK
                 End Try
                 oHRRDB.tblResults.Rows.Add(rowResult)
                 rtnList.Add(rowResult)

@@ -23,10 +23,9 @@ Public Class Misc
                 If xls.GetCellValue(headerRowNumber, colNum) IsNot Nothing Then
                     fieldName = LCase(Trim(xls.GetStringFromCell(headerRowNumber, colNum).ToString))
                     ' Each key keeps the first column that matches it. The tests are not
-                    ' exclusive, so one header can fill several keys. For example, "handicapnotes"
-                    ' in column 3 before "handicap" in column 5 maps both Handicap and
-                    ' HandicapNotes to column 3. "Handicap Notes", with its space, only ever
-                    ' matches Handicap. "Boat type" maps to Name, not Type.
+                    ' exclusive, so one header can fill several keys, except that a handicap
+                    ' notes header ("HandicapNotes", "Handicap Notes") never fills Handicap.
+                    ' "Boat type" maps to Name, not Type.
                     If Not rtnOrderedDictionary.Contains("Name") Then
                         If fieldName.StartsWith("boat") Or fieldName.StartsWith("name") Then
                             rtnOrderedDictionary.Add("Name", colNum)
@@ -128,12 +127,12 @@ Public Class Misc
                         End If
                     End If
                     If Not rtnOrderedDictionary.Contains("Handicap") Then
-                        If fieldName.StartsWith("handicap") Or fieldName.StartsWith("hcap") Then
+                        If (fieldName.StartsWith("handicap") Or fieldName.StartsWith("hcap")) AndAlso Not fieldName.Contains("note") Then
                             rtnOrderedDictionary.Add("Handicap", colNum)
                         End If
                     End If
                     If Not rtnOrderedDictionary.Contains("HandicapNotes") Then
-                        If fieldName.StartsWith("handicapnotes") Or fieldName.StartsWith("hcapnotes") Then
+                        If fieldName.Replace(" ", "").StartsWith("handicapnote") Or fieldName.Replace(" ", "").StartsWith("hcapnote") Then
                             rtnOrderedDictionary.Add("HandicapNotes", colNum)
                         End If
                     End If
