@@ -166,4 +166,54 @@ Public Class Misc
         Return rtnOrderedDictionary
     End Function
 
+    ''' <summary>
+    ''' Opens an .xls or .xlsx workbook. A .csv file is read into a new one-sheet workbook, each
+    ''' field set as Excel sets typed text, so "14:32:10" becomes a time and "1.05" a number.
+    ''' </summary>
+    Friend Shared Function OpenWorkbook(ByVal fileName As String) As XlsFile
+        If String.Compare(IO.Path.GetExtension(fileName), ".csv", True) = 0 Then
+            Dim xls As New XlsFile(False)
+            xls.NewFile(1)
+            Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(fileName)
+                parser.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
+                parser.SetDelimiters(",")
+                parser.HasFieldsEnclosedInQuotes = True
+                While Not parser.EndOfData
+                    Dim rowNum As Integer = CInt(parser.LineNumber)
+                    Dim fields() As String = parser.ReadFields()
+                    For colNum As Integer = 1 To fields.Length
+                        xls.SetCellFromString(rowNum, colNum, fields(colNum - 1))
+                    Next
+                End While
+            End Using
+            Return xls
+        End If
+        Return New XlsFile(fileName, False)
+    End Function
+
+    ''' <summary>
+    ''' The heading row of the sheet: the first of rows 1 to 10 with a heading for one of the given
+    ''' fields, so a title or two may stand above the table. 0 when there is none.
+    ''' </summary>
+    Friend Shared Function FindHeaderRow(ByVal xls As XlsFile, ByVal SheetNumber As Integer, ByVal ParamArray FieldNames() As String) As Integer
+        For rowNum As Integer = 1 To 10
+            Dim dctCols As OrderedDictionary = GetColDictionary(xls, SheetNumber, rowNum)
+            For Each sField As String In FieldNames
+                If dctCols.Contains(sField) Then Return rowNum
+            Next
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' The trimmed text of the row's cell under the field's heading; empty when the cell is empty
+    ''' or the sheet has no such column.
+    ''' </summary>
+    Friend Shared Function GetCellText(ByVal xls As XlsFile, ByVal rowNum As Integer, ByVal dctCols As OrderedDictionary, ByVal FieldName As String) As String
+        If dctCols.Contains(FieldName) Then
+            Return Trim(xls.GetStringFromCell(rowNum, CInt(dctCols(FieldName))).ToString)
+        End If
+        Return String.Empty
+    End Function
+
 End Class

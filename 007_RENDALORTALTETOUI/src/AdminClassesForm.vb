@@ -90,7 +90,7 @@ Public Class AdminClassesForm
             ' This replaces any earlier selection. Each class ends up ticked only if it has no
             ' boats.
             For Each oClass As BL.HRRDB.tblClassesRow In MyState.MyHRRDB.tblClasses.Rows
-                If oClass.GetBoatsInClass(BL.HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.BySailNumber).Count <= 0 Then
+                If oClass.GetBoatsInClass(BL.HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.SailNo).Count <= 0 Then
                     oClass.Selected = True
                     iRows += 1
                 Else
@@ -238,18 +238,18 @@ Public Class AdminClassesForm
                 Me.bsClasses.Sort = "Name"
                 ' The chosen order is kept in State so the next opening of the register restores
                 ' it in ClassesForm_Load.
-                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.ByName
+                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.Name
             ElseIf msiSortByFlag.Checked Then
                 Me.bsClasses.Sort = "Flag"
-                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.ByFlag
+                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.Flag
             ElseIf msiSortByHcapType.Checked Then
                 ' This sorts by the key value, not by the handicap description shown in the
                 ' column.
                 Me.bsClasses.Sort = "HcapTypeKey"
-                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.ByHcapType
+                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.HcapType
             Else
                 Me.bsClasses.Sort = "Name"
-                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.ByName
+                State.ClassSortOrder = BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.Name
             End If
         Catch ex As Exception
             Misc.ErrorMessage("AdminClassesForm - msiSort_Click", ex)
@@ -414,11 +414,11 @@ Public Class AdminClassesForm
             ' sort just as a user click would. An order not listed leaves the designer's sort by
             ' name with nothing checked.
             Select Case State.ClassSortOrder
-                Case BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.ByName
+                Case BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.Name
                     Me.msiSortByName.PerformClick()
-                Case BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.ByFlag
+                Case BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.Flag
                     Me.msiSortByFlag.PerformClick()
-                Case BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.ByHcapType
+                Case BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.HcapType
                     Me.msiSortByHcapType.PerformClick()
             End Select
             ' Points the main window's help at this register's topic.

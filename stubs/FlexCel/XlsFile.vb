@@ -207,6 +207,17 @@ Namespace FlexCel.XlsAdapter
             Return New TRichString(v.ToString)
         End Function
 
+        ''' <summary>The last row of the active sheet that holds cells (0 for an empty sheet).</summary>
+        Public ReadOnly Property RowCount As Integer
+            Get
+                Dim last As Integer = 0
+                For Each r As Integer In Sheet.Rows.Keys
+                    last = r
+                Next
+                Return last
+            End Get
+        End Property
+
         ''' <summary>Attaches a note to a cell; empty text removes it.</summary>
         Public Sub SetComment(ByVal row As Integer, ByVal col As Integer, ByVal text As String)
             Dim key As Long = XlsSheet.CellKey(row, col)
