@@ -185,7 +185,7 @@ Public Class ISAF
     End Function
 
     ''' <summary>
-    ''' Creates one closed race per Race element in document order. Missing start date or time
+    ''' Creates one validated race per Race element in document order. Missing start date or time
     ''' attributes stop the import.
     ''' </summary>
     Private Function LoadRaceTable(ByVal docEvent As XmlDocument, ByVal rowSeries As tblSeriesRow) As List(Of tblRacesRow)

@@ -102,14 +102,14 @@ Partial Public Class AdminBoatsForm
             ' the menu check marks stay in step. Both sail-number orders map to the same item, and
             ' any other value falls back to sail number.
             Select Case State.BoatSortOrder
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.BySailNumber_NoFinal, MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.BySailNumber_Final : msiSortBySailNumber.PerformClick()
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.ByBowNumber : msiSortByBowNumber.PerformClick()
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.ByBoatName : msiSortByBoatName.PerformClick()
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.ByOwner : msiSortByOwner.PerformClick()
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.ByHelm : msiSortByHelm.PerformClick()
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.ByClub : msiSortByClub.PerformClick()
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.ByType : msiSortByType.PerformClick()
-                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.ByEmail : msiSortByEmail.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.SailNo : msiSortBySailNumber.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.BowNo : msiSortByBowNumber.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.Name : msiSortByBoatName.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.Owner : msiSortByOwner.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.Helm : msiSortByHelm.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.Club : msiSortByClub.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.Type : msiSortByType.PerformClick()
+                Case MyState.MyHRRDB.tblBoats.Enum_SortBoatsBy.Email : msiSortByEmail.PerformClick()
                 Case Else : msiSortBySailNumber.PerformClick()
             End Select
             MDIform.HelpProvider1.SetHelpKeyword(MDIform, HelpKeyword)
@@ -514,7 +514,7 @@ Partial Public Class AdminBoatsForm
             ' One handler serves all four menu items, and the sender decides whether to print,
             ' make a web page or export to Excel.
             If (sender Is mssiPrintCrossTab OrElse sender Is msiCrossTab) Then
-                PrintPage(CrosstabDoc, MyState, True, Enum_DocType.CrosstabOnly, Me)
+                PrintPage(CrosstabDoc, MyState, True, Enum_DocType.BoatsInClasses, Me)
             ElseIf sender Is mssiWebCrossTab Then
                 WebPage(CrosstabDoc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
             ElseIf sender Is mssiExcelCrossTab Then

@@ -1,6 +1,5 @@
 Imports RENDALOR.TALTETO.BL
 Imports RENDALOR.TALTETO.BL.RENDALORBase
-Imports RENDALOR.TALTETO.BL.helperfunctions
 Imports RENDALOR.TALTETO.Outputs
 Imports RENDALOR.TALTETO.BL.HRRDB
 
@@ -121,13 +120,13 @@ Partial Public Class AdminBoatsForm
         Try
             Me.Validate()
             ' Each Or adds one more kind of data to the export.
-            Dim switches As SeriesSwitches = SeriesSwitches.Boats
-            switches = switches Or SeriesSwitches.BoatClassLink Or SeriesSwitches.Events Or SeriesSwitches.Race Or SeriesSwitches.Series
-            switches = switches Or SeriesSwitches.OtherEvents Or SeriesSwitches.Type Or SeriesSwitches.Classes
+            Dim switches As SeriesSwitches = SeriesSwitches.ShowSailNumber
+            switches = switches Or SeriesSwitches.ShowBowNumber Or SeriesSwitches.ShowSelFlags Or SeriesSwitches.ShowBoatName Or SeriesSwitches.ShowBoatType
+            switches = switches Or SeriesSwitches.ShowConfig Or SeriesSwitches.ShowOwnerName Or SeriesSwitches.ShowHelmName
 
-            switches = switches Or SeriesSwitches.Ro Or SeriesSwitches.Row Or SeriesSwitches.Membership
+            switches = switches Or SeriesSwitches.ShowCrewName Or SeriesSwitches.ShowClubName Or SeriesSwitches.ShowEmail Or SeriesSwitches.ShowBoatNotes
             ' Sorted by sail number whatever sort is chosen on screen.
-            ExcelPage(Documents.AllBoats(State.ClubName, MyState.MyHRRDB.tblBoats.GetBoats(tblBoatsDataTable.Enum_SortBoatsBy.SailNumber), Nothing, Nothing, switches), Me, "Boats")
+            ExcelPage(Documents.AllBoats(State.ClubName, MyState.MyHRRDB.tblBoats.GetBoats(tblBoatsDataTable.Enum_SortBoatsBy.SailNo), Nothing, Nothing, switches), Me, "Boats")
         Catch ex As Exception
             ErrorMessage("msiExportBoats_Click", ex)
         End Try
@@ -189,17 +188,17 @@ Partial Public Class AdminBoatsForm
                     '  build list of boats
                     Dim sortBoatsBy As tblBoatsDataTable.Enum_SortBoatsBy
                     If msiSortBySailNumber.Checked Then
-                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.SailNumber
+                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.SailNo
                     ElseIf msiSortByBoatName.Checked Then
-                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.BoatName
+                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.Name
                     ElseIf msiSortByBowNumber.Checked Then
-                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.BowNumber
+                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.BowNo
                     ElseIf msiSortByHelm.Checked Then
                         sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.Helm
                     ElseIf msiSortByEmail.Checked Then
                         sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.Email
                     Else
-                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.SailNumber
+                        sortBoatsBy = tblBoatsDataTable.Enum_SortBoatsBy.SailNo
                     End If
                     ' Matches are collected in the order chosen on the Sort menu, falling back
                     ' to sail number, so Find Again steps through them in that order.
@@ -256,7 +255,7 @@ Partial Public Class AdminBoatsForm
             Dim csd As New SelectClassDialogue(ci, False, False, "Select the class whose handicap history you want")
             ' Output is produced only when exactly one class was chosen.
             If csd.ShowDialog = Windows.Forms.DialogResult.OK AndAlso csd.ClassesSelected.Count = 1 Then
-                Dim doc As OutputDocument = Documents.GetHcapHistoryDoc(csd.ClassesSelected(0), 0, State.ClubName, Me.State.TopLeftPrintImage, Me.State.TopRightPrintImage)
+                Dim doc As OutputDocument = Documents.GetHcapHistoryDoc(csd.ClassesSelected(0), 0, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage)
                 If sender Is msiHcapHistory OrElse sender Is mssiPrintHcapHistory Then
                     PrintPage(doc, Me.MyState, True, Enum_DocType.HcapHistory, Me)
                 ElseIf sender Is mssiWebHandicapHistory Then
@@ -284,15 +283,15 @@ Partial Public Class AdminBoatsForm
                             ' carries class information. Otherwise Date.MaxValue is passed in
                             ' its place.
                             If ibm.HasClassInformation Then
-                                Using gddt As New GetDateTimeDialogue(Now.Date, "Date any new handicaps should start", UserControls.RendalorDateTimePicker.Part.Date)
+                                Using gddt As New GetDateTimeDialogue(Now.Date, "Date any new handicaps should start", UserControls.RendalorDateTimePicker.Part.Calendar)
                                     If gddt.ShowDialog() = Windows.Forms.DialogResult.OK Then
                                         ' Cancelling the date dialogue imports nothing, but
                                         ' the form is still set up again below.
-                                        MyState.MyHRRDB.tblBoats.ImportBoats(bdl, ImportBoats.Boats, gddt.DateTime, Nothing)
+                                        MyState.MyHRRDB.tblBoats.ImportBoats(bdl, ImportBoats.ImportEverythingAndUpdateExistingBoats, gddt.DateTime, Nothing)
                                     End If
                                 End Using
                             Else
-                                MyState.MyHRRDB.tblBoats.ImportBoats(bdl, ImportBoats.Boats, Date.MaxValue, Nothing)
+                                MyState.MyHRRDB.tblBoats.ImportBoats(bdl, ImportBoats.ImportEverythingAndUpdateExistingBoats, Date.MaxValue, Nothing)
                             End If
                         End If
                     End If
@@ -405,15 +404,15 @@ Partial Public Class AdminBoatsForm
                 ' The category is decided by which item was clicked. The top-level item and
                 ' the "All" items fall through to Both.
                 If sender Is msssiPrintOnlyCruisers OrElse sender Is msssiWebOnlyCruisers OrElse sender Is msssiExcelOnlyCruisers Then
-                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Cruiser, State.TopLeftPrintImage, Me.State.TopRightPrintImage)
+                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Cruiser, State.TopLeftPrintImage, State.TopRightPrintImage)
                 ElseIf sender Is msssiPrintOnlyDinghies OrElse sender Is msssiWebOnlyDinghies OrElse sender Is msssiExcelOnlyDinghies Then
-                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Dinghy, State.TopLeftPrintImage, Me.State.TopRightPrintImage)
+                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Dinghy, State.TopLeftPrintImage, State.TopRightPrintImage)
                 ElseIf sender Is msssiPrintOnlyKeelboats OrElse sender Is msssiWebOnlyKeelboats OrElse sender Is msssiExcelOnlyKeelboats Then
-                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.KeelBoat, State.TopLeftPrintImage, Me.State.TopRightPrintImage)
+                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.KeelBoat, State.TopLeftPrintImage, State.TopRightPrintImage)
                 ElseIf sender Is msssiPrintOnlyMultihulls OrElse sender Is msssiWebOnlymultihulls OrElse sender Is msssiExcelOnlyMultihulls Then
-                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Multihull, State.TopLeftPrintImage, Me.State.TopRightPrintImage)
+                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Multihull, State.TopLeftPrintImage, State.TopRightPrintImage)
                 Else
-                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Both, State.TopLeftPrintImage, Me.State.TopRightPrintImage)
+                    doc = Documents.GetStandardHcapsDoc(State.ClubName, MyState.StandardBoatTypeDict, BoatTypeCategory.Unknown, State.TopLeftPrintImage, State.TopRightPrintImage)
                 End If
                 ' The top-level item prints, the same as the print items.
                 If sender Is msiStandardHcaps OrElse sender Is mssiPrintStandardHcaps OrElse sender Is msssiPrintOnlyCruisers OrElse sender Is msssiPrintOnlyDinghies OrElse sender Is msssiPrintOnlyKeelboats OrElse sender Is msssiPrintOnlyMultihulls OrElse sender Is msssiPrintAll Then

@@ -3,12 +3,9 @@ Imports RENDALOR.TALTETO.BL.HRRDB
 Imports RENDALOR.TALTETO.BL.RENDALORBase
 
 Imports System.IO
-Imports FlexCel.Core
-Imports FlexCel.Render
 Imports RENDALOR.TALTETO.Outputs
 
 Imports System.ComponentModel
-Imports System.Data.SqlClient
 Imports RENDALOR.TALTETO.UI.Misc
 
 Partial Public Class AdminBoatsForm
@@ -119,10 +116,10 @@ Partial Public Class AdminBoatsForm
         ' Settings are kept only when the dialogue is confirmed.
         rememberSeriesSwitches = dlg.Switches
         ' The list is always ordered by sail number, whatever sort the screen uses.
-        Dim doc As OutputDocument = Documents.AllBoats(State.ClubName, MyState.MyHRRDB.tblBoats.GetBoats(tblBoatsDataTable.Enum_SortBoatsBy.BySailNumber), State.TopLeftPrintImage, State.TopRightPrintImage, dlg.Switches)
+        Dim doc As OutputDocument = Documents.AllBoats(State.ClubName, MyState.MyHRRDB.tblBoats.GetBoats(tblBoatsDataTable.Enum_SortBoatsBy.SailNo), State.TopLeftPrintImage, State.TopRightPrintImage, dlg.Switches)
         ' The plain menu item prints, the same as the print sub-item.
         If (sender Is msiAllBoats) OrElse (sender Is mssiPrintAllBoats) Then
-          Misc.PrintPage(doc, MyState, True, Enum_DocType.Portrait, Me)
+          Misc.PrintPage(doc, MyState, True, Enum_DocType.AllBoats, Me)
         ElseIf (sender Is mssiWebAllBoats) Then
           Misc.WebPage(doc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
         ElseIf (sender Is mssiExcelAllBoats) Then
@@ -199,22 +196,22 @@ Partial Public Class AdminBoatsForm
         ' Handicaps in level classes are never compared with standard values.
         If (Me.thisStandardBoatType IsNot Nothing) AndAlso hcapRow.tblClassesRow.IsLevel = False Then
           Select Case Me.thisStandardBoatType.IsAgreedHcap(hcapRow)
-            Case BoatType.StandardHcapAgreement.NoStandardHcapWithThisType
+            Case BoatType.StandardHcapAgreement.NoStandardExists
               info.HcapBGColour = Color.White
               ' Tooltip text is added only for RYA and PY classes, though the colour is set for
               ' every handicap type.
-              If (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.RYA) OrElse (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.PY) Then
+              If (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.RYA_PY) Then
                 tipText.Append(String.Format("No standard handicap of type {0} exists for this boat.", hcapRow.tblClassesRow.HcapTypeString))
               End If
-            Case BoatType.StandardHcapAgreement.StandardAgreement
+            Case BoatType.StandardHcapAgreement.AgreesWithStandard
               info.HcapBGColour = State.StandardHcapColour
-              If (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.RYA) OrElse (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.PY) Then
+              If (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.RYA_PY) Then
                 tipText.Append("This agrees with the standard handicap for this boat.")
               End If
-            Case BoatType.StandardHcapAgreement.StandardDisagreement
+            Case BoatType.StandardHcapAgreement.DisagreesWithStandard
               info.HcapBGColour = State.NonStandardHcapColour
-              If (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.RYA) OrElse (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.PY) Then
-                tipText.Append(String.Format("This disagrees with the standard handicap for this boat which is {0}.", Me.thisStandardBoatType.get_HandicapString(hcapRow.tblClassesRow.HcapType_Typed)))
+              If (hcapRow.tblClassesRow.HcapType_Typed = HcapTypes.RYA_PY) Then
+                tipText.Append(String.Format("This disagrees with the standard handicap for this boat which is {0}.", Me.thisStandardBoatType.HandicapString(hcapRow.tblClassesRow.HcapType_Typed)))
               End If
           End Select
         End If
@@ -300,7 +297,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "Name"
       Me.rbBoat.Checked = True
       Me.labSort.Text = "Boat Name"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.ByName
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.Name
     ElseIf (msiSortByBowNumber.Checked) Then
       tlsLeft.Text = "Lower bow number <"
       tlsRight.Text = "> Higher bow number"
@@ -308,7 +305,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "BowNumber"
       Me.rbBow.Checked = True
       Me.labSort.Text = "Bow Number"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.ByBowNumber
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.BowNo
     ElseIf (msiSortByHelm.Checked) Then
       tlsLeft.Text = "Lower helm name <"
       tlsRight.Text = "> Higher helm name"
@@ -316,7 +313,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "Helm"
       Me.rbHelm.Checked = True
       Me.labSort.Text = "Helm Name"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.ByHelm
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.Helm
     ElseIf (msiSortBySailNumber.Checked) Then
       tlsLeft.Text = "Lower sail number <"
       tlsRight.Text = "> Higher sail number"
@@ -324,7 +321,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "SailText"
       Me.rbSail.Checked = True
       Me.labSort.Text = "Sail Number"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.BySailNumber
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.SailNo
     ElseIf (msiSortByType.Checked) Then
       tlsRight.Text = "Lower boat type"
       tlsLeft.Text = "Higher boat type"
@@ -332,7 +329,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "Type"
       Me.rbType.Checked = True
       Me.labSort.Text = "Boat Type"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.ByBoatType
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.Type
     ElseIf (msiSortByClub.Checked) Then
       tlsRight.Text = "Lower club name"
       tlsLeft.Text = "Higher club name"
@@ -340,7 +337,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "Club"
       Me.rbClub.Checked = True
       Me.labSort.Text = "Club"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.ByClub
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.Club
     ElseIf (msiSortByOwner.Checked) Then
       tlsRight.Text = "Lower owner name"
       tlsLeft.Text = "Higher owner name"
@@ -348,7 +345,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "Owner"
       Me.rbOwner.Checked = True
       Me.labSort.Text = "Owner"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.ByOwner
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.Owner
     ElseIf (msiSortByEmail.Checked) Then
       tlsRight.Text = "Lower Email address"
       tlsLeft.Text = "Higher Email address"
@@ -356,7 +353,7 @@ Partial Public Class AdminBoatsForm
       lbIndex.DisplayMember = "Email"
       Me.rbEmail.Checked = True
       Me.labSort.Text = "Email"
-      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.ByEmail
+      State.BoatSortOrder = tblBoatsDataTable.Enum_SortBoatsBy.Email
     End If
     Me.SortByMenuItemInProgress = False
   End Sub
@@ -378,7 +375,7 @@ Partial Public Class AdminBoatsForm
       Else
         ' The standard type's configuration replaces the boat's, except when both are rig
         ' categories, so a rig chosen by the user survives.
-        If (thisStandardBoatType.Config.Category_Typed <> BoatTypeCategory.Rig) OrElse (Me.BoatConfigControl1.Config_Typed.Category_Typed <> BoatTypeCategory.Rig) Then
+        If (thisStandardBoatType.Config.Category_Typed <> BoatTypeCategory.Cruiser) OrElse (Me.BoatConfigControl1.Config_Typed.Category_Typed <> BoatTypeCategory.Cruiser) Then
           Me.BoatConfigControl1.Config = thisStandardBoatType.Config.Config
         End If
         rememberConfig = Me.BoatConfigControl1.Config

@@ -9,7 +9,7 @@ Partial Public Class AdminScheduleForm
     Private TandemRaceColour As Color = Color.FromArgb(255, 127, 127)
     Private TandemSeriesColour As Color = Color.FromArgb(127, 0, 0)
 
-    Friend Delegate Sub AdminRaceScheduleFormClosingEventHandler()
+    Public Delegate Sub AdminRaceScheduleFormClosingEventHandler()
 
     Public Sub New()
 
@@ -154,7 +154,7 @@ Partial Public Class AdminScheduleForm
             MyState.MyHRRDB.AcceptChanges()
             ' Series are ordered by start time before the data sources and tree are built from
             ' them.
-            MyState.MyHRRDB.tblSeries.SetOrder(BL.RENDALORBase.SeriesOrder.OrderByStartTime)
+            MyState.MyHRRDB.tblSeries.SetOrder(BL.RENDALORBase.SeriesOrder.FirstRace)
             SetDataSources()
             LoadTreeViewControl()
             If LimitedToThisSeries IsNot Nothing Then
@@ -265,13 +265,13 @@ Partial Public Class AdminScheduleForm
                                 Dim doc As Outputs.OutputDocument = Outputs.Documents.GetPursuitStartTimesDoc(races(iRace), dia.PursuitOutputType, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage)
 
                                 Select Case dia.OutputType
-                                    Case Outputs.Enum_OutputType.Preview, Outputs.Enum_OutputType.Print
-                                        Call Misc.PrintPage(doc, MyState, True, Outputs.Enum_DocType.Race_PursuitStartTimes, Me)
+                                    Case Outputs.Enum_OutputType.Printout
+                                        Call Misc.PrintPage(doc, MyState, True, Outputs.Enum_DocType.PursuitStartTimes, Me)
 
                                     Case Outputs.Enum_OutputType.WebPage
                                         Call Misc.WebPage(doc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
 
-                                    Case Outputs.Enum_OutputType.Excel
+                                    Case Outputs.Enum_OutputType.ExcelSpreadsheet
                                         Misc.ExcelPage(doc, Me, "PursuitStartTimes")
 
                                 End Select
@@ -326,7 +326,7 @@ Partial Public Class AdminScheduleForm
                     Call Misc.WebPage(doc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
 
                 ElseIf sender Is cmsiSeries_OutputRaces OrElse sender Is cmssiSeries_PrintRaces Then
-                    Call Misc.PrintPage(doc, MyState, True, Outputs.Enum_DocType.Series_Races, Me)
+                    Call Misc.PrintPage(doc, MyState, True, Outputs.Enum_DocType.AllRaces, Me)
 
                 ElseIf sender Is cmssiSeries_ExcelRaces Then
                     Misc.ExcelPage(doc, Me, "Races")

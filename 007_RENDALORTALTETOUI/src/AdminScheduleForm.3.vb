@@ -91,7 +91,7 @@ Partial Public Class AdminScheduleForm
             ' get a datetime from the user
             Using GetDateTimeDialogueForm As New GetDateTimeDialogue(Row.StartTimeDate, _
                                                                      "Start time", _
-                                                                     RendalorDateTimePicker.Part.All)
+                                                                     RendalorDateTimePicker.Part.Calendar)
               If GetDateTimeDialogueForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Row.StartTimeDate = GetDateTimeDialogueForm.DateTime
               End If
@@ -237,28 +237,28 @@ Partial Public Class AdminScheduleForm
         ElseIf String.Compare(dgvRaces.Columns(e.ColumnIndex).Name, "colRaceStatus", False) = 0 Then
           Dim Row As tblRacesRow = dgvRaces.Rows(e.RowIndex).DataBoundItem
           If Row.HasResults Then
-            ' This test depends on the numeric order of RaceStatus. Values at or below ToBeRun are
+            ' This test depends on the numeric order of RaceStatus. Values at or below NoResultsYet are
             ' only allowed for races without results, and values above it only for races with
-            ' results. A wrong choice is undone at once, to Finished or to ToBeRun.
-            If Row.Status_Typed <= RaceStatus.ToBeRun Then
+            ' results. A wrong choice is undone at once, to Provisional or to NoResultsYet.
+            If Row.Status_Typed <= RaceStatus.NoResultsYet Then
               ' has results, but you want to set its status to <to be run> or <cancelled>
               MessageBox.Show("This race has some results already.  You cannot set its status to " & _
                               System.Enum.GetName(GetType(RaceStatus), Row.Status_Typed), _
                               State.MyAssemblyInfo.ProductName, _
                               MessageBoxButtons.OK, _
                               MessageBoxIcon.Exclamation)
-              Row.Status_Typed = RaceStatus.Finished
+              Row.Status_Typed = RaceStatus.Provisional
               dgvRaces.Refresh()
             End If
           Else
-            If Row.Status_Typed > RaceStatus.ToBeRun Then
+            If Row.Status_Typed > RaceStatus.NoResultsYet Then
               ' has no results yet, but you've set its status to beyond that for a race with no results
               MessageBox.Show("This race has no results yet.  You cannot set its status to " & _
                               System.Enum.GetName(GetType(RaceStatus), Row.Status_Typed), _
                               State.MyAssemblyInfo.ProductName, _
                               MessageBoxButtons.OK, _
                               MessageBoxIcon.Exclamation)
-              Row.Status_Typed = RaceStatus.ToBeRun
+              Row.Status_Typed = RaceStatus.NoResultsYet
               dgvRaces.Refresh()
             End If
           End If
@@ -363,15 +363,17 @@ Partial Public Class AdminScheduleForm
   Private Sub dgvScoreBase_RowPrePaint(ByVal sender As Object, ByVal e As DataGridViewRowPrePaintEventArgs) Handles dgvScoreBase.RowPrePaint
     Try
       ' Rows with these three statuses are hidden rather than removed, so they stay in the data.
+      ' Their points never come from the score basis (FNE keeps fixed points, RDA is retired, RDG
+      ' is scored by redress).
       ' Handled stops the grid painting them.
       Dim rowResult As HRRDB.tblScoreBasisRow = CType(dgvScoreBase.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
-      If rowResult.Status_Typed = ResultStatus.Landed_Coaching_Disqualification Then
+      If rowResult.Status_Typed = ResultStatus.FNE Then
         dgvScoreBase.Rows(e.RowIndex).Visible = False
         e.Handled = True
-      ElseIf rowResult.Status_Typed = ResultStatus.Removed_Abandoned Then
+      ElseIf rowResult.Status_Typed = ResultStatus.RDA Then
         dgvScoreBase.Rows(e.RowIndex).Visible = False
         e.Handled = True
-      ElseIf rowResult.Status_Typed = ResultStatus.Removed_Transferred Then
+      ElseIf rowResult.Status_Typed = ResultStatus.RDG Then
         dgvScoreBase.Rows(e.RowIndex).Visible = False
         e.Handled = True
       End If

@@ -50,7 +50,7 @@ Partial Public Class AdminScheduleForm
     ''' </summary>
     Private Sub msiRENDALORChampionship_Click(sender As Object, e As EventArgs) Handles msiRENDALORChampionship.Click, cmsiRENDALORChampionshipDefault.Click
         Try
-            MyState.MyHRRDB.tblScoreBasis.ResetScoreBasis(rowSeries, tblScoreBasisDataTable.StandardScoreBases.HALchampionships)
+            MyState.MyHRRDB.tblScoreBasis.ResetScoreBasis(rowSeries, tblScoreBasisDataTable.StandardScoreBases.RENDALORChampionship)
         Catch ex As Exception
             Misc.ErrorMessage("AdminScheduleForm - msiRENDALORChampionship_Click", ex)
         End Try
@@ -66,7 +66,7 @@ Partial Public Class AdminScheduleForm
 
 
     Private Sub msiHighPointScores_Click(sender As Object, e As EventArgs) Handles msiHighPointScores.Click
-        Misc.PrintPage(Documents.HighPointScores, MyState, True, Enum_DocType.Unspecified, Me)
+        Misc.PrintPage(Documents.HighPointScores, MyState, True, Enum_DocType.Unknown, Me)
     End Sub
 
     Private Sub msiNewSeries_Click(sender As System.Object, e As EventArgs) Handles cmsiSeries_NewSeries.Click, msiNewSeries.Click
@@ -107,7 +107,7 @@ Partial Public Class AdminScheduleForm
 
     Private Sub msiRRSLongSeries_Click(sender As Object, e As EventArgs) Handles msiRRSLongSeries.Click
         Try
-            MyState.MyHRRDB.tblScoreBasis.ResetScoreBasis(rowSeries, tblScoreBasisDataTable.StandardScoreBases.RRSLongSeries)
+            MyState.MyHRRDB.tblScoreBasis.ResetScoreBasis(rowSeries, tblScoreBasisDataTable.StandardScoreBases.RRSA9)
         Catch ex As Exception
             Misc.ErrorMessage("AdminScheduleForm - msiRRSLongSeries_Click", ex)
         End Try
@@ -151,7 +151,7 @@ Partial Public Class AdminScheduleForm
                 End If
                 If sender Is msiNewRace OrElse sender Is cmsiRace_NewRace OrElse sender Is cmsiSeries_NewRace Then
                     ' We have explicitly asked for a new race - get the date and time
-                    Using timeDlg As New GetDateTimeDialogue(LastRaceDateTime, "Start time for the new race", RendalorDateTimePicker.Part.All)
+                    Using timeDlg As New GetDateTimeDialogue(LastRaceDateTime, "Start time for the new race", RendalorDateTimePicker.Part.Calendar)
                         If timeDlg.ShowDialog = Windows.Forms.DialogResult.OK Then
                             ' The 90-day warning applies only once the series has races. Without
                             ' races the reference time is just now, and any date is accepted.
@@ -277,7 +277,7 @@ Partial Public Class AdminScheduleForm
                 If sender Is mssiWebAllRaces OrElse sender Is mssiWebRacesByClass Then
                     Misc.WebPage(thisDoc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
                 ElseIf sender Is msiAllRaces OrElse sender Is msiRacesBySeries OrElse sender Is mssiPrintAllRaces OrElse sender Is mssiPrintracesByClass Then
-                    Misc.PrintPage(thisDoc, MyState, True, Enum_DocType.RaceList, Me)
+                    Misc.PrintPage(thisDoc, MyState, True, Enum_DocType.AllRaces, Me)
                 ElseIf sender Is mssiExcelAllRaces OrElse sender Is mssiExcelRacesByClass Then
                     Misc.ExcelPage(thisDoc, Me, "RaceList")
                 End If
@@ -341,8 +341,9 @@ Partial Public Class AdminScheduleForm
             labRacesLeft.Text = "No series selected"
         Else
             SetSeriesDetailsVisible(True)
-            ' The scoring base grid is hidden for shortest-time series, which score by time alone.
-            dgvScoreBase.Visible = Not rowSeries.ScoringSystem_Typed = RENDALORBase.ScoringSystem.ShortestTime
+            ' The scoring base grid is hidden for RORC high-point series, whose non-finishers score 0
+            ' whatever the basis says.
+            dgvScoreBase.Visible = Not rowSeries.ScoringSystem_Typed = RENDALORBase.ScoringSystem.RORC
 
             'Show the navigator
             bsSeries.Position = bsSeries.Find("SeriesKey", rowSeries.SeriesKey)
@@ -470,8 +471,6 @@ Partial Public Class AdminScheduleForm
             End If
         End Set
     End Property
-
-    Friend Delegate Sub AdminRaceScheduleFormClosingEventHandler()
 #End Region
 
 #Region "Change time zone"

@@ -276,7 +276,7 @@ Public Class AdminTandemForm
         Misc.WebPage(rpt, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
       ElseIf sender Is Me.msiListOfTandemSeries OrElse _
              sender Is Me.mssiPrintListOfTandemSeries Then
-        Misc.PrintPage(rpt, MyState, True, Enum_DocType.TandemSeries, Me)
+        Misc.PrintPage(rpt, MyState, True, Enum_DocType.TandemRaces, Me)
 
       ElseIf sender Is Me.mssiExcelListOfTandemSeries Then
         Misc.ExcelPage(rpt, Me, "TandemSeries")

@@ -27,13 +27,13 @@ Public Class ChooseSettingsDialogue
         ' if ShowClub and ShowCrew are set, masking with ShowClub leaves a nonzero value and the
         ' box shows True.
         cbShowBow.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowBowNumber
-        cbShowClub.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowClub
-        cbShowCrew.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowCrew
+        cbShowClub.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowClubName
+        cbShowCrew.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowCrewName
         cbShowSailNumber.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowSailNumber
-        cbShowHelm.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowHelm
-        cbShowOwner.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowOwner
-        cbShowSelFlags.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowSelectionFlags
-        cbShowType.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowType
+        cbShowHelm.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowHelmName
+        cbShowOwner.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowOwnerName
+        cbShowSelFlags.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowSelFlags
+        cbShowType.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowBoatType
         cbShowConfig.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowConfig
         cbShowEmail.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowEmail
         cbShowBoatNotes.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowBoatNotes
@@ -62,12 +62,12 @@ Public Class ChooseSettingsDialogue
             End If
 
             If cbShowType.Checked Then
-                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowType
+                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowBoatType
             End If
 
 
             If cbShowClub.Checked Then
-                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowClub
+                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowClubName
             End If
 
             If cbShowConfig.Checked Then
@@ -76,7 +76,7 @@ Public Class ChooseSettingsDialogue
 
 
             If cbShowCrew.Checked Then
-                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowCrew
+                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowCrewName
             End If
 
             If cbShowSailNumber.Checked Then
@@ -84,7 +84,7 @@ Public Class ChooseSettingsDialogue
             End If
 
             If cbShowHelm.Checked Then
-                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowHelm
+                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowHelmName
             End If
 
             If cbShowBow.Checked Then
@@ -92,11 +92,11 @@ Public Class ChooseSettingsDialogue
             End If
 
             If cbShowOwner.Checked Then
-                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowOwner
+                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowOwnerName
             End If
 
             If cbShowSelFlags.Checked Then
-                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowSelectionFlags
+                switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowSelFlags
             End If
 
             If cbShowBoatNotes.Checked Then
@@ -123,14 +123,14 @@ Public Class ChooseSettingsDialogue
 
             cbShowBoatName.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowBoatName) = BL.RENDALORBase.SeriesSwitches.ShowBoatName
             cbShowConfig.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowConfig) = BL.RENDALORBase.SeriesSwitches.ShowConfig
-            cbShowType.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowType) = BL.RENDALORBase.SeriesSwitches.ShowType
-            cbShowClub.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowClub) = BL.RENDALORBase.SeriesSwitches.ShowClub
-            cbShowCrew.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowCrew) = BL.RENDALORBase.SeriesSwitches.ShowCrew
+            cbShowType.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowBoatType) = BL.RENDALORBase.SeriesSwitches.ShowBoatType
+            cbShowClub.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowClubName) = BL.RENDALORBase.SeriesSwitches.ShowClubName
+            cbShowCrew.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowCrewName) = BL.RENDALORBase.SeriesSwitches.ShowCrewName
             cbShowSailNumber.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowSailNumber) = BL.RENDALORBase.SeriesSwitches.ShowSailNumber
-            cbShowHelm.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowHelm) = BL.RENDALORBase.SeriesSwitches.ShowHelm
+            cbShowHelm.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowHelmName) = BL.RENDALORBase.SeriesSwitches.ShowHelmName
             cbShowBow.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowBowNumber) = BL.RENDALORBase.SeriesSwitches.ShowBowNumber
-            cbShowOwner.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowOwner) = BL.RENDALORBase.SeriesSwitches.ShowOwner
-            cbShowSelFlags.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowSelectionFlags) = BL.RENDALORBase.SeriesSwitches.ShowSelectionFlags
+            cbShowOwner.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowOwnerName) = BL.RENDALORBase.SeriesSwitches.ShowOwnerName
+            cbShowSelFlags.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowSelFlags) = BL.RENDALORBase.SeriesSwitches.ShowSelFlags
             cbShowBoatNotes.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowBoatNotes) = BL.RENDALORBase.SeriesSwitches.ShowBoatNotes
             cbShowEmail.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowEmail) = BL.RENDALORBase.SeriesSwitches.ShowEmail
             cbShowPhone.Checked = (value And BL.RENDALORBase.SeriesSwitches.ShowEmail) = BL.RENDALORBase.SeriesSwitches.ShowEmail

@@ -68,7 +68,7 @@ Public Class EditHcapDialogue
                 If String.Compare(dgvHcaps.Columns(e.ColumnIndex).Name, "colDateValid", True) = 0 Then
 
                     If e.RowIndex = 0 Then
-                        MessageBox.Show("You cannot change the date of the first handicap, but you can add another one to start later.", MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        MessageBox.Show("You cannot change the date of the first handicap, but you can add another one to start later.", State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         e.Cancel = True
                     End If
                 ElseIf String.Compare(dgvHcaps.Columns(e.ColumnIndex).Name, "colHcap", True) <> 0 AndAlso _
@@ -96,7 +96,7 @@ Public Class EditHcapDialogue
                         ' Only row 0 needs the count check; any later row means there are at least
                         ' two.
                         If dgvHcaps.Rows.Count <= 1 Then
-                            MessageBox.Show("You cannot delete the only handicap for this boat in this class.  If you want to remove the boat from this class, uncheck its member box.", MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            MessageBox.Show("You cannot delete the only handicap for this boat in this class.  If you want to remove the boat from this class, uncheck its member box.", State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Else
                             ' Just mark it for deletion from the database when we exit this form.
                             CType(CType(bsHcaps.Item(dgvHcaps.CurrentRow.Index), DataRowView).Row, tblHcapsRow).Delete()
@@ -122,7 +122,7 @@ Public Class EditHcapDialogue
 
                 ElseIf String.Compare(dgvHcaps.Columns(e.ColumnIndex).Name, "colValidDateTime", True) = 0 Then
                     If e.RowIndex = 0 Then
-                        MessageBox.Show("You cannot alter the start time of the first handicap", MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        MessageBox.Show("You cannot alter the start time of the first handicap", State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Else
                         ' Get a new date and time
                         Dim oHcap As tblHcapsRow = CType(CType(bsHcaps.Current, DataRowView).Row, tblHcapsRow)
@@ -199,17 +199,17 @@ Public Class EditHcapDialogue
                         Dim MyStyle As DataGridViewCellStyle = MyCell.Style
 
                         Select Case oStandardType.IsAgreedHcap(oHcap.Handicap, rowClass.HcapType_Typed)
-                            Case BoatType.StandardHcapAgreement.NoStandardForType
+                            Case BoatType.StandardHcapAgreement.NoStandardExists
                                 MyCell.ToolTipText = "There is no standard for this type of boat"
                                 cmsiSetToStandard.Visible = False
 
-                            Case BoatType.StandardHcapAgreement.IsStandard
+                            Case BoatType.StandardHcapAgreement.AgreesWithStandard
                                 MyStyle.BackColor = StandardHcapColour
                                 MyCell.Style = MyStyle
                                 MyCell.ToolTipText = "This is the standard handicap for this type of boat"
                                 cmsiSetToStandard.Visible = False
 
-                            Case BoatType.StandardHcapAgreement.NotStandard
+                            Case BoatType.StandardHcapAgreement.DisagreesWithStandard
                                 MyStyle.BackColor = NonStandardHcapColour
                                 MyCell.Style = MyStyle
                                 MyCell.ToolTipText = "Right-click to set to standard handicap"

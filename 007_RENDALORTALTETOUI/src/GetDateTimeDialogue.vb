@@ -17,6 +17,13 @@ Public Class GetDateTimeDialogue
         RendalorDateTimePicker1.FocusOn(StartFocus)
     End Sub
 
+    ''' <summary>
+    ''' Without a part to focus on, the dialogue starts on the date.
+    ''' </summary>
+    Sub New(ByVal StartTime As Date, ByVal Caption As String)
+        Me.New(StartTime, Caption, RENDALOR.UserControls.RendalorDateTimePicker.Part.Calendar)
+    End Sub
+
     Private Sub GetDateTimeDialogue_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         HelpProvider1.SetHelpKeyword(Me, HelpKeyword)

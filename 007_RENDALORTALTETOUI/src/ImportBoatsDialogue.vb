@@ -102,7 +102,7 @@ Public Class ImportBoatsDialogue
                 Next
             Else
                 Dim oClass As tblClassesRow = oHRRDB.tblClasses.FindByClassKey(nClassKey)
-                For Each boat As tblBoatsRow In oClass.GetBoatsInClass(tblBoatsDataTable.Enum_SortBoatsBy.SailNumber)
+                For Each boat As tblBoatsRow In oClass.GetBoatsInClass(tblBoatsDataTable.Enum_SortBoatsBy.SailNo)
                     Dim BoatDeets As New TALTETO.BL.BoatDetails(boat)
                     ' Handicap and class name are filled in only when one class is chosen. The
                     ' all-classes branch keeps whatever BoatDetails builds from the row.

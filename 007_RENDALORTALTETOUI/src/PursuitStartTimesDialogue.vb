@@ -59,9 +59,9 @@ Public Class PursuitStartTimesDialogue
             cmbOutputType.SelectedIndex = 0 ' default output to printer
 
             ' restore previous races settings
-            If State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.HcapRangeOnly Then
+            If State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly Then
                rbShowHcapRanges.Checked = True
-            ElseIf State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.BoatNamesByHcapRange Then
+            ElseIf State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange Then
                rbShowBoatsByName.Checked = True
             Else
                rbShowStartTimesByBoat.Checked = True
@@ -97,11 +97,11 @@ Public Class PursuitStartTimesDialogue
      rbShowHcapRanges.Validated, rbShowBoatsByName.Validated, rbShowStartTimesByBoat.Validated
       ' UPDATE state variable when either radio button is clicked
       If rbShowHcapRanges.Checked Then
-         State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.HcapRangeOnly
+         State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly
       ElseIf rbShowBoatsByName.Checked Then
-         State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.BoatNamesByHcapRange
+         State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange
       Else
-         State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.StartTimesByBoat
+         State.PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.StartTimeForEachBoat
       End If
    End Sub
 
@@ -152,11 +152,11 @@ Public Class PursuitStartTimesDialogue
       Get
          Dim eOutput As Enum_PursuitStartTimeOutputType
          If rbShowBoatsByName.Checked Then
-            eOutput = Enum_PursuitStartTimeOutputType.BoatNamesByHcapRange
+            eOutput = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange
          ElseIf rbShowStartTimesByBoat.Checked Then
-            eOutput = Enum_PursuitStartTimeOutputType.StartTimesByBoat
+            eOutput = Enum_PursuitStartTimeOutputType.StartTimeForEachBoat
          Else
-            eOutput = Enum_PursuitStartTimeOutputType.HcapRangeOnly
+            eOutput = Enum_PursuitStartTimeOutputType.HandicapRangeOnly
          End If
          Return eOutput
       End Get
@@ -167,16 +167,16 @@ Public Class PursuitStartTimesDialogue
          Dim eType As Enum_OutputType
 
          ' set default type
-         eType = Enum_OutputType.Printer
+         eType = Enum_OutputType.Printout
 
          ' The choice is matched on the item text prefix. Any item that does not start with "Exc"
          ' or "Web" gives Printer.
          If CType(cmbOutputType.SelectedItem, String).StartsWith("Exc", StringComparison.CurrentCultureIgnoreCase) Then
             ' user has selected EXCEL
-            eType = Enum_OutputType.Excel
+            eType = Enum_OutputType.ExcelSpreadsheet
          ElseIf CType(cmbOutputType.SelectedItem, String).StartsWith("Web", StringComparison.CurrentCultureIgnoreCase) Then
             ' user has selected Web page
-            eType = Enum_OutputType.Html
+            eType = Enum_OutputType.WebPage
          End If
 
          Return eType

@@ -137,7 +137,7 @@ Public Class ROAddBoatDialogue
     Private Sub txtSailText_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSailText.Validated
         If Trim(txtSailText.Text).Length > 0 Then
             Dim thisBoatList As List(Of tblBoatsRow)
-            thisBoatList = MyState.MyHRRDB.tblBoats.GetBoatsWithParticularSailNumber(Me.txtSailText.Text, tblBoatsDataTable.Enum_SortBoatsBy.SortByBowNumber)
+            thisBoatList = MyState.MyHRRDB.tblBoats.GetBoatsWithParticularSailNumber(Me.txtSailText.Text, tblBoatsDataTable.Enum_SortBoatsBy.BowNo)
             If thisBoatList.Count >= 1 Then
                 Dim SelectBoatDia As New SelectBoatDialogue(thisBoatList)
                 If SelectBoatDia.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -208,34 +208,12 @@ Public Class ROAddBoatDialogue
                 Case RENDALORBase.HcapTypes.Level
                     .Text = "1.000"
                     .Visible = False
-                Case RENDALORBase.HcapTypes.NRS
-                    .MaxLength = 6
-                    .Text = "0.0000"
                 Case RENDALORBase.HcapTypes.ECHO, _
                     RENDALORBase.HcapTypes.IRC, _
-                    RENDALORBase.HcapTypes.IRC_Time_on_Time, _
-                    RENDALORBase.HcapTypes.ECHO_Time_on_Time, _
-                    RENDALORBase.HcapTypes.IRC_TimeonDistance, _
-                    RENDALORBase.HcapTypes.ECHO_TimeonDistance
+                    RENDALORBase.HcapTypes.NHC
                     .MaxLength = 5
                     .Text = "1.000"
-                Case RENDALORBase.HcapTypes.NHC
-                    .MaxLength = 4
-                    .Text = "1000"
-                    AcceptDecimalPointInHcap = False
-                Case RENDALORBase.HcapTypes.NCHA_Level
-                    .MaxLength = 5
-                    .Text = "1.000"
-                Case RENDALORBase.HcapTypes.MBHC_PY
-                    .MaxLength = 6
-                    .Text = "1.0000"
-                Case RENDALORBase.HcapTypes.SCHA
-                    .MaxLength = 6
-                    .Text = "100.00"
-                Case RENDALORBase.HcapTypes.Trad_Feet
-                    .MaxLength = 6
-                    .Text = "1000.0"
-                Case RENDALORBase.HcapTypes.Trad_Seconds
+                Case RENDALORBase.HcapTypes.RYA_PY
                     .MaxLength = 4
                     .Text = "1000"
                     AcceptDecimalPointInHcap = False

@@ -193,7 +193,7 @@ Public Class ROChooseRacesForm
                         If Race.HasResults Then
                             Misc.PrintPage(Outputs.Documents.GetRaceResultsDoc(Race, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage, _
                                                                                Race.tblSeriesRow.MarkProvisional, State.IncludeSeriesPointsInSingleResults, _
-                                                                               False, (State.UseStopWatch OrElse Race.HasHeats), False), Me.MyState, True, Enum_DocType.Results, Me)
+                                                                               False, (State.UseStopWatch OrElse Race.HasHeats), False), Me.MyState, True, Enum_DocType.RaceResults, Me)
                             ResultsPrinted += 1
                             ' Tandem races derived from several printed races are collected once
                             ' each.
@@ -209,7 +209,7 @@ Public Class ROChooseRacesForm
                             For Each Race As tblRacesRow In tandemRacesToPrint
                                 Misc.PrintPage(Outputs.Documents.GetRaceResultsDoc(Race, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage, _
                                    Race.tblSeriesRow.MarkProvisional, State.IncludeSeriesPointsInSingleResults, _
-                                    False, (State.UseStopWatch OrElse Race.HasHeats), False), Me.MyState, True, Enum_DocType.Results, Me)
+                                    False, (State.UseStopWatch OrElse Race.HasHeats), False), Me.MyState, True, Enum_DocType.RaceResults, Me)
 
                             Next
                         Else : tandemRacesToPrint.Clear()
@@ -292,7 +292,7 @@ Public Class ROChooseRacesForm
                                         e.Cancel = True
                                         MessageBox.Show("This race has been cancelled.  You cannot select if unless you make its status Provisional in the Race Schedule", _
                                                         State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                                    ElseIf Race.Status_Typed = RENDALORBase.RaceStatus.Deleted Then
+                                    ElseIf Race.Status_Typed = RENDALORBase.RaceStatus.Abandoned Then
                                         e.Cancel = True
                                         MessageBox.Show("This race has been validated.  You cannot select if unless you make its status Provisional in the Race Schedule", _
                                                         State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -394,7 +394,7 @@ Public Class ROChooseRacesForm
                                         MessageBoxIcon.None, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No _
                         Then Exit Sub
                         Using dlg As New GetDateTimeDialogue(CDate(Me.dgvRaces.Rows(e.RowIndex).Cells(e.ColumnIndex).Value), _
-                                                             "Start time", UserControls.RendalorDateTimePicker.Part.Time)
+                                                             "Start time", UserControls.RendalorDateTimePicker.Part.Hours)
                             If (dlg.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                                 ' A start later than the next race in the series swaps their
                                 ' order. Cancelling the warning leaves the old start time in
@@ -428,11 +428,11 @@ Public Class ROChooseRacesForm
                                         Dim doc As Outputs.OutputDocument = Outputs.Documents.GetPursuitStartTimesDoc(Race, dlg.PursuitOutputType, State.ClubName, _
                                                                                                                       State.TopLeftPrintImage, State.TopRightPrintImage)
                                         Select Case dlg.OutputType
-                                            Case Enum_OutputType.Preview, Enum_OutputType.Print
+                                            Case Enum_OutputType.Printout
                                                 PrintPage(doc, MyState, True, Enum_DocType.PursuitStartTimes, Me)
-                                            Case Enum_OutputType.Web
+                                            Case Enum_OutputType.WebPage
                                                 WebPage(doc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
-                                            Case Enum_OutputType.Spreadsheet
+                                            Case Enum_OutputType.ExcelSpreadsheet
                                                 ExcelPage(doc, Me, "PursuitStartTimes")
                                         End Select
                                     End If
@@ -637,7 +637,7 @@ Public Class ROChooseRacesForm
     End Sub
     Private Sub msiPrintFinishLineCrossings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles msiPrintFinishLineCrossings.Click
         Try
-            If MyState.RacesSelected.Count > 0 Then Misc.PrintPage(Outputs.Documents.GetBoatsInFinishLineOrderDoc(MyState.RacesSelected, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage), MyState, True, Enum_DocType.FinishLineOrder, Me)
+            If MyState.RacesSelected.Count > 0 Then Misc.PrintPage(Outputs.Documents.GetBoatsInFinishLineOrderDoc(MyState.RacesSelected, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage), MyState, True, Enum_DocType.FinishLineCrossings, Me)
         Catch ex As Exception
             ErrorMessage("msiPrintFinishLineCrossings_Click", ex)
         End Try
@@ -659,9 +659,9 @@ Public Class ROChooseRacesForm
                     ElseIf sender Is mssiRoundSheetByBowNo Then
                         ers = New Outputs.ExcelRoundSheet(State.ClubName, MyState.RacesSelected, Outputs.ExcelRoundSheet.Enum_ShowBy.BowNo)
                     ElseIf sender Is mssiRoundSheetByHelm Then
-                        ers = New Outputs.ExcelRoundSheet(State.ClubName, MyState.RacesSelected, Outputs.ExcelRoundSheet.Enum_ShowBy.HelmName)
+                        ers = New Outputs.ExcelRoundSheet(State.ClubName, MyState.RacesSelected, Outputs.ExcelRoundSheet.Enum_ShowBy.Helm)
                     ElseIf sender Is mssiRoundSheetByOwner Then
-                        ers = New Outputs.ExcelRoundSheet(State.ClubName, MyState.RacesSelected, Outputs.ExcelRoundSheet.Enum_ShowBy.OwnersName)
+                        ers = New Outputs.ExcelRoundSheet(State.ClubName, MyState.RacesSelected, Outputs.ExcelRoundSheet.Enum_ShowBy.Owner)
                     End If
                     ers.Save(Me.sfdRoundSheet.FileName)
                     ' Opens the saved workbook with whatever program the file type is associated
@@ -683,7 +683,7 @@ Public Class ROChooseRacesForm
         Try
             If MyState.RacesSelected.Count > 0 Then
                 Misc.PrintPage(Outputs.Documents.GetStartSequenceDoc(State.ClubName, MyState.RacesSelected, State.TopLeftPrintImage, State.TopRightPrintImage), MyState, _
-                               False, Enum_DocType.StartingSequence, Me)
+                               False, Enum_DocType.StartSequence, Me)
             End If
         Catch ex As Exception
             ErrorMessage("ROChooseRacesForm - msiStartingSequence_Click", ex)

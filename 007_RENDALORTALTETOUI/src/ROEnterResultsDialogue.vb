@@ -304,8 +304,8 @@ Public Class ROEnterResultsDialogue
                   ' Focus goes to elapsed time when more than one second either way is already
                   ' recorded, otherwise to finish time.
                   Me.ResultControl1.FocusOn(If(rowResult IsNot Nothing AndAlso Math.Abs(rowResult.ElapsedSeconds) > 1, _
-                     ResultControl.Enum_ResultControlPart.ElapsedTime, _
-                     ResultControl.Enum_ResultControlPart.FinishTime))
+                     ResultControl.Enum_ResultControlPart.Hour, _
+                     ResultControl.Enum_ResultControlPart.Hour))
                End If
 
             End If
@@ -424,7 +424,7 @@ Public Class ROEnterResultsDialogue
 
                ' A boat that did not sail is stored as having no result row, and its list entry
                ' loses the pink highlight.
-               If thisResult.Status_Typed = Enum_StartStatus.sDidNotSail Then
+               If thisResult.Status_Typed = RENDALORBase.ResultStatus.DNC Then
                   BoatChosen.HasResult = False
                   MyState.MyHRRDB.tblResults.RemovetblResultsRow(thisResult)
                Else

@@ -193,7 +193,7 @@ Public Class RealignedHcapDialogue
                     ' The proposed start date is the day after the last race, with the time of day
                     ' dropped.
                     Dim NextDay As Date = ValidFrom.AddDays(1)
-                    Dim GetWhen As New GetDateTimeDialogue(NextDay.Date, "New handicap valid from", UserControls.RendalorDateTimePicker.Part.all)
+                    Dim GetWhen As New GetDateTimeDialogue(NextDay.Date, "New handicap valid from", UserControls.RendalorDateTimePicker.Part.Calendar)
                     If GetWhen.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                         Results.AddRealignedHandicaps(GetWhen.DateTime)
                         If MessageBox.Show(String.Format("Realigned handicaps added for class '{0}'.{1}Would you like to print the handicap history for the class?", Results.Series.tblClassesRow.Name, vbCrLf), Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then

@@ -63,7 +63,7 @@ Public Class SelectSeriesDialogue
         For Each c As BL.HRRDB.tblClassesRow In MyState.MyHRRDB.tblClasses.GetClasses(False)
             If booIncludeLevel OrElse (Not c.IsLevel) Then
                 If booIncludeNHC OrElse Not c.IsNHC Then
-                    If booIncludeDH OrElse c.HcapType_Typed <> BL.RENDALORBase.HcapTypes.DH_MULTI Then
+                    If booIncludeDH OrElse c.HcapType_Typed <> BL.RENDALORBase.HcapTypes.DH Then
                         For Each aseriesRow As BL.HRRDB.tblSeriesRow In c.GetSeriesList()
                             If booIncludeTandem OrElse Not aseriesRow.IsTandem Then
                                 ' A series starts ticked if the preselected list contains that

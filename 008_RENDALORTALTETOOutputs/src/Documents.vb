@@ -433,7 +433,7 @@ Public Class Documents
         If SelectedClasses.Count > 0 Then
             If SelectedClasses.Count = 1 Then
                 Dim thisClass As BL.HRRDB.tblClassesRow = SelectedClasses(0)
-                Dim theseBoats As List(Of BL.HRRDB.tblBoatsRow) = thisClass.GetBoatsInClass(BL.HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.SailNumber)
+                Dim theseBoats As List(Of BL.HRRDB.tblBoatsRow) = thisClass.GetBoatsInClass(BL.HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.SailNo)
 
                 ' Send the data to theHTML page
                 theseOutputLines = New OutputDocument(OutputItem.PrintFontSize.Normal, True)
@@ -730,7 +730,7 @@ Public Class Documents
         Dim roofUsed As Boolean = False
         Dim StingUpUsed As Boolean = False
         Dim StingDownUsed As Boolean = False
-        For Each thisBoat As BL.HRRDB.tblBoatsRow In oResultsOfSeries.BoatsInSeries(BL.HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.SailNumber)
+        For Each thisBoat As BL.HRRDB.tblBoatsRow In oResultsOfSeries.BoatsInSeries(BL.HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.SailNo)
             Dim BoatGroup As New OutputGroup
             NewRow = New OutputRow
             NewRow.Add(New OutputItem(thisBoat.SailText, True, OutputItem.PrintAlignment.left, Nothing, String.Empty))
