@@ -86,6 +86,8 @@ Partial Public Class AdminBoatsForm
             ' on closing.
             MyState.MyHRRDB.RENDALORAcceptChanges()
             bsBoats.DataSource = MyState.MyHRRDB.tblBoats
+            ' Set here rather than in the designer: Mono sorts only a real list, not the design-time type.
+            bsBoats.Sort = "SailNumber"
             dgvClasses.AutoGenerateColumns = False
             RemakeClassInfoList()
             dgvClasses.DataSource = ClassInfoList

@@ -803,7 +803,6 @@ Partial Class AdminBoatsForm
         Me.bsBoats.AllowNew = False
         Me.bsBoats.DataMember = "tblBoats"
         Me.bsBoats.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsBoats.Sort = "SailNumber"
         '
         'labCrew
         '

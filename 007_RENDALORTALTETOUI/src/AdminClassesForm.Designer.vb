@@ -195,7 +195,6 @@ Partial Class AdminClassesForm
         Me.bsClasses.AllowNew = False
         Me.bsClasses.DataMember = "tblClasses"
         Me.bsClasses.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsClasses.Sort = "Name"
         '
         'msClassRegister
         '

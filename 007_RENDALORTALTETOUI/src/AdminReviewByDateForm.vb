@@ -130,7 +130,7 @@ Public Class AdminReviewByDateForm
                             PrintPage(Outputs.Documents.GetRaceResultsDoc( _
                                 race, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage, race.tblSeriesRow.MarkProvisional, _
                                 State.IncludeSeriesPointsInSingleResults, False, State.UseStopWatch OrElse race.HasHeats, False), _
-                                 MyState, False, Outputs.Enum_DocType.RaceResult, Me)
+                                 MyState, False, Outputs.Enum_DocType.RaceResults, Me)
                             racecount += 1
                         End If
                     Next

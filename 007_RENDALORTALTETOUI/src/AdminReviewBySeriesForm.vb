@@ -256,7 +256,7 @@ Public Class AdminReviewBySeriesForm
             Else
                 Dim doc As RENDALOR.TALTETO.Outputs.OutputDocument = RENDALOR.TALTETO.Outputs.Documents.GetSeriesWinnersDoc(SelectedSeries, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage)
                 If sender Is msiSeriesWinners OrElse sender Is mssiPrintSeriesWinners Then
-                    PrintPage(doc, MyState, True, Outputs.Enum_DocType.SeriesWinnersList, Me)
+                    PrintPage(doc, MyState, True, Outputs.Enum_DocType.SeriesWinners, Me)
                 ElseIf sender Is mssiWebSeriesWinners Then
                     WebPage(doc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
                 ElseIf sender Is mssiExcelSeriesWinners Then
@@ -297,7 +297,7 @@ Public Class AdminReviewBySeriesForm
                 ' The "using" statement will dispose of the series result object when we are done with it
                 For Each mySeries As HRRDB.tblSeriesRow In SelectedSeries
                     Using r As BL.ResultsOfSeries = mySeries.GetSeriesResults(Date.MaxValue, False, False)
-                        For Each boat In r.BoatsInSeries(HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.default_sort_order)
+                        For Each boat In r.BoatsInSeries(HRRDB.tblBoatsDataTable.Enum_SortBoatsBy.None)
                             ' A boat entered in two ticked series appears once in this list, so it
                             ' gets one set of addresses.
                             If Not tblBoatList.Contains(boat) Then

@@ -793,7 +793,6 @@ Partial Class AdminSetupForm
         Me.bsResultStatus.DataMember = "refResultStatus"
         Me.bsResultStatus.DataSource = GetType(RENDALOR.TALTETO.BL.RefTables)
         Me.bsResultStatus.Filter = "StatusKey>=100"
-        Me.bsResultStatus.Sort = "StatusKey"
         '
         'colScoreBase
         '
@@ -812,7 +811,6 @@ Partial Class AdminSetupForm
         Me.bsScoreBaseDescriptions.AllowNew = False
         Me.bsScoreBaseDescriptions.DataMember = "refScoreBaseDescriptions"
         Me.bsScoreBaseDescriptions.DataSource = GetType(RENDALOR.TALTETO.BL.RefTables)
-        Me.bsScoreBaseDescriptions.Sort = "ScoreBaseKey"
         '
         'colMilliPointsToAdd
         '
@@ -827,7 +825,6 @@ Partial Class AdminSetupForm
         Me.bsDefaultScoreBase.AllowNew = False
         Me.bsDefaultScoreBase.DataMember = "tblDefaultScoreBase"
         Me.bsDefaultScoreBase.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsDefaultScoreBase.Sort = "StatusKey"
         '
         'cmbScoring
         '
@@ -848,7 +845,6 @@ Partial Class AdminSetupForm
         Me.bsScoringSystem.AllowNew = False
         Me.bsScoringSystem.DataMember = "refScoringSystem"
         Me.bsScoringSystem.DataSource = GetType(RENDALOR.TALTETO.BL.RefTables)
-        Me.bsScoringSystem.Sort = "ScoreSystemKey"
         '
         'txtDiscardHeader
         '
@@ -906,7 +902,6 @@ Partial Class AdminSetupForm
         Me.bsDefaultDiscards.AllowNew = False
         Me.bsDefaultDiscards.DataMember = "tblDefaultDiscards"
         Me.bsDefaultDiscards.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsDefaultDiscards.Sort = "RacesSailed"
         '
         'rtbInstructionsSeriesSettings
         '
@@ -1096,7 +1091,6 @@ Partial Class AdminSetupForm
         Me.bsSelFlags.AllowNew = False
         Me.bsSelFlags.DataMember = "tblSelections"
         Me.bsSelFlags.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsSelFlags.Sort = "SelFlag"
         '
         'msSetup
         '

@@ -423,7 +423,7 @@ Partial Public Class AdminSetupForm
                 WebPage(SelFlagsDoc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
 
             ElseIf sender Is msiSelFlags OrElse sender Is mssiPrintSelFlags Then
-                PrintPage(SelFlagsDoc, MyState, True, Enum_DocType.SelectionFlags, Me)
+                PrintPage(SelFlagsDoc, MyState, True, Enum_DocType.SelFlags, Me)
 
             ElseIf sender Is mssiExcelSelFlags Then
                 ExcelPage(SelFlagsDoc, Me, "SelectionFlags")

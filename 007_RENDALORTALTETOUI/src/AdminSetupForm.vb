@@ -222,6 +222,13 @@ Partial Public Class AdminSetupForm
         Me.bsDefaultDiscards.DataSource = MyState.MyHRRDB
         Me.bsDefaultScoreBase.DataSource = MyState.MyHRRDB
         Me.bsSelFlags.DataSource = MyState.MyHRRDB
+        ' Set here rather than in the designer: Mono sorts only a real list, not the design-time type.
+        Me.bsScoreBaseDescriptions.Sort = "ScoreBaseKey"
+        Me.bsResultStatus.Sort = "StatusKey"
+        Me.bsScoringSystem.Sort = "ScoreSystemKey"
+        Me.bsDefaultDiscards.Sort = "RacesSailed"
+        Me.bsDefaultScoreBase.Sort = "StatusKey"
+        Me.bsSelFlags.Sort = "SelFlag"
     End Sub
 
     Private Sub SetupForm()

@@ -57,7 +57,6 @@ Partial Class AnalyseHandicapsSummaryForm
         Me.bsAnalyseHcaps_Summary.AllowNew = False
         Me.bsAnalyseHcaps_Summary.DataMember = "tblSummary"
         Me.bsAnalyseHcaps_Summary.DataSource = GetType(RENDALOR.TALTETO.AnalyseHcaps.HcapDB)
-        Me.bsAnalyseHcaps_Summary.Sort = "HcapTypeKey"
         '
         'TempTables
         '

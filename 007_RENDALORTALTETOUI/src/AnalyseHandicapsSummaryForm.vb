@@ -122,6 +122,13 @@ Public Class AnalyseHandicapsSummaryForm
 
             '---- 2. Analysis summary
             bsAnalyseHcaps_Summary.DataSource = oAnalysis.HandicapDB
+            ' The sort by type is set here, on the real table: Mono's BindingSource cannot sort the
+            ' designer's placeholder list, and its grid maps the columns only when handed its
+            ' DataSource again.
+            bsAnalyseHcaps_Summary.DataMember = "tblSummary"
+            bsAnalyseHcaps_Summary.Sort = "HcapTypeKey"
+            dgvSummary.DataSource = Nothing
+            dgvSummary.DataSource = bsAnalyseHcaps_Summary
 
         Finally
             Cursor.Current = OldCursor

@@ -276,7 +276,6 @@ Partial Class AnalyseHcapsReviewForm
         Me.bsRaces.DataMember = "tblHcapRaces"
         Me.bsRaces.DataSource = GetType(RENDALOR.TALTETO.[AnalyseHcaps].HcapDB)
         Me.bsRaces.Filter = ""
-        Me.bsRaces.Sort = "StartTimeDate"
         '
         'labAvCorrectedSeconds
         '

@@ -82,6 +82,12 @@ Public Class AnalyseHcapsReviewForm
             ' the analysis' dataset instance, then filters it to this handicap type.
             bsRaces.DataSource = oAnalysis.HandicapDB
             bsRaces.Filter = String.Format("HcapTypeKey={0}", CInt(HcapType))
+            ' The race order is set here, on the real table: Mono's BindingSource cannot sort the
+            ' designer's placeholder list, and its grid maps the columns only when handed its
+            ' DataSource again.
+            bsRaces.Sort = "StartTimeDate"
+            dgvRaceStats.DataSource = Nothing
+            dgvRaceStats.DataSource = bsRaceStats
             ' Moving to the first race raises CurrentChanged, which fills the panel through
             ' SetupForm.
             bsRaces.MoveFirst()
@@ -211,8 +217,8 @@ Public Class AnalyseHcapsReviewForm
 
                 Select Case dgvBoatStats.Columns(e.ColumnIndex).Name
                     Case "colSailText"
-                        SortedBoatStats = oAnalysis.HandicapDB.tblBoatStats.GetSortedBoatStatsList(tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNumber, HcapType)
-                        If BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNumber _
+                        SortedBoatStats = oAnalysis.HandicapDB.tblBoatStats.GetSortedBoatStatsList(tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNo, HcapType)
+                        If BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNo _
                         AndAlso Not BoatStatsSortReverse Then
                             'reverse it
                             SortedBoatStats.Reverse()
@@ -220,7 +226,7 @@ Public Class AnalyseHcapsReviewForm
                         Else
                             BoatStatsSortReverse = False
                         End If
-                        BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNumber
+                        BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNo
 
                     Case "colBoatName"
                         SortedBoatStats = oAnalysis.HandicapDB.tblBoatStats.GetSortedBoatStatsList(tblBoatStatsDataTable.Enum_BoatStatsSortOrder.BoatName, HcapType)
@@ -334,8 +340,8 @@ Public Class AnalyseHcapsReviewForm
                         BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.Delta
 
                     Case Else 'clicked in the wrong place
-                        SortedBoatStats = oAnalysis.HandicapDB.tblBoatStats.GetSortedBoatStatsList(tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNumber, HcapType)
-                        BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNumber
+                        SortedBoatStats = oAnalysis.HandicapDB.tblBoatStats.GetSortedBoatStatsList(tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNo, HcapType)
+                        BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNo
                 End Select
 
                 If SortedBoatStats IsNot Nothing Then
@@ -402,8 +408,8 @@ Public Class AnalyseHcapsReviewForm
 
                     Select Case col.Name
                         Case "coltypeBoatType"
-                            SortedTypeStats = oAnalysis.HandicapDB.tblTypeStats.GetSortedTypeStatsList(tblTypeStatsDataTable.Enum_TypeStatsSortOrder.BoatType, HcapType)
-                            If TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.BoatType _
+                            SortedTypeStats = oAnalysis.HandicapDB.tblTypeStats.GetSortedTypeStatsList(tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type, HcapType)
+                            If TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type _
                             AndAlso Not TypeStatsSortReverse Then
                                 'reverse it
                                 SortedTypeStats.Reverse()
@@ -411,7 +417,7 @@ Public Class AnalyseHcapsReviewForm
                             Else
                                 TypeStatsSortReverse = False
                             End If
-                            TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.BoatType
+                            TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type
 
                         Case "coltypeConfig"
                             'not sortable
@@ -501,8 +507,8 @@ Public Class AnalyseHcapsReviewForm
                             TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Delta
 
                         Case Else 'clicked in the wrong place
-                            SortedTypeStats = oAnalysis.HandicapDB.tblTypeStats.GetSortedTypeStatsList(tblTypeStatsDataTable.Enum_TypeStatsSortOrder.BoatType, HcapType)
-                            TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.BoatType
+                            SortedTypeStats = oAnalysis.HandicapDB.tblTypeStats.GetSortedTypeStatsList(tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type, HcapType)
+                            TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type
                             TypeStatsSortReverse = False
                     End Select
                 End Using
@@ -574,7 +580,7 @@ Public Class AnalyseHcapsReviewForm
                 OutputPaper = RENDALOR.TALTETO.Outputs.Documents.GetHcapAnalysisOfARaceDoc(State.ClubName, RaceRow, tslExplanation.Text, State.TopLeftPrintImage, State.TopRightPrintImage)
 
                 If sender Is msiRaceStats OrElse sender Is mssiPrintRaceStats Then
-                    Misc.PrintPage(OutputPaper, MyState, True, RENDALOR.TALTETO.Outputs.Enum_DocType.AnalyseHcapsRaceStatsForm, Me)
+                    Misc.PrintPage(OutputPaper, MyState, True, RENDALOR.TALTETO.Outputs.Enum_DocType.HcapAnalysisOfRace, Me)
                 ElseIf sender Is mssiWebRaceStats Then
                     Misc.WebPage(OutputPaper, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
                 ElseIf sender Is mssiExcelRaceStats Then
@@ -590,7 +596,7 @@ Public Class AnalyseHcapsReviewForm
                 OutputPaper = RENDALOR.TALTETO.Outputs.Documents.GetHcapAnalysisBoatbyBoatDoc(State.ClubName, oAnalysis.HandicapDB, HcapType, State.TopLeftPrintImage, State.TopRightPrintImage, BoatStatsSortOrder, BoatStatsSortReverse)
 
                 If sender Is msiBoatStats OrElse sender Is mssiPrintBoatStats Then
-                    Misc.PrintPage(OutputPaper, MyState, True, RENDALOR.TALTETO.Outputs.Enum_DocType.AnalyseHcapsBoatStatsForm, Me)
+                    Misc.PrintPage(OutputPaper, MyState, True, RENDALOR.TALTETO.Outputs.Enum_DocType.HcapAnalysisByBoat, Me)
                 ElseIf sender Is mssiWebBoatStats Then
                     Misc.WebPage(OutputPaper, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
                 ElseIf sender Is mssiExcelBoatStats Then
@@ -607,7 +613,7 @@ Public Class AnalyseHcapsReviewForm
                 OutputPaper = RENDALOR.TALTETO.Outputs.Documents.GetHcapAnalysisTypebyTypeDoc(State.ClubName, oAnalysis.HandicapDB, HcapType, State.TopLeftPrintImage, State.TopRightPrintImage, TypeStatsSortOrder, TypeStatsSortReverse)
 
                 If sender Is msiTypeStats OrElse sender Is mssiPrintTypeStats Then
-                    Misc.PrintPage(OutputPaper, MyState, True, RENDALOR.TALTETO.Outputs.Enum_DocType.AnalyseHcapsTypeStatsForm, Me)
+                    Misc.PrintPage(OutputPaper, MyState, True, RENDALOR.TALTETO.Outputs.Enum_DocType.HcapAnalysisByType, Me)
                 ElseIf sender Is mssiWebTypeStats Then
                     Misc.WebPage(OutputPaper, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
                 ElseIf sender Is mssiExcelTypeStats Then
@@ -878,7 +884,7 @@ Public Class AnalyseHcapsReviewForm
             If Not rowRace Is Nothing Then
                 labRaceDescription.Text = String.Format("Class {0}, series {1}, {2} on {3:dd MMM yy HH:mm}.", rowRace.tblSeriesRow.tblClassesRow.Name, rowRace.tblSeriesRow.Name, rowRace.Name, rowRace.StartTimeDate)
 
-                If rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes.Rating Then
+                If rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes.DH Then
                     labMiles.Text = String.Format("Race length {0:0.00} nm", rowRace.Miles)
                     labMiles.Visible = True
                 Else
@@ -911,7 +917,7 @@ Public Class AnalyseHcapsReviewForm
                 chkUploadedToRYAPY.Enabled = False
             End If
             ' The upload box only appears for Portsmouth analyses.
-            chkUploadedToRYAPY.Visible = (HcapType = RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes.Portsmouth)
+            chkUploadedToRYAPY.Visible = (HcapType = RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes.RYA_PY)
         Else
             ' A value of -1 marks no current race. The output menu and single upload look RaceKey
             ' up, and disable or skip the upload when no row is found.
@@ -940,7 +946,7 @@ Public Class AnalyseHcapsReviewForm
             msiTypeStats.Visible = True
         End If
 
-        If tcAnalyseHcaps.SelectedIndex = 0 AndAlso HcapType = RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes.Portsmouth Then
+        If tcAnalyseHcaps.SelectedIndex = 0 AndAlso HcapType = RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes.RYA_PY Then
             msiRYAPY.Visible = True
             Dim rowRace As RENDALOR.TALTETO.BL.HRRDB.tblRacesRow = MyState.MyHRRDB.tblRaces.FindByRaceKey(RaceKey)
             ' This mirrors ReadyToUploadToRYAPY and also requires a race row to exist. An
@@ -964,13 +970,17 @@ Public Class AnalyseHcapsReviewForm
             My.Forms.MDIform.HelpProvider1.SetHelpKeyword(My.Forms.MDIform, Me.HelpKeyword)
             If tcAnalyseHcaps.SelectedIndex = 1 Then
                 oAnalysis.UpdateBoatAndTypeStats()
-                bsBoatStats.DataSource = oAnalysis.HandicapDB.tblBoatStats.GetSortedBoatStatsList(tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNumber, HcapType)
-                BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNumber
+                bsBoatStats.DataSource = oAnalysis.HandicapDB.tblBoatStats.GetSortedBoatStatsList(tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNo, HcapType)
+                dgvBoatStats.DataSource = Nothing
+                dgvBoatStats.DataSource = bsBoatStats
+                BoatStatsSortOrder = tblBoatStatsDataTable.Enum_BoatStatsSortOrder.SailNo
                 BoatStatsSortReverse = False
             ElseIf tcAnalyseHcaps.SelectedIndex = 2 Then
                 oAnalysis.UpdateBoatAndTypeStats()
-                bsTypeStats.DataSource = oAnalysis.HandicapDB.tblTypeStats.GetSortedTypeStatsList(tblTypeStatsDataTable.Enum_TypeStatsSortOrder.BoatType, HcapType)
-                TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.BoatType
+                bsTypeStats.DataSource = oAnalysis.HandicapDB.tblTypeStats.GetSortedTypeStatsList(tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type, HcapType)
+                dgvTypeStats.DataSource = Nothing
+                dgvTypeStats.DataSource = bsTypeStats
+                TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type
                 TypeStatsSortReverse = False
             End If
 

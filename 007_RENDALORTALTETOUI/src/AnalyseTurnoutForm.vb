@@ -8,7 +8,7 @@ Public Class AnalyseTurnoutForm
     ''' This starts as ByBoatClass to match the order SetupFormAndFillTable first loads. A first
     ''' click on the sail number heading therefore reverses the table straight away.
     ''' </summary>
-    Private SortBy As Enum_OrderBy = Enum_OrderBy.ByBoatClass
+    Private SortBy As Enum_OrderBy = Enum_OrderBy.SailNo
     Private ReverseOrder As Boolean
 
     Public Sub New()
@@ -66,78 +66,78 @@ Public Class AnalyseTurnoutForm
                 ' click on the same column reverses it, and a third goes back to the normal order
                 ' because ReverseOrder is then True.
                 Case "colName" 'Try looking at a new SortBy ( to add a different sort by) & perform the sort. If the SortBy is the same and the user wants to reverse it, then physically reverse the sort.
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByName)
-                    If SortBy = Enum_OrderBy.ByName And Not ReverseOrder Then
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.BoatName)
+                    If SortBy = Enum_OrderBy.BoatName And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
-                    SortBy = Enum_OrderBy.ByName
+                    SortBy = Enum_OrderBy.BoatName
                 Case "colOwner" 'Try looking at a new SortBy ( to add a different sort by) & perform the sort. If the SortBy is the same and the user wants to reverse it, then physically reverse the sort.
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByOwner)
-                    If SortBy = Enum_OrderBy.ByOwner And Not ReverseOrder Then
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.Owner)
+                    If SortBy = Enum_OrderBy.Owner And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
-                    SortBy = Enum_OrderBy.ByOwner
+                    SortBy = Enum_OrderBy.Owner
                 Case "colHelm" 'Try looking at a new SortBy ( to add a different sort by) & perform the sort. If the SortBy is the same and the user wants to reverse it, then physically reverse the sort.
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByHelm)
-                    If SortBy = Enum_OrderBy.ByHelm And Not ReverseOrder Then
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.Helm)
+                    If SortBy = Enum_OrderBy.Helm And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
-                    SortBy = Enum_OrderBy.ByHelm
+                    SortBy = Enum_OrderBy.Helm
                 Case "colCrew" 'Try looking at a new SortBy ( to add a different sort by) & perform the sort. If the SortBy is the same and the user wants to reverse it, then physically reverse the sort.
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByCrew)
-                    If SortBy = Enum_OrderBy.ByCrew And Not ReverseOrder Then
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.Crew)
+                    If SortBy = Enum_OrderBy.Crew And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
-                    SortBy = Enum_OrderBy.ByCrew
+                    SortBy = Enum_OrderBy.Crew
                 Case "colRacesAvailable" 'Try looking at a new SortBy ( to add a different sort by) & perform the sort. If the SortBy is the same and the user wants to reverse it, then physically reverse the sort.
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByRacesAvailabe)
-                    If SortBy = Enum_OrderBy.ByRacesAvailabe And Not ReverseOrder Then
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.RacesAvailable)
+                    If SortBy = Enum_OrderBy.RacesAvailable And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
-                    SortBy = Enum_OrderBy.ByRacesAvailabe
+                    SortBy = Enum_OrderBy.RacesAvailable
                 Case "colRacesSailed" 'Try looking at a new SortBy ( to add a different sort by) & perform the sort. If the SortBy is the same and the user wants to reverse it, then physically reverse the sort.
-                    SortBy = Enum_OrderBy.ByEntries
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByEntries)
-                    If SortBy = Enum_OrderBy.ByEntries And Not ReverseOrder Then
+                    SortBy = Enum_OrderBy.RacesSailed
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.RacesSailed)
+                    If SortBy = Enum_OrderBy.RacesSailed And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
                 Case "colTurnout" 'Try looking at a new SortBy ( to add a different sort by) & perform the sort. If the SortBy is the same and the user wants to reverse it, then physically reverse the sort.
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByPecentTurnout)
-                    If SortBy = Enum_OrderBy.ByPecentTurnout And Not ReverseOrder Then
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.Turnout)
+                    If SortBy = Enum_OrderBy.Turnout And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
-                    SortBy = Enum_OrderBy.ByPecentTurnout
+                    SortBy = Enum_OrderBy.Turnout
                 ' Sail number and any column not named above all sort by boat class.
                 Case Else
-                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByBoatClass)
-                    If SortBy = Enum_OrderBy.ByBoatClass And Not ReverseOrder Then
+                    TurnoutTable = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.SailNo)
+                    If SortBy = Enum_OrderBy.SailNo And Not ReverseOrder Then
                         Turnouttable.Reverse()
                         ReverseOrder = True
                     Else
                         ReverseOrder = False
                     End If
-                    SortBy = Enum_OrderBy.ByBoatClass
+                    SortBy = Enum_OrderBy.SailNo
             End Select
 
             ' The grid is rebound to the new list instead of sorting the BindingSource, because
@@ -181,7 +181,7 @@ Public Class AnalyseTurnoutForm
 
             ' Clicking the "by race" heading itself prints, the same as the print item under it.
             If sender Is msiTurnoutByRace OrElse sender Is mssiPrintTurnoutsByRace Then
-                PrintPage(TurnoutoutputDoc, MyState, True, Enum_DocType.Other, Me)
+                PrintPage(TurnoutoutputDoc, MyState, True, Enum_DocType.TurnoutsBySeries, Me)
             ElseIf sender Is mssiWebTurnoutsBySeries Then
                 WebPage(TurnoutoutputDoc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
             ElseIf sender Is mssiExcelTurnloutsBySeries Then
@@ -203,7 +203,7 @@ Public Class AnalyseTurnoutForm
 
             ' Clicking the "by boat" heading itself prints, the same as the print item under it.
             If sender Is msiTurnoutsByBoat OrElse sender Is mssiPrintTurnoutsByBoat Then
-                PrintPage(TurnoutoutputDoc, MyState, True, Enum_DocType.Other, Me)
+                PrintPage(TurnoutoutputDoc, MyState, True, Enum_DocType.TurnoutsByBoat, Me)
             ElseIf sender Is mssiWebTurnoutsByBoat Then
                 WebPage(TurnoutoutputDoc, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
             ElseIf sender Is mssiExcelTurnoutsByBoat Then
@@ -232,8 +232,11 @@ Public Class AnalyseTurnoutForm
             ' the rows from the previous selection.
             MyState.MyTempTables.Turnouts.FillTurnoutTable(SeriesList)
 
-            Dim turnouttable As List(Of TurnoutsRow) = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.ByBoatClass)
+            Dim turnouttable As List(Of TurnoutsRow) = MyState.MyTempTables.Turnouts.GetTurnouts(Enum_OrderBy.SailNo)
             bsTurnouts.DataSource = turnouttable
+            ' Mono's grid maps its columns to the list's properties only when handed its DataSource.
+            dgvturnouts.DataSource = Nothing
+            dgvturnouts.DataSource = bsTurnouts
 
         Finally
             ' The cursor that was showing before is put back even if the fill throws.

@@ -9,12 +9,12 @@ Public Class EditEmailFromAddressDialogue
     Handles btnGetPassword.Click
         Try
             If String.Compare(txtEmailAddress1.Text, txtEmailAddress2.Text, False) <> 0 Then
-                MessageBox.Show("The two email addresses are not the same.", MyAssemblyInfo.ProductName, _
+                MessageBox.Show("The two email addresses are not the same.", State.MyAssemblyInfo.ProductName, _
                     MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 txtEmailAddress1.Text = String.Empty
                 txtEmailAddress2.Text = String.Empty
             ElseIf String.Compare(txtEmailAddress1.Text, String.Empty, True) = 0 Then
-                MessageBox.Show("You must set an email address.", MyAssemblyInfo.ProductName, _
+                MessageBox.Show("You must set an email address.", State.MyAssemblyInfo.ProductName, _
                     MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
                 ' Generate the retrieval password.
@@ -30,7 +30,7 @@ Public Class EditEmailFromAddressDialogue
                         .Subject = "RENDALOR Club Results Service Password", _
                         .Body = PasswordedTemplate, _
                         .IsBodyHtml = True}
-                    RENDALORWebsiteEmailerIF.SendGeneralEmail(em, IsDebug)
+                    RENDALORWebsiteEmailerIF.SendGeneralEmail(em, State.IsDebug)
                 End Using
 
                 MessageBox.Show(String.Format("An email is on its way to you at {0}.{1}{1}", _
@@ -38,7 +38,7 @@ Public Class EditEmailFromAddressDialogue
                         String.Format("Please go to your email client program to retrieve it.{0}" & _
                         "When you have it, type it into the box on this screen.", _
                               ControlChars.CrLf), _
-                        MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Exception
             Misc.ErrorMessage("EditEmailFromAddressDialogue - btnGetPassword_Click", ex)
@@ -63,7 +63,7 @@ Public Class EditEmailFromAddressDialogue
                     MessageBox.Show(String.Format("'{0}' is not a valid email address.{1}{1}" & _
                             "Please input it again.", .Text, _
                             ControlChars.CrLf), _
-                            MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     .Text = String.Empty
                     e.Cancel = True
                 End If

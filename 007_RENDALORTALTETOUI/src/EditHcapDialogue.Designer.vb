@@ -208,7 +208,6 @@ Partial Class EditHcapDialogue
         '
         Me.bsHcaps.DataMember = "tblHcaps"
         Me.bsHcaps.DataSource = GetType(Global.RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsHcaps.Sort = "ValidDateTime"
         '
         'DataGridViewTextBoxColumn1
         '

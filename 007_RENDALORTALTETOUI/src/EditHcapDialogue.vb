@@ -294,6 +294,8 @@ Public Class EditHcapDialogue
             ' Restricts the shared handicap table to this boat in this class.
             bsHcaps.Filter = String.Format("BoatKey={0} and ClassKey={1}", rowBoat.BoatKey, rowClass.ClassKey)
             bsHcaps.DataSource = MyState.MyHRRDB.tblHcaps
+            ' Set here rather than in the designer: Mono sorts only a real list, not the design-time type.
+            bsHcaps.Sort = "ValidDateTime"
 
             labClass.Text = String.Format("Class: {0}", rowClass.Name)
             labBoat.Text = String.Format("Sail No. {0}, {1}", rowBoat.SailText, rowBoat.Name)

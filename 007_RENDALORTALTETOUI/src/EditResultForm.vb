@@ -71,9 +71,9 @@ Public Class EditResultForm
                 ' A non-zero elapsed time beyond one second means a time exists to correct;
                 ' otherwise the place is edited.
                 If Math.Abs(rowResult.ElapsedSeconds(True)) > 1 Then
-                    ResultControl1.FocusOn(UserControls.ResultControl.Enum_ResultControlPart.rcpFinishTime)
+                    ResultControl1.FocusOn(UserControls.ResultControl.Enum_ResultControlPart.Hour)
                 Else
-                    ResultControl1.FocusOn(UserControls.ResultControl.Enum_ResultControlPart.rcpPlace)
+                    ResultControl1.FocusOn(UserControls.ResultControl.Enum_ResultControlPart.Place)
                 End If
             End If
 

@@ -130,6 +130,11 @@ Public Class ROChooseRacesForm
             ' Rebinds from the designer's type to the state's live TempTables instance, so the
             ' grid shows the rows that ChooseRacesBetween fills.
             Me.bsRaces.DataSource = Me.MyState.MyTempTables
+            ' Mono clears DataMember when DataSource is set, so the table is named again, and its
+            ' grid binds its columns only when given a data source, so it is given it again.
+            Me.bsRaces.DataMember = "ChooseRaces"
+            Me.dgvRaces.DataSource = Nothing
+            Me.dgvRaces.DataSource = Me.bsRaces
             ' Covers the whole of the last selected day. For a selection of 5 June, the range is 5
             ' June 00:00:00 to 5 June 23:59:59.
             Me.MyState.MyTempTables.ChooseRaces.ChooseRacesBetween(Me.MonthCalendar1.SelectionRange.Start, Me.MonthCalendar1.SelectionRange.End.AddDays(1).AddSeconds(-1))

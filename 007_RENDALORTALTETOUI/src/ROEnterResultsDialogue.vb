@@ -205,6 +205,11 @@ Public Class ROEnterResultsDialogue
 
             ' Switches the design-time type sources to the live data sets.
             bsChooseBoat.DataSource = MyState.MyTempTables
+            ' Mono clears DataMember when DataSource is set, so the table is named again, and its
+            ' grid binds its columns only when given a data source, so it is given it again.
+            bsChooseBoat.DataMember = "ChooseBoats"
+            dgvChooseBoat.DataSource = Nothing
+            dgvChooseBoat.DataSource = bsChooseBoat
             bsResults.DataSource = MyState.MyHRRDB.tblResults
 
             SetupForm_Initial()

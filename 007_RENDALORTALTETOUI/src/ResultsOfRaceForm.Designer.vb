@@ -522,7 +522,7 @@ Partial Class ResultsofRaceForm
         Me.RaceStatusControl1.Name = "RaceStatusControl1"
         Me.tlpOuter.SetRowSpan(Me.RaceStatusControl1, 3)
         Me.RaceStatusControl1.Size = New System.Drawing.Size(181, 158)
-        Me.RaceStatusControl1.Status = RENDALOR.TALTETO.BL.RENDALORBase.RaceStatus.Starting
+        Me.RaceStatusControl1.Status = RENDALOR.TALTETO.BL.RENDALORBase.RaceStatus.NoResultsYet
         Me.RaceStatusControl1.TabIndex = 11
         '
         'txtRO

@@ -152,7 +152,7 @@ Public Class ResultsofRaceForm
     Private Sub cmsEditResult_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmsEditResult.Opening
 
         ' Ties can only be set once the race is finished.
-        If RaceStatusControl1.Status <> BL.RENDALORBase.RaceStatus.Finished Then
+        If RaceStatusControl1.Status <> BL.RENDALORBase.RaceStatus.Provisional Then
             e.Cancel = True
             Exit Sub
         End If
@@ -356,7 +356,7 @@ Public Class ResultsofRaceForm
                                 ' importing again replaces them rather than adding to them.
                                 MyState.MyHRRDB.tblHcaps.RemoveRaceKeyImports(rowRace.RaceKey)
                                 MyState.MyHRRDB.tblBoats.ImportBoats(bo.BoatsToImport, _
-                                                                     BL.RENDALORBase.ImportBoats.Replace, _
+                                                                     BL.RENDALORBase.ImportBoats.ImportHandicapsOnly, _
                                                                      rowRace.StartTimeDate.AddMinutes(-1), rowRace)
                                 ' Forces a rebuild so the new handicaps show in the results.
                                 bsRaces_CurrentChanged(Nothing, _
@@ -391,7 +391,7 @@ Public Class ResultsofRaceForm
             ' The parent menu items, including Ctrl+P on Race results, print.
             If sender Is msiRaceResults OrElse sender Is mssiPrintRaceResults OrElse _
                 sender Is msiTimeToWin OrElse sender Is mssiPrintTimeToWin Then
-                PrintPage(thisPage, MyState, True, TALTETO.Outputs.Enum_DocType.Race, Me)
+                PrintPage(thisPage, MyState, True, TALTETO.Outputs.Enum_DocType.RaceResults, Me)
             ElseIf sender Is mssiWebRaceResults OrElse sender Is mssiWebTimeToWin Then
                 WebPage(thisPage, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
             ElseIf sender Is mssiExcelRaceResults OrElse sender Is mssiExcelTimeToWin Then
@@ -411,7 +411,7 @@ Public Class ResultsofRaceForm
                                                                 State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage, _
                                                                 rowRace.tblSeriesRow.MarkProvisional, False, False)
             If sender Is msiSeriesResults OrElse sender Is mssiPrintSeriesResults Then
-                PrintPage(thisPage, MyState, True, TALTETO.Outputs.Enum_DocType.Series, Me)
+                PrintPage(thisPage, MyState, True, TALTETO.Outputs.Enum_DocType.SeriesResults, Me)
             ElseIf sender Is mssiWebSeriesResults Then
                 WebPage(thisPage, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
             ElseIf sender Is mssiExcelSeriesResults Then
@@ -434,7 +434,7 @@ Public Class ResultsofRaceForm
                                                         State.TopRightPrintImage, tandemRace.tblSeriesRow.MarkProvisional, State.IncludeSeriesPointsInSingleResults, _
                                                         False, State.UseStopWatch OrElse rowRace.HasHeats, False)
                 If sender Is msiTandemResults OrElse sender Is mssiPrintTandemResults Then
-                    PrintPage(thisPage, MyState, True, TALTETO.Outputs.Enum_DocType.Race, Me)
+                    PrintPage(thisPage, MyState, True, TALTETO.Outputs.Enum_DocType.RaceResults, Me)
                 ElseIf sender Is mssiWebTandemResults Then
                     WebPage(thisPage, Me, State.TopLeftPrintLogoPath, State.TopRightPrintLogoPath)
                 ElseIf sender Is mssiExcelTandemResults Then
@@ -622,14 +622,14 @@ Public Class ResultsofRaceForm
         RaceStatusControl1.Enabled = (rowRace.tblSeriesRow.IsTandem = False)
         RaceStatusControl1.CanValidate = MyState.AdminLoggedIn
         RaceStatusControl1.RaceHasResults = rowRace.HasResults
-        txtRO.Enabled = ((RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Finished) AndAlso (rowRace.tblSeriesRow.IsTandem = False))
-        WindControl1.Enabled = ((RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Finished) AndAlso (rowRace.tblSeriesRow.IsTandem = False))
-        nudMiles.Enabled = ((RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Finished) AndAlso (rowRace.tblSeriesRow.IsTandem = False))
+        txtRO.Enabled = ((RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Provisional) AndAlso (rowRace.tblSeriesRow.IsTandem = False))
+        WindControl1.Enabled = ((RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Provisional) AndAlso (rowRace.tblSeriesRow.IsTandem = False))
+        nudMiles.Enabled = ((RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Provisional) AndAlso (rowRace.tblSeriesRow.IsTandem = False))
 
         ' Admins can edit notes unless the race was cancelled or abandoned; anyone can edit them
         ' once it is finished.
-        txtNotes.Enabled = ((MyState.AdminLoggedIn AndAlso RaceStatusControl1.Status <> BL.RENDALORBase.RaceStatus.CancelledAbandoned) _
-                            OrElse RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Finished)
+        txtNotes.Enabled = ((MyState.AdminLoggedIn AndAlso RaceStatusControl1.Status <> BL.RENDALORBase.RaceStatus.Cancelled) _
+                            OrElse RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Provisional)
 
 
         labWeight.Text = String.Format("Race weight {0}%", rowRace.Weight)
@@ -641,7 +641,7 @@ Public Class ResultsofRaceForm
 
         'If this is a length handicap, then enable the length text box
         'to allow for entry to total course length in miles
-        labMiles.Visible = rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = BL.RENDALORBase.HcapTypes.Length
+        labMiles.Visible = rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = BL.RENDALORBase.HcapTypes.DH
         nudMiles.Visible = labMiles.Visible
 
         labHcapType.Text = String.Format("Handicap type is {0}", rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed.ToString)
@@ -661,9 +661,9 @@ Public Class ResultsofRaceForm
                     If String.Compare(thisColumn.Name, "colUp", True) = 0 OrElse String.Compare(thisColumn.Name, "colDown", True) = 0 Then
                         ' Up and Down are offered only for finished, non-tandem level or pursuit
                         ' races. Edit and Delete need only finished and non-tandem.
-                        thisColumn.Visible = rowRace.IsLevelOrPursuit AndAlso RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Finished AndAlso rowRace.tblSeriesRow.IsTandem = False
+                        thisColumn.Visible = rowRace.IsLevelOrPursuit AndAlso RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Provisional AndAlso rowRace.tblSeriesRow.IsTandem = False
                     Else
-                        thisColumn.Visible = (RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Finished) AndAlso (rowRace.tblSeriesRow.IsTandem = False)
+                        thisColumn.Visible = (RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Provisional) AndAlso (rowRace.tblSeriesRow.IsTandem = False)
                     End If
                 End If
             Next
@@ -751,10 +751,10 @@ Public Class ResultsofRaceForm
 
         ' A race with no results cannot stay Finished or CancelledAbandoned; the control is reset
         ' to Starting.
-        If rowRace.Status_Typed = BL.RENDALORBase.RaceStatus.Finished OrElse _
-            rowRace.Status_Typed = BL.RENDALORBase.RaceStatus.CancelledAbandoned Then
+        If rowRace.Status_Typed = BL.RENDALORBase.RaceStatus.Provisional OrElse _
+            rowRace.Status_Typed = BL.RENDALORBase.RaceStatus.Cancelled Then
             'If this race does not have any results then we cannot set its status to something else
-            If Not HasResults Then RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.Starting
+            If Not HasResults Then RaceStatusControl1.Status = BL.RENDALORBase.RaceStatus.NoResultsYet
         End If
         FillDataGridView()
 

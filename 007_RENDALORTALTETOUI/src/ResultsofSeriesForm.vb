@@ -193,7 +193,7 @@ Public Class ResultsofSeriesForm
                 Dim LastRaceDate As DateTime = oResultsOfSeries.RaceResults(oResultsOfSeries.RaceResults.Count - 1).Race.StartTimeDate
                 ' Proposes the day after the last race, with the time dropped. For example, a last
                 ' race at 18:30 on 14 Sep proposes 15 Sep.
-                Dim ds As New GetDateTimeDialogue(LastRaceDate.AddDays(1).Date, "New handicap valid from", Part.Date)
+                Dim ds As New GetDateTimeDialogue(LastRaceDate.AddDays(1).Date, "New handicap valid from", Part.Calendar)
                 If ds.ShowDialog = DialogResult.OK Then
                     oResultsOfSeries.AddRealignedHandicaps(ds.DateTime)
                     MessageBox.Show(String.Format("Realigned handicaps added for class '{0}'.{1}Go to the Boat Register if you want to see them.", oResultsOfSeries.Series.tblClassesRow.Name, vbCrLf), Application.ProductName, _
@@ -295,7 +295,7 @@ Public Class ResultsofSeriesForm
                 OrElse sender Is mssiPrintResults _
                 OrElse sender Is msiResultsSummary _
                 OrElse sender Is mssiPrintSummary Then
-                Misc.PrintPage(doc, MyState, True, Enum_DocType.Series, Me)
+                Misc.PrintPage(doc, MyState, True, Enum_DocType.SeriesResults, Me)
 
             ElseIf sender Is mssiWebResults _
                 OrElse sender Is mssiWebSummary Then

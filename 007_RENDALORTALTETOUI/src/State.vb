@@ -494,7 +494,7 @@ Friend Class State
 
     Friend Shared ReadOnly Property RENDALORManualFile As String
         Get
-            Return String.Format("{0}\{1}", My.Application.Info.DirectoryPath, My.Settings.ManualFile)
+            Return IO.Path.Combine(My.Application.Info.DirectoryPath, My.Settings.ManualFile)
         End Get
     End Property
 

@@ -85,6 +85,7 @@ Public Class OutputDocToPrint
     ''' AllDataGroupsPrinted is reset in FirstPage instead.
     ''' </summary>
     Private Sub thisDoc_BeginPrint(ByVal sender As Object, ByVal e As Printing.PrintEventArgs) Handles thisPrintDocument.BeginPrint
+        PagesThroughBitmapsPrintController.Apply(thisPrintDocument)
         PageNumber = 0
         For Each g As OutputGroup In thisOutputDocument.DataGroups
             g.BeenPrinted = False

@@ -17,3 +17,6 @@ Imports System.Runtime.InteropServices
 ' Major.Minor is compared with the latest version on the info server (upgrade offer).
 <Assembly: AssemblyVersion("7.12.0.0")>
 <Assembly: AssemblyFileVersion("7.12.0.0")>
+
+' The test project (assembly Tests) drives State, Misc and SettingsXML directly.
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("Tests")>

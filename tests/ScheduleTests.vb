@@ -1,0 +1,188 @@
+Imports RENDALOR.TALTETO.BL
+Imports RENDALOR.TALTETO.BL.HRRDB
+Imports RENDALOR.TALTETO.BL.RENDALORBase
+Imports RENDALOR.TALTETO.Outputs
+
+''' <summary>
+''' The Race schedule and Tandem series screens (jobs 10 and 11), through the code they call as
+''' they call it: AdminScheduleForm (new series, new races, start sequence, pursuit start times,
+''' copy to another class, spring clean, race list) and AdminTandemForm (tandem series made by
+''' dragging series and races of other classes). The club is TestClub.
+''' </summary>
+Public Class ScheduleTests
+
+    ''' <summary>
+    ''' Series > New series, then Races > New race at a time, + 1 week and + 1 day as the screen
+    ''' adds them: the races are named in start order whatever order they were added in.
+    ''' </summary>
+    <Fact>
+    Public Sub NewRaces_AreNumberedInDateOrder()
+        Dim club As New TestClub()
+        Dim series As tblSeriesRow = club.Handicap.GetNewSeries()
+        ' A new series gets a scoring row for every result status (the score basis grid).
+        Assert.Equal([Enum].GetValues(GetType(ResultStatus)).Length, series.GettblScoreBasisRows().Length)
+
+        ' "New race" at a time, then "+1 week" from the last start.
+        Dim first = series.AddRace(TestClub.RaceDay, "5/4/1", "120/30")
+        Dim week = series.AddRace(series.GetLastStartDateTime.AddDays(7), "5/4/1", "120/30")
+        ' "New race" again, at a time between the two.
+        Dim between = series.AddRace(TestClub.RaceDay.AddDays(1), "5/4/1", "120/30")
+
+        Assert.Equal(TestClub.RaceDay.AddDays(7), series.GetLastStartDateTime)
+        Assert.Equal({"Race_1", "Race_2", "Race_3"}, {first.Name, between.Name, week.Name})
+        Assert.Equal({first, between, week}, series.GetRacesByStartTimeDate(False).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Series > Scoring defaults: RRS long series (appendix A9) scores a boat that did not finish
+    ''' on the boats that came to the start, where RRS scores it on the boats in the class.
+    ''' </summary>
+    <Fact>
+    Public Sub ScoringDefaults_RRSLongSeriesScoresDNFOnCompetitors()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay)
+        Dim dnf = club.Data.tblScoreBasis.FindByStatusKeySeriesKey(ResultStatus.DNF, series.SeriesKey)
+
+        club.Data.tblScoreBasis.ResetScoreBasis(series, tblScoreBasisDataTable.StandardScoreBases.RRS)
+        Dim rrs = CType(dnf.ScoreBase, ScoreBase)
+        club.Data.tblScoreBasis.ResetScoreBasis(series, tblScoreBasisDataTable.StandardScoreBases.RRSA9)
+
+        Assert.Equal(ScoreBase.InClass, rrs)
+        Assert.Equal(ScoreBase.Competitors, CType(dnf.ScoreBase, ScoreBase))
+    End Sub
+
+    ''' <summary>
+    ''' Start sequence and time limit, applied to all races of the series ("10/5/1" minutes,
+    ''' "90/20" minutes): the printed start sequence gives the signals at those times, and the
+    ''' race closes 90 minutes after the start or 20 minutes after the first finisher.
+    ''' </summary>
+    <Fact>
+    Public Sub StartSequenceAndTimeLimit_SetTheSignalsAndTheClose()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay, TestClub.RaceDay.AddDays(7))
+        For Each r In series.GettblRacesRows()
+            r.StartSequence = "10/5/1"
+            r.TimeLimit = "90/20"
+        Next
+        Dim race = TestClub.Races(series)(0)
+
+        Dim signals = race.GetStartSequence().Select(Function(ev) ev.EventTime).ToArray()
+        Assert.Equal({TestClub.RaceDay.AddMinutes(-10), TestClub.RaceDay.AddMinutes(-5), TestClub.RaceDay.AddMinutes(-1), TestClub.RaceDay}, signals)
+        Dim doc = Documents.GetStartSequenceDoc("Club", New List(Of tblRacesRow) From {race}, Nothing, Nothing)
+        Assert.Equal(4, doc.DataGroups.Count)
+
+        Assert.Equal(TestClub.RaceDay.AddMinutes(90), race.TimeLimitCombined)
+        club.Finish(race, "1001", New TimeSpan(1, 20, 0))
+        Assert.Equal(TestClub.RaceDay.AddMinutes(100), race.TimeLimitCombined)
+    End Sub
+
+    ''' <summary>
+    ''' Print pursuit start times: the slowest boat starts first, the fastest last, and every boat
+    ''' is due to finish at the end of the planned race (within one start interval).
+    ''' </summary>
+    <Fact>
+    Public Sub PursuitStartTimes_SlowBoatsStartFirstAndAllFinishTogether()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Handicap, "Pursuit", TestClub.RaceDay)
+        Dim race = TestClub.Races(series)(0)
+        race.IsPursuit = True
+        ' What the pursuit start times dialogue writes back: 100 minute race, a start every minute.
+        race.PursuitDetails = "100/60"
+
+        Dim starts = race.GetPursuitStartsByBoat()
+        Dim finishDue = TestClub.RaceDay.AddMinutes(100)
+
+        Dim bySail = starts.ToDictionary(Function(s) s.RowHcap.tblBoatsRow.SailText)
+        Assert.Equal(4, bySail.Count)
+        ' Topper (PY 1365) is slowest, Laser (PY 1100) fastest.
+        Assert.True(bySail("1002").PursuitStartObject.StartTime < bySail("1004").PursuitStartObject.StartTime)
+        Assert.True(bySail("1003").PursuitStartObject.StartTime < bySail("1001").PursuitStartObject.StartTime)
+        Assert.Equal(1, bySail("1002").StartNumber)
+        For Each s In starts
+            Dim due = s.PursuitStartObject.StartTime.AddSeconds(100 * 60 / s.RowHcap.Handicap)
+            Assert.InRange(Math.Abs((due - finishDue).TotalSeconds), 0, 60)
+        Next
+
+        ' The printed sheet (start time for each boat) lists every boat once.
+        Dim doc = Documents.GetPursuitStartTimesDoc(race, Enum_PursuitStartTimeOutputType.StartTimeForEachBoat, "Club", Nothing, Nothing)
+        Assert.Equal(4, doc.DataGroups.Count)
+    End Sub
+
+    ''' <summary>
+    ''' Series > Copy series to another class, with a 5 minute delay: the races start 5 minutes
+    ''' later, keep their signals and start as not yet sailed.
+    ''' </summary>
+    <Fact>
+    Public Sub CopySeriesToAnotherClass_DelaysTheStarts()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Lasers, "Summer", TestClub.RaceDay, TestClub.RaceDay.AddDays(7))
+        Dim race = TestClub.Races(series)(0)
+        club.Finish(race, "201", New TimeSpan(0, 40, 0))
+        race.Status_Typed = RaceStatus.Provisional
+
+        Dim copy = series.CopyToNewClass(club.Handicap, 5)
+
+        Assert.Same(club.Handicap, copy.tblClassesRow)
+        Assert.Equal("Summer", copy.Name)
+        Dim copied = TestClub.Races(copy)
+        Assert.Equal({TestClub.RaceDay.AddMinutes(5), TestClub.RaceDay.AddDays(7).AddMinutes(5)}, copied.Select(Function(r) r.StartTimeDate).ToArray())
+        Assert.All(copied, Sub(r) Assert.Equal("5/4/1", r.StartSequence))
+        Assert.All(copied, Sub(r) Assert.Equal(RaceStatus.NoResultsYet, r.Status_Typed))
+        Assert.False(copy.HasResults)
+    End Sub
+
+    ''' <summary>
+    ''' Tools > Spring clean: series whose last race is before the date lose their races (or are
+    ''' deleted); later series stay as they are.
+    ''' </summary>
+    <Fact>
+    Public Sub SpringClean_RemovesOnlySeriesBeforeTheDate()
+        Dim club As New TestClub()
+        Dim oldSeries = club.AddSeries(club.Lasers, "Last year", TestClub.RaceDay.AddYears(-1), TestClub.RaceDay.AddYears(-1).AddDays(7))
+        Dim newSeries = club.AddSeries(club.Lasers, "This year", TestClub.RaceDay)
+        Dim cutOff = TestClub.RaceDay.AddMonths(-1)
+
+        ' "Races and results, leave the series"
+        club.Data.tblSeries.SpringClean(cutOff, False)
+        Assert.Equal(0, oldSeries.GettblRacesRows().Length)
+        Assert.Equal(1, newSeries.GettblRacesRows().Length)
+
+        ' "Series, races and results"
+        club.Data.tblSeries.SpringClean(cutOff, True)
+        Assert.Equal({"This year"}, club.Lasers.GettblSeriesRows().Select(Function(s) s.Name).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Tandem series: a series dragged onto another class becomes a tandem series there, a second
+    ''' class's series dropped on it adds its races; each tandem race is linked to its real race,
+    ''' and deleting a tandem race removes its link.
+    ''' </summary>
+    <Fact>
+    Public Sub TandemSeries_LinksEachTandemRaceToItsRealRace()
+        Dim club As New TestClub()
+        Dim combined = club.AddClass("Combined", HcapTypes.RYA_PY)
+        Dim lasers = club.AddSeries(club.Lasers, "Lasers summer", TestClub.RaceDay, TestClub.RaceDay.AddDays(7))
+        Dim handicap = club.AddSeries(club.Handicap, "Handicap summer", TestClub.RaceDay.AddMinutes(5))
+
+        ' Drag the Lasers series onto the class "Combined".
+        Dim tandem = lasers.MakeTandemSeriesInAnotherClass(combined)
+        ' Drag the Handicap series onto the new tandem series.
+        Dim added = tandem.AddSeriesToThisTandemSeries(handicap)
+
+        Assert.True(tandem.IsTandem)
+        Assert.Equal(3, tandem.GettblRacesRows().Length)
+        Dim realOf As Func(Of tblRacesRow, tblRacesRow) =
+            Function(t) club.Data.tblRaces.FindByRaceKey(club.Data.tblTandemRaceLinks.Cast(Of tblTandemRaceLinksRow)().Single(Function(l) l.TandemRaceKey = t.RaceKey).RealRaceKey)
+        Dim tandemRaces = TestClub.Races(tandem)
+        Assert.Equal({TestClub.Races(lasers)(0), TestClub.Races(handicap)(0), TestClub.Races(lasers)(1)}, tandemRaces.Select(realOf).ToArray())
+        Assert.Equal(TestClub.RaceDay.AddMinutes(5), added(0).StartTimeDate)
+
+        ' Remove a tandem race (right-click > Delete this tandem race).
+        added(0).Delete()
+        club.Data.AcceptChanges()
+        Assert.Equal(2, club.Data.tblTandemRaceLinks.Rows.Count)
+        ' A real series cannot take tandem races.
+        Assert.Throws(Of RendalorException)(Function() handicap.AddSeriesToThisTandemSeries(lasers))
+    End Sub
+
+End Class

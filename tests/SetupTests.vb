@@ -1,0 +1,123 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Text.RegularExpressions
+Imports RENDALOR.TALTETO.UI
+
+''' <summary>
+''' The Setup screen (job 14) through the program's own code: the permission boxes on the Setup
+''' screen decide which buttons a user who is not the administrator gets on the main window, and
+''' the From address is only taken with the check code the e-mailer sent to it.
+''' The UI's classes and controls are Friend, so they are reached by reflection.
+''' </summary>
+Public Class SetupTests
+
+    Private Shared ReadOnly UIAssembly As Assembly = GetType(AdminSetupForm).Assembly
+    Private Const AnyMember As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
+
+    Private Shared Function GetMember(ByVal target As Object, ByVal name As String) As Object
+        Dim t As Type = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
+        Dim obj As Object = If(TypeOf target Is Type, Nothing, target)
+        Return t.GetProperty(name, AnyMember).GetValue(obj)
+    End Function
+
+    Private Shared Sub SetMember(ByVal target As Object, ByVal name As String, ByVal value As Object)
+        Dim t As Type = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
+        Dim obj As Object = If(TypeOf target Is Type, Nothing, target)
+        t.GetProperty(name, AnyMember).SetValue(obj, value)
+    End Sub
+
+    Private Shared Function Ctl(Of T As Control)(ByVal form As Object, ByVal name As String) As T
+        Return DirectCast(GetMember(form, name), T)
+    End Function
+
+    ''' <summary>The main window the program starts (My.Forms.MDIform) with its State, demonstration data open, no administrator.</summary>
+    Private Shared Function MainWindow() As Form
+        Dim forms As Object = GetMember(UIAssembly.GetType("RENDALOR.TALTETO.UI.My.MyProject"), "Forms")
+        Dim mdi As Form = DirectCast(GetMember(forms, "MDIform"), Form)
+        Dim stateType As Type = UIAssembly.GetType("RENDALOR.TALTETO.UI.State")
+        Dim state As Object = stateType.GetConstructor(AnyMember, Nothing, {mdi.GetType()}, Nothing).Invoke({mdi})
+        SetMember(mdi, "MyState", state)
+        SetMember(state, "IsDemoData", True)
+        SetMember(state, "AdminLoggedIn", False)
+        Return mdi
+    End Function
+
+    ''' <summary>Opens the Setup screen, lets Change tick its boxes, and closes it with its Close button.</summary>
+    Private Shared Sub UseSetupScreen(ByVal Change As Action(Of AdminSetupForm))
+        Using setup As New AdminSetupForm()
+            setup.Show()
+            Change(setup)
+            Ctl(Of Button)(setup, "btnBaselineRight").PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PermissionBoxes_DecideTheMainWindowButtonsOfOtherUsers()
+        Dim mdi As Form = MainWindow()
+        Dim setupMain As MethodInfo = mdi.GetType().GetMethod("SetupMDIForm", AnyMember)
+
+        UseSetupScreen(Sub(f)
+                           Ctl(Of CheckBox)(f, "chkAllowAnalysis").Checked = True
+                           Ctl(Of CheckBox)(f, "chkAllowUploadCRS").Checked = False
+                           Ctl(Of CheckBox)(f, "chkAllowUploadSailRacer").Checked = False
+                       End Sub)
+        setupMain.Invoke(mdi, Nothing)
+        Assert.True(Ctl(Of Control)(mdi, "btnAnalyseHandicaps").Enabled)
+        Assert.True(Ctl(Of Control)(mdi, "btnAnalyseTurnouts").Enabled)
+        Assert.False(Ctl(Of Control)(mdi, "btnUploadToCRS").Enabled)
+        Assert.False(Ctl(Of Control)(mdi, "btnUploadToSailracer").Enabled)
+        Assert.False(Ctl(Of Control)(mdi, "btnAdminSetup").Enabled)
+
+        UseSetupScreen(Sub(f)
+                           Ctl(Of CheckBox)(f, "chkAllowAnalysis").Checked = False
+                           Ctl(Of CheckBox)(f, "chkAllowUploadCRS").Checked = True
+                       End Sub)
+        setupMain.Invoke(mdi, Nothing)
+        Assert.False(Ctl(Of Control)(mdi, "btnAnalyseHandicaps").Enabled)
+        Assert.True(Ctl(Of Control)(mdi, "btnUploadToCRS").Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub FromAddress_IsTakenOnlyWithTheMailedCode()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "setup-mail-" & Guid.NewGuid.ToString("N"))
+        Dim port As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        port = DirectCast(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Using servers As New Global.Servers.StandInServers(folder) With {.LogRequests = False}
+            servers.Start(New Dictionary(Of String, Integer) From {{"crs", 0}, {"info", 0}, {"mail", port}, {"sailracer", 0}, {"ryapy", 0}})
+            Global.RENDALOR.TALTETO.BL.My.MySettings.Default.Item("RendalorEmailer") = String.Format("http://127.0.0.1:{0}/RendalorEmailer.asmx", port)
+
+            Using dlg As New EditEmailFromAddressDialogue()
+                Ctl(Of TextBox)(dlg, "txtEmailAddress1").Text = "results@club.example"
+                Ctl(Of TextBox)(dlg, "txtEmailAddress2").Text = "results@club.example"
+                ' "Get password via email" ends with a message box: close it when it shows.
+                Using closer As New Timer With {.Interval = 200}
+                    AddHandler closer.Tick, Sub()
+                                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                    If f IsNot dlg Then f.Close()
+                                                Next
+                                            End Sub
+                    closer.Start()
+                    Ctl(Of Button)(dlg, "btnGetPassword").PerformClick()
+                    closer.Stop()
+                End Using
+
+                Dim mails As String() = Directory.GetFiles(servers.Emailer.OutboxFolder, "*.eml")
+                Assert.Single(mails)
+                Dim mail As String = File.ReadAllText(mails(0))
+                Assert.Contains("To: results@club.example", mail)
+                Dim code As String = Regex.Match(mail, "<b>([A-Z0-9]+)</b>").Groups(1).Value
+                Assert.NotEqual(String.Empty, code)
+
+                Dim fromAddress As PropertyInfo = dlg.GetType().GetProperty("FromEmailAddress", AnyMember)
+                Ctl(Of TextBox)(dlg, "txtPassword").Text = code.ToLower()
+                Assert.Equal("results@club.example", fromAddress.GetValue(dlg))
+                Ctl(Of TextBox)(dlg, "txtPassword").Text = "ABC123"
+                Assert.Equal(String.Empty, fromAddress.GetValue(dlg))
+            End Using
+        End Using
+    End Sub
+
+End Class
