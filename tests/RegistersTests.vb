@@ -244,13 +244,25 @@ Public Class RegistersTests
     Private NotInheritable Class ModalResponder
         Implements IDisposable
 
-        Private WithEvents Ticker As New Timer With {.Interval = 100}
+        ''' <summary>
+        ''' A timer does not tick again while its own Tick handler runs, so each answer that opens a
+        ''' further dialogue gets a new timer to answer that one.
+        ''' </summary>
+        Private ReadOnly Tickers As New List(Of Timer)
         Private ReadOnly Steps As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
         Public ReadOnly Unexpected As New List(Of String)
 
         Public Sub New()
-            Ticker.Start()
+            StartTicker()
         End Sub
+
+        Private Function StartTicker() As Timer
+            Dim ticker As New Timer With {.Interval = 100}
+            AddHandler ticker.Tick, AddressOf Ticker_Tick
+            Tickers.Add(ticker)
+            ticker.Start()
+            Return ticker
+        End Function
 
         Public ReadOnly Property Pending As Integer
             Get
@@ -272,16 +284,19 @@ Public Class RegistersTests
             Return f.GetType().FullName.Contains("MessageBox")
         End Function
 
-        Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
+        Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs)
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                 If Not f.Visible OrElse Not f.Modal Then Continue For
                 If Steps.Count > 0 AndAlso Steps.Peek().Key(f) Then
                     Dim answer As Action(Of Form) = Steps.Dequeue().Value
+                    Dim nested As Timer = StartTicker()
                     Try
                         answer(f)
                     Catch ex As Exception
                         Unexpected.Add(String.Format("{0}: {1}", f.GetType().Name, ex))
                         f.DialogResult = DialogResult.Cancel
+                    Finally
+                        nested.Stop()
                     End Try
                     Exit Sub
                 End If
@@ -305,8 +320,10 @@ Public Class RegistersTests
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            Ticker.Stop()
-            Ticker.Dispose()
+            For Each ticker As Timer In Tickers
+                ticker.Stop()
+                ticker.Dispose()
+            Next
         End Sub
     End Class
 

@@ -99,8 +99,9 @@ Public Class RendalorDateTimePicker
     End Sub
 
     Private Sub mtbHours_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtbHours.TextChanged
-        ' Any write of two characters moves focus on, including writes made from code.
-        If mtbHours.Text.Length >= 2 Then mtbMinutes.Focus()
+        ' Any write of two characters moves focus on, including writes made from code. The mask
+        ' says when both are in: Mono's Text counts the prompt characters of a part-filled box.
+        If mtbHours.MaskCompleted Then mtbMinutes.Focus()
     End Sub
 
     Private Sub mtbHours_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mtbHours.Validating
@@ -138,7 +139,7 @@ Public Class RendalorDateTimePicker
     End Sub
 
     Private Sub mtbMinutes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtbMinutes.TextChanged
-        If mtbMinutes.Text.Length >= 2 Then mtbSeconds.Focus()
+        If mtbMinutes.MaskCompleted Then mtbSeconds.Focus()
     End Sub
 
     Private Sub mtbMinutes_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mtbMinutes.Validating
@@ -170,7 +171,7 @@ Public Class RendalorDateTimePicker
     Private Sub mtbSeconds_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtbSeconds.TextChanged
         ' Only the seconds box raises TimeChanged. It also fires when the TimeHMS setter writes
         ' the seconds.
-        If mtbSeconds.Text.Length >= 2 Then RaiseEvent TimeChanged(Nothing, New EventArgs)
+        If mtbSeconds.MaskCompleted Then RaiseEvent TimeChanged(Nothing, New EventArgs)
     End Sub
 
     Private Sub mtbSeconds_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mtbSeconds.Validating

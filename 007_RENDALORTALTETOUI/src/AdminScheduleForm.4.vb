@@ -307,6 +307,22 @@ Partial Public Class AdminScheduleForm
     Private Sub SetDataSources()
         ' The navigator binds to the whole database. ShowThisSeries positions it by SeriesKey.
         bsSeries.DataSource = MyState.MyHRRDB
+        ' Members, sorts and the filter are set once the real data is bound: Mono clears DataMember
+        ' whenever DataSource is set, and cannot sort the designer's type-only list.
+        bsSeries.DataMember = "tblSeries"
+        bsSeries.Sort = "Order_temp"
+        bsDiscards.DataMember = "FK_tblSeries_tblDiscardsBySeries"
+        bsDiscards.Sort = "RacesSailed"
+        bsScoreBase.DataMember = "reltblSeriestblScoreBasis"
+        bsScoreBase.Filter = "StatusKey>=100"
+        bsScoreBase.Sort = "StatusKey"
+        ' Mono's grids keep the columns of the list first bound, so they are bound again.
+        dgvDiscards.DataSource = Nothing
+        dgvDiscards.DataSource = bsDiscards
+        dgvScoreBase.DataSource = Nothing
+        dgvScoreBase.DataSource = bsScoreBase
+        ' A series made as a tandem copy has no Echo blend; shown as 0, as .NET shows a null there.
+        numEchoBlend.DataBindings("Value").NullValue = 0D
         cmbScoring.DataSource = MyState.MyRefTables.refScoringSystem
         cmbScoring.DisplayMember = "ScoreSystemName"
         cmbScoring.ValueMember = "ScoreSystemKey"

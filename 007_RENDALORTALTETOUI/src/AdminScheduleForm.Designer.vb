@@ -536,7 +536,6 @@ Partial Class AdminScheduleForm
         Me.bsSeries.AllowNew = False
         Me.bsSeries.DataMember = "tblSeries"
         Me.bsSeries.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsSeries.Sort = "Order_temp"
         '
         'dgvDiscards
         '
@@ -580,7 +579,6 @@ Partial Class AdminScheduleForm
         '
         Me.bsDiscards.DataMember = "FK_tblSeries_tblDiscardsBySeries"
         Me.bsDiscards.DataSource = Me.bsSeries
-        Me.bsDiscards.Sort = "RacesSailed"
         '
         'dgvScoreBase
         '
@@ -664,8 +662,6 @@ Partial Class AdminScheduleForm
         '
         Me.bsScoreBase.DataMember = "reltblSeriestblScoreBasis"
         Me.bsScoreBase.DataSource = Me.bsSeries
-        Me.bsScoreBase.Filter = "StatusKey>=100"
-        Me.bsScoreBase.Sort = "StatusKey"
         '
         'labSwitches
         '

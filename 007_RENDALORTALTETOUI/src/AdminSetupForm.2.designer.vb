@@ -1758,7 +1758,7 @@ Partial Class AdminSetupForm
         '
         'AdminSetupForm
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(120.0!, 120.0!)
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.CancelButton = Me.btnBaselineRight
         Me.ClientSize = New System.Drawing.Size(1004, 749)

@@ -380,6 +380,13 @@ Partial Public Class AdminSetupForm
                         e.FormattingApplied = True
                     End If
                 End If
+            ElseIf TypeOf dgvScoring.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn AndAlso e.Value IsNot Nothing Then
+                ' Mono shows a combo cell's key: show the text the column's list gives that key.
+                Dim drv As DataRowView = ComboListRow(dgvScoring.Columns(e.ColumnIndex), e.Value, True)
+                If drv IsNot Nothing Then
+                    e.Value = drv(CType(dgvScoring.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).DisplayMember)
+                    e.FormattingApplied = True
+                End If
             End If
         Catch ex As Exception
             ErrorMessage("AdminSetupForm - dgvScoring_CellFormatting", ex)
@@ -398,11 +405,60 @@ Partial Public Class AdminSetupForm
                 ' integer and throws on overflow.
                 e.Value = CInt(n * 1000.0#)
                 e.ParsingApplied = True
+            ElseIf TypeOf dgvScoring.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
+                ' The chosen text back to its key.
+                Dim drv As DataRowView = ComboListRow(dgvScoring.Columns(e.ColumnIndex), e.Value, False)
+                If drv IsNot Nothing Then
+                    e.Value = drv(CType(dgvScoring.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).ValueMember)
+                    e.ParsingApplied = True
+                End If
             End If
         Catch ex As Exception
             ErrorMessage("AdminSetupForm - dgvScoring_CellParsing", ex)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The row of a combo column's list whose key (ByKey) or text equals Value; Nothing if none.
+    ''' </summary>
+    Private Shared Function ComboListRow(ByVal Column As DataGridViewColumn, ByVal Value As Object, ByVal ByKey As Boolean) As DataRowView
+        With CType(Column, DataGridViewComboBoxColumn)
+            For Each drv As DataRowView In CType(.DataSource, BindingSource)
+                If drv(If(ByKey, .ValueMember, .DisplayMember)).Equals(Value) Then Return drv
+            Next
+        End With
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Mono never raises CellParsing, parses a combo cell's text rather than its key, and opens a
+    ''' combo cell on the first item of its list. So the editing combo is set to the cell's key, and
+    ''' when an edit ends (CellValidating if Mono could parse the text, DataError if not) the text is
+    ''' parsed by dgvScoring_CellParsing, written to the row, and the edit is closed.
+    ''' </summary>
+    Private Sub dgvScoring_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) _
+    Handles dgvScoring.EditingControlShowing
+        If TypeOf e.Control Is ComboBox Then CType(e.Control, ComboBox).SelectedValue = dgvScoring.CurrentCell.Value
+    End Sub
+
+    Private Sub dgvScoring_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles dgvScoring.CellValidating
+        If ParsedByThisForm(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
+    End Sub
+
+    Private Sub dgvScoring_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles dgvScoring.DataError
+        ParsedByThisForm(e.RowIndex, e.ColumnIndex)
+    End Sub
+
+    Private Function ParsedByThisForm(ByVal RowIndex As Integer, ByVal ColumnIndex As Integer) As Boolean
+        If Not dgvScoring.IsCurrentCellInEditMode OrElse dgvScoring.EditingControl Is Nothing Then Return False
+        Dim col As DataGridViewColumn = dgvScoring.Columns(ColumnIndex)
+        Dim pe As New DataGridViewCellParsingEventArgs(RowIndex, ColumnIndex, dgvScoring.EditingControl.Text, col.ValueType, dgvScoring.CurrentCell.InheritedStyle)
+        dgvScoring_CellParsing(dgvScoring, pe)
+        If Not pe.ParsingApplied Then Return False
+        CType(dgvScoring.Rows(RowIndex).DataBoundItem, DataRowView)(col.DataPropertyName) = pe.Value
+        dgvScoring.CancelEdit()
+        Return True
+    End Function
 
 #End Region ' Default Scoring
 

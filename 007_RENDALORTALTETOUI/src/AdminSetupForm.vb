@@ -97,7 +97,6 @@ Partial Public Class AdminSetupForm
             cmbCRSEmailPolicy.SelectedItem = System.Enum.GetName(GetType(RENDALORBase.CRSEmailsToSend), State.CRS_EmailPolicy)
             txtSRLogin.Text = State.SailRacerLogin
             txtSRPassword.Text = State.SailRacerPassword
-            cmbScoring.SelectedValue = State.DefaultScoringSystem
             SeriesSwitchesControl1.Switches = State.DefaultSeriesSwitches
             btnStartSequence.Text = State.DefaultStartSequence
             btnTimeLimit.Text = State.DefaultTimeLimit
@@ -114,6 +113,8 @@ Partial Public Class AdminSetupForm
             chkUseTopTwoThirds.Checked = State.AnalyseHcaps_UseTopThirds
             chkIncludeTandemSeries.Checked = State.AnalyseHcaps_IncludeTandem
             SetDataSources()
+            ' Selected once the combo has its list, and by the number its list holds.
+            cmbScoring.SelectedValue = CInt(State.DefaultScoringSystem)
             SetupImageInfo()
             rtbCRSInstructions.LoadFile(Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.CRSInstructions.rtf"), RichTextBoxStreamType.RichText)
             rtbCRSAdmin.LoadFile(Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.CRSAdmin.rtf"), RichTextBoxStreamType.RichText)
@@ -173,7 +174,7 @@ Partial Public Class AdminSetupForm
                     ' The controls are not bound to State, so after the reset each one is loaded
                     ' again from the new defaults.
                     State.ResetDefaultScoring()
-                    cmbScoring.SelectedValue = State.DefaultScoringSystem
+                    cmbScoring.SelectedValue = CInt(State.DefaultScoringSystem)
                     SeriesSwitchesControl1.Switches = State.DefaultSeriesSwitches
                     btnStartSequence.Text = State.DefaultStartSequence
                     btnTimeLimit.Text = State.DefaultTimeLimit
@@ -222,7 +223,14 @@ Partial Public Class AdminSetupForm
         Me.bsDefaultDiscards.DataSource = MyState.MyHRRDB
         Me.bsDefaultScoreBase.DataSource = MyState.MyHRRDB
         Me.bsSelFlags.DataSource = MyState.MyHRRDB
-        ' Set here rather than in the designer: Mono sorts only a real list, not the design-time type.
+        ' Mono drops the designer's DataMember when the design-time DataSource is a type, so the
+        ' tables are named again here; then they are sorted (Mono sorts only a real list).
+        Me.bsScoreBaseDescriptions.DataMember = "refScoreBaseDescriptions"
+        Me.bsResultStatus.DataMember = "refResultStatus"
+        Me.bsScoringSystem.DataMember = "refScoringSystem"
+        Me.bsDefaultDiscards.DataMember = "tblDefaultDiscards"
+        Me.bsDefaultScoreBase.DataMember = "tblDefaultScoreBase"
+        Me.bsSelFlags.DataMember = "tblSelections"
         Me.bsScoreBaseDescriptions.Sort = "ScoreBaseKey"
         Me.bsResultStatus.Sort = "StatusKey"
         Me.bsScoringSystem.Sort = "ScoreSystemKey"

@@ -80,12 +80,13 @@ Public Class AnalyseHcapsReviewForm
 
             ' The designer binds to the HcapDB type for the schema only. At run time this swaps in
             ' the analysis' dataset instance, then filters it to this handicap type.
-            bsRaces.DataSource = oAnalysis.HandicapDB
+            ' The table itself is given, and the race order and the races' finishers relation are
+            ' named here: Mono drops the designer's DataMembers and cannot sort its placeholder
+            ' list, and its grid maps the columns only when handed its DataSource again.
+            bsRaces.DataSource = oAnalysis.HandicapDB.tblHcapRaces
             bsRaces.Filter = String.Format("HcapTypeKey={0}", CInt(HcapType))
-            ' The race order is set here, on the real table: Mono's BindingSource cannot sort the
-            ' designer's placeholder list, and its grid maps the columns only when handed its
-            ' DataSource again.
             bsRaces.Sort = "StartTimeDate"
+            FKtblHcapRacestblRaceStatsBindingSource.DataMember = "FK_tblHcapRaces_tblRaceStats"
             dgvRaceStats.DataSource = Nothing
             dgvRaceStats.DataSource = bsRaceStats
             ' Moving to the first race raises CurrentChanged, which fills the panel through
@@ -203,9 +204,10 @@ Public Class AnalyseHcapsReviewForm
     ''' freshly sorted list. A second click on the same column reverses it, and a third returns to
     ''' ascending. For example: Name, then Name, then Name gives ascending, reversed, ascending,
     ''' with BoatStatsSortReverse going False, True, False. Switching to another column always
-    ''' starts non-reversed.
+    ''' starts non-reversed. Mono raises CellClick for data cells only, so the three grids'
+    ''' sorts run on the header's own click event.
     ''' </summary>
-    Private Sub dgvBoatStats_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvBoatStats.CellClick
+    Private Sub dgvBoatStats_CellClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvBoatStats.ColumnHeaderMouseClick
 
         Try
             'Only want to sort if a column has been clicked.
@@ -362,7 +364,7 @@ Public Class AnalyseHcapsReviewForm
     ''' underlying view, not the displayed SailText and DeltaPercent. Delta is always descending,
     ''' with no toggle.
     ''' </summary>
-    Private Sub dgvRaceStats_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvRaceStats.CellClick
+    Private Sub dgvRaceStats_CellClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvRaceStats.ColumnHeaderMouseClick
 
         Try
             'Only want to sort if a column has been clicked.
@@ -393,7 +395,7 @@ Public Class AnalyseHcapsReviewForm
     ''' This follows the same rules as dgvBoatStats_CellClick, keeping the state in
     ''' TypeStatsSortOrder and TypeStatsSortReverse for the type document.
     ''' </summary>
-    Private Sub dgvTypeStats_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvTypeStats.CellClick
+    Private Sub dgvTypeStats_CellClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvTypeStats.ColumnHeaderMouseClick
 
         Try
 

@@ -52,7 +52,8 @@ Public Class AnalyseTurnoutForm
         MyBase.btnBaselineRight_Click(sender, e)
     End Sub
 
-    Private Sub dgvturnouts_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvturnouts.CellClick
+    ' Mono raises CellClick for data cells only, so the header's own click event drives the sort.
+    Private Sub dgvturnouts_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvturnouts.ColumnHeaderMouseClick
         'This routine detects when the column headers are the cell clicked and sorts the table appropriately
         Try
             ' Header clicks arrive with RowIndex -1, so any click on a data row leaves the table

@@ -105,7 +105,7 @@ Public Class CRS_SeriesForm
     Private Function HasOutOfDateSeries() As Boolean
         HasOutOfDateSeries = False
         For Each thisRow As tblCombinedSeriesRow In SeriesTable.Rows
-            If thisRow.SeriesStatus <> CRSSeriesStatus.OK Then
+            If thisRow.SeriesStatus <> CRSSeriesStatus.OnServerAndUpToDate Then
                 HasOutOfDateSeries = True
             End If
         Next
@@ -258,7 +258,7 @@ Public Class CRS_SeriesForm
                 Dim CRSStatus As CRSSeriesStatus = DirectCast(CurrentRow.Item("SeriesStatus"), CRSSeriesStatus)
                 Dim Email As CRSEmailsToSend = DirectCast(CurrentRow.Item("EmailKey"), CRSEmailsToSend)
                 Dim Omit As Boolean = CType(CurrentRow.Item("Omit"), Boolean)
-                If Omit OrElse chkForceCompleteUpdate.Checked OrElse CRSStatus <> CRSSeriesStatus.OK OrElse Email <> CRSEmailsToSend.None Then
+                If Omit OrElse chkForceCompleteUpdate.Checked OrElse CRSStatus <> CRSSeriesStatus.OnServerAndUpToDate OrElse Email <> CRSEmailsToSend.None Then
                     'Only update if something has changed.
                     Try
                         ' Every series that needs work is deleted on the server first. Omitted
@@ -266,7 +266,7 @@ Public Class CRS_SeriesForm
                         ' rest are uploaded fresh.
                         MyState.MyCRS.DeleteSeries(DSKey, CurrentRow.SeriesKey)
 
-                        If Omit OrElse CRSStatus = CRSSeriesStatus.NotInLocalFile Then
+                        If Omit OrElse CRSStatus = CRSSeriesStatus.NotOnLocal Then
                             bgwUpdateServer.ReportProgress(0, New ProgressReport(CurrentRow.SeriesKey, ProgressReport.ProgressMade.SeriesDeleted))
                         Else
                             Dim ThisSeriesRow As HRRDB.tblSeriesRow = MyState.MyHRRDB.tblSeries.FindBySeriesKey(CurrentRow.SeriesKey)
@@ -356,18 +356,18 @@ Public Class CRS_SeriesForm
 
                 For Each thisRow As DataRow In SeriesTable.Rows
                     Select Case DirectCast(thisRow("SeriesStatus"), CRSSeriesStatus)
-                        Case CRSSeriesStatus.OK
+                        Case CRSSeriesStatus.OnServerAndUpToDate
                             thisRow("StatusImage") = GetBitMapImage(State.CRS_UpToDateColour)
                             ' Series that are up to date or only on the server send no emails by
                             ' default. Series that are new or changed follow the email policy.
                             thisRow("EmailKey") = CRSEmailsToSend.None
-                        Case CRSSeriesStatus.OnServerOutOfDate
+                        Case CRSSeriesStatus.OnServerButOutOfDate
                             thisRow("StatusImage") = GetBitMapImage(State.CRS_OutOfDateColour)
                             thisRow("EmailKey") = State.CRS_EmailPolicy
                         Case CRSSeriesStatus.NotOnServer
                             thisRow("StatusImage") = GetBitMapImage(State.CRS_NotOnServerColour)
                             thisRow("EmailKey") = State.CRS_EmailPolicy
-                        Case CRSSeriesStatus.NotInLocalFile
+                        Case CRSSeriesStatus.NotOnLocal
                             thisRow("StatusImage") = GetBitMapImage(State.CRS_NotInLocalColour)
                             thisRow("EmailKey") = CRSEmailsToSend.None
                         Case Else

@@ -79,7 +79,6 @@ Partial Class EditStartSequenceDialogue
         Me.nudWarning.Name = "nudWarning"
         Me.nudWarning.Size = New System.Drawing.Size(74, 22)
         Me.nudWarning.TabIndex = 3
-        Me.nudWarning.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'labPrepUp
         '
@@ -99,7 +98,6 @@ Partial Class EditStartSequenceDialogue
         Me.nudPrepUp.Name = "nudPrepUp"
         Me.nudPrepUp.Size = New System.Drawing.Size(74, 22)
         Me.nudPrepUp.TabIndex = 5
-        Me.nudPrepUp.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'labPrepDown
         '
@@ -119,7 +117,6 @@ Partial Class EditStartSequenceDialogue
         Me.nudPrepDown.Name = "nudPrepDown"
         Me.nudPrepDown.Size = New System.Drawing.Size(74, 22)
         Me.nudPrepDown.TabIndex = 7
-        Me.nudPrepDown.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'labTypeOfSignal
         '

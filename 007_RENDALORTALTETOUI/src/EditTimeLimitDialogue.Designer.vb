@@ -70,7 +70,6 @@ Partial Public Class EditTimeLimitDialogue
         Me.nudTimeLimitMinutes.Name = "nudTimeLimitMinutes"
         Me.nudTimeLimitMinutes.Size = New System.Drawing.Size(74, 22)
         Me.nudTimeLimitMinutes.TabIndex = 1
-        Me.nudTimeLimitMinutes.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.nudTimeLimitMinutes.Value = New Decimal(New Integer() {120, 0, 0, 0})
         '
         'labMinutesForOtherBoats
@@ -92,7 +91,6 @@ Partial Public Class EditTimeLimitDialogue
         Me.nudOtherBoatMinutes.Name = "nudOtherBoatMinutes"
         Me.nudOtherBoatMinutes.Size = New System.Drawing.Size(74, 22)
         Me.nudOtherBoatMinutes.TabIndex = 3
-        Me.nudOtherBoatMinutes.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.nudOtherBoatMinutes.Value = New Decimal(New Integer() {30, 0, 0, 0})
         '
         'chkApplyToAllRacesInSeries

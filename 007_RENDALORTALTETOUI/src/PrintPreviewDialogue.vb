@@ -76,6 +76,8 @@ Friend Class PrintPreviewDialogue
                     ptDocument.doc.PrinterSettings.ToPage = Me.pcPrint.StartPage + 1
                 End If
 
+                ' Mono's preview control leaves its own controller on the document: print to the printer again.
+                ptDocument.doc.PrintController = New StandardPrintController
                 ptDocument.doc.Print()
 
                 ' OK tells the caller the document was sent to the printer; Close gives Cancel.

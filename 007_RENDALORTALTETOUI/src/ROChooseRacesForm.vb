@@ -136,7 +136,9 @@ Public Class ROChooseRacesForm
             Me.dgvRaces.DataSource = Nothing
             Me.dgvRaces.DataSource = Me.bsRaces
             ' Covers the whole of the last selected day. For a selection of 5 June, the range is 5
-            ' June 00:00:00 to 5 June 23:59:59.
+            ' June 00:00:00 to 5 June 23:59:59. The grid's current cell is dropped first: Mono's
+            ' grid fails to leave a cell whose row the refill has already removed.
+            Me.dgvRaces.CurrentCell = Nothing
             Me.MyState.MyTempTables.ChooseRaces.ChooseRacesBetween(Me.MonthCalendar1.SelectionRange.Start, Me.MonthCalendar1.SelectionRange.End.AddDays(1).AddSeconds(-1))
             ' Starts the screen with nothing selected, whatever a previous screen left behind.
             Me.MyState.ClearRacesSelected()
@@ -356,7 +358,7 @@ Public Class ROChooseRacesForm
                         ' A 0.5 point struck-out font makes the button text unreadable, marking
                         ' the button as not applying to this row. The style is applied to the cell
                         ' itself, so it stays until the cell style is reset.
-                        ds.Font = New Font(Me.dgvRaces.Font.SystemFontName, 0.5, FontStyle.Strikeout)
+                        ds.Font = New Font(Me.dgvRaces.Font.FontFamily, 0.5, FontStyle.Strikeout)
                         c.Style.ApplyStyle(ds)
                     End If
                 End If
@@ -367,7 +369,7 @@ Public Class ROChooseRacesForm
                 If Not MyState.MyHRRDB.tblRaces.FindByRaceKey(ChooseRacesRow.RaceKey).IsPursuit Then
                     Dim c As DataGridViewButtonCell = CType(Me.dgvRaces.Rows(e.RowIndex).Cells(e.ColumnIndex), DataGridViewButtonCell)
                     Dim ds As DataGridViewCellStyle = c.Style.Clone
-                    ds.Font = New Font(Me.dgvRaces.Font.SystemFontName, 0.5, FontStyle.Strikeout)
+                    ds.Font = New Font(Me.dgvRaces.Font.FontFamily, 0.5, FontStyle.Strikeout)
                     c.Style.ApplyStyle(ds)
                 End If
             End If
@@ -703,6 +705,7 @@ Public Class ROChooseRacesForm
     End Sub
     Private Sub GetRacesForThisDate(ByVal thisDate As Date, ByVal selectedRaces As List(Of tblRacesRow))
         ' Same whole-day range as on load. For 5 June, rows from 00:00:00 to 23:59:59 are loaded.
+        Me.dgvRaces.CurrentCell = Nothing
         Me.MyState.MyTempTables.ChooseRaces.ChooseRacesBetween(thisDate.Date, thisDate.Date.AddDays(1).AddSeconds(-1))
         Me.bsRaces.CurrencyManager.Refresh()
         ' With a list, the matching rows are re-ticked. Without one, the selection is cleared and

@@ -110,10 +110,12 @@ Public Class ROEnterResultsDialogue
       Try
 
          ' CheckedChanged can fire while InitializeComponent is still setting Checked. Nothing
-         ' runs until the grid has a named first column.
+         ' runs until the grid has a named first column and the list can be sorted (on Mono the
+         ' designer's placeholder list cannot, until Load binds the live table).
          If dgvChooseBoat Is Nothing OrElse _
             dgvChooseBoat.Columns.Count <= 0 OrElse _
-            String.Compare(dgvChooseBoat.Columns(0).Name, String.Empty, False) = 0 Then _
+            String.Compare(dgvChooseBoat.Columns(0).Name, String.Empty, False) = 0 OrElse _
+            Not bsChooseBoat.SupportsSorting Then _
             Exit Sub
 
          ' Each switch raises CheckedChanged twice, once for the old button and once for the new.

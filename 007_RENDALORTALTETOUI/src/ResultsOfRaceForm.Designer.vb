@@ -180,7 +180,6 @@ Partial Class ResultsofRaceForm
         Me.bsRaces.AllowNew = False
         Me.bsRaces.DataMember = "tblRaces"
         Me.bsRaces.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsRaces.Sort = "StartTimeDate"
         '
         'BindingNavigatorCountItem
         '

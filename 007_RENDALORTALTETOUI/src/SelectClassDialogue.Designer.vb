@@ -33,7 +33,6 @@ Partial Class SelectClassDialogue
         '
         Me.bsClasses.DataMember = "tblClasses"
         Me.bsClasses.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsClasses.Sort = "Name"
         '
         'dgvClasses
         '

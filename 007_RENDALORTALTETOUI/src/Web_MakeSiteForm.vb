@@ -217,10 +217,9 @@ Public Class Web_MakeSiteForm
                     Dim sTopLeftLogoFileName As String = String.Empty
                     If Not String.IsNullOrEmpty(MyState.TopLeftPrintLogoPath) Then
                         If MyState.myComputer.FileSystem.FileExists(MyState.TopLeftPrintLogoPath) Then
-                            ' Takes the part after the last backslash. A path with no backslash
-                            ' gives -1 + 1 = 0, so the whole path is used. An existing copy is
+                            ' Takes the file name after the last folder separator. An existing copy is
                             ' overwritten.
-                            sTopLeftLogoFileName = MyState.TopLeftPrintLogoPath.Substring(MyState.TopLeftPrintLogoPath.LastIndexOf("\", StringComparison.Ordinal) + 1)
+                            sTopLeftLogoFileName = IO.Path.GetFileName(MyState.TopLeftPrintLogoPath)
                             MyState.myComputer.FileSystem.CopyFile(MyState.TopLeftPrintLogoPath, sWebSiteFolder & sTopLeftLogoFileName, True)
                         Else
                             ' A missing logo is reported, but the site is still made with no logo
@@ -231,7 +230,7 @@ Public Class Web_MakeSiteForm
                     Dim sTopRightLogoFileName As String = String.Empty
                     If Not String.IsNullOrEmpty(MyState.TopRightPrintLogoPath) Then
                         If MyState.myComputer.FileSystem.FileExists(MyState.TopRightPrintLogoPath) Then
-                            sTopRightLogoFileName = MyState.TopRightPrintLogoPath.Substring(MyState.TopRightPrintLogoPath.LastIndexOf("\", StringComparison.Ordinal) + 1)
+                            sTopRightLogoFileName = IO.Path.GetFileName(MyState.TopRightPrintLogoPath)
                             MyState.myComputer.FileSystem.CopyFile(MyState.TopRightPrintLogoPath, sWebSiteFolder & sTopRightLogoFileName, True)
                         Else
                             MessageBox.Show("The image you have stipulated in Setup as the logo to show at the top right of all web pages is not available.")
@@ -282,7 +281,7 @@ Public Class Web_MakeSiteForm
             WebBrowser1.Visible = True
         Else
             ' Hiding the preview is what disables the make button in SetupForm.
-            WebBrowser1.Url = Nothing
+            WebBrowser1.Url = New Uri("about:blank")
             WebBrowser1.Visible = False
         End If
     End Sub
