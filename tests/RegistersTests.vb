@@ -33,7 +33,7 @@ Public Class RegistersTests
             For Each boat As tblBoatsRow In copied
                 Assert.Equal(boat.GetHcapInClass(club.Handicap, Date.MaxValue, Nothing).Handicap, boat.GetHcapInClass(added, Date.MaxValue, Nothing).Handicap, 6)
             Next
-            Assert.Empty(answers.Unexpected)
+            Assert.True(answers.Unexpected.Count = 0, String.Join(vbLf, answers.Unexpected))
         End Using
     End Sub
 
@@ -82,7 +82,7 @@ Public Class RegistersTests
             Dim gridRow As DataGridViewRow = dgv.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colName").Value) = "Handicap")
             Assert.True(CBool(gridRow.Cells("colMember").Value))
             Assert.Equal("1365", CStr(gridRow.Cells("colHcap").Value))
-            Assert.Empty(answers.Unexpected)
+            Assert.True(answers.Unexpected.Count = 0, String.Join(vbLf, answers.Unexpected))
         End Using
     End Sub
 
@@ -118,7 +118,7 @@ Public Class RegistersTests
                 End Sub)
             ClickClassCell(form, club.Handicap, "colHcap")
             Assert.Equal(0, answers.Pending)
-            Assert.Empty(answers.Unexpected)
+            Assert.True(answers.Unexpected.Count = 0, String.Join(vbLf, answers.Unexpected))
         End Using
 
         Dim hcaps As List(Of tblHcapsRow) = gipsy.GetHcapsForBoatInClass(club.Handicap, False)
@@ -161,7 +161,7 @@ Public Class RegistersTests
                 End Sub)
             Handler(form, "msiImportBoats_Click", Member(form, "msiImportBoats"), EventArgs.Empty)
             Assert.Equal(0, answers.Pending)
-            Assert.Empty(answers.Unexpected)
+            Assert.True(answers.Unexpected.Count = 0, String.Join(vbLf, answers.Unexpected))
         End Using
         IO.File.Delete(sheet)
 

@@ -2,35 +2,86 @@ Imports RENDALOR.TALTETO.BL
 Imports RENDALOR.TALTETO.BL.HRRDB
 Imports RENDALOR.TALTETO.BL.RENDALORBase
 Imports RENDALOR.TALTETO.Outputs
+Imports System.Reflection
+Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
 ''' The Race schedule and Tandem series screens (jobs 10 and 11), through the code they call as
 ''' they call it: AdminScheduleForm (new series, new races, start sequence, pursuit start times,
 ''' copy to another class, spring clean, race list) and AdminTandemForm (tandem series made by
-''' dragging series and races of other classes). The club is TestClub.
+''' dragging series and races of other classes). The club is TestClub. The UI's dialogues and
+''' members are Friend, so they are reached by reflection.
 ''' </summary>
 Public Class ScheduleTests
 
+    Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
+    Private Shared ReadOnly UIAssembly As Assembly = GetType(AdminScheduleForm).Assembly
+
     ''' <summary>
-    ''' Series > New series, then Races > New race at a time, + 1 week and + 1 day as the screen
-    ''' adds them: the races are named in start order whatever order they were added in.
+    ''' Races > "New race 1 day after this one" on the first race, then "New race one week after
+    ''' last one", on the schedule screen: each new race takes its place in the numbering by date.
     ''' </summary>
     <Fact>
-    Public Sub NewRaces_AreNumberedInDateOrder()
+    Public Sub ScheduleScreen_NewRacesAreNumberedInDateOrder()
         Dim club As New TestClub()
-        Dim series As tblSeriesRow = club.Handicap.GetNewSeries()
-        ' A new series gets a scoring row for every result status (the score basis grid).
+        Dim series = club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay, TestClub.RaceDay.AddDays(14))
+        ' A new series has a scoring row for every result status (the score basis grid).
         Assert.Equal([Enum].GetValues(GetType(ResultStatus)).Length, series.GettblScoreBasisRows().Length)
+        UseClub(club)
 
-        ' "New race" at a time, then "+1 week" from the last start.
-        Dim first = series.AddRace(TestClub.RaceDay, "5/4/1", "120/30")
-        Dim week = series.AddRace(series.GetLastStartDateTime.AddDays(7), "5/4/1", "120/30")
-        ' "New race" again, at a time between the two.
-        Dim between = series.AddRace(TestClub.RaceDay.AddDays(1), "5/4/1", "120/30")
+        Using form As New AdminScheduleForm()
+            form.Show()
+            SetMember(form, "rowSeries", series)
+            Dim grid = DirectCast(Member(form, "dgvRaces"), DataGridView)
+            grid.CurrentCell = grid.Rows(0).Cells("colStartTimeDate")
+            Handler(form, "NewRace", Member(form, "cmsiRace_NewRace1Day"), EventArgs.Empty)
+            Handler(form, "NewRace", Member(form, "msiNewRaceOneWeek"), EventArgs.Empty)
+            Assert.Equal(4, grid.Rows.Count)
+        End Using
 
-        Assert.Equal(TestClub.RaceDay.AddDays(7), series.GetLastStartDateTime)
-        Assert.Equal({"Race_1", "Race_2", "Race_3"}, {first.Name, between.Name, week.Name})
-        Assert.Equal({first, between, week}, series.GetRacesByStartTimeDate(False).ToArray())
+        Dim races = TestClub.Races(series)
+        Assert.Equal({TestClub.RaceDay, TestClub.RaceDay.AddDays(1), TestClub.RaceDay.AddDays(14), TestClub.RaceDay.AddDays(21)}, races.Select(Function(r) r.StartTimeDate).ToArray())
+        Assert.Equal({"Race_1", "Race_2", "Race_3", "Race_4"}, races.Select(Function(r) r.Name).ToArray())
+        ' New races take the default start sequence.
+        Assert.Equal("5/4/1", races(1).StartSequence)
+    End Sub
+
+    ''' <summary>
+    ''' The start sequence dialogue keeps warning &gt;= raise &gt;= lower: "2/4/1" is put in order as
+    ''' 4/4/1, and hiding "apply to all races" also unticks it.
+    ''' </summary>
+    <Fact>
+    Public Sub StartSequenceDialogue_PutsTheSignalsInOrder()
+        Dim t As Type = UIAssembly.GetType("RENDALOR.TALTETO.UI.EditStartSequenceDialogue")
+        Using dia As Form = DirectCast(Activator.CreateInstance(t, Any, Nothing, {"Start sequence", "2/4/1"}, Nothing), Form)
+            Assert.Equal("4/4/1", Member(dia, "Value"))
+            SetMember(dia, "ApplyToAllRacesInSeries", True)
+            SetMember(dia, "ShowApplyToAllRacesInSeries", False)
+            Assert.False(CBool(Member(dia, "ApplyToAllRacesInSeries")))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The pursuit start times dialogue for a 100 minute race, a start every minute: the slowest
+    ''' boat (Topper, PY 1365) starts first, 136 minutes before the finish at 15:40, and the
+    ''' fastest (Laser, PY 1100) last, 110 minutes before it.
+    ''' </summary>
+    <Fact>
+    Public Sub PursuitDialogue_SlowestBoatStartsFirstFastestLast()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Handicap, "Pursuit", TestClub.RaceDay)
+        Dim race = TestClub.Races(series)(0)
+        race.IsPursuit = True
+        race.PursuitDetails = "100/60"
+
+        Using dia As New PursuitStartTimesDialogue(race)
+            dia.Show()
+            Assert.Equal("15:40", DirectCast(Member(dia, "txtFinish"), TextBox).Text)
+            Assert.Equal("13:24", DirectCast(Member(dia, "txtFirst"), TextBox).Text)
+            Assert.Equal("13:50", DirectCast(Member(dia, "txtLast"), TextBox).Text)
+            Assert.Equal("100/60", Member(dia, "PursuitDetails"))
+            Assert.Equal(TestClub.RaceDay, CDate(Member(dia, "ScratchStartTime")))
+        End Using
     End Sub
 
     ''' <summary>
@@ -183,6 +234,42 @@ Public Class ScheduleTests
         Assert.Equal(2, club.Data.tblTandemRaceLinks.Rows.Count)
         ' A real series cannot take tandem races.
         Assert.Throws(Of RendalorException)(Function() handicap.AddSeriesToThisTandemSeries(lasers))
+    End Sub
+
+    ' ---- Helpers ---------------------------------------------------------------------------
+
+    ''' <summary>The main window's State (as MDIform's Load makes it) holding the club's data.</summary>
+    Private Shared Sub UseClub(ByVal club As TestClub)
+        Dim forms As Object = UIAssembly.GetType("RENDALOR.TALTETO.UI.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
+        Dim mdi As Object = forms.GetType().GetProperty("MDIform", Any).GetValue(forms)
+        Dim state As Object = Activator.CreateInstance(UIAssembly.GetType("RENDALOR.TALTETO.UI.State"), Any, Nothing, {mdi}, Nothing)
+        state.GetType().GetProperty("MyHRRDB", Any).SetValue(state, club.Data)
+        mdi.GetType().GetProperty("MyState", Any).SetValue(mdi, state)
+        club.Data.AcceptChanges()
+    End Sub
+
+    Private Shared Function Member(ByVal obj As Object, ByVal name As String) As Object
+        Dim t As Type = obj.GetType()
+        Do While t IsNot Nothing
+            Dim p As PropertyInfo = t.GetProperty(name, Any Or BindingFlags.DeclaredOnly)
+            If p IsNot Nothing Then Return p.GetValue(obj)
+            Dim f As FieldInfo = t.GetField(name, Any Or BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then Return f.GetValue(obj)
+            t = t.BaseType
+        Loop
+        Throw New MissingMemberException(obj.GetType().Name, name)
+    End Function
+
+    Private Shared Sub SetMember(ByVal obj As Object, ByVal name As String, ByVal value As Object)
+        obj.GetType().GetProperty(name, Any).SetValue(obj, value)
+    End Sub
+
+    Private Shared Sub Handler(ByVal obj As Object, ByVal name As String, ByVal sender As Object, ByVal e As Object)
+        Try
+            obj.GetType().GetMethod(name, Any).Invoke(obj, {sender, e})
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
     End Sub
 
 End Class

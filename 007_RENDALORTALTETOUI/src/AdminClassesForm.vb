@@ -409,9 +409,12 @@ Public Class AdminClassesForm
             MyState.MyHRRDB.AcceptChanges()
             ' The real data objects replace the design-time types the binding sources were given.
             Me.bsClasses.DataSource = MyState.MyHRRDB
-            ' Set here rather than in the designer: Mono sorts only a real list, not the design-time type.
+            ' Mono drops the designer's DataMember when the design-time type is replaced, and sorts
+            ' only a real list, so both are set here.
+            Me.bsClasses.DataMember = "tblClasses"
             Me.bsClasses.Sort = "Name"
             Me.bsHcapTypes.DataSource = MyState.MyRefTables
+            Me.bsHcapTypes.DataMember = "refHcapTypes"
             ' PerformClick runs msiSort_Click, so the saved order sets both the check mark and the
             ' sort just as a user click would. An order not listed leaves the designer's sort by
             ' name with nothing checked.

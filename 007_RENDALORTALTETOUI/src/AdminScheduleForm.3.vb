@@ -278,6 +278,11 @@ Partial Public Class AdminScheduleForm
       cs.BackColor = TandemRaceColour
       e.CellStyle = cs
     End If
+    ' Mono shows a combo cell's key: the status name is shown, as the status list gives it.
+    If e.ColumnIndex >= 0 AndAlso dgvRaces.Columns(e.ColumnIndex) Is colRaceStatus AndAlso TypeOf e.Value Is Integer Then
+      e.Value = System.Enum.GetName(GetType(RaceStatus), e.Value)
+      e.FormattingApplied = True
+    End If
   End Sub
 
   Private Sub dgvRaces_CellMouseDown(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles dgvRaces.CellMouseDown
@@ -293,7 +298,24 @@ Partial Public Class AdminScheduleForm
     End Try
   End Sub
 
+  Private Sub dgvRaces_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles dgvRaces.EditingControlShowing, dgvScoreBase.EditingControlShowing
+    ' Mono opens a combo cell on the first item of its list: it is set to the cell's own value.
+    If TypeOf e.Control Is ComboBox Then CType(e.Control, ComboBox).SelectedValue = CType(sender, DataGridView).CurrentCell.Value
+  End Sub
+
   Private Sub dgvRaces_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles dgvRaces.DataError
+    ' Mono's grid cannot turn the status name chosen back into its value and fails the commit:
+    ' the name is turned into the status here, and the end-of-edit checks run as usual.
+    If e.RowIndex >= 0 AndAlso (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 AndAlso _
+       String.Compare(dgvRaces.Columns(e.ColumnIndex).Name, "colRaceStatus", False) = 0 Then
+      Dim Chosen As String = CStr(dgvRaces.Rows(e.RowIndex).Cells(e.ColumnIndex).EditedFormattedValue)
+      If [Enum].IsDefined(GetType(RaceStatus), Chosen) Then
+        dgvRaces.CancelEdit()
+        CType(dgvRaces.Rows(e.RowIndex).DataBoundItem, tblRacesRow).Status_Typed = CType([Enum].Parse(GetType(RaceStatus), Chosen), RaceStatus)
+        dgvRaces_CellEndEdit(sender, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+        dgvRaces.Refresh()
+      End If
+    End If
     e.Cancel = True
   End Sub
 
@@ -312,7 +334,11 @@ Partial Public Class AdminScheduleForm
 
   Private Sub dgvScoreBase_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgvScoreBase.CellFormatting
     Try
-      If String.Compare(dgvScoreBase.Columns(e.ColumnIndex).Name, "colAdd", False) = 0 AndAlso Not e.Value Is Nothing Then
+      If (dgvScoreBase.Columns(e.ColumnIndex) Is colResultStatus OrElse dgvScoreBase.Columns(e.ColumnIndex) Is colScoreBase) AndAlso TypeOf e.Value Is Integer Then
+        ' Mono shows a combo cell's key: the name is shown, as the status and basis lists give it.
+        e.Value = System.Enum.GetName(If(dgvScoreBase.Columns(e.ColumnIndex) Is colResultStatus, GetType(ResultStatus), GetType(ScoreBase)), e.Value)
+        e.FormattingApplied = True
+      ElseIf String.Compare(dgvScoreBase.Columns(e.ColumnIndex).Name, "colAdd", False) = 0 AndAlso Not e.Value Is Nothing Then
         Dim sValue As String = e.Value
         ' An empty value is left for the grid to format. A non-integer string makes Integer.Parse
         ' throw, and that lands in the Catch below.
@@ -357,6 +383,15 @@ Partial Public Class AdminScheduleForm
   End Sub
 
   Private Sub dgvScoreBase_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles dgvScoreBase.DataError
+    ' As for the race status: Mono fails the commit of the basis name chosen, so it is stored here.
+    If e.RowIndex >= 0 AndAlso (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 AndAlso dgvScoreBase.Columns(e.ColumnIndex) Is colScoreBase Then
+      Dim Chosen As String = CStr(dgvScoreBase.Rows(e.RowIndex).Cells(e.ColumnIndex).EditedFormattedValue)
+      If [Enum].IsDefined(GetType(ScoreBase), Chosen) Then
+        dgvScoreBase.CancelEdit()
+        CType(CType(dgvScoreBase.Rows(e.RowIndex).DataBoundItem, DataRowView).Row, tblScoreBasisRow).ScoreBase = CInt([Enum].Parse(GetType(ScoreBase), Chosen))
+        dgvScoreBase_CellEndEdit(sender, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+      End If
+    End If
     e.Cancel = True
   End Sub
 

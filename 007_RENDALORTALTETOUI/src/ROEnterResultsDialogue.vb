@@ -597,7 +597,13 @@ Public Class ROEnterResultsDialogue
          ResultControl1.TimeLimit = rowResult.tblRacesRow.TimeLimitCombined
          ' Narrows bsResults to this one row so the ResultControl1 bindings show and edit it.
          ' Example: RaceKey=7 AND HcapKey=42.
+         bsResults.RaiseListChangedEvents = True
          bsResults.Filter = String.Format("RaceKey={0} AND HcapKey={1}", rowResult.RaceKey, rowResult.HcapKey)
+         ' The control reads the row once; then the row's changes are not passed on while it is
+         ' edited: Mono's DataView reports each value written back, and re-reading the row then
+         ' would undo a status chosen before the remaining values are saved.
+         bsResults.ResetBindings(False)
+         bsResults.RaiseListChangedEvents = False
          MyState.MyHRRDB.SetLastUpdatedDate(rowResult.tblRacesRow)
          ' Kept so btnOK_Click can pass the pre-edit finish time to AllowForTiedPlaces.
          InitialFinishTime = rowResult.FinishTime

@@ -146,6 +146,7 @@ Public Class ResultsofSeriesForm
 
         If oResultsOfSeries.ResultsTable.Rows.Count > 0 Then
             'Put the Series comments in the footer
+            txtFooter.Text = String.Empty
             For Each footnote As String In oResultsOfSeries.NotesRO
                 txtFooter.Text &= footnote & vbCrLf
             Next
@@ -306,7 +307,7 @@ Public Class ResultsofSeriesForm
                 Misc.ExcelPage(doc, Me, SharedFileOps.GetSeriesFileName(rowSeries))
             ElseIf sender Is mssiXMLResults Then
                 'Writing out the ISAF file of results
-                sfdPathToISAFXMLFile.InitialDirectory = State.PathToISAFXMLFile.Substring(0, State.PathToISAFXMLFile.LastIndexOf("\"))
+                sfdPathToISAFXMLFile.InitialDirectory = State.PathToISAFXMLFile.Substring(0, State.PathToISAFXMLFile.LastIndexOfAny({"\"c, "/"c}))
                 sfdPathToISAFXMLFile.FileName = String.Format("ISAFXML_{0}_{1}", rowSeries.tblClassesRow.Name, rowSeries.Name)
                 If sfdPathToISAFXMLFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                     'the file save box has been opened
@@ -325,7 +326,7 @@ Public Class ResultsofSeriesForm
                             ' assembly.
                             Using sr As New System.IO.StreamReader(Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.ShowISAFResults.xslt"))
                                 'This writes the xslt beside the ISAF xml results, where it can be edited.
-                                Dim stylesheet As String = String.Format("{0}\ShowISAFResults.xslt", sfdPathToISAFXMLFile.FileName.Substring(0, sfdPathToISAFXMLFile.FileName.LastIndexOf("\"c)))
+                                Dim stylesheet As String = String.Format("{0}\ShowISAFResults.xslt", sfdPathToISAFXMLFile.FileName.Substring(0, sfdPathToISAFXMLFile.FileName.LastIndexOfAny({"\"c, "/"c})))
                                 ' Overwrites any stylesheet of the same name in the target folder,
                                 ' because append is False.
                                 MyState.myComputer.FileSystem.WriteAllText(stylesheet, _
