@@ -90,8 +90,8 @@ Public Class SetupTests
             Global.RENDALOR.TALTETO.BL.My.MySettings.Default.Item("RendalorEmailer") = String.Format("http://127.0.0.1:{0}/RendalorEmailer.asmx", port)
 
             Using dlg As New EditEmailFromAddressDialogue()
-                Ctl(Of TextBox)(dlg, "txtEmailAddress1").Text = "results@club.example"
-                Ctl(Of TextBox)(dlg, "txtEmailAddress2").Text = "results@club.example"
+                Ctl(Of TextBox)(dlg, "txtEmailAddress1").Text = "results@harbour.test"
+                Ctl(Of TextBox)(dlg, "txtEmailAddress2").Text = "results@harbour.test"
                 ' "Get password via email" ends with a message box: close it when it shows.
                 Using closer As New Timer With {.Interval = 200}
                     AddHandler closer.Tick, Sub()
@@ -107,13 +107,13 @@ Public Class SetupTests
                 Dim mails As String() = Directory.GetFiles(servers.Emailer.OutboxFolder, "*.eml")
                 Assert.Single(mails)
                 Dim mail As String = File.ReadAllText(mails(0))
-                Assert.Contains("To: results@club.example", mail)
+                Assert.Contains("To: results@harbour.test", mail)
                 Dim code As String = Regex.Match(mail, "<b>([A-Z0-9]+)</b>").Groups(1).Value
                 Assert.NotEqual(String.Empty, code)
 
                 Dim fromAddress As PropertyInfo = dlg.GetType().GetProperty("FromEmailAddress", AnyMember)
                 Ctl(Of TextBox)(dlg, "txtPassword").Text = code.ToLower()
-                Assert.Equal("results@club.example", fromAddress.GetValue(dlg))
+                Assert.Equal("results@harbour.test", fromAddress.GetValue(dlg))
                 Ctl(Of TextBox)(dlg, "txtPassword").Text = "ABC123"
                 Assert.Equal(String.Empty, fromAddress.GetValue(dlg))
             End Using

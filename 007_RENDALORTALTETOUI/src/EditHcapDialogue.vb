@@ -24,6 +24,11 @@ Public Class EditHcapDialogue
     Private ReadOnly StandardHcapColour As Color = Color.FromArgb(127, 255, 127)
     Private dgvCellClicked As DataGridViewCell
     Private ContainsProvisionalHandicap As Boolean
+    ''' <summary>
+    ''' Mono's grid never raises CellParsing and stores the typed text as a plain number. What the
+    ''' CellParsing handler makes of the typed handicap is kept here and put in the row at CellEndEdit.
+    ''' </summary>
+    Private ParsedHcap As Object
 
     ''' <summary>
     ''' thisStandardType may be Nothing. Then there is no standard highlighting, and new handicaps
@@ -150,6 +155,8 @@ Public Class EditHcapDialogue
 
 
                 Dim oHcap As tblHcapsRow = CType(CType(bsHcaps.Current, DataRowView).Row, tblHcapsRow)
+                If ParsedHcap IsNot Nothing Then oHcap.Handicap = CDbl(ParsedHcap)
+                ParsedHcap = Nothing
 
                 ' The class's last-updated date is only touched when this handicap already has
                 ' results.
@@ -268,6 +275,19 @@ Public Class EditHcapDialogue
             End If
         Catch ex As Exception
             ErrorMessage("EditHcapDialogue - dgvHcaps_CellParsing", ex)
+        End Try
+    End Sub
+
+    Private Sub dgvHcaps_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs) Handles dgvHcaps.CellValidating
+        Try
+            ParsedHcap = Nothing
+            If dgvHcaps.IsCurrentCellInEditMode AndAlso String.Compare(dgvHcaps.Columns(e.ColumnIndex).Name, "colHcap", True) = 0 Then
+                Dim parsing As New DataGridViewCellParsingEventArgs(e.RowIndex, e.ColumnIndex, e.FormattedValue, GetType(Double), dgvHcaps.Rows(e.RowIndex).Cells(e.ColumnIndex).InheritedStyle)
+                dgvHcaps_CellParsing(sender, parsing)
+                If parsing.ParsingApplied Then ParsedHcap = parsing.Value
+            End If
+        Catch ex As Exception
+            ErrorMessage("EditHcapDialogue - dgvHcaps_CellValidating", ex)
         End Try
     End Sub
 
