@@ -9,12 +9,18 @@ Imports RENDALOR.TALTETO.BL.HRRDB
 Imports RENDALOR.TALTETO.BL.RENDALORBase
 Imports RENDALOR.TALTETO.UI
 
+''' <summary>The review screens share the main window and run alone (WinForms and GDI+ are not used from two test threads at once).</summary>
+<CollectionDefinition("Review UI", DisableParallelization:=True)>
+Public Class ReviewUICollection
+End Class
+
 ''' <summary>
 ''' Review by series and Review by date (jobs 12 and 13) through the screens' own code: the series
 ''' list opens a series' results table, its Review button opens the race's results, whose Edit
 ''' button opens the result editor; the date list opens the day's races. The club is TestClub. The
 ''' screens' handlers are Private, so they are called by reflection, with the grid cell clicked.
 ''' </summary>
+<Collection("Review UI")>
 Public Class ReviewTests
     Implements IDisposable
 
@@ -57,20 +63,20 @@ Public Class ReviewTests
             Assert.Equal("3", seriesGrid.Rows(0).Cells("colRacesSailed").Value)
             Click(review, "dgvSeries_CellClick", seriesGrid, "colReview", 0)
 
-            Dim seriesForm = Opened(Of ResultsofSeriesForm)(review, "frmSeriesResults")
+            Dim seriesForm = DirectCast(Member(review, "frmSeriesResults"), ResultsofSeriesForm)
             Dim table = seriesForm.dgvResults
             Assert.Equal({"1001", "1002", "1003"}, Column(table, "Sail No"))
             Assert.Equal({"2", "4", "6"}, Column(table, "Nt Pts"))
 
             Click(seriesForm, "dgvResults_CellClick", table, race1.Name, 0)
-            Dim raceForm = Opened(Of ResultsofRaceForm)(seriesForm, "frmRaceResults")
+            Dim raceForm = DirectCast(Member(seriesForm, "frmRaceResults"), ResultsofRaceForm)
             Dim raceGrid = raceForm.dgvResults
             AssertSeriesColumnAgreesWithRace(table, race1.Name, raceGrid)
 
             ' Edit 1001's result: it finishes last (elapsed 80 minutes).
             Dim row1001 = Array.IndexOf(Column(raceGrid, "colSailNo", 0), "1001")
             Click(raceForm, "dgvResults_CellClick", raceGrid, "colEdit", row1001)
-            Dim editor = Opened(Of EditResultForm)(raceForm, "frmEditResult")
+            Dim editor = DirectCast(Member(raceForm, "frmEditResult"), EditResultForm)
             editor.ResultControl1.FinishTime = race1.StartTimeDate.AddMinutes(80)
             Invoke(editor, "btnBaselineRight_Click", editor.btnBaselineRight, EventArgs.Empty)
 
@@ -188,7 +194,7 @@ Public Class ReviewTests
             Assert.Equal(2, CInt(days.Rows(0).Cells("colSailed").Value))
             Click(review, "dgvReviewBydate_CellClick", days, "colReview", 0)
 
-            Dim raceForm = Opened(Of ResultsofRaceForm)(review, "frmRaceResults")
+            Dim raceForm = DirectCast(Member(review, "frmRaceResults"), ResultsofRaceForm)
             Assert.Equal(2, raceForm.bsRaces.Count)
             Assert.Same(handicapRace, raceForm.CurrentRace)
             Dim raceGrid = raceForm.dgvResults
@@ -196,7 +202,7 @@ Public Class ReviewTests
             Assert.True(raceGrid.Columns("colEdit").Visible)
 
             Click(raceForm, "dgvResults_CellClick", raceGrid, "colEdit", 0)
-            Dim editor = Opened(Of EditResultForm)(raceForm, "frmEditResult")
+            Dim editor = DirectCast(Member(raceForm, "frmEditResult"), EditResultForm)
             editor.ResultControl1.Status64 = MakeStatus64(ResultStatus.DNF, 0)
             Invoke(editor, "btnBaselineRight_Click", editor.btnBaselineRight, EventArgs.Empty)
             Assert.Equal({"1002", "1001"}, Column(raceGrid, "colSailNo", 0))
@@ -251,18 +257,17 @@ Public Class ReviewTests
         st.AdminLoggedIn = True
         mdi.MyState = st
         club.Data.AcceptChanges()
+        ' The screens open their results as children of the main window, so it is shown, without
+        ' its start-up (Load opens the last file, Shown asks for the club name on first use).
+        If Not mdi.Visible Then
+            Dim events = DirectCast(GetType(System.ComponentModel.Component).GetProperty("Events", Any).GetValue(mdi), System.ComponentModel.EventHandlerList)
+            For Each key In GetType(Form).GetFields(Any).Where(Function(f) f.IsStatic AndAlso f.FieldType Is GetType(Object) AndAlso (f.Name.Contains("Load") OrElse f.Name.Contains("Shown") OrElse f.Name.Contains("LOAD") OrElse f.Name.Contains("SHOWN")))
+                Dim k As Object = key.GetValue(Nothing)
+                events.RemoveHandler(k, events(k))
+            Next
+            mdi.Show()
+        End If
     End Sub
-
-    ''' <summary>
-    ''' The window a screen has just opened as a child of the main window. The main window is not
-    ''' shown here (its Load would open the last file), so the child is shown on its own.
-    ''' </summary>
-    Private Shared Function Opened(Of T As Form)(ByVal opener As Object, ByVal field As String) As T
-        Dim child = DirectCast(Member(opener, field), T)
-        child.MdiParent = Nothing
-        child.Show()
-        Return child
-    End Function
 
     Private Shared Sub Click(ByVal form As Object, ByVal handlerName As String, ByVal grid As DataGridView, ByVal columnName As String, ByVal rowIndex As Integer)
         Invoke(form, handlerName, grid, New DataGridViewCellEventArgs(grid.Columns(columnName).Index, rowIndex))

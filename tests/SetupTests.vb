@@ -5,8 +5,9 @@ Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
 ''' The Setup screen (job 14) through the program's own code: the permission boxes on the Setup
-''' screen decide which buttons a user who is not the administrator gets on the main window, and
-''' the From address is only taken with the check code the e-mailer sent to it.
+''' screen decide which buttons a user who is not the administrator gets on the main window, the
+''' default scoring edited there is kept as the data holds it, and the From address is only taken
+''' with the check code the e-mailer sent to it.
 ''' The UI's classes and controls are Friend, so they are reached by reflection.
 ''' </summary>
 Public Class SetupTests
@@ -42,12 +43,28 @@ Public Class SetupTests
         Return mdi
     End Function
 
+    ''' <summary>Runs Action while closing any message box it shows (the OK a user would click).</summary>
+    Private Shared Sub ClosingMessageBoxes(ByVal Keep As Form, ByVal Action As Action)
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                            If f IsNot Keep AndAlso f.Modal Then f.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            Action()
+            closer.Stop()
+        End Using
+    End Sub
+
     ''' <summary>Opens the Setup screen, lets Change tick its boxes, and closes it with its Close button.</summary>
     Private Shared Sub UseSetupScreen(ByVal Change As Action(Of AdminSetupForm))
         Using setup As New AdminSetupForm()
-            setup.Show()
-            Change(setup)
-            Ctl(Of Button)(setup, "btnBaselineRight").PerformClick()
+            ClosingMessageBoxes(setup, Sub()
+                                           setup.Show()
+                                           Change(setup)
+                                           Ctl(Of Button)(setup, "btnBaselineRight").PerformClick()
+                                       End Sub)
         End Using
     End Sub
 
@@ -77,6 +94,45 @@ Public Class SetupTests
         Assert.True(Ctl(Of Control)(mdi, "btnUploadToCRS").Enabled)
     End Sub
 
+    ''' <summary>
+    ''' Default scoring: the scoring system chosen is shown again when the screen reopens (and so is
+    ''' not put back to the first one on closing); points typed as "2.5" are kept as 2500
+    ''' thousandths; a score base chosen by its name is kept as its key.
+    ''' </summary>
+    <Fact>
+    Public Sub DefaultScoring_EditsAreKeptAsTheDataHoldsThem()
+        Dim mdi As Form = MainWindow()
+        Dim state As Object = GetMember(mdi, "MyState")
+        Dim stateType As Type = state.GetType()
+        Dim db As RENDALOR.TALTETO.BL.HRRDB = DirectCast(GetMember(state, "MyHRRDB"), RENDALOR.TALTETO.BL.HRRDB)
+        db.tblDefaultScoreBase.FillToRRSDefault()
+        SetMember(stateType, "DefaultScoringSystem", RENDALOR.TALTETO.BL.RENDALORBase.ScoringSystem.P75)
+        Dim first, second As DataRowView
+
+        UseSetupScreen(Sub(f)
+                           Assert.Equal(CInt(RENDALOR.TALTETO.BL.RENDALORBase.ScoringSystem.P75), Ctl(Of ComboBox)(f, "cmbScoring").SelectedValue)
+                           Ctl(Of TabControl)(f, "tcSetup").SelectedTab = Ctl(Of TabPage)(f, "tpScoring")
+                           Dim g As DataGridView = Ctl(Of DataGridView)(f, "dgvScoring")
+                           first = DirectCast(g.Rows(0).DataBoundItem, DataRowView)
+                           second = DirectCast(g.Rows(1).DataBoundItem, DataRowView)
+
+                           g.CurrentCell = g.Rows(1).Cells("colMilliPointsToAdd")
+                           g.BeginEdit(True)
+                           g.EditingControl.Text = "2.5"
+                           g.EndEdit()
+
+                           g.CurrentCell = g.Rows(0).Cells("colScoreBase")
+                           g.BeginEdit(True)
+                           DirectCast(g.EditingControl, ComboBox).SelectedValue = CInt(RENDALOR.TALTETO.BL.RENDALORBase.ScoreBase.Competitors)
+                           g.EndEdit()
+                           Assert.Equal("Competitors", g.Rows(0).Cells("colScoreBase").FormattedValue)
+                       End Sub)
+
+        Assert.Equal(2500, CInt(second("MilliPointsToAdd")))
+        Assert.Equal(CInt(RENDALOR.TALTETO.BL.RENDALORBase.ScoreBase.Competitors), CInt(first("ScoreBase")))
+        Assert.Equal(RENDALOR.TALTETO.BL.RENDALORBase.ScoringSystem.P75, GetMember(stateType, "DefaultScoringSystem"))
+    End Sub
+
     <Fact>
     Public Sub FromAddress_IsTakenOnlyWithTheMailedCode()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "setup-mail-" & Guid.NewGuid.ToString("N"))
@@ -92,17 +148,11 @@ Public Class SetupTests
             Using dlg As New EditEmailFromAddressDialogue()
                 Ctl(Of TextBox)(dlg, "txtEmailAddress1").Text = "results@harbour.test"
                 Ctl(Of TextBox)(dlg, "txtEmailAddress2").Text = "results@harbour.test"
-                ' "Get password via email" ends with a message box: close it when it shows.
-                Using closer As New Timer With {.Interval = 200}
-                    AddHandler closer.Tick, Sub()
-                                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                    If f IsNot dlg Then f.Close()
-                                                Next
-                                            End Sub
-                    closer.Start()
-                    Ctl(Of Button)(dlg, "btnGetPassword").PerformClick()
-                    closer.Stop()
-                End Using
+                ' "Get password via email" ends with a message box.
+                ClosingMessageBoxes(dlg, Sub()
+                                             dlg.Show()
+                                             Ctl(Of Button)(dlg, "btnGetPassword").PerformClick()
+                                         End Sub)
 
                 Dim mails As String() = Directory.GetFiles(servers.Emailer.OutboxFolder, "*.eml")
                 Assert.Single(mails)

@@ -40,6 +40,8 @@ Partial Public Class AdminBoatsForm
                     ' Locate the new boat by key, because its index depends on the current
                     ' sort and filter.
                     bsBoats.Position = bsBoats.Find("BoatKey", r.BoatKey)
+                    ' Mono raises no CurrentChanged when the first boat joins an empty list.
+                    If bsBoats.Count = 1 Then bsBoatsForceChange()
                     txtSailNumber.Focus()
                     txtSailNumber.SelectAll()
                 End If

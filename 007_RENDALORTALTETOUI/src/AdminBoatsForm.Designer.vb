@@ -950,6 +950,7 @@ Partial Class AdminBoatsForm
         Me.colMember.DataPropertyName = "Member"
         Me.colMember.HeaderText = "Member"
         Me.colMember.Name = "colMember"
+        Me.colMember.ReadOnly = True
         Me.colMember.ToolTipText = "Is this boat a member of this class?"
         Me.colMember.Width = 65
         '

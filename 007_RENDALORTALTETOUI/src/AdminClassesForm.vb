@@ -415,6 +415,11 @@ Public Class AdminClassesForm
             Me.bsClasses.Sort = "Name"
             Me.bsHcapTypes.DataSource = MyState.MyRefTables
             Me.bsHcapTypes.DataMember = "refHcapTypes"
+            ' Mono's grid keeps the columns of the list it was first bound to, so it is bound again.
+            Me.dgvClasses.DataSource = Nothing
+            Me.dgvClasses.DataSource = Me.bsClasses
+            Me.colHcapTypeKey_Classes.DataSource = Nothing
+            Me.colHcapTypeKey_Classes.DataSource = Me.bsHcapTypes
             ' PerformClick runs msiSort_Click, so the saved order sets both the check mark and the
             ' sort just as a user click would. An order not listed leaves the designer's sort by
             ' name with nothing checked.
@@ -493,13 +498,39 @@ Public Class AdminClassesForm
                 If Row.HasResults(True) Then
                     MyState.MyHRRDB.SetLastUpdatedDate(Row)
                 End If
+                ' Mono's grid fails when the sorted view moves the edited row while the current
+                ' cell is moving on, so the row is committed and the grid redrawn afterwards.
+                If String.Compare(dgvClasses.Columns(e.ColumnIndex).DataPropertyName, Me.bsClasses.Sort, True) = 0 Then
+                    Me.bsClasses.RaiseListChangedEvents = False
+                    Me.BeginInvoke(New MethodInvoker(AddressOf CommitSortedClassRow))
+                End If
             End If
         Catch ex As Exception
             Misc.ErrorMessage("AdminClassesForm - dgvClasses_CellEndEdit", ex)
         End Try
     End Sub
 
+    Private Sub CommitSortedClassRow()
+        Try
+            If Me.IsDisposed Then Exit Sub
+            Me.bsClasses.EndEdit()
+            Me.bsClasses.RaiseListChangedEvents = True
+            Me.bsClasses.ResetBindings(False)
+        Catch ex As Exception
+            Misc.ErrorMessage("AdminClassesForm - CommitSortedClassRow", ex)
+        End Try
+    End Sub
+
     Private Sub dgvClasses_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvClasses.DataError
+        ' Mono's combo cell cannot turn the chosen description back into its key, so the key is
+        ' taken from the drop-down itself.
+        If e.ColumnIndex = Me.colHcapTypeKey_Classes.Index AndAlso TypeOf Me.dgvClasses.EditingControl Is ComboBox Then
+            Dim key As Object = DirectCast(Me.dgvClasses.EditingControl, ComboBox).SelectedValue
+            If key IsNot Nothing Then
+                Me.dgvClasses.CancelEdit()
+                Me.dgvClasses.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = key
+            End If
+        End If
         ' Handling the event stops the grid from showing its own error dialog for bad cell values.
         e.Cancel = True
     End Sub

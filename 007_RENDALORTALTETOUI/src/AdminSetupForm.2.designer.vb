@@ -1037,7 +1037,7 @@ Partial Class AdminSetupForm
         'tpSelFlags
         '
         Me.tpSelFlags.Controls.Add(Me.dgSelFlags)
-        Me.tpSelFlags.Controls.Add(Me.msSetup)
+        Me.Controls.Add(Me.msSetup)
         Me.tpSelFlags.Location = New System.Drawing.Point(4, 29)
         Me.tpSelFlags.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.tpSelFlags.Name = "tpSelFlags"

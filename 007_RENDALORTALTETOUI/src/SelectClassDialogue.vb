@@ -19,6 +19,9 @@ Public Class SelectClassDialogue
         dgvClasses.MultiSelect = AllowMultipleSelections
         ' Replaces the designer's tblClasses binding, so the grid shows only the rows passed in.
         bsClasses.DataSource = ClassList
+        ' Mono's grid keeps the columns of the list it was first bound to, so it is bound again.
+        dgvClasses.DataSource = Nothing
+        dgvClasses.DataSource = bsClasses
         booPreselectClasses = PreselectClasses
         Me.Text = Title
 

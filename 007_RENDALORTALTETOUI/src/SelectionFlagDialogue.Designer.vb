@@ -50,7 +50,6 @@ Partial Class SelectionFlagDialogue
         Me.bsSelFlags.AllowNew = False
         Me.bsSelFlags.DataMember = "tblSelections"
         Me.bsSelFlags.DataSource = GetType(RENDALOR.TALTETO.BL.HRRDB)
-        Me.bsSelFlags.Sort = "SelFlag"
         '
         'dgvSelFlags
         '
