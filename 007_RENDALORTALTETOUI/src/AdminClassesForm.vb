@@ -456,6 +456,10 @@ Public Class AdminClassesForm
                 Else : e.Cancel = False
                 End If
             End If
+            ' An edit of the sort column is held in the row until CellEndEdit commits it (see there).
+            If Not e.Cancel AndAlso String.Compare(Me.dgvClasses.Columns(e.ColumnIndex).DataPropertyName, Me.bsClasses.Sort, True) = 0 Then
+                DirectCast(Me.bsClasses.Current, DataRowView).BeginEdit()
+            End If
         Catch ex As Exception
             Misc.ErrorMessage("AdminClassesForm - dgvClasses_CellBeginEdit", ex)
         End Try

@@ -15,6 +15,12 @@ Partial Friend Class MDIform
 
    Private Sub MDIform_Load(sender As Object, e As EventArgs) Handles MyBase.Load
       Try
+         ' Mono raises no MdiChildActivate when a child closes; the MdiClient losing the child
+         ' runs the same handler, so the File menu comes back.
+         For Each c As Control In Me.Controls
+            If TypeOf c Is MdiClient Then AddHandler c.ControlRemoved, AddressOf MDIform_MdiChildActivate
+         Next
+
          ' Settings are checked before State is built from them.
          VerifySettings()
 
@@ -81,10 +87,10 @@ Partial Friend Class MDIform
 
    Private Sub MDIform_MdiChildActivate(sender As Object, e As EventArgs) Handles MyBase.MdiChildActivate
       Try
-         ' ActiveControl is a Form only while a child screen is active. The File menu is available
-         ' only when no child is open. This event also fires when a child closes, which is how the
-         ' menu comes back.
-         If (TypeOf (Me.ActiveControl) Is Form) Then
+         ' ActiveControl is a visible Form only while a child screen is active (a closing child
+         ' may still be ActiveControl, hidden). The File menu is available only when no child is
+         ' open. This event also fires when a child closes, which is how the menu comes back.
+         If (TypeOf (Me.ActiveControl) Is Form) AndAlso Me.ActiveControl.Visible Then
             SetButtonArrows(CType(Me.ActiveControl, Form))
             miFile.Enabled = False
          Else

@@ -180,9 +180,9 @@ Partial Friend Class MDIform
                         MessageBox.Show(String.Format("This database is not compatible with RENDALOR Mk.1{0}{0}" & _
                                                       "It will be saved as a Mk.2 read-only file.", vbCrLf), _
                                         State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK)
-                        ' Appending "x" turns the name into a Mk.2 one, e.g. "club.fennezo" becomes
-                        ' "club.hrrx", and the recursive call with IsArchive True writes it and
-                        ' marks it read-only without making it the current file.
+                        ' Changing the extension to "hrrx" turns the name into a Mk.2 one, e.g.
+                        ' "club.fennezo" becomes "club.hrrx", and the recursive call with IsArchive
+                        ' True writes it and marks it read-only without making it the current file.
                         SaveInFile(System.IO.Path.ChangeExtension(FilePath, "hrrx"), True)
                     End If
                 Else

@@ -616,7 +616,9 @@ Public Class ROChooseRacesForm
     Private Sub msiImportFromExcel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles msiImportFromExcel.Click
         Try
             ' Pushes grid edits into the bound table before the import reads the selected races.
+            ' On Mono validating the form leaves a tick still being edited in the grid cell.
             Me.Validate()
+            Me.dgvRaces.EndEdit()
             Me.bsRaces.EndEdit()
             If MyState.RacesSelected.Count > 0 AndAlso Me.ofdImportExcel.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
