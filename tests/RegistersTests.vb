@@ -71,6 +71,8 @@ Public Class RegistersTests
             Raise(txtType, "Validating", New CancelEventArgs())
             Raise(txtType, "Validated", EventArgs.Empty)
             Assert.Equal("Topper", boat.Type)
+            ' The standard type's configuration is stored with the boat.
+            Assert.Equal(BoatTypeCategory.Dinghy, New BoatConfiguration(boat.Config).Category_Typed)
 
             ClickClassCell(form, club.Handicap, "colMember")
 

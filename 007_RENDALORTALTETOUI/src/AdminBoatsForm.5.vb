@@ -226,6 +226,11 @@ Partial Public Class AdminBoatsForm
       info.ToolTipText = tipText.ToString
       ClassInfoList.Add(info)
     Next
+    ' Mono's grid keeps the ClassInfo objects it was first given, so it is bound to the new ones.
+    If dgvClasses.DataSource IsNot Nothing Then
+      dgvClasses.DataSource = Nothing
+      dgvClasses.DataSource = ClassInfoList
+    End If
   End Sub
 
   Private Sub SetupForm()
@@ -382,6 +387,8 @@ Partial Public Class AdminBoatsForm
         ' Replaces the typed text with the standard name, so a difference only in case, found by
         ' the fallback lookup, is corrected.
         Me.txtType.Text = thisStandardBoatType.NameWithoutConfiguration
+        ' Mono's EndEdit does not pull a changed control value into the row, so it is written first.
+        Me.BoatConfigControl1.DataBindings("Config").WriteValue()
         bsBoats.EndEdit()
       End If
       SetupForm()

@@ -421,8 +421,8 @@ Public Class AdminClassesForm
             Me.colHcapTypeKey_Classes.DataSource = Nothing
             Me.colHcapTypeKey_Classes.DataSource = Me.bsHcapTypes
             ' PerformClick runs msiSort_Click, so the saved order sets both the check mark and the
-            ' sort just as a user click would. An order not listed leaves the designer's sort by
-            ' name with nothing checked.
+            ' sort just as a user click would. An order not listed leaves the sort by name set
+            ' above with nothing checked.
             Select Case State.ClassSortOrder
                 Case BL.HRRDB.tblClassesDataTable.Enum_ClassSortOrder.Name
                     Me.msiSortByName.PerformClick()
