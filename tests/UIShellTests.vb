@@ -131,4 +131,24 @@ Public Class UIShellTests
         Assert.Equal(RENDALOR.TALTETO.Outputs.Enum_PursuitStartTimeOutputType.StartTimeForEachBoat, older.PursuitStartTimeOutputType)
     End Sub
 
+    <Fact>
+    Public Sub FileMenuComesBackWhenTheLastScreenCloses()
+        Dim firstUse As Boolean = State.IsFirstUse
+        State.IsFirstUse = False
+        Try
+            Using mdi As New MDIform()
+                mdi.Show()
+                Dim screen As New Form With {.MdiParent = mdi}
+                screen.Show()
+                Application.DoEvents()
+                Assert.False(mdi.miFile.Enabled)
+                screen.Close()
+                Application.DoEvents()
+                Assert.True(mdi.miFile.Enabled, "File menu still greyed after the last screen closed")
+            End Using
+        Finally
+            State.IsFirstUse = firstUse
+        End Try
+    End Sub
+
 End Class

@@ -135,6 +135,9 @@ Public Class ROAddBoatDialogue
     ''' and locked, and OK reuses that row instead of creating a new one.
     ''' </summary>
     Private Sub txtSailText_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSailText.Validated
+        ' Mono validates the box again while the dialogue closes, when OK may already have added
+        ' the boat; the lookup is only for a sail number being typed.
+        If Me.DialogResult <> Windows.Forms.DialogResult.None Then Exit Sub
         If Trim(txtSailText.Text).Length > 0 Then
             Dim thisBoatList As List(Of tblBoatsRow)
             thisBoatList = MyState.MyHRRDB.tblBoats.GetBoatsWithParticularSailNumber(Me.txtSailText.Text, tblBoatsDataTable.Enum_SortBoatsBy.BowNo)
