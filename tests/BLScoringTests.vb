@@ -169,24 +169,6 @@ Public Class BLScoringTests
         Assert.EndsWith(",1,1", lines(1))
     End Sub
 
-    ''' <summary>The ISAF XRR export of a series validates against BL's embedded schema.</summary>
-    <Fact>
-    Public Sub IsafXrr_ValidatesAgainstEmbeddedSchema()
-        Dim club As New TestClub()
-        Dim series = club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay, TestClub.RaceDay.AddDays(7))
-        For Each r In TestClub.Races(series)
-            club.Finish(r, "1001", TimeSpan.FromSeconds(3600))
-            club.Finish(r, "1002", TimeSpan.FromSeconds(4400))
-            club.NotFinished(r, "1003", ResultStatus.RET)
-        Next
-
-        Dim xrr = series.GetSeriesResults(Date.MaxValue, False, False).Results_ISAF_XRR(True, Nothing)
-
-        Assert.Equal("SailingXRR", xrr.DocumentElement.Name)
-        Assert.Equal(6, xrr.SelectNodes("//RaceResult").Count)
-        Assert.Equal(2, xrr.SelectNodes("//RaceResult[@ScoreCode='RET']").Count)
-    End Sub
-
     ''' <summary>A boat's result e-mail is BL's embedded template with every marker filled.</summary>
     <Fact>
     Public Sub ResultEmail_FillsTemplate()

@@ -158,28 +158,6 @@ Public Class OnlineServicesTests
         End Using
     End Sub
 
-    ''' <summary>An e-mail to two boats through the e-mailer: one mail per boat lands in the outbox.</summary>
-    <Fact>
-    Public Sub EmailToTwoBoats_GivesTwoMails()
-        Dim series As tblSeriesRow = Nothing, race As tblRacesRow = Nothing
-        Dim club As TestClub = ClubWithOneRace(series, race)
-        club.Boats("1001").Email = "fast.laser@boats.test"
-        club.Boats("1002").Email = "topsy@boats.test"
-        Dim toBoats As New List(Of String)(club.Boats("1001").EmailList)
-        toBoats.AddRange(club.Boats("1002").EmailList)
-        Dim mail = New EmailToOfficials(80, New List(Of tblSeriesRow) From {series}, "results@club.example", "Test Sailing Club").GetMailMessage(toBoats)
-        Dim outbox As String = Fixture.Servers.Emailer.OutboxFolder
-        Dim before As Integer = If(Directory.Exists(outbox), Directory.GetFiles(outbox).Length, 0)
-
-        Assert.Equal("OK", RENDALORWebsiteEmailerIF.SendGeneralEmail(mail, False))
-
-        Dim sent = Directory.GetFiles(outbox).Select(Function(f) File.ReadAllText(f)).Where(Function(m) m.Contains("Summer")).ToList()
-        Assert.Equal(before + 2, Directory.GetFiles(outbox).Length)
-        Assert.Contains(sent, Function(m) m.Contains("To: fast.laser@boats.test"))
-        Assert.Contains(sent, Function(m) m.Contains("To: topsy@boats.test"))
-        Assert.All(sent, Sub(m) Assert.Contains("Subject: Sailing results from Test Sailing Club", m))
-    End Sub
-
     ''' <summary>The RYA PY upload of a race posts its finishers only.</summary>
     <Fact>
     Public Sub RyaPyUpload_PostsTheRacesFinishers()

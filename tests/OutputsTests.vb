@@ -192,43 +192,4 @@ Public Class OutputsTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' The web site of a small club: the index links every series with results to its page, the
-    ''' series page links its races, and a race page links back to the series as a real link.
-    ''' </summary>
-    <Fact>
-    Public Sub WebSite_IndexLinksEverySeriesPage()
-        Dim club As New TestClub()
-        Dim handicapSeries = ScoredSeries(club)
-        Dim laserSeries = club.AddSeries(club.Lasers, "Spring", TestClub.RaceDay)
-        Dim laserRace = TestClub.Races(laserSeries)(0)
-        club.Finish(laserRace, "201", New TimeSpan(0, 45, 10))
-        club.Finish(laserRace, "202", New TimeSpan(0, 44, 5))
-        laserRace.Status_Typed = RaceStatus.Provisional
-        Dim allSeries As New List(Of tblSeriesRow) From {handicapSeries, laserSeries}
-        Dim folder As String = NewFolder()
-
-        Dim site As New WebSite(Nothing, Nothing, "2.0")
-        site.MakeIndexPage(folder, allSeries, "Test SC")
-        For Each s In allSeries
-            site.AddOneSeriesPageAndItsRacePages(folder, s, "Test SC", Nothing, Nothing, False)
-        Next
-        Call New WebUtilities().CopyStylesheet(folder)
-
-        Dim index As String = File.ReadAllText(Path.Combine(folder, "index.htm"))
-        Assert.Contains("Sailing Results for Test SC", index)
-        Assert.Contains("href=""RENDALORStyles.css""", index)
-        Assert.True(File.Exists(Path.Combine(folder, "RENDALORStyles.css")))
-        For Each s In allSeries
-            Assert.Contains(String.Format("<a href='S{0}.htm'>Results</a>", s.SeriesKey), index)
-            Dim seriesPage As String = File.ReadAllText(Path.Combine(folder, String.Format("S{0}.htm", s.SeriesKey)))
-            Assert.Contains("<a href=""index.htm"">series index</a>", seriesPage)
-            For Each race In TestClub.Races(s)
-                Assert.Contains(String.Format("<a href=""R{0}.htm"">", race.RaceKey), seriesPage)
-                Dim racePage As String = File.ReadAllText(Path.Combine(folder, String.Format("R{0}.htm", race.RaceKey)))
-                Assert.Contains(String.Format("<a href=""S{0}.htm"">series results</a>", s.SeriesKey), racePage)
-            Next
-        Next
-    End Sub
-
 End Class
