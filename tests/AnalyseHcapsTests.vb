@@ -9,9 +9,6 @@ Imports RENDALOR.TALTETO.BL.RENDALORBase
 ''' </summary>
 Public Class AnalyseHcapsTests
 
-    Private Shared ReadOnly Day2 As Date = TestClub.RaceDay.AddDays(7)
-    Private Shared ReadOnly Day3 As Date = TestClub.RaceDay.AddDays(14)
-
     Private Shared Function NewRefTables() As RefTables
         Dim ref As New RefTables()
         ref.Populate()

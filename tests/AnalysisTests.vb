@@ -9,9 +9,6 @@ Imports RENDALOR.TALTETO.BL.TempTables.TurnoutsDataTable
 ''' </summary>
 Public Class AnalysisTests
 
-    Private Shared ReadOnly Day2 As Date = TestClub.RaceDay.AddDays(7)
-    Private Shared ReadOnly Day3 As Date = TestClub.RaceDay.AddDays(14)
-
     Private Shared Function Row(ByVal Turnouts As List(Of TempTables.TurnoutsRow), ByVal Sail As String) As TempTables.TurnoutsRow
         Return Turnouts.Single(Function(r) r.SailNumber = Sail)
     End Function

@@ -11,13 +11,6 @@ Public Class BoatTypesTests
 
     Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
-    Private Shared Function Member(form As BoatTypes.MainForm, name As String) As Object
-        ' A WithEvents control is a property over a hidden field.
-        Dim field = GetType(BoatTypes.MainForm).GetField(name, Flags)
-        If field IsNot Nothing Then Return field.GetValue(form)
-        Return GetType(BoatTypes.MainForm).GetProperty(name, Flags).GetValue(form)
-    End Function
-
     Private Shared Function Run(form As BoatTypes.MainForm, name As String, ParamArray args() As Object) As Object
         Return GetType(BoatTypes.MainForm).GetMethod(name, Flags).Invoke(form, args)
     End Function

@@ -49,14 +49,6 @@ Public Class StandInServersFixture
         settings.Item("RYAPYURL") = String.Format("http://127.0.0.1:{0}/pys_xml_interface.php", ports("ryapy"))
     End Sub
 
-    Private Shared Function FreePort() As Integer
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Return port
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Servers.Dispose()
         Directory.Delete(Folder, True)

@@ -21,8 +21,6 @@ End Class
 Public Class OnlineUITests
     Implements IDisposable
 
-    Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
-    Private Shared ReadOnly UIAssembly As Assembly = GetType(CRS_SeriesForm).Assembly
     Private Shared ReadOnly StateType As Type = UIAssembly.GetType("RENDALOR.TALTETO.UI.State")
 
     Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "onlineui-" & Guid.NewGuid.ToString("N"))
@@ -68,22 +66,9 @@ Public Class OnlineUITests
 
     ' ---- Helpers ---------------------------------------------------------------------------
 
-    Private Shared Function FreePort() As Integer
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Return port
-    End Function
-
-    ''' <summary>The main window's State (as MDIform's Load makes it) holding the club's data.</summary>
+    ''' <summary>The main window's State (UITestSupport.UseClub) holding the club's data, kept for the test.</summary>
     Private Sub UseClub(ByVal club As TestClub)
-        Dim forms As Object = UIAssembly.GetType("RENDALOR.TALTETO.UI.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
-        Dim mdi As Object = forms.GetType().GetProperty("MDIform", Any).GetValue(forms)
-        m_State = Activator.CreateInstance(StateType, Any, Nothing, {mdi}, Nothing)
-        StateType.GetProperty("MyHRRDB", Any).SetValue(m_State, club.Data)
-        mdi.GetType().GetProperty("MyState", Any).SetValue(mdi, m_State)
-        club.Data.AcceptChanges()
+        m_State = UITestSupport.UseClub(club)
     End Sub
 
     ''' <summary>Sets one of State's shared settings for this test; the old value comes back afterwards.</summary>
@@ -91,31 +76,6 @@ Public Class OnlineUITests
         Dim p As PropertyInfo = StateType.GetProperty(name, Any)
         If Not m_SavedSettings.ContainsKey(name) Then m_SavedSettings(name) = p.GetValue(Nothing)
         p.SetValue(Nothing, value)
-    End Sub
-
-    Private Shared Function Member(ByVal obj As Object, ByVal name As String) As Object
-        Dim t As Type = obj.GetType()
-        Do While t IsNot Nothing
-            Dim p As PropertyInfo = t.GetProperty(name, Any Or BindingFlags.DeclaredOnly)
-            If p IsNot Nothing Then Return p.GetValue(obj)
-            Dim f As FieldInfo = t.GetField(name, Any Or BindingFlags.DeclaredOnly)
-            If f IsNot Nothing Then Return f.GetValue(obj)
-            t = t.BaseType
-        Loop
-        Throw New MissingMemberException(obj.GetType().Name, name)
-    End Function
-
-    Private Shared Function Ctl(Of T As Control)(ByVal form As Object, ByVal name As String) As T
-        Return DirectCast(Member(form, name), T)
-    End Function
-
-    ''' <summary>Calls a form's handler as Windows Forms would.</summary>
-    Private Shared Sub Handler(ByVal obj As Object, ByVal name As String, ByVal e As EventArgs)
-        Try
-            obj.GetType().GetMethod(name, Any).Invoke(obj, {Nothing, e})
-        Catch ex As TargetInvocationException
-            Throw ex.InnerException
-        End Try
     End Sub
 
     ''' <summary>

@@ -12,8 +12,6 @@ Imports RENDALOR.TALTETO.UI
 ''' </summary>
 Public Class RaceOfficerTests
 
-    Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
-
     <Fact>
     Public Sub FinishEntered_BecomesTheBoatsResult_WithItsElapsedTime_AndIsScored()
         Dim club As New TestClub()
@@ -160,10 +158,6 @@ Public Class RaceOfficerTests
     Private Shared Function ResultOfBoat(ByVal race As tblRacesRow, ByVal sail As String) As tblResultsRow
         Return race.GettblResultsRows().SingleOrDefault(Function(r) r.tblHcapsRow.tblBoatsRow.SailText = sail)
     End Function
-
-    Private Shared Sub SetMember(ByVal obj As Object, ByVal name As String, ByVal value As Object)
-        obj.GetType().GetField(name, Any).SetValue(obj, value)
-    End Sub
 
     Private Shared Sub Call0(ByVal obj As Object, ByVal name As String)
         Try

@@ -13,8 +13,6 @@ Imports RENDALOR.TALTETO.UI
 ''' </summary>
 Public Class RegistersTests
 
-    Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
-
     ' ---- Class register ------------------------------------------------------------------
 
     <Fact>
@@ -179,42 +177,6 @@ Public Class RegistersTests
     End Sub
 
     ' ---- Helpers ---------------------------------------------------------------------------
-
-    ''' <summary>
-    ''' The main window's State (made as MDIform's Load makes it) holding the club's data; the
-    ''' registers and dialogues built after this read it as MyState.
-    ''' </summary>
-    Private Shared Sub UseClub(ByVal club As TestClub)
-        Dim ui As Assembly = GetType(AdminBoatsForm).Assembly
-        Dim myProject As Type = ui.GetType("RENDALOR.TALTETO.UI.My.MyProject")
-        Dim forms As Object = myProject.GetProperty("Forms", Any).GetValue(Nothing)
-        Dim mdi As Object = forms.GetType().GetProperty("MDIform", Any).GetValue(forms)
-        Dim state As Object = Activator.CreateInstance(ui.GetType("RENDALOR.TALTETO.UI.State"), Any, Nothing, {mdi}, Nothing)
-        state.GetType().GetProperty("MyHRRDB", Any).SetValue(state, club.Data)
-        mdi.GetType().GetProperty("MyState", Any).SetValue(mdi, state)
-        club.Data.AcceptChanges()
-    End Sub
-
-    Private Shared Function Member(ByVal obj As Object, ByVal name As String) As Object
-        Dim t As Type = obj.GetType()
-        Do While t IsNot Nothing
-            Dim p As PropertyInfo = t.GetProperty(name, Any Or BindingFlags.DeclaredOnly)
-            If p IsNot Nothing Then Return p.GetValue(obj)
-            Dim f As FieldInfo = t.GetField(name, Any Or BindingFlags.DeclaredOnly)
-            If f IsNot Nothing Then Return f.GetValue(obj)
-            t = t.BaseType
-        Loop
-        Throw New MissingMemberException(obj.GetType().Name, name)
-    End Function
-
-    Private Shared Sub Handler(ByVal obj As Object, ByVal name As String, ByVal sender As Object, ByVal e As Object)
-        Dim m As MethodInfo = obj.GetType().GetMethod(name, Any)
-        Try
-            m.Invoke(obj, {sender, e})
-        Catch ex As TargetInvocationException
-            Throw ex.InnerException
-        End Try
-    End Sub
 
     ''' <summary>Raises a control's event the way Windows Forms does, so every handler runs.</summary>
     Private Shared Sub Raise(ByVal control As Control, ByVal eventName As String, ByVal e As EventArgs)

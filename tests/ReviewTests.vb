@@ -24,7 +24,6 @@ End Class
 Public Class ReviewTests
     Implements IDisposable
 
-    Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
     Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "review_" & Guid.NewGuid.ToString("N"))
 
     Public Sub New()
@@ -271,26 +270,6 @@ Public Class ReviewTests
 
     Private Shared Sub Click(ByVal form As Object, ByVal handlerName As String, ByVal grid As DataGridView, ByVal columnName As String, ByVal rowIndex As Integer)
         Invoke(form, handlerName, grid, New DataGridViewCellEventArgs(grid.Columns(columnName).Index, rowIndex))
-    End Sub
-
-    Private Shared Function Member(ByVal obj As Object, ByVal name As String) As Object
-        Dim t As Type = obj.GetType()
-        Do While t IsNot Nothing
-            Dim p As PropertyInfo = t.GetProperty(name, Any Or BindingFlags.DeclaredOnly)
-            If p IsNot Nothing Then Return p.GetValue(obj)
-            Dim f As FieldInfo = t.GetField(name, Any Or BindingFlags.DeclaredOnly)
-            If f IsNot Nothing Then Return f.GetValue(obj)
-            t = t.BaseType
-        Loop
-        Throw New MissingMemberException(obj.GetType().Name, name)
-    End Function
-
-    Private Shared Sub Invoke(ByVal obj As Object, ByVal name As String, ByVal sender As Object, ByVal e As Object)
-        Try
-            obj.GetType().GetMethod(name, Any).Invoke(obj, {sender, e})
-        Catch ex As TargetInvocationException
-            Throw ex.InnerException
-        End Try
     End Sub
 
 End Class

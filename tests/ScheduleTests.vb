@@ -14,8 +14,6 @@ Imports RENDALOR.TALTETO.UI
 ''' </summary>
 Public Class ScheduleTests
 
-    Private Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
-    Private Shared ReadOnly UIAssembly As Assembly = GetType(AdminScheduleForm).Assembly
 
     ''' <summary>
     ''' Races > "New race 1 day after this one" on the first race, then "New race one week after
@@ -237,39 +235,5 @@ Public Class ScheduleTests
     End Sub
 
     ' ---- Helpers ---------------------------------------------------------------------------
-
-    ''' <summary>The main window's State (as MDIform's Load makes it) holding the club's data.</summary>
-    Private Shared Sub UseClub(ByVal club As TestClub)
-        Dim forms As Object = UIAssembly.GetType("RENDALOR.TALTETO.UI.My.MyProject").GetProperty("Forms", Any).GetValue(Nothing)
-        Dim mdi As Object = forms.GetType().GetProperty("MDIform", Any).GetValue(forms)
-        Dim state As Object = Activator.CreateInstance(UIAssembly.GetType("RENDALOR.TALTETO.UI.State"), Any, Nothing, {mdi}, Nothing)
-        state.GetType().GetProperty("MyHRRDB", Any).SetValue(state, club.Data)
-        mdi.GetType().GetProperty("MyState", Any).SetValue(mdi, state)
-        club.Data.AcceptChanges()
-    End Sub
-
-    Private Shared Function Member(ByVal obj As Object, ByVal name As String) As Object
-        Dim t As Type = obj.GetType()
-        Do While t IsNot Nothing
-            Dim p As PropertyInfo = t.GetProperty(name, Any Or BindingFlags.DeclaredOnly)
-            If p IsNot Nothing Then Return p.GetValue(obj)
-            Dim f As FieldInfo = t.GetField(name, Any Or BindingFlags.DeclaredOnly)
-            If f IsNot Nothing Then Return f.GetValue(obj)
-            t = t.BaseType
-        Loop
-        Throw New MissingMemberException(obj.GetType().Name, name)
-    End Function
-
-    Private Shared Sub SetMember(ByVal obj As Object, ByVal name As String, ByVal value As Object)
-        obj.GetType().GetProperty(name, Any).SetValue(obj, value)
-    End Sub
-
-    Private Shared Sub Handler(ByVal obj As Object, ByVal name As String, ByVal sender As Object, ByVal e As Object)
-        Try
-            obj.GetType().GetMethod(name, Any).Invoke(obj, {sender, e})
-        Catch ex As TargetInvocationException
-            Throw ex.InnerException
-        End Try
-    End Sub
 
 End Class

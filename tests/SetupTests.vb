@@ -12,23 +12,12 @@ Imports RENDALOR.TALTETO.UI
 ''' </summary>
 Public Class SetupTests
 
-    Private Shared ReadOnly UIAssembly As Assembly = GetType(AdminSetupForm).Assembly
     Private Const AnyMember As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static
 
     Private Shared Function GetMember(ByVal target As Object, ByVal name As String) As Object
         Dim t As Type = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
         Dim obj As Object = If(TypeOf target Is Type, Nothing, target)
         Return t.GetProperty(name, AnyMember).GetValue(obj)
-    End Function
-
-    Private Shared Sub SetMember(ByVal target As Object, ByVal name As String, ByVal value As Object)
-        Dim t As Type = If(TypeOf target Is Type, DirectCast(target, Type), target.GetType())
-        Dim obj As Object = If(TypeOf target Is Type, Nothing, target)
-        t.GetProperty(name, AnyMember).SetValue(obj, value)
-    End Sub
-
-    Private Shared Function Ctl(Of T As Control)(ByVal form As Object, ByVal name As String) As T
-        Return DirectCast(GetMember(form, name), T)
     End Function
 
     ''' <summary>The main window the program starts (My.Forms.MDIform) with its State, demonstration data open, no administrator.</summary>
