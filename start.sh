@@ -9,8 +9,8 @@ dotnet build stubs/Servers/Servers.vbproj -nologo -v q -clp:NoSummary
 export MONO_IOMAP=all
 # printer stand-in
 if command -v cupsd >/dev/null; then
-  lpstat -r >/dev/null 2>&1 || cupsd || true
-  for i in $(seq 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
+  lpstat -r 2>/dev/null | grep -q "is running" || cupsd || true
+  for i in $(seq 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
   lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
   lpadmin -d PDF
 fi
