@@ -7,22 +7,10 @@ Imports RENDALOR.TALTETO.FileInOut
 ''' (.fennezo), and a damaged file opened through its reversion copy.
 ''' </summary>
 Public Class FileInOutTests
-    Implements IDisposable
-
-    Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "fileio_" & Guid.NewGuid.ToString("N"))
+    Inherits TempFolderTest
 
     Public Sub New()
-        Directory.CreateDirectory(m_Folder)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            For Each f As String In Directory.GetFiles(m_Folder)
-                File.SetAttributes(f, FileAttributes.Normal)
-            Next
-            Directory.Delete(m_Folder, True)
-        Catch
-        End Try
+        MyBase.New("fileio_")
     End Sub
 
     <Fact>

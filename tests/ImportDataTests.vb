@@ -9,19 +9,10 @@ Imports RENDALOR.TALTETO.BL.RENDALORBase
 ''' a race officer's results sheet, and an ISAF results XML.
 ''' </summary>
 Public Class ImportDataTests
-    Implements IDisposable
-
-    Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "importdata_" & Guid.NewGuid.ToString("N"))
+    Inherits TempFolderTest
 
     Public Sub New()
-        Directory.CreateDirectory(m_Folder)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            Directory.Delete(m_Folder, True)
-        Catch
-        End Try
+        MyBase.New("importdata_")
     End Sub
 
     ''' <summary>A one-sheet workbook of the given rows (the first is the heading row).</summary>

@@ -19,17 +19,17 @@ End Class
 
 <Collection("Online UI")>
 Public Class OnlineUITests
-    Implements IDisposable
+    Inherits TempFolderTest
 
     Private Shared ReadOnly StateType As Type = UIAssembly.GetType("RENDALOR.TALTETO.UI.State")
 
-    Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "onlineui-" & Guid.NewGuid.ToString("N"))
     Private ReadOnly m_Servers As Global.Servers.StandInServers
     Private ReadOnly m_SavedSettings As New Dictionary(Of String, Object)
     Private ReadOnly m_SavedBLSettings As New Dictionary(Of String, Object)
     Private m_State As Object
 
     Public Sub New()
+        MyBase.New("onlineui-")
         Directory.CreateDirectory(Path.Combine(m_Folder, "crs"))
         ' Both accounts expired (registered in 2024); a test's own call may give one a later expiry.
         File.WriteAllText(Path.Combine(m_Folder, "crs", "clubs.xml"),
@@ -50,7 +50,7 @@ Public Class OnlineUITests
         settings.Item("SailRacerURL") = String.Format("http://127.0.0.1:{0}/eventsites/tools/rendalor/", ports("sailracer"))
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         For Each kv In m_SavedSettings
             StateType.GetProperty(kv.Key, Any).SetValue(Nothing, kv.Value)
         Next
@@ -58,10 +58,7 @@ Public Class OnlineUITests
             Global.RENDALOR.TALTETO.BL.My.MySettings.Default.Item(kv.Key) = kv.Value
         Next
         m_Servers.Dispose()
-        Try
-            Directory.Delete(m_Folder, True)
-        Catch
-        End Try
+        MyBase.Dispose()
     End Sub
 
     ' ---- Helpers ---------------------------------------------------------------------------

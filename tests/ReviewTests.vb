@@ -22,19 +22,10 @@ End Class
 ''' </summary>
 <Collection("Review UI")>
 Public Class ReviewTests
-    Implements IDisposable
-
-    Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "review_" & Guid.NewGuid.ToString("N"))
+    Inherits TempFolderTest
 
     Public Sub New()
-        Directory.CreateDirectory(m_Folder)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Try
-            Directory.Delete(m_Folder, True)
-        Catch
-        End Try
+        MyBase.New("review_")
     End Sub
 
     ''' <summary>

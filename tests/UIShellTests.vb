@@ -8,25 +8,18 @@ Imports RENDALOR.TALTETO.UI
 ''' command line opened at start, the demonstration data and the settings of an older installation.
 ''' </summary>
 Public Class UIShellTests
-    Implements IDisposable
+    Inherits TempFolderTest
 
-    Private ReadOnly m_Folder As String = Path.Combine(Path.GetTempPath(), "uishell_" & Guid.NewGuid.ToString("N"))
     Private ReadOnly m_SavedRecentFiles As String
 
     Public Sub New()
-        Directory.CreateDirectory(m_Folder)
+        MyBase.New("uishell_")
         m_SavedRecentFiles = State.RecentFiles
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         State.RecentFiles = m_SavedRecentFiles
-        Try
-            For Each f As String In Directory.GetFiles(m_Folder, "*", SearchOption.AllDirectories)
-                File.SetAttributes(f, FileAttributes.Normal)
-            Next
-            Directory.Delete(m_Folder, True)
-        Catch
-        End Try
+        MyBase.Dispose()
     End Sub
 
     ''' <summary>The demonstration data as the program ships it (File > Open demonstration data).</summary>
