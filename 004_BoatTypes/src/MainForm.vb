@@ -244,9 +244,9 @@ Public Class MainForm
         Dim BTH As BoatTypeHandicap = CType(lastRightClickedCell.Value, BoatTypeHandicap)
         Dim BT As BoatType = CType(dgvBoatTypes.Rows(lastRightClickedCell.RowIndex).Tag, BoatType)
         Dim theHType As String = BTH.HcapType.ToString
-        ' NHC and NHC_Progressive both read "NHC" in the menu text, matching the single NHC
+        ' NHC and NHC_Reg both read "NHC" in the menu text, matching the single NHC
         ' column.
-        If BTH.HcapType = RENDALORBase.HcapTypes.NHC OrElse BTH.HcapType = RENDALORBase.HcapTypes.NHC Then theHType = "NHC"
+        If BTH.HcapType = RENDALORBase.HcapTypes.NHC_Reg OrElse BTH.HcapType = RENDALORBase.HcapTypes.NHC Then theHType = "NHC"
         cmsiNewHandicap.Text = _
             String.Format("New {0} handicap for {1}", theHType, BT.NameWithoutConfiguration)
 
@@ -794,7 +794,7 @@ Public Class MainForm
     ''' <summary>
     ''' Writes the name and config fields, then one Scheme element per handicap. Handicap types not
     ''' listed in the Select are dropped without notice. VYC is written under the name "ASY",
-    ''' matching the column header. NHC and NHC_Progressive are both written as "NHC", so the file
+    ''' matching the column header. NHC and NHC_Reg are both written as "NHC", so the file
     ''' cannot tell them apart.
     ''' </summary>
     Private Shared Function GetXmlNodeFromStandardBoatType(ByVal thisType As BoatType, ByVal thisDOM As System.Xml.XmlDocument) As System.Xml.XmlNode
@@ -847,7 +847,7 @@ Public Class MainForm
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "NHC", thisDOM))
                 Case RENDALORBase.HcapTypes.Level
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "Level", thisDOM))
-                Case RENDALORBase.HcapTypes.NHC
+                Case RENDALORBase.HcapTypes.NHC_Reg
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "NHC", thisDOM))
                 Case RENDALORBase.HcapTypes.DH
                     thisNode.AppendChild(GetLocalSchemeElement(RENDALORBase.DisplayHcapString(thisHandicap.LocalHandicap, thisHandicap.HcapType), "DH", thisDOM))
