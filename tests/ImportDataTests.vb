@@ -60,6 +60,22 @@ Public Class ImportDataTests
     End Sub
 
     <Fact>
+    Public Sub BoatImportReadsXlsxWhoseFillHasNoPatternType()
+        Dim sheet As String = MakeSheet("other-tool.xlsx", {"Sail No", "Boat name"}, {"401", "Kestrel"})
+        ' As other tools write it: <patternFill/>, no pattern type, which means none.
+        Using zip As ZipArchive = ZipFile.Open(sheet, ZipArchiveMode.Update)
+            Dim xml As String
+            Using r As New StreamReader(zip.GetEntry("xl/styles.xml").Open) : xml = r.ReadToEnd : End Using
+            zip.GetEntry("xl/styles.xml").Delete()
+            Using w As New StreamWriter(zip.CreateEntry("xl/styles.xml").Open) : w.Write(xml.Replace("patternType=""none""", "")) : End Using
+        End Using
+
+        Using bo As New ImportData.ImportBoatsfromExcel(sheet)
+            Assert.Equal("Kestrel", bo.BoatsToImport.Single.Name)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RaceHandicapImportWithoutClassColumnGivesHandicapsInTheRaceClass()
         Dim club As New TestClub()
         Dim rowRace As tblRacesRow = TestClub.Races(club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay))(0)

@@ -109,7 +109,12 @@ Namespace FlexCel.XlsAdapter
             f.Borders.Right.Color = IndexedColorOf(wb, st.RightBorderColor)
             f.Borders.Bottom.Color = IndexedColorOf(wb, st.BottomBorderColor)
             f.Borders.Left.Color = IndexedColorOf(wb, st.LeftBorderColor)
-            If st.FillPattern = FillPattern.SolidForeground Then
+            Dim pattern As FillPattern = FillPattern.NoFill
+            Try
+                pattern = st.FillPattern
+            Catch ex As InvalidOperationException ' NPOI throws on a fill without a pattern type, which is no fill
+            End Try
+            If pattern = FillPattern.SolidForeground Then
                 f.FillPattern.Pattern = TFlxPatternStyle.Solid
                 f.FillPattern.FgColor = ColorOf(st.FillForegroundColorColor)
             End If
