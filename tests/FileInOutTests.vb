@@ -69,6 +69,7 @@ Public Class FileInOutTests
         Assert.Null(SharedFileOps.OpenFile(filePath, New HRRDB))
 
         Assert.NotNull(SharedFileOps.RevertFile(filePath))
+        Assert.False(New FileInfo(filePath).IsReadOnly)
         Dim opened As New HRRDB
         Assert.NotNull(SharedFileOps.OpenFile(filePath, opened))
         Assert.Equal(Snapshot(club.tblBoats), Snapshot(opened.tblBoats))

@@ -125,6 +125,72 @@ Public Class UIShellTests
     End Sub
 
     <Fact>
+    Public Sub SettingsNeverSetAreSavedOnExitWithTheirDefaults()
+        ' The Shutdown event saves My.Settings; the provider writes each setting's SerializedValue.
+        GetType(RENDALOR.TALTETO.UI.My.MyApplication).GetMethod("OnShutdown", Any).Invoke(New RENDALOR.TALTETO.UI.My.MyApplication(), Nothing)
+        Assert.Equal("120/30", State.MySettings.PropertyValues("DefaultTimeLimit").SerializedValue)
+        Assert.Equal("5/4/1", State.MySettings.PropertyValues("DefaultStartSequence").SerializedValue)
+    End Sub
+
+    ''' <summary>
+    ''' Runs Action while its modal windows are answered: a file dialogue with FilePath and its Save
+    ''' button, any other (a message box) by closing it.
+    ''' </summary>
+    Private Shared Sub AnsweringDialogues(ByVal FilePath As String, ByVal Action As Action)
+        Using answer As New Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                            If Not f.Modal Then Continue For
+                                            If f.GetType().Name <> "DialogForm" Then f.Close() : Continue For
+                                            Ctl(Of ComboBox)(Member(f, "owner"), "fileNameComboBox").Text = FilePath
+                                            Ctl(Of Button)(Member(f, "owner"), "openSaveButton").PerformClick()
+                                        Next
+                                    End Sub
+            answer.Start()
+            Action()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FileNewAsTheFirstActionLeavesTheDataRaisingItsEvents()
+        Using mdi As New MDIform()
+            mdi.MyState = New State(mdi)
+            Dim filePath As String = Path.Combine(m_Folder, "new.hrrx")
+            AnsweringDialogues(filePath, Sub() Handler(mdi, "msiNew_Click", Nothing, EventArgs.Empty))
+            Assert.Equal(filePath, mdi.MyState.CurrentFilePath)
+            ' The data's own rules run: a handicap over 3.0 is stored as 3.0.
+            Dim hcap As HRRDB.tblHcapsRow = mdi.MyState.MyHRRDB.tblBoats.NewBoat().AddToClass(mdi.MyState.MyHRRDB.tblClasses.AddNewClass())
+            hcap.Handicap = 3.5
+            Assert.Equal(3.0, hcap.Handicap)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArchiveLeavesTheOpenFilesReversionCopy()
+        Using mdi As New MDIform()
+            mdi.MyState = New State(mdi)
+            Dim club As String = WriteDemoFile("club.hrrx")
+            GetType(MDIform).GetMethod("OpenFile", Any).Invoke(mdi, {club})
+            Handler(mdi, "SaveInFile", Path.Combine(m_Folder, "archive.hrrx"), True)
+            Assert.True(File.Exists(Path.Combine(m_Folder, "club_Revert.hrrx")))
+            Assert.True(New FileInfo(Path.Combine(m_Folder, "archive.hrrx")).IsReadOnly)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitWithAnotherWindowOpenClosesItAndFinishesTheCloseSteps()
+        Using mdi As New MDIform()
+            mdi.MyState = New State(mdi)
+            Dim preview As New Form()
+            preview.Show()
+            AnsweringDialogues(Nothing, Sub() Handler(mdi, "MDIform_FormClosing", mdi, New FormClosingEventArgs(CloseReason.UserClosing, False)))
+            Assert.True(preview.IsDisposed)
+            ' The last close step disposes MyState, which lets its data go.
+            Assert.Null(mdi.MyState.MyHRRDB)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FileMenuComesBackWhenTheLastScreenCloses()
         Dim firstUse As Boolean = State.IsFirstUse
         State.IsFirstUse = False

@@ -156,6 +156,8 @@ Public Class SharedFileOps
             Dim oMyComputer As Microsoft.VisualBasic.Devices.Computer = New Devices.Computer
             oMyComputer.FileSystem.CopyFile(oReversionFileInfo.FullName, Path, True)
             oFileInfo = oMyComputer.FileSystem.GetFileInfo(Path)
+            ' The copy keeps the reversion file's read-only flag, which the data file must not have.
+            oFileInfo.IsReadOnly = False
         End If
         Return oFileInfo
 

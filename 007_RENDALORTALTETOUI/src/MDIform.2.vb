@@ -63,7 +63,8 @@ Partial Friend Class MDIform
         Try
             If e.CloseReason = CloseReason.UserClosing Then
                 ' Check if any Progress dialog is still open!
-                For Each open As Form In Application.OpenForms
+                ' A copy is looped over because closing a form removes it from OpenForms.
+                For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
                     ' MDI children are skipped here so SaveDataAndCloseAllMDIForms can save and
                     ' close them; any other open form, such as a progress dialog, is closed
                     ' unsaved.

@@ -19,6 +19,8 @@ Partial Class MDIform
                     MyState.MyHRRDB.Clear()
                     MyState.MyHRRDB.tblDefaultDiscards.FillDefault()
                     MyState.MyHRRDB.tblSelections.FillDefault()
+                    ' Open leaves the data events on, so the new file's data raises them too.
+                    MyState.MyHRRDB.AllowEventsToBeRaised = True
                     Dim Path As String = SaveFileDialog.FileName
                     'make a blank file
                     Dim x As FENNEZOMk2XMLFile = New FENNEZOMk2XMLFile(MyState.MyHRRDB)

@@ -131,7 +131,7 @@ Partial Friend Class MDIform
                     Using fs As New System.IO.FileStream(FilePath, System.IO.FileMode.Truncate)
                         If String.Compare(XMLFile.SaveAs(fs, Application.ProductVersion, State.ClubName), String.Empty) = 0 Then
                             ' Returned a blank message from SaveAs
-                            FileInOut.SharedFileOps.DeleteReversionFile(MyState.CurrentFilePath)
+                            If Not IsArchive Then FileInOut.SharedFileOps.DeleteReversionFile(MyState.CurrentFilePath)
                         Else
                             ' Something must have gone wrong
                             Throw New BL.RendalorException(String.Format("Failed to write data to existing file '{0}'.", _
@@ -143,7 +143,7 @@ Partial Friend Class MDIform
                     Using fs As New System.IO.FileStream(FilePath, IO.FileMode.CreateNew)
                         If String.Compare(XMLFile.SaveAs(fs, Application.ProductVersion, State.ClubName), String.Empty) = 0 Then
                             ' Returned a blank message from SaveAs
-                            FileInOut.SharedFileOps.DeleteReversionFile(MyState.CurrentFilePath)
+                            If Not IsArchive Then FileInOut.SharedFileOps.DeleteReversionFile(MyState.CurrentFilePath)
                         Else
                             ' Something must have gone wrong
                             Throw New BL.RendalorException(String.Format("Failed to write data to new file '{0}'.", _

@@ -25,6 +25,17 @@ Namespace My
             Me.MainForm = Global.RENDALOR.TALTETO.UI.MDIform
         End Sub
 
+        ''' <summary>
+        ''' Mono's settings provider saves a setting never set in the session as empty, so each one
+        ''' is given its own value before the Shutdown event saves My.Settings.
+        ''' </summary>
+        Protected Overrides Sub OnShutdown()
+            For Each p As Global.System.Configuration.SettingsProperty In My.Settings.Properties
+                My.Settings(p.Name) = My.Settings(p.Name)
+            Next
+            MyBase.OnShutdown()
+        End Sub
+
     End Class
 
 End Namespace
