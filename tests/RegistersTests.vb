@@ -128,6 +128,33 @@ Public Class RegistersTests
     End Sub
 
     <Fact>
+    Public Sub DeletingALaterHandicap_RemovesItsRowAndKeepsTheFirst()
+        Dim club As New TestClub()
+        Dim gipsy As tblBoatsRow = club.Boats("1003")
+        club.Data.tblHcaps.AddtblHcapsRow(gipsy, club.Handicap, TestClub.PY(1150), String.Empty, 1, Now, False, 0, False, 0, 0, 0, 0)
+        UseClub(club)
+        Using form As New AdminBoatsForm(), answers As New ModalResponder()
+            form.Show()
+            GoToBoat(form, gipsy)
+            ' The history opened and closed once before.
+            answers.Expect(Of EditHcapDialogue)(Sub(dlg) DirectCast(Member(dlg, "btnCancel"), Button).PerformClick())
+            ClickClassCell(form, club.Handicap, "colHcap")
+            answers.Expect(Of EditHcapDialogue)(
+                Sub(dlg)
+                    Dim dgv As DataGridView = DirectCast(Member(dlg, "dgvHcaps"), DataGridView)
+                    dgv.CurrentCell = dgv.Rows(1).Cells("colDelete")
+                    Handler(dlg, "dgvHcaps_CellClick", dgv, New DataGridViewCellEventArgs(dgv.Columns("colDelete").Index, 1))
+                    Assert.Equal(1, dgv.Rows.Count)
+                    DirectCast(Member(dlg, "btnOK"), Button).PerformClick()
+                End Sub)
+            ClickClassCell(form, club.Handicap, "colHcap")
+            Assert.Equal(0, answers.Pending)
+            Assert.True(answers.Unexpected.Count = 0, String.Join(vbLf, answers.Unexpected))
+        End Using
+        Assert.Equal(TestClub.PY(1130), gipsy.GetHcapsForBoatInClass(club.Handicap, False).Single().Handicap, 6)
+    End Sub
+
+    <Fact>
     Public Sub ImportingASpreadsheet_UpdatesExistingBoatsAndAddsNewOnes()
         Dim club As New TestClub()
         UseClub(club)

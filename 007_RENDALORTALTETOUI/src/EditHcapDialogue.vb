@@ -334,6 +334,12 @@ Public Class EditHcapDialogue
         End Try
     End Sub
 
+    Private Sub HcapEditDialogue_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Mono leaves a closed dialogue's binding listening to the handicap table. Its grid then fails
+        ' on the next deletion, and the next dialogue's grid never hears of it, so it is unbound here.
+        bsHcaps.DataSource = Nothing
+    End Sub
+
     Friend Shared ReadOnly Property HelpKeyword() As String
         Get
             Return m_HelpKeyword
