@@ -155,6 +155,22 @@ Public Class RegistersTests
     End Sub
 
     <Fact>
+    Public Sub ResetToStandard_AfterMovingBetweenBoats_GivesTheCurrentBoatItsOwnTypesHandicap()
+        Dim club As New TestClub()
+        Dim sole As tblBoatsRow = club.Boats("1004")
+        sole.GetHcapInClass(club.Handicap, Date.MaxValue, Nothing).Handicap = TestClub.PY(1200)
+        UseClub(club)
+        Using form As New AdminBoatsForm(), answers As New ModalResponder()
+            form.Show()
+            GoToBoat(form, club.Boats("1002"))
+            GoToBoat(form, sole)
+            Handler(form, "msiResetHandicapsToStandard_Click", Member(form, "msiResetHandicapsToStandard"), EventArgs.Empty)
+            Assert.True(answers.Unexpected.Count = 0, String.Join(vbLf, answers.Unexpected))
+        End Using
+        Assert.Equal(TestClub.PY(1142), sole.GetHcapInClass(club.Handicap, Date.MaxValue, Nothing).Handicap, 6)
+    End Sub
+
+    <Fact>
     Public Sub ImportingASpreadsheet_UpdatesExistingBoatsAndAddsNewOnes()
         Dim club As New TestClub()
         UseClub(club)

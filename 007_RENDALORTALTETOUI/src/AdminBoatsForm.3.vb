@@ -162,6 +162,10 @@ Partial Public Class AdminBoatsForm
 
     Private Sub bsBoats_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsBoats.CurrentChanged
         Try
+            ' Mono raises CurrentChanged before the bound boxes show the new boat, and the standard
+            ' type is looked up from them, so they are read from the new boat first.
+            txtType.DataBindings("Text").ReadValue()
+            BoatConfigControl1.DataBindings("Config").ReadValue()
             SetStandardBoatType()
             SetupForm()
         Catch ex As Exception
