@@ -127,7 +127,8 @@ Public Class ScheduleTests
 
     ''' <summary>
     ''' Print pursuit start times: the slowest boat starts first, the fastest last, and every boat
-    ''' is due to finish at the end of the planned race (within one start interval).
+    ''' starts at the minute nearest its exact start for finishing at the end of the planned race,
+    ''' as the dialogue rounds (Topper's is 13:26:25, Laser's 13:50:48).
     ''' </summary>
     <Fact>
     Public Sub PursuitStartTimes_SlowBoatsStartFirstAndAllFinishTogether()
@@ -135,11 +136,11 @@ Public Class ScheduleTests
         Dim series = club.AddSeries(club.Handicap, "Pursuit", TestClub.RaceDay)
         Dim race = TestClub.Races(series)(0)
         race.IsPursuit = True
-        ' What the pursuit start times dialogue writes back: 100 minute race, a start every minute.
-        race.PursuitDetails = "100/60"
+        ' What the pursuit start times dialogue writes back: 92 minute race, a start every minute.
+        race.PursuitDetails = "92/60"
 
         Dim starts = race.GetPursuitStartsByBoat()
-        Dim finishDue = TestClub.RaceDay.AddMinutes(100)
+        Dim finishDue = TestClub.RaceDay.AddMinutes(92)
 
         Dim bySail = starts.ToDictionary(Function(s) s.RowHcap.tblBoatsRow.SailText)
         Assert.Equal(4, bySail.Count)
@@ -148,8 +149,7 @@ Public Class ScheduleTests
         Assert.True(bySail("1003").PursuitStartObject.StartTime < bySail("1001").PursuitStartObject.StartTime)
         Assert.Equal(1, bySail("1002").StartNumber)
         For Each s In starts
-            Dim due = s.PursuitStartObject.StartTime.AddSeconds(100 * 60 / s.RowHcap.Handicap)
-            Assert.InRange(Math.Abs((due - finishDue).TotalSeconds), 0, 60)
+            Assert.Equal(finishDue.AddMinutes(-Math.Round(92 / s.RowHcap.Handicap)).ToShortTimeString, s.PursuitStartObject.StartTime.ToShortTimeString)
         Next
 
         ' The printed sheet (start time for each boat) lists every boat once.

@@ -230,7 +230,7 @@ Partial Public Class HRRDB
 
                 Do
                     TempStart = TempStart.AddSeconds(-PursuitStartSecs)
-                Loop While TempStart >= FinishSectionStart
+                Loop While TempStart > FinishSectionStart.AddSeconds(-PursuitStartSecs / 2.0)
                 FinishSectionStart = TempStart.AddSeconds(PursuitStartSecs)
 
                 AllPossibleStarts = GetAllPossibleStarts(FinishSectionEnd, PursuitLengthSeconds)
@@ -259,10 +259,10 @@ Partial Public Class HRRDB
 
                         ' go on to next start
                         ThisStartTime = ThisStartTime.AddSeconds(PursuitStartSecs)
-                        ' Once the grid passes the fastest boat's exact start, the start time
-                        ' jumps to the finish. Every later candidate then joins one last group,
-                        ' and none of them reaches the marking branch.
-                        If ThisStartTime > FinishSectionStartIfFast Then ThisStartTime = FinishSectionEnd
+                        ' Once a start's half interval before it begins after the fastest boat's
+                        ' exact start, the start time jumps to the finish. Every later candidate
+                        ' then joins one last group, which holds no boat and is dropped.
+                        If ThisStartTime.AddSeconds(-PursuitStartSecs / 2.0) > FinishSectionStartIfFast Then ThisStartTime = FinishSectionEnd
                     End If
                 Next
 
