@@ -45,6 +45,28 @@ Public Class ScheduleTests
     End Sub
 
     ''' <summary>
+    ''' Race schedule on a file whose series scores BP: the scoring box shows BP, and leaving the
+    ''' box untouched keeps it.
+    ''' </summary>
+    <Fact>
+    Public Sub ScheduleScreen_ScoringBoxShowsAndKeepsTheSeriesScoring()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay)
+        series.ScoringSystem_Typed = ScoringSystem.BP
+        UseClub(club)
+
+        Using form As New AdminScheduleForm()
+            form.Show()
+            SetMember(form, "rowSeries", series)
+            Dim box = Ctl(Of ComboBox)(form, "cmbScoring")
+            Assert.Equal("BP", box.Text)
+            box.Focus()
+            Ctl(Of Control)(form, "dgvRaces").Focus()
+        End Using
+        Assert.Equal(ScoringSystem.BP, series.ScoringSystem_Typed)
+    End Sub
+
+    ''' <summary>
     ''' The start sequence dialogue keeps warning &gt;= raise &gt;= lower: "2/4/1" is put in order as
     ''' 4/4/1, and hiding "apply to all races" also unticks it.
     ''' </summary>

@@ -326,6 +326,7 @@ Partial Public Class AdminScheduleForm
         cmbScoring.DataSource = MyState.MyRefTables.refScoringSystem
         cmbScoring.DisplayMember = "ScoreSystemName"
         cmbScoring.ValueMember = "ScoreSystemKey"
+        cmbScoring.DataBindings.Add("SelectedValue", bsSeries, "ScoringSystem", True)
 
         colResultStatus.DataSource = MyState.MyRefTables.refResultStatus
         colResultStatus.DisplayMember = "ShortDescription"

@@ -688,7 +688,6 @@ Partial Class AdminScheduleForm
         '
         'cmbScoring
         '
-        Me.cmbScoring.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.bsSeries, "ScoringSystem", True))
         Me.cmbScoring.DisplayMember = "ScoreSystemKey"
         Me.cmbScoring.Dock = System.Windows.Forms.DockStyle.Right
         Me.cmbScoring.FormattingEnabled = True
