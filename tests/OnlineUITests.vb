@@ -7,9 +7,10 @@ Imports RENDALOR.TALTETO.BL.RENDALORBase
 Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
-''' The online and web-site screens through their own code (jobs 16, 17, 18, 22): the Club Results
+''' The online and web-site screens through their own code (jobs 16, 17, 18, 20, 22): the Club Results
 ''' Service upload screen (expired account blocked; behind the check the worker uploads and the
-''' officials get their e-mail), Make web site, the SailRacer upload form, Send e-mails.
+''' officials get their e-mail), Make web site, the SailRacer upload form, a race's upload to RYA PY,
+''' Send e-mails.
 ''' Each test runs the stand-in servers on free ports and points BL's settings at them; BL's
 ''' settings are shared by the whole process, so these tests run alone (no parallel collection).
 ''' </summary>
@@ -42,12 +43,13 @@ Public Class OnlineUITests
         m_Servers = New Global.Servers.StandInServers(m_Folder) With {.LogRequests = False}
         m_Servers.Start(ports)
         Dim settings = Global.RENDALOR.TALTETO.BL.My.MySettings.Default
-        For Each name As String In {"CRS7_crs7", "RendalorEmailer", "SailRacerURL"}
+        For Each name As String In {"CRS7_crs7", "RendalorEmailer", "SailRacerURL", "RYAPYURL"}
             m_SavedBLSettings(name) = settings.Item(name)
         Next
         settings.Item("CRS7_crs7") = String.Format("http://127.0.0.1:{0}/crs7.asmx", ports("crs"))
         settings.Item("RendalorEmailer") = String.Format("http://127.0.0.1:{0}/RendalorEmailer.asmx", ports("mail"))
         settings.Item("SailRacerURL") = String.Format("http://127.0.0.1:{0}/eventsites/tools/rendalor/", ports("sailracer"))
+        settings.Item("RYAPYURL") = String.Format("http://127.0.0.1:{0}/pys_xml_interface.php", ports("ryapy"))
     End Sub
 
     Public Overrides Sub Dispose()
@@ -302,6 +304,33 @@ Public Class OnlineUITests
         Assert.Contains(Global.RENDALOR.TALTETO.BL.My.MySettings.Default.SailRacerURL, html)
         Assert.Contains("1001", html)
         Assert.Contains("1002", html)
+    End Sub
+
+    ' ---- RYA PY (job 20) ------------------------------------------------------------------------
+
+    ''' <summary>
+    ''' Analyse handicaps, the race shown sent to RYA PY (as "Send all eligible races" sends each):
+    ''' the race stays marked as uploaded, and only the other race is counted as still to send.
+    ''' </summary>
+    <Fact>
+    Public Sub RyaPyUpload_MarksTheRaceUploaded()
+        Dim summer As tblSeriesRow = Nothing, lasers As tblSeriesRow = Nothing
+        Dim club As TestClub = ClubWithResults(summer, lasers)
+        UseClub(club)
+        SetSetting("RYAPY_ClubID", "C123")
+        SetSetting("RYAPY_ClubPassword", "py-secret")
+        Dim refs As New RefTables()
+        refs.Populate()
+        Using analysis As New RENDALOR.TALTETO.AnalyseHcaps.HcapAnalysis(club.Data, New List(Of tblSeriesRow) From {summer}, refs, 10, False, 1, False),
+              form As New AnalyseHcapsReviewForm(HcapTypes.RYA_PY, analysis)
+            form.Show()
+            Assert.Equal(2, analysis.NumberOfEligibleRacesNotYetUploaded)
+            Handler(form, "mssiRYAPY_Single_Click", EventArgs.Empty)
+            Assert.Single(Directory.GetFiles(m_Servers.RyaPy.UploadFolder))
+            ' The race row (saved with the file) is marked before anything reads the analysis again.
+            Assert.True(TestClub.Races(summer)(0).UploadedToRYAPY)
+            Assert.Equal(1, analysis.NumberOfEligibleRacesNotYetUploaded)
+        End Using
     End Sub
 
     ' ---- E-mails (job 22) -----------------------------------------------------------------------

@@ -652,6 +652,8 @@ Public Class AnalyseHcapsReviewForm
                     suppressCheckboxClickEventforUploadToRYAPY = True
                     chkUploadedToRYAPY.Checked = True
                     suppressCheckboxClickEventforUploadToRYAPY = False
+                    RaceRow.UploadedToRYAPY = True
+                    CType(CType(bsRaces.Current, DataRowView).Row, tblHcapRacesRow).UploadedToRYAPY = True
                 Else
                     'Popup a box asking for the race and boat identifiers.
                     Using Popup As New RYAPYUploadDialogue(RaceRow)
@@ -663,6 +665,8 @@ Public Class AnalyseHcapsReviewForm
                                 suppressCheckboxClickEventforUploadToRYAPY = True
                                 chkUploadedToRYAPY.Checked = True
                                 suppressCheckboxClickEventforUploadToRYAPY = False
+                                RaceRow.UploadedToRYAPY = True
+                                CType(CType(bsRaces.Current, DataRowView).Row, tblHcapRacesRow).UploadedToRYAPY = True
                                 If sender IsNot Nothing Then
                                     If Popup.OpenBrowser Then
                                         ' When the dialogue asked for a browser, the site is
