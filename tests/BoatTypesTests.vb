@@ -79,4 +79,24 @@ Public Class BoatTypesTests
         IO.File.Delete(file)
     End Sub
 
+    ''' <summary>Types > New type: the persons typed into the dialogue (one digit) are the new type's.</summary>
+    <Fact>
+    Public Sub NewType_TakesThePersonsTyped()
+        Using editor As New BoatTypes.MainForm(), answer As New Timer With {.Interval = 50}
+            SetMember(editor, "SaveOnExit", False)
+            editor.Show()
+            AddHandler answer.Tick, Sub()
+                                        For Each dlg In Application.OpenForms.OfType(Of BoatTypes.AddTypeDialogue)().ToList()
+                                            answer.Stop()
+                                            DirectCast(Member(dlg, "txtTypeName"), TextBox).Text = "Coracle"
+                                            DirectCast(Member(dlg, "nudPersons"), NumericUpDown).Text = "2"
+                                            DirectCast(Member(dlg, "btnOK"), Button).PerformClick()
+                                        Next
+                                    End Sub
+            answer.Start()
+            Run(editor, "msiNewType_Click", editor, EventArgs.Empty)
+            Assert.Equal("2", Cell(editor, "Coracle", "colPersons").Value)
+        End Using
+    End Sub
+
 End Class

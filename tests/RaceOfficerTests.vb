@@ -12,6 +12,26 @@ Imports RENDALOR.TALTETO.UI
 ''' </summary>
 Public Class RaceOfficerTests
 
+    ''' <summary>
+    ''' The race officer's login: a minimum wind speed typed into its box (one digit) and confirmed
+    ''' with OK is the wind taken, the maximum raised to it.
+    ''' </summary>
+    <Fact>
+    Public Sub Login_TypedWindSpeed_IsTaken()
+        UseClub(New TestClub())
+        Using dlg As New LoginRODialogue(), typing As New Timer With {.Interval = 50}
+            dlg.Wind = "0/0/0"
+            AddHandler typing.Tick, Sub()
+                                        typing.Stop()
+                                        Ctl(Of NumericUpDown)(dlg.WindControl1, "nudMin").Text = "8"
+                                        dlg.btnOK.PerformClick()
+                                    End Sub
+            typing.Start()
+            Assert.Equal(DialogResult.OK, dlg.ShowDialog())
+            Assert.Equal("8/8/0", dlg.Wind)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub FinishEntered_BecomesTheBoatsResult_WithItsElapsedTime_AndIsScored()
         Dim club As New TestClub()
