@@ -32,28 +32,14 @@ Public Class SetupTests
         Return mdi
     End Function
 
-    ''' <summary>Runs Action while closing any message box it shows (the OK a user would click).</summary>
-    Private Shared Sub ClosingMessageBoxes(ByVal Keep As Form, ByVal Action As Action)
-        Using closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                            If f IsNot Keep AndAlso f.Modal Then f.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-            Action()
-            closer.Stop()
-        End Using
-    End Sub
-
     ''' <summary>Opens the Setup screen, lets Change tick its boxes, and closes it with its Close button.</summary>
     Private Shared Sub UseSetupScreen(ByVal Change As Action(Of AdminSetupForm))
         Using setup As New AdminSetupForm()
-            ClosingMessageBoxes(setup, Sub()
-                                           setup.Show()
-                                           Change(setup)
-                                           Ctl(Of Button)(setup, "btnBaselineRight").PerformClick()
-                                       End Sub)
+            AnsweringDialogues(setup, Nothing, Sub()
+                                                   setup.Show()
+                                                   Change(setup)
+                                                   Ctl(Of Button)(setup, "btnBaselineRight").PerformClick()
+                                               End Sub)
         End Using
     End Sub
 
@@ -138,10 +124,10 @@ Public Class SetupTests
                 Ctl(Of TextBox)(dlg, "txtEmailAddress1").Text = "results@harbour.test"
                 Ctl(Of TextBox)(dlg, "txtEmailAddress2").Text = "results@harbour.test"
                 ' "Get password via email" ends with a message box.
-                ClosingMessageBoxes(dlg, Sub()
-                                             dlg.Show()
-                                             Ctl(Of Button)(dlg, "btnGetPassword").PerformClick()
-                                         End Sub)
+                AnsweringDialogues(dlg, Nothing, Sub()
+                                                     dlg.Show()
+                                                     Ctl(Of Button)(dlg, "btnGetPassword").PerformClick()
+                                                 End Sub)
 
                 Dim mails As String() = Directory.GetFiles(servers.Emailer.OutboxFolder, "*.eml")
                 Assert.Single(mails)

@@ -132,31 +132,12 @@ Public Class UIShellTests
         Assert.Equal("5/4/1", State.MySettings.PropertyValues("DefaultStartSequence").SerializedValue)
     End Sub
 
-    ''' <summary>
-    ''' Runs Action while its modal windows are answered: a file dialogue with FilePath and its Save
-    ''' button, any other (a message box) by closing it.
-    ''' </summary>
-    Private Shared Sub AnsweringDialogues(ByVal FilePath As String, ByVal Action As Action)
-        Using answer As New Timer With {.Interval = 100}
-            AddHandler answer.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                            If Not f.Modal Then Continue For
-                                            If f.GetType().Name <> "DialogForm" Then f.Close() : Continue For
-                                            Ctl(Of ComboBox)(Member(f, "owner"), "fileNameComboBox").Text = FilePath
-                                            Ctl(Of Button)(Member(f, "owner"), "openSaveButton").PerformClick()
-                                        Next
-                                    End Sub
-            answer.Start()
-            Action()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub FileNewAsTheFirstActionLeavesTheDataRaisingItsEvents()
         Using mdi As New MDIform()
             mdi.MyState = New State(mdi)
             Dim filePath As String = Path.Combine(m_Folder, "new.hrrx")
-            AnsweringDialogues(filePath, Sub() Handler(mdi, "msiNew_Click", Nothing, EventArgs.Empty))
+            AnsweringDialogues(Nothing, filePath, Sub() Handler(mdi, "msiNew_Click", Nothing, EventArgs.Empty))
             Assert.Equal(filePath, mdi.MyState.CurrentFilePath)
             ' The data's own rules run: a handicap over 3.0 is stored as 3.0.
             Dim hcap As HRRDB.tblHcapsRow = mdi.MyState.MyHRRDB.tblBoats.NewBoat().AddToClass(mdi.MyState.MyHRRDB.tblClasses.AddNewClass())
@@ -183,7 +164,7 @@ Public Class UIShellTests
             mdi.MyState = New State(mdi)
             Dim preview As New Form()
             preview.Show()
-            AnsweringDialogues(Nothing, Sub() Handler(mdi, "MDIform_FormClosing", mdi, New FormClosingEventArgs(CloseReason.UserClosing, False)))
+            AnsweringDialogues(Nothing, Nothing, Sub() Handler(mdi, "MDIform_FormClosing", mdi, New FormClosingEventArgs(CloseReason.UserClosing, False)))
             Assert.True(preview.IsDisposed)
             ' The last close step disposes MyState, which lets its data go.
             Assert.Null(mdi.MyState.MyHRRDB)

@@ -96,4 +96,24 @@ Friend Module UITestSupport
         Return port
     End Function
 
+    ''' <summary>
+    ''' Runs Action while its modal windows are answered as a user would: a file dialogue with FilePath
+    ''' and its Save button, any other modal window but Keep (a message box) closed.
+    ''' </summary>
+    Friend Sub AnsweringDialogues(ByVal Keep As Form, ByVal FilePath As String, ByVal Action As Action)
+        Using answer As New Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                            If f Is Keep OrElse Not f.Modal Then Continue For
+                                            If f.GetType().Name <> "DialogForm" OrElse FilePath Is Nothing Then f.Close() : Continue For
+                                            Ctl(Of ComboBox)(Member(f, "owner"), "fileNameComboBox").Text = FilePath
+                                            Ctl(Of Button)(Member(f, "owner"), "openSaveButton").PerformClick()
+                                        Next
+                                    End Sub
+            answer.Start()
+            Action()
+            answer.Stop()
+        End Using
+    End Sub
+
 End Module
