@@ -13,22 +13,23 @@ Imports RENDALOR.TALTETO.UI
 Public Class RaceOfficerTests
 
     ''' <summary>
-    ''' The race officer's login: a minimum wind speed typed into its box (one digit) and confirmed
-    ''' with OK is the wind taken, the maximum raised to it.
+    ''' The race officer's login: a minimum and a maximum wind speed typed into their boxes (one
+    ''' digit each) and confirmed with OK are the wind taken, both of them.
     ''' </summary>
     <Fact>
     Public Sub Login_TypedWindSpeed_IsTaken()
         UseClub(New TestClub())
         Using dlg As New LoginRODialogue(), typing As New Timer With {.Interval = 50}
-            dlg.Wind = "0/0/0"
+            dlg.Wind = "0/0/45"
             AddHandler typing.Tick, Sub()
                                         typing.Stop()
-                                        Ctl(Of NumericUpDown)(dlg.WindControl1, "nudMin").Text = "8"
+                                        Ctl(Of NumericUpDown)(dlg.WindControl1, "nudMin").Text = "5"
+                                        Ctl(Of NumericUpDown)(dlg.WindControl1, "nudMax").Text = "9"
                                         dlg.btnOK.PerformClick()
                                     End Sub
             typing.Start()
             Assert.Equal(DialogResult.OK, dlg.ShowDialog())
-            Assert.Equal("8/8/0", dlg.Wind)
+            Assert.Equal("5/9/45", dlg.Wind)
         End Using
     End Sub
 

@@ -170,6 +170,29 @@ Public Class RegistersTests
         Assert.Equal(TestClub.PY(1142), sole.GetHcapInClass(club.Handicap, Date.MaxValue, Nothing).Handicap, 6)
     End Sub
 
+    ''' <summary>
+    ''' A crew typed into the configuration (one digit, the box's first edit) and followed by a
+    ''' click on another boat in the list is kept for the boat it was typed for.
+    ''' </summary>
+    <Fact>
+    Public Sub CrewTyped_ThenAnotherBoatClicked_IsKeptForItsBoat()
+        Dim club As New TestClub()
+        UseClub(club)
+        Using form As New AdminBoatsForm(), answers As New ModalResponder()
+            form.Show()
+            GoToBoat(form, club.Boats("1001"))
+            Dim nudPersons As NumericUpDown = Ctl(Of NumericUpDown)(Member(form, "BoatConfigControl1"), "nudPersons")
+            nudPersons.Focus()
+            nudPersons.Text = "3"
+            Dim lbIndex As ListBox = Ctl(Of ListBox)(form, "lbIndex")
+            lbIndex.Focus()
+            lbIndex.SelectedIndex += 1
+            Assert.Equal(3, New BoatConfiguration(club.Boats("1001").Config).Persons)
+            Assert.Equal(0, New BoatConfiguration(club.Boats("1002").Config).Persons)
+            Assert.True(answers.Unexpected.Count = 0, String.Join(vbLf, answers.Unexpected))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ImportingASpreadsheet_UpdatesExistingBoatsAndAddsNewOnes()
         Dim club As New TestClub()

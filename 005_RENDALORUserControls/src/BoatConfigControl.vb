@@ -56,6 +56,8 @@ Public Class BoatConfigControl
     <Bindable(True)> _
     Public Property Config() As String
         Get
+            ' The crew shown is taken first, since Mono may leave a typed digit out of Value.
+            TakeTypedNumbers(nudPersons)
             Return m_Config.Config
         End Get
         Set(ByVal value As String)

@@ -81,12 +81,9 @@ Public Class WindControl
 
     Public Property Wind() As String
         Get
-            ' Mono takes a box's first keystroke after the program set its text as its own change, so
-            ' one typed digit never reaches Value. The text shown is taken through the setters, which
-            ' clamp it and keep min and max in order as the boxes' own handlers do.
-            Dim typed As Decimal
-            If Decimal.TryParse(nudMin.Text, typed) Then MinSpeed = CInt(typed)
-            If Decimal.TryParse(nudMax.Text, typed) Then MaxSpeed = CInt(typed)
+            ' Both typed numbers are read before either is set, since the min box's handler may
+            ' rewrite the max box.
+            RENDALOR.TALTETO.BL.TakeTypedNumbers(nudMin, nudMax)
             Return String.Format("{0:0}/{1:0}/{2}", MinSpeed, MaxSpeed, DirectionString)
         End Get
         Set(value As String)
