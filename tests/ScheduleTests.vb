@@ -82,6 +82,20 @@ Public Class ScheduleTests
     End Sub
 
     ''' <summary>
+    ''' The start sequence dialogue: 12 typed as the warning and committed (as Tab does), then
+    ''' corrected to 9 by one keystroke: the 9 the box shows is returned, though Mono's spinner keeps
+    ''' 12 as its Value.
+    ''' </summary>
+    <Fact>
+    Public Sub StartSequenceDialogue_TakesATypedCorrection()
+        Using dia As New EditStartSequenceDialogue("Start sequence", "5/4/1")
+            Ctl(Of NumericUpDown)(dia, "nudWarning").Text = "12"
+            Ctl(Of NumericUpDown)(dia, "nudWarning").Text = "9"
+            Assert.Equal("9/4/1", Member(dia, "Value"))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The pursuit start times dialogue for a 100 minute race, a start every minute: the slowest
     ''' boat (Topper, PY 1365) starts first, 136 minutes before the finish at 15:40, and the
     ''' fastest (Laser, PY 1100) last, 110 minutes before it.

@@ -80,6 +80,7 @@ Partial Public Class EditStartSequenceDialogue
     ''' </summary>
     Friend Property Value() As String
         Get
+            RENDALOR.TALTETO.BL.TakeTypedNumbers(nudWarning, nudPrepUp, nudPrepDown)
             Return Convert.ToInt32(nudWarning.Value).ToString & String.Format("/{0}", Convert.ToInt32(nudPrepUp.Value)) & String.Format("/{0}", Convert.ToInt32(nudPrepDown.Value))
         End Get
         Set(ByVal value As String)

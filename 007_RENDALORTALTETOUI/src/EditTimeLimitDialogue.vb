@@ -51,6 +51,7 @@ Public Class EditTimeLimitDialogue
 
     Public Property Value() As String
         Get
+            RENDALOR.TALTETO.BL.TakeTypedNumbers(nudTimeLimitMinutes, nudOtherBoatMinutes)
             ' CInt rounds each spin box value, giving text such as "90/20".
             Return CInt(nudTimeLimitMinutes.Value).ToString & String.Format("/{0}", CInt(nudOtherBoatMinutes.Value))
         End Get

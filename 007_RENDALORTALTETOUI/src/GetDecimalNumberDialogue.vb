@@ -78,6 +78,7 @@ Public Class GetDecimalNumberDialogue
 
     Public Property Value() As Decimal
         Get
+            TakeTypedNumbers(Me.nudNumber)
             Return Me.nudNumber.Value
         End Get
         Set(ByVal value As Decimal)

@@ -61,6 +61,7 @@ Public Class GetNumberDialogue
 
     Public Property Value() As Integer
         Get
+            TakeTypedNumbers(Me.nudNumber)
             ' Within plus or minus 10000, CInt cannot overflow.
             Return CInt(Me.nudNumber.Value)
         End Get
