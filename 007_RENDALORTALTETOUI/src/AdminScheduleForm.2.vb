@@ -238,6 +238,11 @@ Partial Public Class AdminScheduleForm
         MyBase.btnBaselineRight_Click(sender, e)
     End Sub
 
+    Private Sub numEchoBlend_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles numEchoBlend.Validating
+        ' Before the binding takes Value into the series: Mono can lose a one-digit edit.
+        RENDALOR.TALTETO.BL.TakeTypedNumbers(numEchoBlend)
+    End Sub
+
     Private Sub cmbScoring_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbScoring.Validated
         ' Handles entry in Series NEW state
         ShowThisSeries()

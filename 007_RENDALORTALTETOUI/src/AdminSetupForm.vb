@@ -46,6 +46,7 @@ Partial Public Class AdminSetupForm
             State.RYAPY_ClubPassword = Trim(txtRYAPYClubPassword.Text)
             State.SailRacerLogin = txtSRLogin.Text
             State.SailRacerPassword = txtSRPassword.Text
+            TakeTypedNumbers(nudMinGoodPerformers, nudPoorPerfThreshold)
             State.AnalyseHcaps_MinGoodPerformers = nudMinGoodPerformers.Value
             State.AnalyseHcaps_PoorPerfThreshold = nudPoorPerfThreshold.Value
             State.AnalyseHcaps_UseTopThirds = chkUseTopTwoThirds.Checked
@@ -334,6 +335,7 @@ Partial Public Class AdminSetupForm
     ''' </summary>
     Private Sub tpAnalysis_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tpAnalysis.Validated
         Try
+            TakeTypedNumbers(nudMinGoodPerformers, nudPoorPerfThreshold)
             State.AnalyseHcaps_MinGoodPerformers = nudMinGoodPerformers.Value
             State.AnalyseHcaps_PoorPerfThreshold = nudPoorPerfThreshold.Value
             State.AnalyseHcaps_UseTopThirds = chkUseTopTwoThirds.Checked

@@ -34,6 +34,11 @@ Public Class PursuitStartTimesDialogue
    End Sub
 
 
+   Private Sub nudLengthOfRace_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles nudLengthOfRace.Validating
+      TakeTypedNumbers(nudLengthOfRace)
+   End Sub
+
+
    Private Sub PursuitStartTimesDialogue_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
       Try
          ' if the open race is not a pursuit race, then close this dialogue

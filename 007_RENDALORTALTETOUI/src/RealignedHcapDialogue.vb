@@ -168,6 +168,10 @@ Public Class RealignedHcapDialogue
         SetupForm()
     End Sub
 
+    Private Sub nud_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles nudRacesToAverageOver.Validating, nudMinPercentChange.Validating, nudPoorPerformanceThreshold.Validating, nudMinGoodPerformers.Validating
+        TakeTypedNumbers(nudRacesToAverageOver, nudMinPercentChange, nudPoorPerformanceThreshold, nudMinGoodPerformers)
+    End Sub
+
     Protected Overrides Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Saved so the Finally block can restore it on every path, including errors.
         Dim savedCursor As System.Windows.Forms.Cursor = Cursor.Current

@@ -804,6 +804,11 @@ Public Class ResultsofRaceForm
         RaiseEvent RaceResultChanged(Me, New RaceResultChangedEventArgs(RaceResultChangedEventArgs.WhatHasChanged.RaceOfficer))
     End Sub
 
+    Private Sub nudMiles_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles nudMiles.Validating
+        ' Before the binding takes Value: Mono can lose a one-digit edit. A change runs ValueChanged.
+        RENDALOR.TALTETO.BL.TakeTypedNumbers(nudMiles)
+    End Sub
+
     Private Sub nudMiles_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudMiles.ValueChanged
         ' ValueChanged can fire while binding, before a race is current.
         If rowRace IsNot Nothing Then
