@@ -52,10 +52,7 @@ Public Class AddTypeDialogue
 
     Private ReadOnly Property Persons() As Integer
         Get
-            ' Mono takes the spinner's first keystroke after its text was set as its own change, so
-            ' one typed digit never reaches Value: the text shown is taken, within the range.
-            Dim typed As Decimal
-            If Decimal.TryParse(nudPersons.Text, typed) Then nudPersons.Value = Math.Min(Math.Max(typed, nudPersons.Minimum), nudPersons.Maximum)
+            TakeTypedNumbers(nudPersons)
             ' The spinner keeps its default range of 0 to 100 whole numbers, so the clamp only
             ' matters if that range is widened below zero.
             Return Math.Max(Convert.ToInt32(nudPersons.Value), 0)

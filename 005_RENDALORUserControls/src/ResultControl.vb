@@ -205,6 +205,7 @@ Public Class ResultControl
 
     Public Property Laps() As Integer
         Get
+            RENDALOR.TALTETO.BL.TakeTypedNumbers(nudLaps)
             Return nudLaps.Value
         End Get
         Set(ByVal value As Integer)

@@ -71,6 +71,7 @@ Public Class ResultStatus64
     ''' </summary>
     Private Function GetStatusSupplement(ByVal thisStatus_Typed As ResultStatus) As Integer
         Dim ReturnValue As Integer = 0
+        TakeTypedNumbers(nudSCP, nudXPA, nudPTP, nudPTA, nudDPI, nudFNE, nudRDG4, nudRDG5)
         Select Case thisStatus_Typed
             Case ResultStatus.SCP
                 ' Convert.ToInt32 on a Decimal rounds to the nearest whole number, with ties going
