@@ -90,13 +90,16 @@ Public Class ISAF
             For Each nodeTeam As XmlNode In TeamList
                 Dim rowBoat As tblBoatsRow
                 rowBoat = oHRRDB.tblBoats.NewtblBoatsRow
-                If Not String.IsNullOrEmpty(nodeTeam.Attributes("BoatName").Value) Then
+                If nodeTeam.Attributes("BoatName") IsNot Nothing AndAlso Not String.IsNullOrEmpty(nodeTeam.Attributes("BoatName").Value) Then
                     rowBoat.Name = nodeTeam.Attributes("BoatName").Value
                     rowSeries.ShowBoatName = True
                 End If
                 rowBoat.SailText = nodeTeam.Attributes("SailNumber").Value
                 'Find the associated team
                 For Each nodeCrew As XmlNode In theseTeams
+                    If nodeCrew.Attributes("TeamID") Is Nothing Then
+                        Throw New RendalorException("There is a team with no TeamID")
+                    End If
                     ' A boat is linked to the Team whose TeamID equals its BoatID. A boat with no
                     ' matching team gets no ISAF_BoatID, so no result can be matched to it.
                     If String.Compare(nodeCrew.Attributes("TeamID").Value, nodeTeam.Attributes("BoatID").Value) = 0 Then
