@@ -19,7 +19,7 @@ Public Class SharedFileOps
             ' The name is cut at its first dot and the extension is taken after its last dot, so
             ' "C:\Races\Club.fennezo" gives "C:\Races\Club_Revert.fennezo" and "Club.v2.xml" gives
             ' "Club_Revert.xml".
-            sReversionPath = String.Format("{0}\{1}_Revert{2}", oFileInfo.DirectoryName, oFileInfo.Name.Substring(0, oFileInfo.Name.IndexOf(".", System.StringComparison.Ordinal)), oFileInfo.Extension)
+            sReversionPath = String.Format("{0}\{1}_Revert{2}", oFileInfo.DirectoryName, oFileInfo.Name.Split("."c)(0), oFileInfo.Extension)
         End If
         oMyComputer = Nothing
 
@@ -63,6 +63,9 @@ Public Class SharedFileOps
             ' An empty reversion path means the main file does not exist, so there is nothing to
             ' copy.
             If String.Compare(sReversionPath, String.Empty, False) <> 0 Then
+                If oMyComputer.FileSystem.FileExists(sReversionPath) Then
+                    oMyComputer.FileSystem.GetFileInfo(sReversionPath).IsReadOnly = False
+                End If
                 oMyComputer.FileSystem.CopyFile(Path, sReversionPath, True)
                 oMyComputer.FileSystem.GetFileInfo(sReversionPath).IsReadOnly = True
             End If
