@@ -178,9 +178,9 @@ Partial Public Class HcapDB
                         Case tblBoatStatsDataTable.Enum_BoatStatsSortOrder.BoatType
                             If x.BoatType > y.BoatType Then
                                 Result = 1
-                            ElseIf String.Compare(x.BoatType, y.BoatType, True) = 0 AndAlso x.Config > y.Config Then
+                            ElseIf x.BoatType = y.BoatType AndAlso x.Config > y.Config Then
                                 Result = 1
-                            ElseIf String.Compare(x.BoatType, y.BoatType, True) = 0 AndAlso x.Config < y.Config Then
+                            ElseIf x.BoatType = y.BoatType AndAlso x.Config < y.Config Then
                                 Result = -1    'sort secondaries
                             ElseIf x.BoatType < y.BoatType Then
                                 Result = -1
