@@ -79,6 +79,20 @@ Public Class BoatTypesTests
         IO.File.Delete(file)
     End Sub
 
+    ''' <summary>Saving the local types and importing them again in the same editor leaves the standard handicaps.</summary>
+    <Fact>
+    Public Sub LocalTypes_SavedThenImportedInTheSameEditor_KeepTheStandardHandicaps()
+        Using editor = LoadedEditor()
+            EditCell(editor, "Laser", "colNHC", "0.850")
+            Dim written = DirectCast(Run(editor, "ReadGridIntoLocalDom", False), XmlDocument)
+            DirectCast(Member(editor, "myBoatTypesDictionary"), BoatTypeDictionary).AddLocalTypesToDictionary(written)
+            Run(editor, "FillGridFromDictionary")
+
+            Assert.Equal("1100", DirectCast(Cell(editor, "Laser", "colRYAPY").Value, BoatTypeHandicap).StandardHandicapString)
+            Assert.Equal("0.850", DirectCast(Cell(editor, "Laser", "colNHC").Value, BoatTypeHandicap).LocalHandicapString)
+        End Using
+    End Sub
+
     ''' <summary>Types > New type: the persons typed into the dialogue (one digit) are the new type's.</summary>
     <Fact>
     Public Sub NewType_TakesThePersonsTyped()

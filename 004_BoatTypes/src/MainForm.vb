@@ -237,7 +237,7 @@ Public Class MainForm
         lastRightClickedCell.ColumnIndex > indexLastHcapColumn _
         Then
             ' Keeps the context menu off headers and off the name and configuration columns.
-            cmsMain.Close()
+            e.Cancel = True
             Exit Sub
         End If
 
@@ -415,6 +415,7 @@ Public Class MainForm
 #Region "msiImportNHC_Click"
     Private Sub msiImportNHC_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles msiImportNHC.Click
         Dim newNHCBoatTypes As List(Of BoatType), iReturn As Integer
+        Try
         If ofdNHC.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Assume we have a RENDALOR NHC data file based on an extract of the NHC website listing, i.e.
             '  with Make/Model/Year merged into a design name attached to type
@@ -492,7 +493,7 @@ Public Class MainForm
                         isEndData = True
                     End If
                 End If
-            Loop Until isEndData
+            Loop Until isEndData OrElse iRow >= newNHCFile.RowCount
 
             ' Add in any new types
             For Each BT As BoatType In newNHCBoatTypes
@@ -531,6 +532,9 @@ Public Class MainForm
                 , dgvBoatTypes.Rows.Count, vbCrLf), _
                 Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
+        Catch ex As Exception
+            ErrorMessage("Error in msiImportNHC_Click", ex)
+        End Try
     End Sub
 
 #End Region
@@ -574,6 +578,7 @@ Public Class MainForm
 
                 WriteInfo()
             End If
+            addTypeForm.Dispose()
             addTypeForm = Nothing
 
         Catch ex As Exception
@@ -888,8 +893,8 @@ Public Class MainForm
                         (includeStandardHandicaps AndAlso thisHandicap.Status = RENDALORBase.TypedHcapStatus.Standard) _
                         Then handicaps.Add(thisHandicap)
                     Next
-                    thisBoatType.Handicaps = handicaps
-                    typeSet.AppendChild(GetXmlNodeFromStandardBoatType(thisBoatType, thisDOM))
+                    typeSet.AppendChild(GetXmlNodeFromStandardBoatType( _
+                        New BoatType(thisBoatType.NameWithoutConfiguration, thisBoatType.Config, handicaps), thisDOM))
                 End If
             End If
         Next
@@ -927,8 +932,8 @@ Public Class MainForm
                         End If
                     End If
                 Next
-                thisBoatType.Handicaps = handicaps
-                typeSet.AppendChild(GetXmlNodeFromStandardBoatType(thisBoatType, thisDOM))
+                typeSet.AppendChild(GetXmlNodeFromStandardBoatType( _
+                    New BoatType(thisBoatType.NameWithoutConfiguration, thisBoatType.Config, handicaps), thisDOM))
             End If
         Next
         Return thisDOM
@@ -1030,7 +1035,7 @@ Public Class MainForm
             If Row.Visible Then count += 1
         Next
         ' Counts visible rows only, so the figure follows the current filters.
-        labInfo.Text = String.Format("There are {0} types.", count)
+        labInfo.Text = String.Format("There are {0} types", count)
         If msiShowOnlyCruisers.Checked Then
             labInfo.Text &= " of cruisers"
         ElseIf msiShowOnlyDinghies.Checked Then
@@ -1040,6 +1045,7 @@ Public Class MainForm
         ElseIf msiShowOnlyMultihulls.Checked Then
             labInfo.Text &= " of multihulls"
         End If
+        labInfo.Text &= "."
     End Sub
 
 #End Region
@@ -1183,8 +1189,9 @@ Public Class MainForm
                 Dim cell As DataGridViewTextBoxCell = CType(dgvBoatTypes.Rows(e.RowIndex).Cells(e.ColumnIndex), DataGridViewTextBoxCell)
                 ' The Tag is left untouched and the edit goes onto a clone, so the standard value
                 ' stays available for revert. Any edit, even one that retypes the standard value,
-                ' becomes a local handicap. The cell Value arrives as the typed text; this line
+                ' becomes a local handicap. After a change, the cell Value arrives as the typed text; this line
                 ' replaces it with the handicap object the rest of the form casts to.
+                If TypeOf cell.Value Is BoatTypeHandicap Then Exit Sub
                 Dim newBTH As BoatTypeHandicap = CType(cell.Tag, BoatTypeHandicap).Clone
                 newBTH.LocalHandicapString = CType(cell.Value, String)
                 cell.Value = newBTH
