@@ -27,6 +27,19 @@ Public Class UserControlsTests
         End Using
     End Sub
 
+    ' ------------------------------------------------------------------ RaceStatusControl
+
+    <Fact>
+    Public Sub RaceStatusControl_ValidatedStaysOffWhenValidationIsNotPermitted()
+        Using rsc As New RaceStatusControl()
+            ' In the order ResultsOfRaceForm sets them, for a user who is not the administrator.
+            rsc.CanValidate = False
+            rsc.RaceHasResults = True
+            Assert.True(Part(Of RadioButton)(rsc, "rbProvisional").Enabled)
+            Assert.False(Part(Of RadioButton)(rsc, "rbValidated").Enabled)
+        End Using
+    End Sub
+
     ' ------------------------------------------------------------------ ResultControl (job 15)
 
     <Fact>

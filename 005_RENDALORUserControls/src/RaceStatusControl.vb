@@ -51,7 +51,7 @@ Public Class RaceStatusControl
             rbAbandoned.Enabled = Not m_RaceHasResults
             rbNoResults.Enabled = Not m_RaceHasResults
             rbProvisional.Enabled = m_RaceHasResults
-            rbValidated.Enabled = m_RaceHasResults
+            rbValidated.Enabled = m_RaceHasResults AndAlso m_CanValidate
         End Set
     End Property
 
@@ -65,8 +65,8 @@ Public Class RaceStatusControl
         Set(ByVal value As Boolean)
 #End If
             m_CanValidate = value
-            ' The RaceHasResults setter enables Validated on results alone, so set CanValidate
-            ' after it.
+            ' Validated is enabled only when the race has results and validation is permitted,
+            ' whichever of the two is set last.
             rbValidated.Enabled = RaceHasResults AndAlso m_CanValidate
         End Set
 
