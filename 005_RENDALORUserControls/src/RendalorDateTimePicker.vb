@@ -90,7 +90,7 @@ Public Class RendalorDateTimePicker
         rectTxt.Width = ClientRectangle.Width - 20
         rectTxt.Height = ClientRectangle.Height - mtbHours.Height - 20
         Using fnt As New Font(Font.FontFamily, 25, FontStyle.Bold, GraphicsUnit.Pixel)
-            e.Graphics.DrawString("Stop Watch Time (Elapsed Time) not Clock Time", fnt, New SolidBrush(Color.Gray), rectTxt)
+            e.Graphics.DrawString("Stop Watch Time (Elapsed Time) not Clock Time", fnt, Brushes.Gray, rectTxt)
         End Using
     End Sub
 

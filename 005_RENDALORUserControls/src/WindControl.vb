@@ -262,8 +262,10 @@ Public Class WindControl
     Private Sub gbMain_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles gbMain.Paint
 
         ' Draw the compass rose
-        e.Graphics.FillPolygon(New SolidBrush(Me.RoseColour), Me.CompassVertices)
-        e.Graphics.DrawPolygon(New Pen(Color.Gray), Me.CompassVertices)
+        Using roseBrush As New SolidBrush(Me.RoseColour)
+            e.Graphics.FillPolygon(roseBrush, Me.CompassVertices)
+        End Using
+        e.Graphics.DrawPolygon(Pens.Gray, Me.CompassVertices)
 
         Using theBrush As New SolidBrush(Me.ForeColor)
             e.Graphics.DrawString("Unk", rbVar.Font, theBrush, Me.CompassCentre.X - 28, Me.CompassCentre.Y - (rbVar.Font.Height \ 2))
