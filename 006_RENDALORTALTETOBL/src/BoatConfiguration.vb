@@ -618,7 +618,7 @@ Public Class BoatConfiguration
                Return "IB3"
             Case "OB"
                Return "OB"
-            Case "0"
+            Case "0", "NONE"
                Return "0"
             Case Else
                Return "U"
