@@ -118,11 +118,12 @@ Public Class BoatTypeDictionary
     Try
       Dim PathToLocal = PathToLocalTypes()
       ' An empty path means the folder could not be prepared, so nothing is saved. Save errors are
-      ' swallowed.
+      ' passed on to the caller.
       If PathToLocal <> String.Empty Then
         localTypes.Save(PathToLocal)
       End If
     Catch ex As Exception
+      Throw
     End Try
   End Sub
   Public Function GetTypesInOrder() As List(Of BoatType)
