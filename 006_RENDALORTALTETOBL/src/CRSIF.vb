@@ -141,9 +141,10 @@ Public Class CRSIF
                         If dsCRS.Tables.Contains("tblSeriesOnServer") Then
                             For Each rowCRS As DataRow In dsCRS.Tables("tblSeriesOnServer").Rows
                                 Dim SeriesKey As Integer = CType(rowCRS("SeriesKey"), Integer)
-                                ' Server rows are matched to local rows by SeriesKey only. A
-                                ' server series with no local match is added as NotOnLocal.
-                                If CTT.tblCombinedSeries.FindBySeriesKey(SeriesKey) Is Nothing Then
+                                ' Server rows are matched to local rows by SeriesKey, or by
+                                ' SeryID when sail IDs are used. A server series with no local
+                                ' match is added as NotOnLocal.
+                                If FindCombinedRow(CTT.tblCombinedSeries, SeriesKey) Is Nothing Then
                                     Dim rowCS As CRSTempTables.tblCombinedSeriesRow = CTT.tblCombinedSeries.NewtblCombinedSeriesRow
                                     rowCS.SeriesKey = SeriesKey
                                     ' A series that exists only on the server has no local
@@ -160,7 +161,7 @@ Public Class CRSIF
                                     rowCS.EmailKey = 0
                                     CTT.tblCombinedSeries.Rows.Add(rowCS)
                                 Else
-                                    Dim rowComb As CRSTempTables.tblCombinedSeriesRow = CTT.tblCombinedSeries.FindBySeriesKey(SeriesKey)
+                                    Dim rowComb As CRSTempTables.tblCombinedSeriesRow = FindCombinedRow(CTT.tblCombinedSeries, SeriesKey)
                                     ' Every series listed by the server starts as out of date.
                                     ' It is raised to up to date only when the server time is
                                     ' no more than a second behind the local time and the
@@ -191,6 +192,18 @@ Public Class CRSIF
             End If
             Return CTT.tblCombinedSeries
         End Using
+    End Function
+
+    Private Function FindCombinedRow(ByVal tbl As CRSTempTables.tblCombinedSeriesDataTable, ByVal ServerKey As Integer) As CRSTempTables.tblCombinedSeriesRow
+        If Not _useRENDALORSailIDs Then
+            Return tbl.FindBySeriesKey(ServerKey)
+        End If
+        For Each row As CRSTempTables.tblCombinedSeriesRow In tbl.Rows
+            If row.SeryID = ServerKey Then
+                Return row
+            End If
+        Next
+        Return Nothing
     End Function
 
     Public Function GetExpiryDate(ByVal ClubKey As Integer) As Date
@@ -242,8 +255,10 @@ Public Class CRSIF
             End If
             LoginClub = iReturn
         Catch wex As System.Net.WebException
+            oCRSDB = Nothing
             Return -1
         Catch ex As Exception
+            oCRSDB = Nothing
             Return 0
         End Try
     End Function
