@@ -108,11 +108,11 @@ Public Class CSS
     For ind As Integer = 0 To keys.Count - 1
       Dim key As String = keys(ind)
       sReturn &= String.Format("{0} {{", key)
-      Dim sp As StylePairs = oTags(key)
+      Dim sp As StylePairs = oTags.StylesAt(ind)
       Dim spKeys As Specialized.NameObjectCollectionBase.KeysCollection = sp.Keys
       For ind2 As Integer = 0 To spKeys.Count - 1
         Dim spKey As String = spKeys(ind2)
-        sReturn &= String.Format("{0}:{1}; ", spKey, sp(spKey))
+        sReturn &= String.Format("{0}:{1}; ", spKey, sp.ValueAt(ind2))
       Next
 
       sReturn &= String.Format("}}{0}", ControlChars.CrLf)
@@ -169,6 +169,7 @@ Public Class CSS
           ' Only this update path drops a "transparent" background-color; the Add below stores it
           ' as given.
           sp(StyleName) = value
+          Exit For
         End If
       Next
 
@@ -252,6 +253,10 @@ Public Class CSS
       MyBase.BaseAdd(StyleName, StyleValue)
     End Sub
 
+    Friend Function ValueAt(index As Integer) As String
+      Return MyBase.BaseGet(index)
+    End Function
+
     ''' <summary>
     ''' BaseRemove removes every entry with that key, so duplicates go too.
     ''' </summary>
@@ -292,6 +297,10 @@ Public Class CSS
     Sub add(TagName As String, theseStyles As StylePairs)
       MyBase.BaseAdd(TagName, theseStyles)
     End Sub
+
+    Friend Function StylesAt(index As Integer) As StylePairs
+      Return MyBase.BaseGet(index)
+    End Function
 
     Default Public Overloads Property Styles(TagName As String) As StylePairs
       Get
