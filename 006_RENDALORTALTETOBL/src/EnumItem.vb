@@ -18,9 +18,15 @@ Public Class EnumItem
   End Sub
 
   ''' <summary>
-  ''' Name "A" and Description "B" show as "A - B".
+  ''' With NameAndDescription, Name "A" and Description "B" show as "A - B".
   ''' </summary>
   Public Overrides Function ToString() As String
+    Select Case iShowString
+      Case PublicFaceEnum.Name
+        Return Me.Name
+      Case PublicFaceEnum.Description
+        Return Me.Description
+    End Select
     Return String.Format("{0} - {1}", Me.Name, Me.Description)
   End Function
 
