@@ -612,6 +612,7 @@ Partial Public Class HRRDB
                         Else
                             'OK, we have it easy
                             AllHcapsForThisBoatInThisClass(0).Handicap = thisStandardBoatType(r.HcapType_Typed)
+                            ResetToStandardHandicaps += 1
                         End If
                     End If
                 End If
