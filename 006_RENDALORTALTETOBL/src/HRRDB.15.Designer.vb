@@ -637,6 +637,7 @@ Partial Public Class HRRDB
             Dim count As Integer = 0
             For Each boat As tblBoatsRow In ds.tblBoats.Rows
                 If Not IsBoatInClass(boat) Then
+                    Dim copied As Boolean = False
                     For Each hcap As tblHcapsRow In boat.GettblHcapsRows()
                         If hcap.ClassKey = OtherClass.ClassKey Then
                             Dim newHcap As tblHcapsRow = ds.tblHcaps.NewtblHcapsRow()
@@ -645,9 +646,10 @@ Partial Public Class HRRDB
                             newHcap.Handicap = hcap.Handicap
                             newHcap.ValidDateTime = hcap.ValidDateTime
                             ds.tblHcaps.Rows.Add(newHcap)
+                            copied = True
                         End If
                     Next
-                    count += 1
+                    If copied Then count += 1
                 End If
             Next
             Return count
