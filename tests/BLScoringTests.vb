@@ -54,6 +54,22 @@ Public Class BLScoringTests
         Assert.Equal("5/DNF", TestClub.ResultOf(scored, "204").PointsString(True))
     End Sub
 
+    ''' <summary>Level-rated race: two boats on the same finish time share the place, also when scored again.</summary>
+    <Fact>
+    Public Sub LevelRace_SameFinishTimeSharesThePlace()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Lasers, "Summer", TestClub.RaceDay)
+        Dim race = TestClub.Races(series)(0)
+        club.Finish(race, "201", New TimeSpan(0, 44, 5))
+        club.Finish(race, "202", New TimeSpan(0, 44, 5))
+        club.Finish(race, "203", New TimeSpan(0, 46, 30))
+        series.GetSeriesResults(Date.MaxValue, False, False).Dispose()
+
+        Dim scored = series.GetSeriesResults(Date.MaxValue, False, False).ResultsOfARace(race)
+
+        Assert.Equal({1, 1, 3}, {"201", "202", "203"}.Select(Function(s) TestClub.ResultOf(scored, s).Place).ToArray())
+    End Sub
+
     ''' <summary>Three races, two count: each boat's worst race is discarded; DNC is padded in.</summary>
     <Fact>
     Public Sub Series_DiscardsWorstRace()

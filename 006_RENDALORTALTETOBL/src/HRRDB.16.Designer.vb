@@ -116,7 +116,11 @@ Partial Public Class HRRDB
                     Else
                         ResultRecord.NumberEqual = 1
                     End If
-                    ResultRecord.SecondsToWin = CInt(LeaderTime / ResultRecord.tblHcapsRow.Handicap)
+                    If ResultRecord.tblHcapsRow.Handicap <> 0 Then
+                        ResultRecord.SecondsToWin = CInt(LeaderTime / ResultRecord.tblHcapsRow.Handicap)
+                    Else
+                        ResultRecord.SecondsToWin = 0
+                    End If
                 Next
 
                 'Score the race using an instance of RacePointsBaseNumbers,
@@ -246,6 +250,7 @@ Partial Public Class HRRDB
                 Dim OneMinute As TimeSpan = TimeSpan.FromMinutes(1)
                 Dim NextExpectedFinishTime As Date = StartTimeDate.Add(OneMinute)
                 Dim MinimumFinishTime As Date = StartTimeDate
+                Dim LastAssignedFinishTime As Date = StartTimeDate
                 For Listindex As Integer = 0 To SelectList.Count - 1
                     Dim resultsrow As tblResultsRow = SelectList(Listindex)
                     
@@ -253,9 +258,10 @@ Partial Public Class HRRDB
                         'All is normal FT > MFT
                         MinimumFinishTime = resultsrow.FinishTime
                         resultsrow.FinishTime = NextExpectedFinishTime
+                        LastAssignedFinishTime = NextExpectedFinishTime
                     Else
                         'Somehow FT <= MFT
-                        resultsrow.FinishTime = MinimumFinishTime
+                        resultsrow.FinishTime = LastAssignedFinishTime
                     End If
                     
                     ' next row
