@@ -250,7 +250,7 @@ Partial Public Class HRRDB
             For Each rowHcap In Me.Rows
                 ' Returns only the number of rows switched here. Rows that were already approved
                 ' are not counted.
-                If rowHcap.IsProvisional Then
+                If rowHcap.RowState <> DataRowState.Deleted AndAlso rowHcap.IsProvisional Then
                     rowHcap.IsProvisional = False
                     Result += 1
                 End If
@@ -267,9 +267,9 @@ Partial Public Class HRRDB
             Dim Result As Integer = 0
             Dim rowHcap As tblHcapsRow
 
-            For Each rowHcap In Me.Rows
+            For Each rowHcap In New List(Of tblHcapsRow)(Me)
                 ' A ProgressiveSeriesKey of 0 marks a handicap that is not progressive.
-                If rowHcap.ProgressiveSeriesKey <> 0 Then
+                If rowHcap.RowState <> DataRowState.Deleted AndAlso rowHcap.ProgressiveSeriesKey <> 0 Then
                     rowHcap.Delete()
                     Result += 1
                 End If
@@ -278,7 +278,7 @@ Partial Public Class HRRDB
             ' ProgHcapNotes is cleared on every series, including series that had no progressive
             ' handicaps.
             For Each rowSeries As tblSeriesRow In CType(Me.DataSet, HRRDB).tblSeries.Rows
-                rowSeries.ProgHcapNotes = String.Empty
+                If rowSeries.RowState <> DataRowState.Deleted Then rowSeries.ProgHcapNotes = String.Empty
             Next
 
             Return Result
@@ -456,14 +456,14 @@ Partial Public Class HRRDB
                 ' ProgressiveSeriesKey means not progressive.
                 If SeriesKey = 0 Then
                     For Each rowHcap As tblHcapsRow In Me.Rows
-                        If rowHcap.ProgressiveSeriesKey <> 0 Then
+                        If rowHcap.RowState <> DataRowState.Deleted AndAlso rowHcap.ProgressiveSeriesKey <> 0 Then
                             ContainsProgressives = True
                             Exit For
                         End If
                     Next
                 Else
                     For Each rowHcap As tblHcapsRow In Me.Rows
-                        If rowHcap.ProgressiveSeriesKey = SeriesKey Then
+                        If rowHcap.RowState <> DataRowState.Deleted AndAlso rowHcap.ProgressiveSeriesKey = SeriesKey Then
                             ContainsProgressives = True
                             Exit For
                         End If
