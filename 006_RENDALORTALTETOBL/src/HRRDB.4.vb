@@ -328,7 +328,9 @@ Partial Public Class HRRDB
 
       Dim intNumber As Integer = 0
       For Each s As HRRDB.tblSeriesRow In Me.Rows
-        If s.IsTandem Then
+        If s.RowState <> DataRowState.Deleted AndAlso _
+           s.RowState <> DataRowState.Detached AndAlso _
+           s.IsTandem Then
           intNumber += 1
         End If
       Next
