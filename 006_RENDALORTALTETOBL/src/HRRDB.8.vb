@@ -780,11 +780,11 @@ Partial Public Class HRRDB
                 ' becomes "3725".
                 strValue = CType(Value, Integer).ToString("0")
             ElseIf Value.GetType Is GetType(Single) Then
-                ' Single and Double use the current culture, so the decimal separator can be a
-                ' comma on some systems. For example, 1.5 may be written as "1,5".
-                strValue = CType(Value, Single).ToString
+                ' Single and Double use the invariant culture, so the decimal separator is always
+                ' a point. For example, 1.5 is written as "1.5".
+                strValue = CType(Value, Single).ToString(System.Globalization.CultureInfo.InvariantCulture)
             ElseIf Value.GetType Is GetType(Double) Then
-                strValue = CType(Value, Double).ToString
+                strValue = CType(Value, Double).ToString(System.Globalization.CultureInfo.InvariantCulture)
             Else
                 strValue = String.Empty
             End If
