@@ -332,6 +332,7 @@ Partial Public Class HRRDB
                     Dim lCurrent As tblDefaultDiscardsRow = Me.FindByRacesSailed(lLoop)
                     Dim lNext As tblDefaultDiscardsRow = Me.FindByRacesSailed((lLoop + 1))
                     If ((Not (lNext) Is Nothing) _
+                                AndAlso (Not (lCurrent) Is Nothing) _
                                 AndAlso (lNext.RacesToCount < lCurrent.RacesToCount)) Then
                         lNext.RacesToCount = lCurrent.RacesToCount
                     End If
