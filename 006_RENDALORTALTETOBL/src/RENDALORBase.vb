@@ -636,7 +636,7 @@ Public Class RENDALORBase
         Dim HcapNum As Double = 1.0
         ' A bare leading point such as ".95" gets a leading zero before the numeric test and
         ' parsing.
-        If thisHcapString.StartsWith(".") Then HcapString = "0" & thisHcapString
+        If Not String.IsNullOrEmpty(thisHcapString) AndAlso thisHcapString.StartsWith(".") Then HcapString = "0" & thisHcapString
         If Not String.IsNullOrEmpty(HcapString) AndAlso IsNumeric(HcapString) Then
             Select Case thisHcapType
                 Case HcapTypes.Level
@@ -919,7 +919,7 @@ Public Class RENDALORBase
         End If
         If thisLoc Is Nothing Then Throw New Exception("Cannot find the registry key with the location of the BoatTypes.xml file.")
         Dim fInfo As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(thisLoc.ToString)
-        If fInfo Is Nothing Then Throw New Exception("The BoatTypes.xml file is not present where it should be.")
+        If fInfo Is Nothing OrElse Not fInfo.Exists Then Throw New Exception("The BoatTypes.xml file is not present where it should be.")
         If String.Compare(fInfo.Name, "BoatTypes.xml", True) <> 0 Then Throw New Exception("The file at the location specified in the registry is not called BoatTypes.xml")
         Return fInfo
     End Function
