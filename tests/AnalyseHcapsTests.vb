@@ -133,4 +133,30 @@ Public Class AnalyseHcapsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' NHC regatta race with a DNF: the race's stats count the DNF at the finishers' median
+    ''' corrected time, so the performances are not all zero.
+    ''' </summary>
+    <Fact>
+    Public Sub RaceStats_NHCRegattaDNF_CountsAtTheMedianFinisher()
+        Dim club As New TestClub()
+        Dim regatta = club.AddClass("Regatta", HcapTypes.NHC_Reg)
+        club.AddBoat("3001", "Nimble", "Sigma 33", regatta, 0.92)
+        club.AddBoat("3002", "Steady", "Contessa 32", regatta, 0.88)
+        club.AddBoat("3003", "Stately", "Westerly 33", regatta, 0.9)
+        club.AddBoat("3004", "Slow", "Folkboat", regatta, 0.85)
+        Dim series = club.AddSeries(regatta, "Regatta", TestClub.RaceDay)
+        Dim race = TestClub.Races(series)(0)
+        club.Finish(race, "3001", TimeSpan.FromSeconds(5000))
+        club.Finish(race, "3002", TimeSpan.FromSeconds(5600))
+        club.Finish(race, "3003", TimeSpan.FromSeconds(5500))
+        club.NotFinished(race, "3004", ResultStatus.DNF)
+        Dim results = series.GetSeriesResults(Date.MaxValue, False, False).ResultsOfARace(race).ResultsList
+
+        Using stats As New RaceStats(results, 10, False)
+            Dim median = results.Where(Function(r) r.IsFinisher).Select(Function(r) r.CorrectedSeconds).OrderBy(Function(s) s).ElementAt(1)
+            Assert.Equal(median, stats.CorrectedSecondsNHCRegattaDNF)
+            Assert.True(stats.AvPerformance > 0)
+        End Using
+    End Sub
 End Class

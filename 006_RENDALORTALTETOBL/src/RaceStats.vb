@@ -316,21 +316,21 @@ Public NotInheritable Class RaceStats
     ''' <remarks></remarks>
     Public ReadOnly Property CorrectedSecondsNHCRegattaDNF() As Double
         Get
-            ' Indexing assumes Race.GetFinishersInOrder holds at least NumberOfFinishers rows.
-            ' NumberOfFinishers is the count made from ResultsList.
+            ' The count is taken from Race.GetFinishersInOrder, so it is known even while the
+            ' constructor is still tallying finishers from ResultsList.
             If m_CorrectedSecondsNHCRegattaDNF < 0 Then
                 Dim finishers As List(Of HRRDB.tblResultsRow) = Race.GetFinishersInOrder
-                If NumberOfFinishers > 0 Then
+                If finishers.Count > 0 Then
                     ' get the av corrected secs of the middle two if even # of finishers
-                    If NumberOfFinishers Mod 2 = 0 Then
+                    If finishers.Count Mod 2 = 0 Then
                         ' With 4 finishers, loc is 2 and the result averages items 1 and 2
                         ' (zero-based). With 5, loc is 2 and item 2 is the median.
-                        Dim loc As Integer = NumberOfFinishers \ 2
+                        Dim loc As Integer = finishers.Count \ 2
                         m_CorrectedSecondsNHCRegattaDNF = (finishers(loc - 1).CorrectedSeconds + _
                                                            finishers(loc).CorrectedSeconds) / 2
                     Else
                         ' get the median corrected secs if odd number of finishers
-                        Dim loc As Integer = NumberOfFinishers \ 2
+                        Dim loc As Integer = finishers.Count \ 2
                         m_CorrectedSecondsNHCRegattaDNF = finishers(loc).CorrectedSeconds
                     End If
                 Else
