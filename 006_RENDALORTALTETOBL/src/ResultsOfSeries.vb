@@ -337,7 +337,8 @@ Public Class ResultsOfSeries
 
     Private Sub Recalculate()
         ' These caches are cleared so that boats, NHC values and results are rebuilt from the
-        ' current data. m_CalculationNotes is read-only and is not cleared here.
+        ' current data. m_CalculationNotes is emptied as well, so each note appears once.
+        m_CalculationNotes.Clear()
         m_BoatsInSeries = Nothing
         dictNHCValues = Nothing
         m_RaceResults = New List(Of ResultsOfRace)()
@@ -956,13 +957,16 @@ Public Class ResultsOfSeries
         Dim blnPreviousTied As Boolean = False
         For BoatCount As Integer = 0 To ResultsByBoat.Count - 1
             Dim rowSeriesResults As ResultsForOneBoatInOneSeries = ResultsByBoat(BoatCount)
-            ' Unlike the results table, this only checks IsTied when carrying a place forward.
-            ' Net points are not compared here.
-            If blnPreviousTied AndAlso Not rowSeriesResults.IsTied Then
+            ' As in the results table, a place is carried forward only while the boat is tied
+            ' and has the same net points as the boat before it.
+            If blnPreviousTied AndAlso (Not rowSeriesResults.IsTied OrElse rowSeriesResults.NetMilliPoints <> ResultsByBoat(BoatCount - 1).NetMilliPoints) Then
                 blnPreviousTied = False
             End If
             If Not blnPreviousTied Then
                 CurrentPlace = BoatCount + 1
+            End If
+            If rowSeriesResults.IsTied Then
+                blnPreviousTied = True
             End If
             Dim resultElement As Xml.XmlElement = dom.CreateElement("SeriesResult")
             resultElement.SetAttribute("TeamID", GetISAF_ID(rowSeriesResults.rowBoat))
@@ -1103,6 +1107,7 @@ Public Class ResultsOfSeries
                         If Series.ShowCrewName Then sbRes.Append(row("Crew").ToString & ",")
                         If Series.ShowClubName Then sbRes.Append(row("Club").ToString & ",")
                         If Not Series.tblClassesRow.IsLevel Then sbRes.Append(row("Hcap").ToString & ",")
+                        If Me.booIncludeTurnouts Then sbRes.Append(ResultsByBoat(row.LineNumber - 1).RacesSailed.ToString & ",")
                         For Each race In listRaces
                             ' Race values are looked up as FillCRStblSeriesResults wrote them,
                             ' "Race n" by position in listRaces (not by RaceNumber, which also
