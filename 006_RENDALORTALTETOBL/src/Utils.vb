@@ -71,10 +71,10 @@ Public Class ResultsOfRace
             Me.Race.Wind = GetTandemRaceWind()
         End If
         ' The race is scored before its rows are read so points and places are current. With no
-        ' results the list stays Nothing, and ResultsList retries this on every read.
+        ' results the list stays empty.
+        m_ResultsList = New List(Of tblResultsRow)
         If Me.Race.HasResults Then
             Me.Race.ScoreRace(oResultsOfSeries)
-            m_ResultsList = New List(Of tblResultsRow)
             For Each oResultRow As tblResultsRow In Me.Race.GettblResultsRows
                 m_ResultsList.Add(oResultRow)
             Next
@@ -273,7 +273,7 @@ Public Class ResultsOfRace
 
     ''' <summary>
     ''' An empty wind counts as not yet set, so the next race's wind replaces it. After that, any
-    ''' race with a different wind, ignoring case, gives "unk/unk".
+    ''' race with a different non-empty wind, ignoring case, gives "unk/unk".
     ''' </summary>
     Private Function GetTandemRaceWind() As String
         If Me.Race.tblSeriesRow.IsTandem Then
@@ -287,7 +287,7 @@ Public Class ResultsOfRace
                 If String.Compare(wind, String.Empty) = 0 Then
                     'first race, so set wind to it
                     wind = rowRealRace.Wind
-                ElseIf String.Compare(rowRealRace.Wind, wind, True) <> 0 Then
+                ElseIf (Not String.IsNullOrEmpty(rowRealRace.Wind)) AndAlso String.Compare(rowRealRace.Wind, wind, True) <> 0 Then
                     'different wind from that in the other race so show unk/unk.
                     wind = "unk/unk"
                 End If
@@ -364,7 +364,7 @@ Public Class ResultsForOneBoatInOneSeries
             oMessage.Body = GetBLManifestResource("ResultMessageWithPlace.htm")
             ' Series, class, boat, race and club names are HTML-encoded because the body is sent
             ' as HTML.
-            oMessage.Body = oMessage.Body.Replace("[message]", String.Format("You have new sailing results from {0}.", ClubName))
+            oMessage.Body = oMessage.Body.Replace("[message]", String.Format("You have new sailing results from {0}.", System.Web.HttpUtility.HtmlEncode(ClubName)))
             oMessage.Body = oMessage.Body.Replace("[class]", System.Web.HttpUtility.HtmlEncode(rowSeries.tblClassesRow.Name))
             oMessage.Body = oMessage.Body.Replace("[series]", System.Web.HttpUtility.HtmlEncode(rowSeries.Name))
             Dim BoatID As String = String.Empty
@@ -618,7 +618,7 @@ Public Class ResultsForOneBoatInOneSeries
                     If oResult.Status_Typed = ResultStatus.RDG Then
                         m_Notes.Add(String.Format("{0} in {1} given redress of {2}{3}", oResult.tblHcapsRow.tblBoatsRow.SailText, oResult.tblRacesRow.Name, RDG.GetRDGDescription(oResult.RDGType), vbCrLf))
                     End If
-                    If Me.FirstRaceWithNonDNCResult Is Nothing Then
+                    If Me.FirstRaceWithNonDNCResult Is Nothing AndAlso oResult.Status_Typed <> ResultStatus.DNC Then
                         m_FirstRaceWithNonDNCResult = oResult.tblRacesRow
                     End If
                     ResultForBoatInThisRace = True
