@@ -34,10 +34,10 @@ Friend NotInheritable Class AboutForm
             LabelVersion.Text &= String.Format(".{0:00}", State.RENDALORVersion.Minor)
             LabelVersion.Text &= String.Format(".{0:00}", State.RENDALORVersion.Build)
             LabelVersion.Text &= String.Format(".{0:0}", State.RENDALORVersion.Revision)
-            ' The latest version is shown only when both parts are above zero, so a release with
-            ' minor 0 is never shown. For example, 3 and 5 give " (latest released version is
+            ' The latest version is shown only when the major part is above zero and the minor
+            ' part is not negative. For example, 3 and 5 give " (latest released version is
             ' 3.05)".
-            If MyState.LatestVersionOnServerMajor > 0 AndAlso MyState.LatestVersionOnServerMinor > 0 Then
+            If MyState.LatestVersionOnServerMajor > 0 AndAlso MyState.LatestVersionOnServerMinor >= 0 Then
                 LabelVersion.Text &= String.Format(" (latest released version is {0}.{1:00})", MyState.LatestVersionOnServerMajor, MyState.LatestVersionOnServerMinor)
             End If
             LabelCopyright.Text = My.Application.Info.Copyright
