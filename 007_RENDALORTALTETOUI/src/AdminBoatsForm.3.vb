@@ -241,7 +241,10 @@ Partial Public Class AdminBoatsForm
                 cell.ToolTipText = thisClassInfo.ToolTipText
                 ' Italic marks a class where the boat has more than one handicap entry.
                 If thisClassInfo.numberHcapEntries > 1 Then
-                    style.Font = New Font(e.CellStyle.Font, FontStyle.Italic)
+                    If italicHcapFont Is Nothing Then
+                        italicHcapFont = New Font(e.CellStyle.Font, FontStyle.Italic)
+                    End If
+                    style.Font = italicHcapFont
                 Else
                     style.Font = dgvClasses.Font
                 End If
@@ -250,6 +253,13 @@ Partial Public Class AdminBoatsForm
         Catch ex As Exception
             ErrorMessage("AdminBoatsForm - dgvClasses_CellFormatting", ex)
         End Try
+    End Sub
+    Private italicHcapFont As Font
+    Private Sub ReleaseItalicHcapFont(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If italicHcapFont IsNot Nothing Then
+            italicHcapFont.Dispose()
+            italicHcapFont = Nothing
+        End If
     End Sub
     Private Sub dgvClasses_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvClasses.KeyDown
         Try
@@ -493,6 +503,7 @@ Partial Public Class AdminBoatsForm
                                     , State.MyAssemblyInfo.ProductName _
                                     , MessageBoxButtons.OK _
                                     , MessageBoxIcon.Information)
+                    msiShowOnlyBoatsWithNoResults.Checked = False
                 End If
             End If
         Catch ex As Exception
