@@ -224,9 +224,9 @@ Partial Public Class AdminBoatsForm
                                 End If
                             Next
                         ElseIf sender Is msiFindByBowNumber Then
-                            ' The bow number is matched without LCase, so under Option Compare
-                            ' Binary this comparison is case-sensitive.
-                            If boat.BowNumber Like strValue Then
+                            ' The bow number is lower-cased like the other fields, so this
+                            ' comparison ignores case.
+                            If LCase(boat.BowNumber) Like strValue Then
                                 FindBoatList.Add(boat)
                             End If
                         End If
@@ -254,7 +254,7 @@ Partial Public Class AdminBoatsForm
         Try
             Me.Validate()
             Dim ci As List(Of tblClassesRow) = MyState.MyHRRDB.tblClasses.GetHandicapClasses(False)
-            Dim csd As New SelectClassDialogue(ci, False, False, "Select the class whose handicap history you want")
+            Using csd As New SelectClassDialogue(ci, False, False, "Select the class whose handicap history you want")
             ' Output is produced only when exactly one class was chosen.
             If csd.ShowDialog = Windows.Forms.DialogResult.OK AndAlso csd.ClassesSelected.Count = 1 Then
                 Dim doc As OutputDocument = Documents.GetHcapHistoryDoc(csd.ClassesSelected(0), 0, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage)
@@ -266,7 +266,7 @@ Partial Public Class AdminBoatsForm
                     ExcelPage(doc, Me, "HandicapHistory")
                 End If
             End If
-            csd = Nothing
+            End Using
         Catch ex As Exception
             ErrorMessage("AdminBoatsForm - msiHcapHistory_Click", ex)
         End Try
@@ -460,12 +460,12 @@ Partial Public Class AdminBoatsForm
                     ' is confirmed by the user. If there are no matches, or the user cancels,
                     ' the boat is left unchanged.
                     If ci.Count >= 1 Then
-                        Dim sbtd As New SelectBoatTypeDialogue(ci)
+                        Using sbtd As New SelectBoatTypeDialogue(ci)
                         sbtd.Text = String.Format("{0} {1}", rowBoat.SailText, rowBoat.Name)
                         If sbtd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                             bt = sbtd.BoatTypeChosen
                         End If
-                        sbtd = Nothing
+                        End Using
                     End If
                     If bt IsNot Nothing Then
                         ' For cruisers whose configuration is already a cruiser, merge instead
