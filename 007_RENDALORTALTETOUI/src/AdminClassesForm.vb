@@ -474,11 +474,10 @@ Public Class AdminClassesForm
                 Dim AllTicked As Boolean = True
                 Dim i As Integer
                 For i = 0 To dgvClasses.Rows.Count - 1
-                    Using oCheck As DataGridViewCheckBoxCell = DirectCast(Me.dgvClasses.Rows(i).Cells(0), DataGridViewCheckBoxCell)
+                    Dim oCheck As DataGridViewCheckBoxCell = DirectCast(Me.dgvClasses.Rows(i).Cells(0), DataGridViewCheckBoxCell)
                         If Not CBool(oCheck.FormattedValue) Then
                             AllTicked = False
                         End If
-                    End Using
                 Next
                 ' When every row is already ticked, one header click clears all ticks. Otherwise
                 ' it ticks all rows. For example, with 3 rows and 2 ticked, all 3 become ticked.
