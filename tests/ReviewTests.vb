@@ -212,6 +212,27 @@ Public Class ReviewTests
             Invoke(raceForm, "btnBaselineRight_Click", raceForm.btnBaselineRight, EventArgs.Empty)
         End Using
     End Sub
+    ''' <summary>
+    ''' Review by date with the days sorted newest first: Review on the top row shows that day's
+    ''' race.
+    ''' </summary>
+    <Fact>
+    Public Sub ReviewByDate_SortedGridReviewsTheClickedDay()
+        Dim club As New TestClub()
+        Dim races = TestClub.Races(club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay, Day2))
+        UseClub(club)
+
+        Using review As New AdminReviewByDateForm()
+            review.Show()
+            Dim days = review.dgvReviewBydate
+            days.Sort(days.Columns("colDate"), System.ComponentModel.ListSortDirection.Descending)
+            Click(review, "dgvReviewBydate_CellClick", days, "colReview", 0)
+
+            Dim raceForm = DirectCast(Member(review, "frmRaceResults"), ResultsofRaceForm)
+            Assert.Same(races(1), raceForm.CurrentRace)
+            Invoke(raceForm, "btnBaselineRight_Click", raceForm.btnBaselineRight, EventArgs.Empty)
+        End Using
+    End Sub
 
     ''' <summary>
     ''' A race with results is Provisional (the data set marks it so when a result of an

@@ -5,8 +5,8 @@ Public Class AdminReviewByDateForm
     Inherits MDIChildBaseForm
 
     ''' <summary>
-    ''' WithEvents ties RaceResultChanged to the results form opened last; opening another one
-    ''' unhooks the earlier form, so its changes no longer refresh this grid.
+    ''' Holds the results form opened last; RaceResultChanged of every opened form is hooked up
+    ''' when it is opened, so changes in any of them refresh this grid.
     ''' </summary>
     Private WithEvents frmRaceResults As ResultsofRaceForm
 #Region " Variables "
@@ -66,21 +66,22 @@ Public Class AdminReviewByDateForm
                 ' disables its button.
                 If String.Compare(Me.dgvReviewBydate.Columns(e.ColumnIndex).Name, "colReview", True) = 0 Then
 
-                    ' The grid row index is used directly as the table row index, so grid row N
-                    ' must show table row N.
-                    Dim racesBydate As TempTables.RacesBydateRow = MyState.MyTempTables.RacesBydate.Rows(e.RowIndex)
+                    ' The table row is taken from the grid row's bound item, so sorting the grid
+                    ' does not change which date is used.
+                    Dim racesBydate As TempTables.RacesBydateRow = CType(CType(Me.dgvReviewBydate.Rows(e.RowIndex).DataBoundItem, System.Data.DataRowView).Row, TempTables.RacesBydateRow)
                     ' The range covers the whole day, from 00:00:00 up to 23:59:59, the second
                     ' before the next midnight.
                     Dim races As List(Of HRRDB.tblRacesRow) = MyState.MyHRRDB.tblRaces.GetRaces(racesBydate.thisDate, racesBydate.thisDate.AddDays(1).AddSeconds(-1), msiIncludeTandem.Checked)
 
                     frmRaceResults = New ResultsofRaceForm(races) With {.MdiParent = MyState.MyMDIForm}
+                    AddHandler frmRaceResults.RaceResultChanged, AddressOf frmRaceResults_RaceResultChanged
                     frmRaceResults.Show()
 
                 ElseIf String.Compare(Me.dgvReviewBydate.Columns(e.ColumnIndex).Name, "colValidate", True) = 0 Then
 
                     ' The end of the clicked day is only an upper bound: races on every earlier
                     ' date are validated too, not just this row's day.
-                    Dim thisDateEnd As Date = CType(MyState.MyTempTables.RacesBydate.Rows(e.RowIndex), TempTables.RacesBydateRow).thisDate.AddDays(1).AddSeconds(-1)
+                    Dim thisDateEnd As Date = CType(CType(Me.dgvReviewBydate.Rows(e.RowIndex).DataBoundItem, System.Data.DataRowView).Row, TempTables.RacesBydateRow).thisDate.AddDays(1).AddSeconds(-1)
                     Dim res As DialogResult = MessageBox.Show( _
                         String.Format("Validate all races with starts before midnight on {0} that have been sailed.{1}", thisDateEnd.ToLongDateString, NewLine) & _
                         "Race officers will no longer be able to alter results," & _
@@ -101,7 +102,7 @@ Public Class AdminReviewByDateForm
 
                     ' As for validation, every unsailed race up to the end of this day is
                     ' cancelled, whatever its date.
-                    Dim thisDateEnd As Date = CType(MyState.MyTempTables.RacesBydate.Rows(e.RowIndex), TempTables.RacesBydateRow).thisDate.AddDays(1).AddSeconds(-1)
+                    Dim thisDateEnd As Date = CType(CType(Me.dgvReviewBydate.Rows(e.RowIndex).DataBoundItem, System.Data.DataRowView).Row, TempTables.RacesBydateRow).thisDate.AddDays(1).AddSeconds(-1)
                     Dim res As DialogResult = MessageBox.Show( _
                         String.Format("Cancel all races with starts before midnight on {0} that have not been sailed.", thisDateEnd.ToLongDateString) & NewLine & _
                         "Race officers will no longer be able to input any results for these races," & _
@@ -120,7 +121,7 @@ Public Class AdminReviewByDateForm
                     End Select
 
                 ElseIf String.Compare(Me.dgvReviewBydate.Columns(e.ColumnIndex).Name, "colPrint", True) = 0 Then
-                    Dim racesBydate As TempTables.RacesBydateRow = MyState.MyTempTables.RacesBydate.Rows(e.RowIndex)
+                    Dim racesBydate As TempTables.RacesBydateRow = CType(CType(Me.dgvReviewBydate.Rows(e.RowIndex).DataBoundItem, System.Data.DataRowView).Row, TempTables.RacesBydateRow)
                     Dim races As List(Of HRRDB.tblRacesRow) = MyState.MyHRRDB.tblRaces.GetRaces(racesBydate.thisDate, racesBydate.thisDate.AddDays(1).AddSeconds(-1), msiIncludeTandem.Checked)
                     Dim racecount As Integer = 0
                     For Each race As HRRDB.tblRacesRow In races
@@ -213,7 +214,7 @@ Public Class AdminReviewByDateForm
         End Get
     End Property
 
-    Private Sub frmRaceResults_RaceResultChanged(ByVal sender As System.Object, ByVal e As ResultsofRaceForm.RaceResultChangedEventArgs) Handles frmRaceResults.RaceResultChanged
+    Private Sub frmRaceResults_RaceResultChanged(ByVal sender As System.Object, ByVal e As ResultsofRaceForm.RaceResultChangedEventArgs)
         Try
             ' Only result changes refresh the grid; other kinds of change leave the counts as they
             ' are.
