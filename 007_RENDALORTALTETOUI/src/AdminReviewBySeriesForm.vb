@@ -92,21 +92,19 @@ Public Class AdminReviewBySeriesForm
                         ' in progress, so the values written below are not replaced by it.
                         dgvSeries.CurrentCell = dgvSeries.Rows(0).Cells(1)
                         For Each myRow As DataGridViewRow In dgvSeries.Rows
-                            Using cell As DataGridViewCheckBoxCell = DirectCast(myRow.Cells(0), System.Windows.Forms.DataGridViewCheckBoxCell)
+                            Dim cell As DataGridViewCheckBoxCell = DirectCast(myRow.Cells(0), System.Windows.Forms.DataGridViewCheckBoxCell)
                                 If Not CBool(cell.FormattedValue) Then
                                     ' if the current value of any one cell is false, turn them all on
                                     NewValue = False
                                     Exit For
                                 End If
-                            End Using
                         Next
                         For Each myRow As DataGridViewRow In dgvSeries.Rows
-                            Using cell As DataGridViewCheckBoxCell = DirectCast(myRow.Cells(0), System.Windows.Forms.DataGridViewCheckBoxCell)
+                            Dim cell As DataGridViewCheckBoxCell = DirectCast(myRow.Cells(0), System.Windows.Forms.DataGridViewCheckBoxCell)
                                 ' NewValue ends up False if any box was unticked, so one header
                                 ' click ticks every row. It only clears them all when every row
                                 ' was already ticked.
                                 cell.Value = Not NewValue
-                            End Using
                         Next
                     End If
                 End If
@@ -280,7 +278,7 @@ Public Class AdminReviewBySeriesForm
     Private Sub frmSeriesResults_SeriesUpdated() Handles frmSeriesResults.SeriesUpdated
         Try
             'There was a change to the results of a race
-            FillDataGrid(MyState.AdminReviewSeriesForm_ShowOnlySelectedClasses)
+            FillDataGrid(msiFilterByClass.CheckState = CheckState.Checked)
         Catch ex As Exception
             ErrorMessage("frmSeriesResults_SeriesUpdated", ex)
         End Try
