@@ -192,6 +192,36 @@ Public Class ScheduleTests
         Dim doc = Documents.GetPursuitStartTimesDoc(race, Enum_PursuitStartTimeOutputType.StartTimeForEachBoat, "Club", Nothing, Nothing)
         Assert.Equal(4, doc.DataGroups.Count)
     End Sub
+    ''' <summary>
+    ''' Races > Print pursuit start times on the first row, after that race's start was moved past
+    ''' the second's (the grid keeps its rows until it is rebuilt): the dialogue is for the race of
+    ''' that row.
+    ''' </summary>
+    <Fact>
+    Public Sub PursuitStartTimes_AreForTheRaceOfTheClickedRow()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Handicap, "Pursuit", TestClub.RaceDay, Day2)
+        Dim first = TestClub.Races(series)(0)
+        first.IsPursuit = True
+        UseClub(club)
+
+        Dim shownFor As Object = Nothing
+        Using form As New AdminScheduleForm(), answer As New Timer With {.Interval = 50}
+            form.Show()
+            SetMember(form, "rowSeries", series)
+            first.StartTimeDate = Day3
+            SetMember(form, "iRace", 0)
+            AddHandler answer.Tick, Sub()
+                                        For Each dia In Application.OpenForms.OfType(Of PursuitStartTimesDialogue)().ToList()
+                                            shownFor = Member(dia, "rowRace")
+                                            dia.DialogResult = DialogResult.Cancel
+                                        Next
+                                    End Sub
+            answer.Start()
+            Handler(form, "cmsiPrintPursuitStartTimes_Click", EventArgs.Empty)
+        End Using
+        Assert.Same(first, shownFor)
+    End Sub
 
     ''' <summary>
     ''' Series > Copy series to another class, with a 5 minute delay: the races start 5 minutes

@@ -252,22 +252,22 @@ Partial Public Class AdminScheduleForm
         Try
             If rowSeries IsNot Nothing Then
                 ' iRace is a grid row index set when the race menu opens, with -1 meaning no
-                ' pursuit race was under the selection. It indexes the series' races sorted by
-                ' start time, so it picks the intended race only while the grid shows them in that
-                ' same order.
-                If iRace >= 0 Then
+                ' pursuit race was under the selection. The race bound to that grid row is
+                ' looked up among the series' races, so the grid's sort order does not matter.
+                If iRace >= 0 AndAlso iRace < dgvRaces.Rows.Count Then
                     Dim races As List(Of BL.HRRDB.tblRacesRow) = rowSeries.GetRacesByStartTimeDate(False)
-                    ' Bounds check, because the race count may have changed since the menu opened.
-                    If races.Count > iRace Then
-                        Using dia As PursuitStartTimesDialogue = New PursuitStartTimesDialogue(races(iRace))
+                    Dim iSorted As Integer = races.IndexOf(TryCast(dgvRaces.Rows(iRace).DataBoundItem, BL.HRRDB.tblRacesRow))
+                    ' The race must still be in the series, because the races may have changed since the menu opened.
+                    If iSorted >= 0 Then
+                        Using dia As PursuitStartTimesDialogue = New PursuitStartTimesDialogue(races(iSorted))
                             If dia.ShowDialog = Windows.Forms.DialogResult.OK Then
                                 ' The dialogue's start time and pursuit details are written to the
                                 ' race before the document is built, so the output reflects them.
                                 ' Cancelling the dialogue leaves the race unchanged.
-                                races(iRace).StartTimeDate = dia.ScratchStartTime
-                                races(iRace).PursuitDetails = dia.PursuitDetails
+                                races(iSorted).StartTimeDate = dia.ScratchStartTime
+                                races(iSorted).PursuitDetails = dia.PursuitDetails
 
-                                Dim doc As Outputs.OutputDocument = Outputs.Documents.GetPursuitStartTimesDoc(races(iRace), dia.PursuitOutputType, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage)
+                                Dim doc As Outputs.OutputDocument = Outputs.Documents.GetPursuitStartTimesDoc(races(iSorted), dia.PursuitOutputType, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage)
 
                                 Select Case dia.OutputType
                                     Case Outputs.Enum_OutputType.Printout
