@@ -578,7 +578,11 @@ Partial Public Class AdminScheduleForm
 
         Using GetClassDialogueForm As SelectClassDialogue = New SelectClassDialogue(lClasses, False, False, "Select the class to copy this series to")
           If GetClassDialogueForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim rowClassSelected As HRRDB.tblClassesRow = GetClassDialogueForm.ClassesSelected(0)
+            Dim lClassesSelected As List(Of HRRDB.tblClassesRow) = GetClassDialogueForm.ClassesSelected
+            If lClassesSelected.Count > 1 Then
+              MessageBox.Show("Please select just one class.", State.MyAssemblyInfo.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ElseIf lClassesSelected.Count = 1 Then
+            Dim rowClassSelected As HRRDB.tblClassesRow = lClassesSelected(0)
 
             ' need start delay
             Dim Prompt As String = "Please give the number of minutes delay between the start of each race in the "
@@ -599,6 +603,7 @@ Partial Public Class AdminScheduleForm
                 Me.rowSeries = rowNewSeries
               End If
             End Using
+            End If
 
           End If
         End Using
