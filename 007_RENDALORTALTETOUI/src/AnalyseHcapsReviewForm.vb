@@ -647,7 +647,9 @@ Public Class AnalyseHcapsReviewForm
                 ' is discarded, and the race is marked uploaded once the call returns without
                 ' throwing. An exception skips the marking and goes to the Catch.
                 If sender Is Nothing Then
-                    Call New RENDALOR.TALTETO.BL.RYAPYdatabaseIF(State.ClubName, State.RYAPY_ClubID, State.RYAPY_ClubPassword).UploadRaceToRyaPySite(RaceRow, "RENDALOR")
+                    Using rya As New RENDALOR.TALTETO.BL.RYAPYdatabaseIF(State.ClubName, State.RYAPY_ClubID, State.RYAPY_ClubPassword)
+                        rya.UploadRaceToRyaPySite(RaceRow, "RENDALOR")
+                    End Using
 
                     suppressCheckboxClickEventforUploadToRYAPY = True
                     chkUploadedToRYAPY.Checked = True
@@ -662,11 +664,13 @@ Public Class AnalyseHcapsReviewForm
                         If Popup.ShowDialog = DialogResult.OK Then
                             Using rya As New RENDALOR.TALTETO.BL.RYAPYdatabaseIF(State.ClubName, State.RYAPY_ClubID, State.RYAPY_ClubPassword)
                                 UploadResults = rya.UploadRaceToRyaPySite(RaceRow, "RENDALOR")
-                                suppressCheckboxClickEventforUploadToRYAPY = True
-                                chkUploadedToRYAPY.Checked = True
-                                suppressCheckboxClickEventforUploadToRYAPY = False
-                                RaceRow.UploadedToRYAPY = True
-                                CType(CType(bsRaces.Current, DataRowView).Row, tblHcapRacesRow).UploadedToRYAPY = True
+                                If String.Compare(UploadResults, String.Empty, False) <> 0 Then
+                                    suppressCheckboxClickEventforUploadToRYAPY = True
+                                    chkUploadedToRYAPY.Checked = True
+                                    suppressCheckboxClickEventforUploadToRYAPY = False
+                                    RaceRow.UploadedToRYAPY = True
+                                    CType(CType(bsRaces.Current, DataRowView).Row, tblHcapRacesRow).UploadedToRYAPY = True
+                                End If
                                 If sender IsNot Nothing Then
                                     If Popup.OpenBrowser Then
                                         ' When the dialogue asked for a browser, the site is
@@ -729,7 +733,7 @@ Public Class AnalyseHcapsReviewForm
                                     MessageBoxButtons.OKCancel,
                                     MessageBoxIcon.Warning,
                                     MessageBoxDefaultButton.Button2) = DialogResult.OK Then
-                        Dim TabNumber As Integer = tcAnalyseHcaps.TabIndex
+                        Dim TabNumber As Integer = tcAnalyseHcaps.SelectedIndex
                         tcAnalyseHcaps.TabPages.Item("tpRaceByRace").Show()
 
                         Dim uploadCount As Integer
@@ -744,7 +748,7 @@ Public Class AnalyseHcapsReviewForm
                             Application.DoEvents()
                             If ReadyToUploadToRYAPY Then
                                 mssiRYAPY_Single_Click(Nothing, Nothing)
-                                uploadCount += 1
+                                If chkUploadedToRYAPY.Checked Then uploadCount += 1
                             End If
                             ' The loop stops after processing the last position. With one race it
                             ' runs once, and it never calls MoveNext past the end.
@@ -877,7 +881,7 @@ Public Class AnalyseHcapsReviewForm
     ''' </summary>
     Private Sub SetupForm()
 
-        Dim rowHcapRace As tblHcapRacesRow = CType(CType(bsRaces.Current, DataRowView).Row, tblHcapRacesRow)
+        Dim rowHcapRace As tblHcapRacesRow = If(bsRaces.Current Is Nothing, Nothing, CType(CType(bsRaces.Current, DataRowView).Row, tblHcapRacesRow))
 
         If Not rowHcapRace Is Nothing Then
 
