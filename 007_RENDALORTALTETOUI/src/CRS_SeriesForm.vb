@@ -264,7 +264,10 @@ Public Class CRS_SeriesForm
                         ' Every series that needs work is deleted on the server first. Omitted
                         ' series and series no longer in the local file are left deleted, and the
                         ' rest are uploaded fresh.
-                        MyState.MyCRS.DeleteSeries(DSKey, CurrentRow.SeriesKey)
+                        Dim DeleteError As String = MyState.MyCRS.DeleteSeries(DSKey, CurrentRow.SeriesKey)
+                        If String.Compare(DeleteError, String.Empty, False) <> 0 Then
+                            Throw New RendalorException(String.Format("Cannot delete series {0}", CurrentRow.SeriesKey))
+                        End If
 
                         If Omit OrElse CRSStatus = CRSSeriesStatus.NotOnLocal Then
                             bgwUpdateServer.ReportProgress(0, New ProgressReport(CurrentRow.SeriesKey, ProgressReport.ProgressMade.SeriesDeleted))
