@@ -53,7 +53,7 @@ Public Class ChooseSettingsDialogue
                 switch = switch Or BL.RENDALORBase.SeriesSwitches.CheckedOut
             End If
 
-            If ShowSailNumber Then
+            If ShowSailNumber AndAlso cbShowSailNumber.Checked Then
                 switch = switch Or BL.RENDALORBase.SeriesSwitches.ShowSailNumber
             End If
 
