@@ -21,8 +21,11 @@ Public Class EditEmailFromAddressDialogue
                 Dim Password As String = GeneratePassword(txtEmailAddress1.Text)
 
                 ' Put the password in the email template.
-                Dim s As String = (New IO.StreamReader(Misc.GetManifestResourceStream( _
-                    "RENDALOR.TALTETO.UI.EmailAddressPasswordMessage.htm"))).ReadToEnd()
+                Dim s As String
+                Using sr As New IO.StreamReader(Misc.GetManifestResourceStream( _
+                    "RENDALOR.TALTETO.UI.EmailAddressPasswordMessage.htm"))
+                    s = sr.ReadToEnd()
+                End Using
                 Dim PasswordedTemplate As String = s.Replace("[password]", Password)
 
                 ' Send the email to the address.
@@ -47,8 +50,10 @@ Public Class EditEmailFromAddressDialogue
 
     Private Sub EditEmailFromAddressDialogue_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles MyBase.Load
-        rtbInstructions.LoadFile(Misc.GetManifestResourceStream( _
-            "RENDALOR.TALTETO.UI.EmailFromAddressInstructions.rtf"), RichTextBoxStreamType.RichText)
+        Using rtfStream As IO.Stream = Misc.GetManifestResourceStream( _
+            "RENDALOR.TALTETO.UI.EmailFromAddressInstructions.rtf")
+            rtbInstructions.LoadFile(rtfStream, RichTextBoxStreamType.RichText)
+        End Using
 
         HelpProvider1.SetHelpKeyword(Me, HelpKeyword)
     End Sub
