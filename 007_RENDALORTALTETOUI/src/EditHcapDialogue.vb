@@ -184,7 +184,7 @@ Public Class EditHcapDialogue
                 ' GetHcapFromString, so the two must round-trip.
                 e.Value = oHcap.ToString
 
-                Using MyCell As DataGridViewCell = dgvHcaps.Rows(e.RowIndex).Cells(e.ColumnIndex)
+                Dim MyCell As DataGridViewCell = dgvHcaps.Rows(e.RowIndex).Cells(e.ColumnIndex)
                     If oHcap.IsProvisional Then
                         ' Provisional handicaps show in red.
                         Dim MyStyle As DataGridViewCellStyle = MyCell.InheritedStyle
@@ -227,7 +227,6 @@ Public Class EditHcapDialogue
                         cmsiSetToStandard.Visible = False
                     End If
 
-                End Using
 
             ElseIf String.Compare(dgvHcaps.Columns(e.ColumnIndex).Name, "colValidDateTime", True) = 0 Then
 
