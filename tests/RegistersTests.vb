@@ -242,6 +242,34 @@ Public Class RegistersTests
         Assert.Equal(TestClub.PY(1142), newbie.GetHcapInClass(club.Handicap, Date.MaxValue, Nothing).Handicap, 6)
     End Sub
 
+    ''' <summary>A spreadsheet whose name ends in capitals (.XLSX), which the file dialogue offers, is imported too.</summary>
+    <Fact>
+    Public Sub ImportingASpreadsheetNamedInCapitals_AddsItsBoats()
+        Dim club As New TestClub()
+        UseClub(club)
+        Dim sheet As String = IO.Path.Combine(IO.Path.GetTempPath(), String.Format("BOATS{0}.XLSX", Guid.NewGuid.ToString("N")))
+        Dim xls As New FlexCel.XlsAdapter.XlsFile(True)
+        xls.NewFile(1)
+        xls.SetCellValue(1, 1, "Sail number") : xls.SetCellValue(1, 2, "Boat name")
+        xls.SetCellValue(2, 1, "1005") : xls.SetCellValue(2, 2, "Newbie")
+        xls.Save(sheet)
+
+        Using form As New AdminBoatsForm(), answers As New ModalResponder()
+            form.Show()
+            answers.Expect(Of ImportBoatsDialogue)(
+                Sub(dlg)
+                    DirectCast(Member(dlg, "txtFile"), TextBox).Text = sheet
+                    DirectCast(Member(dlg, "btnOK"), Button).PerformClick()
+                End Sub)
+            answers.ExpectMessageBox(DialogResult.OK)
+            Handler(form, "msiImportBoats_Click", Member(form, "msiImportBoats"), EventArgs.Empty)
+            Assert.Equal(0, answers.Pending)
+        End Using
+        IO.File.Delete(sheet)
+
+        Assert.Equal("Newbie", club.Data.tblBoats.Rows.Cast(Of tblBoatsRow)().Single(Function(b) b.SailText = "1005").Name)
+    End Sub
+
     ' ---- Helpers ---------------------------------------------------------------------------
 
     ''' <summary>Raises a control's event the way Windows Forms does, so every handler runs.</summary>

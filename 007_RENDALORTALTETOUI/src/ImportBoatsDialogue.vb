@@ -37,11 +37,11 @@ Public Class ImportBoatsDialogue
              My.Computer.FileSystem.FileExists(Trim(txtFile.Text)) Then
 
                 Dim sFileExt As String = Trim(txtFile.Text)
-                ' EndsWith here is case-sensitive. A path with any other ending or case matches
+                ' EndsWith here ignores case. A path with any other ending matches
                 ' neither branch, so OK closes the dialogue with nothing imported.
-                If sFileExt.EndsWith(".fennezo") OrElse sFileExt.EndsWith(".hrrx") Then
+                If sFileExt.EndsWith(".fennezo", StringComparison.OrdinalIgnoreCase) OrElse sFileExt.EndsWith(".hrrx", StringComparison.OrdinalIgnoreCase) Then
                     ImportFromRENDALOR()
-                ElseIf sFileExt.EndsWith(".xls") OrElse sFileExt.EndsWith(".xlsx") Then
+                ElseIf sFileExt.EndsWith(".xls", StringComparison.OrdinalIgnoreCase) OrElse sFileExt.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase) Then
                     Using oExcel As New ImportData.ImportBoatsfromExcel(sFileExt)
                         ' The Excel path replaces the list, while the results-file path adds to
                         ' it.
@@ -74,7 +74,9 @@ Public Class ImportBoatsDialogue
 
     Private Sub ImportBoatsDialogue_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            rtbInstructions.LoadFile(Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.ImportBoatsInstructions.rtf"), RichTextBoxStreamType.RichText)
+            Using oStream As IO.Stream = Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.ImportBoatsInstructions.rtf")
+                rtbInstructions.LoadFile(oStream, RichTextBoxStreamType.RichText)
+            End Using
             Me.HelpProvider1.SetHelpKeyword(Me, HelpKeyword)
         Catch ex As Exception
             Misc.ErrorMessage("ImportBoatsDialogue - ImportBoatsDialogue_Load", ex)
@@ -121,11 +123,13 @@ Public Class ImportBoatsDialogue
             Me.Cursor = Cursors.WaitCursor
             Try
                 Dim sFileExt As String = Trim(txtFile.Text)
-                If sFileExt.EndsWith(".fennezo") OrElse sFileExt.EndsWith(".hrrx") Then
+                If sFileExt.EndsWith(".fennezo", StringComparison.OrdinalIgnoreCase) OrElse sFileExt.EndsWith(".hrrx", StringComparison.OrdinalIgnoreCase) Then
                     ' A new database on each read, so classes from an earlier file don't remain in
                     ' the combo.
-                    oHRRDB = New BL.HRRDB
-                    FileInOut.SharedFileOps.OpenFile(sFileExt, oHRRDB)
+                    oHRRDB = Nothing
+                    Dim oNewDB As New BL.HRRDB
+                    FileInOut.SharedFileOps.OpenFile(sFileExt, oNewDB)
+                    oHRRDB = oNewDB
                     Dim listClasses As List(Of tblClassesRow) = oHRRDB.tblClasses.GetClasses(False)
                     cmbClassToGetBoatsFrom.ValueMember = "Key"
                     cmbClassToGetBoatsFrom.DisplayMember = "Name"
