@@ -38,7 +38,7 @@ Public Class LoginAdminDialogue
     Handles Me.KeyDown
         Try
             If e.Alt AndAlso e.Shift AndAlso e.Control AndAlso (e.KeyCode = Keys.F9) Then
-                txtPassword.Text = AdminPassword
+                txtPassword.Text = String.Empty
                 e.Handled = True
             End If
         Catch exp As System.Exception
