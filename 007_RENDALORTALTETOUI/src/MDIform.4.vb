@@ -104,9 +104,11 @@ Partial Class MDIform
                             ' The New command clears the database and writes a blank file before
                             ' the import fills it.
                             msiNew.PerformClick()
-                            Using ISAFobj = New ImportData.ISAF(MyState.MyHRRDB)
-                                ISAFobj.Load_ISAFxml(Contents)
-                            End Using
+                            If Not String.IsNullOrEmpty(MyState.CurrentFilePath) Then
+                                Using ISAFobj = New ImportData.ISAF(MyState.MyHRRDB)
+                                    ISAFobj.Load_ISAFxml(Contents)
+                                End Using
+                            End If
                         End If
                     Catch ex As System.Data.DataException
                         ErrorMessage("Problems loading file", ex)
