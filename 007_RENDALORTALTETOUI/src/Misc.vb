@@ -286,9 +286,10 @@ Friend Class Misc
                     outExcel.Save(dlg.FileName)
                     ' This opens the saved file with the program Windows associates with it. If
                     ' that fails, the file is already saved and the error is still reported.
-                    Dim p As Process = New Process()
-                    p.StartInfo.FileName = dlg.FileName
-                    p.Start()
+                    Using p As Process = New Process()
+                        p.StartInfo.FileName = dlg.FileName
+                        p.Start()
+                    End Using
                 End If
             End Using
         Catch ex As Exception
