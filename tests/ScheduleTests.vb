@@ -119,6 +119,28 @@ Public Class ScheduleTests
     End Sub
 
     ''' <summary>
+    ''' The pursuit start times dialogue for a race in a class with no boats yet still opens on the
+    ''' race's start, length and start interval, with no handicaps to show.
+    ''' </summary>
+    <Fact>
+    Public Sub PursuitDialogue_ClassWithNoBoats_OpensOnTheRace()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.AddClass("Pursuit fleet", HcapTypes.RYA_PY), "Pursuit", TestClub.RaceDay)
+        Dim race = TestClub.Races(series)(0)
+        race.IsPursuit = True
+        race.PursuitDetails = "90/30"
+
+        Using dia As New PursuitStartTimesDialogue(race), closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(f) f.Close())
+            closer.Start()
+            dia.Show()
+            Assert.Equal("90/30", Member(dia, "PursuitDetails"))
+            Assert.Equal(TestClub.RaceDay, CDate(Member(dia, "ScratchStartTime")))
+            Assert.Equal(String.Empty, DirectCast(Member(dia, "txtSlowestHcap"), TextBox).Text)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Series > Scoring defaults: RRS long series (appendix A9) scores a boat that did not finish
     ''' on the boats that came to the start, where RRS scores it on the boats in the class.
     ''' </summary>

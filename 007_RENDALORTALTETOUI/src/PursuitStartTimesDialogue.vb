@@ -50,8 +50,10 @@ Public Class PursuitStartTimesDialogue
             txtSeries.Text = rowRace.tblSeriesRow.Name
             txtRace.Text = rowRace.Name
             HcapLimits = rowRace.GetHcapLimits    ' get the boats with maximum and minimum handicaps in this race
-            txtSlowestHcap.Text = HcapLimits(0).ToString ' display the slowest and fastest handicaps in dialogue
-            txtFastestHcap.Text = HcapLimits(1).ToString
+            If HcapLimits IsNot Nothing AndAlso HcapLimits.Count >= 2 Then
+               txtSlowestHcap.Text = HcapLimits(0).ToString ' display the slowest and fastest handicaps in dialogue
+               txtFastestHcap.Text = HcapLimits(1).ToString
+            End If
             txtDate.Text = rowRace.StartTimeDate.Date.ToShortDateString
             ' Setting this value, the race length and the start interval each raise ValueChanged
             ' and run Recalculate. HcapLimits must therefore be loaded before these lines.
