@@ -148,7 +148,7 @@ Public Class ROAddBoatDialogue
                         rowBoat = SelectBoatDia.BoatChosen
                     End If
                 End If
-                SelectBoatDia = Nothing
+                SelectBoatDia.Dispose()
             End If
             If rowBoat Is Nothing Then
                 txtBoatName.Enabled = True
@@ -194,9 +194,9 @@ Public Class ROAddBoatDialogue
     End Sub
 
     ''' <summary>
-    ''' This runs on every activation, including after SelectBoatDialogue closes.
+    ''' This runs once, when the dialogue is first shown, not when SelectBoatDialogue closes.
     ''' </summary>
-    Private Sub ROAddBoatDialogue_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub ROAddBoatDialogue_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         txtSailText.Focus()
     End Sub
 
