@@ -122,7 +122,9 @@ Public Class ROChooseRacesForm
             Me.AcceptButton = Nothing
             ' Reads the instructions from an embedded resource. The name must match the resource
             ' exactly.
-            Me.rtbInstructions.LoadFile(Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.ROSelectRacesInstructions.rtf"), RichTextBoxStreamType.RichText)
+            Using InstructionsStream As System.IO.Stream = Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.ROSelectRacesInstructions.rtf")
+                Me.rtbInstructions.LoadFile(InstructionsStream, RichTextBoxStreamType.RichText)
+            End Using
             'If we have changed screens to this one from choose series,then 
             'Change the menu, etc
             If Me.IsMdiChild AndAlso Me.MdiParent Is Me.MyState.MyMDIForm Then Me.MyState.MyMDIForm.MDIform_Resize(Nothing, Nothing)
@@ -276,9 +278,9 @@ Public Class ROChooseRacesForm
                 Dim saveCursor As Cursor = Cursor.Current
                 Try
                     Cursor.Current = Cursors.WaitCursor
-                    Using dg As DataGridViewColumn = Me.dgvRaces.Columns(e.ColumnIndex)
+                    Dim dg As DataGridViewColumn = Me.dgvRaces.Columns(e.ColumnIndex)
                         If TypeOf dg Is DataGridViewCheckBoxColumn Then
-                            Using ck As DataGridViewCheckBoxCell = CType(Me.dgvRaces.Rows(e.RowIndex).Cells(e.ColumnIndex), DataGridViewCheckBoxCell)
+                            Dim ck As DataGridViewCheckBoxCell = CType(Me.dgvRaces.Rows(e.RowIndex).Cells(e.ColumnIndex), DataGridViewCheckBoxCell)
                                 Dim icr As ChooseRacesRow = CType(CType(Me.bsRaces.Current, DataRowView).Row, ChooseRacesRow)
                                 Dim Race As tblRacesRow = MyState.MyHRRDB.tblRaces.FindByRaceKey(icr.RaceKey)
                                 'If it is a new value to be set checked here but not done until the mouse button is let go
@@ -317,9 +319,7 @@ Public Class ROChooseRacesForm
                                         If LCase(Race.Wind).Contains("unk") Then Race.Wind = Me.MyState.Wind
                                     End If
                                 End If
-                            End Using
                         End If
-                    End Using
                 Finally
                     Cursor.Current = saveCursor
                 End Try
@@ -378,7 +378,7 @@ Public Class ROChooseRacesForm
     Private Sub dgvRaces_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvRaces.CellMouseClick
         Try
             If Not e.RowIndex < 0 AndAlso Not e.ColumnIndex < 0 AndAlso e.Button = MouseButtons.Left Then
-                Using dg As DataGridViewColumn = Me.dgvRaces.Columns(e.ColumnIndex)
+                Dim dg As DataGridViewColumn = Me.dgvRaces.Columns(e.ColumnIndex)
                     If String.Compare(dg.Name, "colStart_chooseraces", False) = 0 Then
                         Dim ChooseRacesRow As ChooseRacesRow = CType(CType(Me.dgvRaces.Rows(e.RowIndex).DataBoundItem, DataRowView).Row, ChooseRacesRow)
                         Dim Race As tblRacesRow = MyState.MyHRRDB.tblRaces.FindByRaceKey(ChooseRacesRow.RaceKey)
@@ -485,7 +485,6 @@ Public Class ROChooseRacesForm
                             End Using
                         End If
                     End If
-                End Using
             End If
         Catch ex As Exception
             Misc.ErrorMessage("ROChooseRacesForm - dgvRaces_CellMouseClick", ex)
@@ -515,7 +514,7 @@ Public Class ROChooseRacesForm
                 ' is set after the first non-empty name whatever the answer, and only
                 ' GetRacesForThisDate clears it.
                 If Not Me.RONameUpdated Then
-                    Using dg As DataGridViewColumn = Me.dgvRaces.Columns(e.ColumnIndex)
+                    Dim dg As DataGridViewColumn = Me.dgvRaces.Columns(e.ColumnIndex)
                         If String.Compare(dg.Name, "colROName_chooseraces", False) = 0 AndAlso
                         Me.dgvRaces.Rows.Count > 1 Then
                             Dim ROName As DataGridViewTextBoxCell = CType(Me.dgvRaces.Rows(e.RowIndex).Cells(e.ColumnIndex), DataGridViewTextBoxCell)
@@ -531,7 +530,6 @@ Public Class ROChooseRacesForm
                                 Me.RONameUpdated = True
                             End If
                         End If
-                    End Using
                 End If
             End If
         Catch ex As Exception
