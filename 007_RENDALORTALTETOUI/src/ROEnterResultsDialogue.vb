@@ -182,7 +182,9 @@ Public Class ROEnterResultsDialogue
          MyState.MyHRRDB.AcceptChanges()
 
          btnClose.Text = "Close input and go to review/print"
-         rtbInstructions.LoadFile(Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.ROEnterResultInstructions.rtf"), RichTextBoxStreamType.RichText)
+         Using InstructionsStream As IO.Stream = Misc.GetManifestResourceStream("RENDALOR.TALTETO.UI.ROEnterResultInstructions.rtf")
+            rtbInstructions.LoadFile(InstructionsStream, RichTextBoxStreamType.RichText)
+         End Using
 
          HelpProvider1.SetHelpKeyword(Me, HelpKeyword)
          HelpProvider1.HelpNamespace = State.RENDALORHelpFile
@@ -488,7 +490,7 @@ Public Class ROEnterResultsDialogue
                   SelectedClass = scd.ClassesSelected(0)
                End If
             End If
-            scd = Nothing
+            scd.Dispose()
          End If
 
          If SelectedClass IsNot Nothing Then
@@ -497,7 +499,7 @@ Public Class ROEnterResultsDialogue
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso _
                frm.BoatWasAdded Then
 
-               If MessageBox.Show(String.Format("You have added a boat to class {0}.", SelectedClass.Name)) = Windows.Forms.DialogResult.OK Then
+               If MessageBox.Show(String.Format("You have added a boat to class {0}.", SelectedClass.Name), State.MyAssemblyInfo.ProductName, MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then
                   ' Listeners get the new handicap row. The choice list is then rebuilt so the
                   ' boat can be found at once.
                   RaiseEvent BoatAddedByRO(Nothing, New BoatAddedEventArg(frm.rowHcap))
@@ -511,7 +513,7 @@ Public Class ROEnterResultsDialogue
                End If
 
             End If
-            frm = Nothing
+            frm.Dispose()
          End If
 
       Catch ex As Exception
@@ -646,6 +648,7 @@ Public Class ROEnterResultsDialogue
                   End If
                   Dim frm As FlashMessage = New FlashMessage(sMsg, 5000, Color.FromArgb(255, 150, 150))
                   frm.ShowDialog()
+                  frm.Dispose()
                   ProgressMade = ChoiceState.NotStarted
                   ' Re-armed before clearing, so the clear runs a second pass through
                   ' txtInput_TextChanged that empties the filter and resets the form.
@@ -838,6 +841,7 @@ Public Class ROEnterResultsDialogue
          UpdateSelection()
 
       End If
+      frm.Dispose()
       SetupForm(rowResult)
    End Sub
 
