@@ -38,6 +38,7 @@ Public Class RealignedHcapDialogue
         End If
         If TheSeries Is Nothing Then
             txtHeader.Text = "Set new progressive handicaps"
+            btnOK.Enabled = False
             labAverageOverNRaces.Visible = False
             labPoorPerformanceThreshold.Visible = False
             labRequiredGoodPerformers.Visible = False
@@ -48,6 +49,7 @@ Public Class RealignedHcapDialogue
             nudRacesToAverageOver.Visible = False
         ElseIf TheSeries.tblClassesRow.IsNHC Then
             txtHeader.Text = String.Format("Set realigned handicaps in class '{0}'", TheSeries.tblClassesRow.Name)
+            btnOK.Enabled = True
             labAverageOverNRaces.Visible = False
             labPoorPerformanceThreshold.Visible = False
             labRequiredGoodPerformers.Visible = False
@@ -204,6 +206,7 @@ Public Class RealignedHcapDialogue
                             PrintPage(Documents.GetHcapHistoryDoc(Me.thisSeries.tblClassesRow, 0, State.ClubName, State.TopLeftPrintImage, State.TopRightPrintImage), MyState, True, Enum_DocType.HcapHistory, Me)
                         End If
                     End If
+                    GetWhen.Dispose()
                     GetWhen = Nothing
                 End Using
             Else
