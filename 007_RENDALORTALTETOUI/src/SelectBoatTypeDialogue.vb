@@ -30,7 +30,7 @@ Public Class SelectBoatTypeDialogue
         End If
         For i As Integer = 0 To listTypes.Count - 1
             Dim t As BL.BoatType = listTypes(i)
-            Using row As DataGridViewRow = dgvBoatTypes.Rows(i + 1)
+            Dim row As DataGridViewRow = dgvBoatTypes.Rows(i + 1)
                 row.Tag = t
                 row.Cells(0).Value = t.NameWithoutConfiguration
                 row.Cells(1).Value = t.Config.Category
@@ -39,7 +39,6 @@ Public Class SelectBoatTypeDialogue
                 row.Cells(4).Value = t.Config.Spinnaker
                 row.Cells(5).Value = t.Config.Engine
                 row.Cells(6).Value = t.Config.Keel
-            End Using
         Next
 
     End Sub
