@@ -43,9 +43,8 @@ Public Class SelectClassDialogue
             For i As Integer = 0 To dgvClasses.Rows.Count - 1
                 ' The clicked row keeps whatever state the grid's own toggle gives it.
                 If i = e.RowIndex Then Continue For
-                Using cb As DataGridViewCheckBoxCell = dgvClasses.Rows(i).Cells("colSelected")
-                    cb.Value = False
-                End Using
+                Dim cb As DataGridViewCheckBoxCell = dgvClasses.Rows(i).Cells("colSelected")
+                cb.Value = False
 
             Next
         Catch ex As Exception
