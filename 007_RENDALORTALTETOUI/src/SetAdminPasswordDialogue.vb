@@ -3,7 +3,7 @@ Public Class SetAdminPasswordDialogue
     Protected Overrides Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Case is ignored, so "Abc" and "abc" count as the same password.
         If String.Compare(txtPwdTop.Text, txtPwdBottom.Text, True) = 0 Then
-            If String.Compare(txtPwdTop.Text, String.Empty) = 0 Then
+            If String.Compare(Trim(txtPwdTop.Text), String.Empty) = 0 Then
                 ' Button2 is the default, so pressing Enter cancels instead of removing the
                 ' password.
                 If MessageBox.Show("You will remove the password if you continue.  Anybody will be able to log in as administrator.", State.MyAssemblyInfo.ProductName, _
