@@ -25,7 +25,9 @@ Public Class SpringCleanDialogue
         Try
             ' If the resource is missing, the error is reported and the dialogue still opens with
             ' blank instructions.
-            rtbInstructions.LoadFile(GetManifestResourceStream("RENDALOR.TALTETO.UI.SpringCleanInstructions.rtf"), RichTextBoxStreamType.RichText)
+            Using instructionsStream As System.IO.Stream = GetManifestResourceStream("RENDALOR.TALTETO.UI.SpringCleanInstructions.rtf")
+                rtbInstructions.LoadFile(instructionsStream, RichTextBoxStreamType.RichText)
+            End Using
 
             HelpProvider1.SetHelpKeyword(Me, HelpKeyword)
 
