@@ -992,7 +992,7 @@ Friend Class State
                 Case Enum_DocType.TandemRaces
                     Res = verifyPrintSettings(My.Settings.PrintSetting_TandemRaces)
                 Case Enum_DocType.HcapAnalysisByBoat
-                    Res = My.Settings.PrintSetting_HcapAnalysisByBoat
+                    Res = verifyPrintSettings(My.Settings.PrintSetting_HcapAnalysisByBoat)
                 Case Enum_DocType.HcapAnalysisOfRace
                     Res = verifyPrintSettings(My.Settings.PrintSetting_HcapAnalysisOfRace)
                 Case Enum_DocType.HcapAnalysisByType
