@@ -266,6 +266,29 @@ Public Class OnlineUITests
         End Using
     End Sub
 
+    ''' <summary>A folder typed into the box, not browsed to, is where the site is made, as the preview shows.</summary>
+    <Fact>
+    Public Sub MakeWebSite_IntoATypedFolder_WritesThere()
+        Dim summer As tblSeriesRow = Nothing, lasers As tblSeriesRow = Nothing
+        UseClub(ClubWithResults(summer, lasers))
+        Dim before As String = Path.Combine(m_Folder, "before")
+        Dim typed As String = Path.Combine(m_Folder, "typed")
+        Directory.CreateDirectory(before)
+        Directory.CreateDirectory(typed)
+        SetSetting("StaticWebSiteFolder", before)
+
+        Dim form As New Web_MakeSiteForm()
+        WithMessageBoxesClosed(Sub()
+                                   form.Show()
+                                   Ctl(Of TextBox)(form, "txtFolder").Text = typed
+                                   Handler(form, "txtFolder_LostFocus", Nothing, EventArgs.Empty)
+                                   Handler(form, "btnBaselineRight_Click", EventArgs.Empty)
+                               End Sub, Function() form.IsDisposed)
+
+        Assert.True(File.Exists(Path.Combine(typed, "index.htm")))
+        Assert.False(File.Exists(Path.Combine(before, "index.htm")))
+    End Sub
+
     ' ---- SailRacer (job 18) --------------------------------------------------------------------
 
     ''' <summary>

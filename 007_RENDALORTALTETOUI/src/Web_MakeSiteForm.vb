@@ -44,8 +44,9 @@ Public Class Web_MakeSiteForm
         Try
             Dim myList As List(Of HRRDB.tblSeriesRow) = GetAllSelectedSeries()
             ' With nothing selected the worker ends without writing anything. The completion
-            ' handler still reports the site as complete.
+            ' handler then treats the run as cancelled.
             If myList.Count < 1 Then
+                e.Cancel = True
                 Exit Sub
             End If
             ' The index page is written before any series page, so it lists every selected series
@@ -66,18 +67,19 @@ Public Class Web_MakeSiteForm
                 oWebSite.AddOneSeriesPageAndItsRacePages(MyState.StaticWebSiteFolder, s, MyState.ClubName,
                                                          MyState.TopLeftPrintLogoPath, MyState.TopRightPrintLogoPath,
                                                          bUseStopWatch)
-                ' Progress is reported before the counter moves on, so 4 series report 0, 25, 50
-                ' and 75. The bar never reaches 100 from here, and 3 series round to 0, 33 and 67.
-                bgwMakeWebSite.ReportProgress(CInt(i * 100 / myList.Count))
+                ' Progress is reported after the counter moves on, so 4 series report 25, 50, 75
+                ' and 100, and 3 series round to 33, 67 and 100.
                 i += 1
+                bgwMakeWebSite.ReportProgress(CInt(i * 100 / myList.Count))
                 ' Cancellation is checked only after a series and its race pages are written, so
                 ' the series in progress always finishes.
                 If bgwMakeWebSite.CancellationPending Then
+                    e.Cancel = True
                     Exit For
                 End If
             Next
         Catch ex As Exception
-            MessageBox.Show(ex.ToString)
+            Throw
         End Try
     End Sub
 
@@ -92,6 +94,15 @@ Public Class Web_MakeSiteForm
     Private Sub bgwMakeWebSite_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) _
         Handles bgwMakeWebSite.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                MessageBox.Show(e.Error.ToString)
+                Me.Close()
+                Exit Sub
+            End If
+            If e.Cancelled Then
+                Me.Close()
+                Exit Sub
+            End If
             Dim result As DialogResult = MessageBox.Show(String.Format("Web site complete.{0}", vbCrLf) & "Do you want to open your browser to see it?", _
                 MyState.MyAssemblyInfo.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If result = DialogResult.Yes Then
@@ -116,8 +127,11 @@ Public Class Web_MakeSiteForm
     ''' </summary>
     Protected Overrides Sub btnBaselineMiddle_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         MyState.MyHRRDB.RejectChanges()
-        bgwMakeWebSite.CancelAsync()
-        Me.Close()
+        If bgwMakeWebSite.IsBusy Then
+            bgwMakeWebSite.CancelAsync()
+        Else
+            Me.Close()
+        End If
     End Sub
 
     ''' <summary>
@@ -128,6 +142,9 @@ Public Class Web_MakeSiteForm
             ProgressBar1.Value = 0
             ProgressBar1.Visible = True
             MyState.MyHRRDB.AcceptChanges()
+            If MyState.myComputer.FileSystem.DirectoryExists(Trim$(txtFolder.Text)) Then
+                MyState.StaticWebSiteFolder = Trim$(txtFolder.Text)
+            End If
             MakeWebSite()
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
@@ -340,7 +357,9 @@ Public Class Web_MakeSiteForm
         MyState.MyHRRDB.AcceptChanges()
         MDIform.HelpProvider1.SetHelpKeyword(MDIform, HelpKeyword)
         ' Load the instructions into the screen.
-        rtbInstructions.LoadFile(GetManifestResourceStream("RENDALOR.TALTETO.UI.WebSiteInstructions.rtf"), RichTextBoxStreamType.RichText)
+        Using InstructionsStream As IO.Stream = GetManifestResourceStream("RENDALOR.TALTETO.UI.WebSiteInstructions.rtf")
+            rtbInstructions.LoadFile(InstructionsStream, RichTextBoxStreamType.RichText)
+        End Using
 
         txtFolder.Text = MyState.StaticWebSiteFolder
         ' Load the dropdown with all the classes and allocate the checkboxes accordingly.
