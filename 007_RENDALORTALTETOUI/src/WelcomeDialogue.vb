@@ -13,7 +13,9 @@ Public Class WelcomeDialogue
     Private Sub WelcomeDialogue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' If this load fails, the help keyword below is never set.
-            Me.rtbInstructions.LoadFile(GetManifestResourceStream("RENDALOR.TALTETO.UI.Welcome.rtf"), RichTextBoxStreamType.RichText)
+            Using rtfStream As System.IO.Stream = GetManifestResourceStream("RENDALOR.TALTETO.UI.Welcome.rtf")
+                Me.rtbInstructions.LoadFile(rtfStream, RichTextBoxStreamType.RichText)
+            End Using
             HelpProvider1.SetHelpKeyword(Me, Me.HelpKeyword)
         Catch ex As Exception
             ErrorMessage("WelcomeDialogue - WelcomeDialogue_Load", ex)
