@@ -82,4 +82,26 @@ Public Class AnalysisTests
         Assert.Equal({"Fast Laser", "Gipsy", "Sole", "Topsy"}, turnouts.Select(Function(r) r.Name).ToArray())
     End Sub
 
+    ''' <summary>
+    ''' Turnout by race for an NHC series: the progressive handicaps worked out while counting
+    ''' are taken out again, so the club's handicaps are as they were.
+    ''' </summary>
+    <Fact>
+    Public Sub TurnoutByRace_NHCSeries_LeavesNoProgressiveHandicaps()
+        Dim club As New TestClub()
+        Dim cruisers = club.AddClass("Cruisers", HcapTypes.NHC)
+        club.AddBoat("3001", "Ariel", "Cruiser", cruisers, 0.95)
+        club.AddBoat("3002", "Bonito", "Cruiser", cruisers, 1.0)
+        Dim series = club.AddSeries(cruisers, "Evening", TestClub.RaceDay, Day2)
+        For Each race In TestClub.Races(series)
+            club.Finish(race, "3001", TimeSpan.FromSeconds(3800))
+            club.Finish(race, "3002", TimeSpan.FromSeconds(3500))
+        Next
+        Dim hcaps As Integer = club.Data.tblHcaps.Count
+
+        RENDALOR.TALTETO.Outputs.Documents.GetTurnoutByRaceDoc("Test SC", New List(Of tblSeriesRow) From {series}, Nothing, Nothing)
+
+        Assert.Equal(hcaps, club.Data.tblHcaps.Count)
+    End Sub
+
 End Class

@@ -1754,7 +1754,7 @@ Public Class Documents
             Dim LastClass As Integer = -1
             Dim MaxBoats As Integer
             For Each thisSeries As BL.HRRDB.tblSeriesRow In SeriesList
-                Dim thisResults As BL.ResultsOfSeries = thisSeries.GetSeriesResults(Date.MaxValue, True, False)
+                Using thisResults As BL.ResultsOfSeries = thisSeries.GetSeriesResults(Date.MaxValue, True, False)
                 NewGroup = New OutputGroup
                 If thisSeries.ClassKey <> LastClass Then
                     LastClass = thisSeries.ClassKey
@@ -1803,6 +1803,7 @@ Public Class Documents
                 Next
 
                 theseOutputLines.DataGroups.Add(NewGroup)
+                End Using
             Next
             theseOutputLines.AddBottomLeft("Lines marked 'Overall' show the number of boats that took part in any race in the series")
         End If
