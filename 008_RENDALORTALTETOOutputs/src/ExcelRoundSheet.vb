@@ -27,8 +27,8 @@ Public Class ExcelRoundSheet
 
     Public Sub New(ByVal thisClubName As String, ByVal theseRaces As List(Of tblRacesRow), ByVal showByThis As Enum_ShowBy)
 
-        ' An empty or Nothing race list returns before any field is set, so no workbook is loaded.
-        If theseRaces Is Nothing OrElse theseRaces.Count <= 0 Then Exit Sub
+        ' A Nothing race list is treated as empty, so the workbook still loads with only the club name.
+        If theseRaces Is Nothing Then theseRaces = New List(Of tblRacesRow)
 
         ClubName = thisClubName
         iShowBy = showByThis
