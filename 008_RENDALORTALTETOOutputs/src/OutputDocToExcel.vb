@@ -188,8 +188,8 @@ Public Class OutputDocToExcel
     End Sub
 
     ''' <summary>
-    ''' bFirst changes only after the whole first group, so every line of the first group gets a
-    ''' thin top border and later groups get none. Double borders mark the outer left and right
+    ''' bFirst is cleared after the first data line, so only that line gets a thin top border,
+    ''' under the header, and later lines get none. Double borders mark the outer left and right
     ''' columns.
     ''' </summary>
     Private Sub SetTableData()
@@ -203,6 +203,7 @@ Public Class OutputDocToExcel
                 Me.iRow += 1
                 If bFirst Then
                     Format.Borders.Top.Style = TFlxBorderStyle.Thin
+                    bFirst = False
                 Else
                     Format.Borders.Top.Style = TFlxBorderStyle.None
                 End If
