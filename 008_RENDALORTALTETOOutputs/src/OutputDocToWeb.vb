@@ -104,7 +104,7 @@ Public Class OutputDocToWeb
         ' The fixed name means each call overwrites the previous preview.
         Dim tmpFN As String = String.Format("{0}\temp.htm", sTempDirectory)
 
-        My.Computer.FileSystem.WriteAllText(tmpFN, Me.ToString, False)
+        My.Computer.FileSystem.WriteAllText(tmpFN, MakeWebPage(False), False)
         ' Copying the logos into the temp folder lets the name-only src values resolve.
         CopyLogos(sTempDirectory)
 
