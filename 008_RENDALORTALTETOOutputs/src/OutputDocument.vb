@@ -499,7 +499,7 @@ Public Class OutputDocument
 
                             ' got to do some chopping and re-arrranging here for the class attribute
                             If (String.IsNullOrEmpty(item.CSSClass)) Then
-                                data = String.Format("<td>{0}</td>{1}", System.Web.HttpUtility.HtmlEncode(item.ToString), ControlChars.NewLine)
+                                data = String.Format("<td>{0}</td>{1}", item.ToHTMLString, ControlChars.NewLine)
                             Else
                                 data = String.Format("<td class=""{0}"">{1}</td>{2}", System.Web.HttpUtility.HtmlAttributeEncode(item.CSSClass), item.ToHTMLString, ControlChars.NewLine)
                             End If
