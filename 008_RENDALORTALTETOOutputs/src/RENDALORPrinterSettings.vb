@@ -6,6 +6,18 @@ Imports System.Drawing.Printing
 ''' </summary>
 Public Class RENDALORPrinterSettings : Inherits PrinterSettings
 
+    Private ReadOnly mPageSettings As PageSettings = New PageSettings(Me)
+
+    ''' <summary>
+    ''' The base property builds a new page-settings object on each access, so callers read the
+    ''' remembered orientation and paper here.
+    ''' </summary>
+    Public Shadows ReadOnly Property DefaultPageSettings() As PageSettings
+        Get
+            Return mPageSettings
+        End Get
+    End Property
+
     ''' <summary>
     ''' Margins use the units of System.Drawing.Printing.Margins, which are hundredths of an inch.
     ''' </summary>
@@ -16,7 +28,7 @@ Public Class RENDALORPrinterSettings : Inherits PrinterSettings
         Me.MarginBottom = BottomMargin
         Me.MarginLeft = LeftMargin
         Me.MarginRight = RightMargin
-        Me.DefaultPageSettings.Landscape = IsLandscape
+        mPageSettings.Landscape = IsLandscape
         Me.ConstrainToOneSheetWide = IsConstrainedToOneSheetInWidth
 
     End Sub
@@ -50,7 +62,7 @@ Public Class RENDALORPrinterSettings : Inherits PrinterSettings
             sb.Append(String.Format("{0}, ", Me.MarginBottom))
             sb.Append(String.Format("{0}, ", Me.MarginLeft))
             sb.Append(String.Format("{0}, ", Me.MarginRight))
-            sb.Append(If(Me.DefaultPageSettings.Landscape, "Landscape" & ", ", "Portrait" & ", "))
+            sb.Append(If(mPageSettings.Landscape, "Landscape" & ", ", "Portrait" & ", "))
             sb.Append(Me.ConstrainToOneSheetWide.ToString)
 
             Return sb.ToString
@@ -68,7 +80,7 @@ Public Class RENDALORPrinterSettings : Inherits PrinterSettings
             If Terms.Length >= 4 Then Int32.TryParse(Terms(3), Me.MarginRight)
             ' Only "landscape", ignoring case and surrounding spaces, gives landscape; any other
             ' text gives portrait.
-            If Terms.Length >= 5 Then Me.DefaultPageSettings.Landscape = CBool(If(String.Compare(Trim(Terms(4)), "landscape", True) = 0, 1, 0))
+            If Terms.Length >= 5 Then mPageSettings.Landscape = CBool(If(String.Compare(Trim(Terms(4)), "landscape", True) = 0, 1, 0))
             If Terms.Length >= 6 Then Boolean.TryParse(Terms(5), Me.ConstrainToOneSheetWide)
 
         End Set
@@ -82,37 +94,37 @@ Public Class RENDALORPrinterSettings : Inherits PrinterSettings
     ''' </summary>
     Public Overloads Property MarginBottom() As Integer
         Get
-            Return MyBase.DefaultPageSettings.Margins.Bottom
+            Return mPageSettings.Margins.Bottom
         End Get
         Set(ByVal Value As Integer)
-            MyBase.DefaultPageSettings.Margins.Bottom = Value
+            mPageSettings.Margins.Bottom = Value
         End Set
     End Property
 
     Public Overloads Property MarginLeft() As Integer
         Get
-            Return MyBase.DefaultPageSettings.Margins.Left
+            Return mPageSettings.Margins.Left
         End Get
         Set(ByVal Value As Integer)
-            MyBase.DefaultPageSettings.Margins.Left = Value
+            mPageSettings.Margins.Left = Value
         End Set
     End Property
 
     Public Overloads Property MarginRight() As Integer
         Get
-            Return MyBase.DefaultPageSettings.Margins.Right
+            Return mPageSettings.Margins.Right
         End Get
         Set(ByVal Value As Integer)
-            MyBase.DefaultPageSettings.Margins.Right = Value
+            mPageSettings.Margins.Right = Value
         End Set
     End Property
 
     Public Overloads Property MarginTop() As Integer
         Get
-            Return MyBase.DefaultPageSettings.Margins.Top
+            Return mPageSettings.Margins.Top
         End Get
         Set(ByVal Value As Integer)
-            MyBase.DefaultPageSettings.Margins.Top = Value
+            mPageSettings.Margins.Top = Value
         End Set
     End Property
 
