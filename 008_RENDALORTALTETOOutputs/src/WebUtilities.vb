@@ -24,16 +24,22 @@ Public Class WebUtilities
                 sFlag = sFlag.ToLower.Substring(0, 1)
                 Select Case sFlag
                     Case "a" To "z"
-                        ' A missing resource gives a null stream. FromStream then throws, and
+                        ' A missing resource gives a null stream. Copying it then throws, and
                         ' the Catch turns that into Nothing.
                         Using strmFlag As Stream = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(
                                String.Format("RENDALOR.TALTETO.Outputs.flag_{0}.gif", sFlag))
-                            oOut = System.Drawing.Image.FromStream(strmFlag)
+                            Dim msFlag As New MemoryStream()
+                            strmFlag.CopyTo(msFlag)
+                            msFlag.Position = 0
+                            oOut = System.Drawing.Image.FromStream(msFlag)
                         End Using
                     Case "0" To "9"
                         Using strmFlag As Stream = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(
                             String.Format("RENDALOR.TALTETO.Outputs.flag_{0}.gif", sFlag))
-                            oOut = System.Drawing.Image.FromStream(strmFlag)
+                            Dim msFlag As New MemoryStream()
+                            strmFlag.CopyTo(msFlag)
+                            msFlag.Position = 0
+                            oOut = System.Drawing.Image.FromStream(msFlag)
                         End Using
                 End Select
             Catch ex As Exception
@@ -100,8 +106,11 @@ Public Class WebUtilities
     Public Sub CopyDummyWebPage(ByVal ToFolder As String)
         If My.Computer.FileSystem.DirectoryExists(ToFolder) Then
 
-            Dim dummyHTML As String = New StreamReader(System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(
-                     "RENDALOR.TALTETO.Outputs.dummy.htm")).ReadToEnd
+            Dim dummyHTML As String
+            Using SR As New StreamReader(System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(
+                     "RENDALOR.TALTETO.Outputs.dummy.htm"))
+                dummyHTML = SR.ReadToEnd
+            End Using
             myComputer.FileSystem.WriteAllText(String.Format("{0}\Dummy.htm", ToFolder), dummyHTML, False)
         Else
             Throw New BL.RendalorException(String.Format("Folder '{0}' does not exist.", ToFolder))
