@@ -445,7 +445,7 @@ Public Class HcapAnalysis
         For Each rowHcapTypesDB As BL.RefTables.refHcapTypesRow In oRefTables.refHcapTypes.Rows
 
             ' handicap type code has to be valid (not Level); 10 and 11 are now NHC_Reg and NHC, which are analysed
-            If (rowHcapTypesDB.HcapType_Typed = Nothing) Then
+            If (rowHcapTypesDB.HcapType_Typed = RENDALOR.TALTETO.BL.RENDALORBase.HcapTypes.Level) Then
                 Continue For
             End If
 

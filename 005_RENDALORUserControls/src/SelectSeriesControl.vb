@@ -40,9 +40,9 @@ Public Class SelectSeriesControl
         If CType(cn.Tag, tblSeriesRow) Is thisSeries Then
           found = True
           If setCheckMark Then
-            cn.ImageIndex = 1
+            cn.ImageIndex = NodeState.Checked
           Else
-            cn.ImageIndex = 0
+            cn.ImageIndex = NodeState.Unchecked
           End If
           thisSeriesTree = cn
           Exit For
@@ -51,9 +51,9 @@ Public Class SelectSeriesControl
       If Not found Then
         thisSeriesTree = New TreeNode(thisSeries.Name) With {.Tag = thisSeries, .Checked = setCheckMark}
         If setCheckMark Then
-          thisSeriesTree.ImageIndex = 1
+          thisSeriesTree.ImageIndex = NodeState.Checked
         Else
-          thisSeriesTree.ImageIndex = 0
+          thisSeriesTree.ImageIndex = NodeState.Unchecked
         End If
         thisClassTree.Nodes.Add(thisSeriesTree)
       End If

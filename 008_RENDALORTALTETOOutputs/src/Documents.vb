@@ -462,7 +462,7 @@ Public Class Documents
 
             Else
                 ' do multiple classes
-                Dim TheseSwitches As BL.RENDALORBase.SeriesSwitches = BL.RENDALORBase.SeriesSwitches.ShowSelFlags Or BL.RENDALORBase.SeriesSwitches.ShowBoatName Or BL.RENDALORBase.SeriesSwitches.ShowBoatType Or CType(64, BL.RENDALORBase.SeriesSwitches)
+                Dim TheseSwitches As BL.RENDALORBase.SeriesSwitches = BL.RENDALORBase.SeriesSwitches.ShowSelFlags Or BL.RENDALORBase.SeriesSwitches.ShowBoatName Or BL.RENDALORBase.SeriesSwitches.ShowBoatType Or BL.RENDALORBase.SeriesSwitches.ShowFullSailText
                 ' The DataTable is disposed when the block ends. Each cell is copied out with
                 ' ToString, so the document keeps no reference to the table.
                 Using thisDT As DataTable = MyHRRDB.tblClasses.GetCrossTab(TheseSwitches, SelectedClasses)
@@ -2176,9 +2176,9 @@ Public Class Documents
 
         Dim NewGroup As New OutputGroup
         Dim NewRow As OutputRow = New OutputRow
-        ' A value of 0 is treated like the handicap-range layout but without the boat list
-        ' column, so an unset option still prints the table of starts.
-        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse CInt(PursuitOutputType) = 0 Then
+        ' HandicapRangeOnly (0, also an unset option) gives the handicap-range layout without the
+        ' boat list column, so it still prints the table of starts.
+        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse PursuitOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly Then
             NewRow.Add(New OutputItem("Start", True, OutputItem.PrintAlignment.left, Nothing, "date"))
             NewRow.Add(New OutputItem("Time", True, OutputItem.PrintAlignment.centre, Nothing, "time"))
             NewRow.Add(New OutputItem("Slowest Hcap", True, OutputItem.PrintAlignment.centre, Nothing, "hcap"))
@@ -2198,7 +2198,7 @@ Public Class Documents
 
         ' This test must match the header test above. Any other value except
         ' StartTimeForEachBoat prints the per-boat header with no rows.
-        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse CInt(PursuitOutputType) = 0 Then
+        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse PursuitOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly Then
             Dim PursuitStarts As List(Of BL.PursuitStart) = rowRace.GetPursuitStarts
             ' Starts are numbered from 1 in the order GetPursuitStarts returns them.
             For PursuitStartCounter As Integer = 0 To PursuitStarts.Count - 1
