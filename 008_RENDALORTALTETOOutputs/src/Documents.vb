@@ -1179,7 +1179,7 @@ Public Class Documents
         theseOutputLines.PrintLogoTopLeft = TopLeftPrintImage
         theseOutputLines.PrintLogoTopRight = TopRightPrintImage
 
-        Dim ButtonName As String = "Race Schedule - "
+        Dim BannerText As String = "Race Schedule - "
 
         Dim theseSeries As List(Of BL.HRRDB.tblSeriesRow) = BL.RENDALORBase.GetSeriesList(RaceList)
         Dim theseClasses As List(Of BL.HRRDB.tblClassesRow) = BL.RENDALORBase.GetClassList(theseSeries)
@@ -1188,17 +1188,17 @@ Public Class Documents
         ' gives zero classes and so reaches "Multiple Classes", with no rows and no count
         ' line.
         If theseClasses.Count = MyHRRDB.tblClasses.Count AndAlso theseClasses.Count > 1 Then
-            ButtonName &= "All Classes"
+            BannerText &= "All Classes"
         ElseIf theseClasses.Count = 1 Then
             If theseSeries.Count = 1 Then
-                ButtonName &= String.Format("Class: {0}, Series {1}", theseClasses(0).Name, theseSeries(0).Name)
+                BannerText &= String.Format("Class: {0}, Series {1}", theseClasses(0).Name, theseSeries(0).Name)
             Else
-                ButtonName &= String.Format("Class: {0}", theseClasses(0).Name)
+                BannerText &= String.Format("Class: {0}", theseClasses(0).Name)
             End If
         Else
-            ButtonName &= "Multiple Classes"
+            BannerText &= "Multiple Classes"
         End If
-        theseOutputLines.AddBanner(ButtonName)
+        theseOutputLines.AddBanner(BannerText)
 
         ' The class column appears only when races span several classes. The series column
         ' also appears when one class has several series. The data rows below test the same
@@ -1948,18 +1948,18 @@ Public Class Documents
         If rowRace.tblSeriesRow.IsTandem Then
             ' Notes are gathered only from source races that have them, and are printed after
             ' the list of sources.
-            Dim theseRoceRaceSources As List(Of BL.HRRDB.tblRacesRow) = rowRace.TandemRaceSources
-            Dim theseRace0RaceNotes As New List(Of String)
-            If theseRoceRaceSources.Count >= 1 Then
+            Dim theseSourceRaces As List(Of BL.HRRDB.tblRacesRow) = rowRace.TandemRaceSources
+            Dim theseSourceRaceNotes As New List(Of String)
+            If theseSourceRaces.Count >= 1 Then
                 theseOutputLines.AddBottomLeft("This is a tandem race drawn from the following real race results:")
-                For Each RealRace As BL.HRRDB.tblRacesRow In theseRoceRaceSources
+                For Each RealRace As BL.HRRDB.tblRacesRow In theseSourceRaces
                     theseOutputLines.AddBottomLeft(String.Format("   Class: {0}, Series: {1}, {2}", RealRace.tblSeriesRow.tblClassesRow.Name, RealRace.tblSeriesRow.Name, RealRace.Name))
-                    If Not String.IsNullOrEmpty(RealRace.Notes) Then theseRace0RaceNotes.Add(RealRace.Notes)
+                    If Not String.IsNullOrEmpty(RealRace.Notes) Then theseSourceRaceNotes.Add(RealRace.Notes)
                 Next
             End If
-            If theseRace0RaceNotes.Count > 0 Then
+            If theseSourceRaceNotes.Count > 0 Then
                 theseOutputLines.AddBottomLeft("The following notes come from the real races:")
-                For Each aNote As String In theseRace0RaceNotes
+                For Each aNote As String In theseSourceRaceNotes
                     theseOutputLines.AddBottomLeft(aNote)
                 Next
             End If

@@ -108,11 +108,11 @@ Public Class OutputDocToWeb
         ' Copying the logos into the temp folder lets the name-only src values resolve.
         CopyLogos(sTempDirectory)
 
-        Using ooo As New Process
+        Using oProcess As New Process
             ' Starting a .htm file opens it with the program Windows associates with that
             ' extension. Disposing the Process object afterwards does not close that program.
-            ooo.StartInfo.FileName = tmpFN
-            ooo.Start()
+            oProcess.StartInfo.FileName = tmpFN
+            oProcess.Start()
         End Using
     End Sub
 

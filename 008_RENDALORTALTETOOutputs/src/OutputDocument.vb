@@ -456,10 +456,10 @@ Public Class OutputDocument
                 For Each headerRow As OutputRow In DataHeaderLines
                     MyBuilder.Append(String.Format("<tr>{0}", ControlChars.NewLine))
 
-                    Dim friggsRequired As Integer = 0
+                    Dim cellCount As Integer = 0
 
                     For Each item As OutputItem In headerRow
-                        friggsRequired += 1
+                        cellCount += 1
 
                         If (String.IsNullOrEmpty(item.CSSClass)) Then
                             MyBuilder.Append(String.Format("<th>{0}</th>{1}", item.ToHTMLString, ControlChars.NewLine))
@@ -471,7 +471,7 @@ Public Class OutputDocument
 
                     ' Header padding uses th cells so the header row keeps the same cell type
                     ' throughout.
-                    For i As Integer = friggsRequired + 1 To maxCols ' pop empty cells on the end
+                    For i As Integer = cellCount + 1 To maxCols ' pop empty cells on the end
                         MyBuilder.Append(String.Format("<th>{0}</th>{1}", nbsp, ControlChars.NewLine))
                     Next
                     MyBuilder.Append(String.Format("</tr>{0}", ControlChars.NewLine))
@@ -492,10 +492,10 @@ Public Class OutputDocument
                             MyBuilder.Append(String.Format("<tr class=""odd"">{0}", ControlChars.NewLine))
                         End If
 
-                        Dim friggsRequired As Integer = 0
+                        Dim cellCount As Integer = 0
 
                         For Each item As OutputItem In row
-                            friggsRequired += 1
+                            cellCount += 1
 
                             ' got to do some chopping and re-arrranging here for the class attribute
                             If (String.IsNullOrEmpty(item.CSSClass)) Then
@@ -529,7 +529,7 @@ Public Class OutputDocument
                             shadeThisRow = Not shadeThisRow
                         End If
 
-                        For i As Integer = friggsRequired + 1 To maxCols ' pop empty cells on the end
+                        For i As Integer = cellCount + 1 To maxCols ' pop empty cells on the end
                             MyBuilder.Append(String.Format("<td>{0}</td>{1}", nbsp, ControlChars.NewLine))
                         Next
                         MyBuilder.Append(String.Format("</tr>{0}", ControlChars.NewLine))
@@ -541,13 +541,13 @@ Public Class OutputDocument
                     ' Footer rows put no line break between cells, and their padding cells lack
                     ' the datafooter class.
                     MyBuilder.Append("<tr>")
-                    Dim friggsRequired As Integer = 0
+                    Dim cellCount As Integer = 0
 
                     For Each item As OutputItem In footerRow
-                        friggsRequired += 1
+                        cellCount += 1
                         MyBuilder.Append(String.Format("<td class=""datafooter"">{0}</td>", item.ToHTMLString))
                     Next
-                    For i As Integer = friggsRequired + 1 To maxCols ' pop empty cells on the end
+                    For i As Integer = cellCount + 1 To maxCols ' pop empty cells on the end
                         MyBuilder.Append(String.Format("<td>{0}</td>", nbsp))
 
                     Next
