@@ -207,7 +207,7 @@ Public Class Documents
                 Case RENDALORBase.HcapTypes.ASY
                     NewRow.Add(New OutputItem("ASY", True, OutputItem.PrintAlignment.centre, Nothing, "ASY"))
                 Case RENDALORBase.HcapTypes.NHC_Reg
-                    ' Town_NHC and Yard_NHC share a single "NHC" column. Whichever comes first
+                    ' NHC_Reg and NHC share a single "NHC" column. Whichever comes first
                     ' in theseHcapTypes creates it, and the other adds nothing, so the header
                     ' has one NHC cell even when both types are present.
                     If Not NHCShown Then
@@ -1092,7 +1092,7 @@ Public Class Documents
         End If
 
         If oResultsOfSeries.Series.tblClassesRow.HcapType_Typed = BL.RENDALORBase.HcapTypes.NHC Then
-            ' Shown only for Yard_NHC classes. The ratio is formatted to four decimals, so
+            ' Shown only for NHC classes. The ratio is formatted to four decimals, so
             ' 0.98765 prints as "0.9877".
             theseOutputLines.AddBottomRight(String.Format("The handicap realignment ratio at the end of the series is {0:0.0000}", oResultsOfSeries.realignmentRatio))
         End If
@@ -1933,7 +1933,7 @@ Public Class Documents
         End With
         ' If this is a level rating race, add a line with the race length.
         If rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.Level Then
-            ' Race length is added only for RYALvl classes, with one decimal place in nautical
+            ' Race length is added only for Level classes, with one decimal place in nautical
             ' miles.
             theseOutputLines.AddBottomLeft(String.Format("Race length {0:0.0} nm.", rowRace.Miles))
         End If
