@@ -68,8 +68,7 @@ Public Class ISAF
             Integer.TryParse(StartTime.Substring(4, 2), Second)
             ' DateSerial gives midnight of the start date, and the time is added on top. For
             ' example "093015" adds 9 h, 30 min and 15 s.
-            Dim rtnDateTime = dtRaceStart.AddHours(Hour).AddMinutes(Minute).AddSeconds(Second)
-            Return rtnDateTime
+            Return dtRaceStart.AddHours(Hour).AddMinutes(Minute).AddSeconds(Second)
         Else
             Throw New RendalorException("The start time for a race is in the wrong format - " & StartTime)
         End If
@@ -347,7 +346,7 @@ Public Class ISAF
         Dim RaceList = LoadRaceTable(docEvent, rowSeries)
 
         'load the results
-        Dim ResultList = LoadResultsTable(docEvent, RaceList, BoatList)
+        LoadResultsTable(docEvent, RaceList, BoatList)
     End Sub
 
     ''' <summary>

@@ -221,8 +221,7 @@ Public Class ResultStatus64
     Public Property Status64() As Int64
         Get
             Dim TypedStatus = GetStatus_Typed()
-            Dim ReturnValue As Int64 = MakeStatus64(TypedStatus, GetStatusSupplement(TypedStatus))
-            Return ReturnValue
+            Return MakeStatus64(TypedStatus, GetStatusSupplement(TypedStatus))
         End Get
         Set(ByVal Variable As Int64)
             Dim StatusType = ExtractStatus_Typed(Variable)

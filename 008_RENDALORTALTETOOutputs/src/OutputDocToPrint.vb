@@ -475,8 +475,7 @@ Public Class OutputDocToPrint
         ' The page footer's height at the bottom of the margin area is kept clear of the
         ' table.
         Dim bottomLine As Single = (e.MarginBounds.Bottom - PageFooterHeight)
-        Dim ypyTHH As Single = (yPos + thisHeight)
-        Return ypyTHH <= bottomLine
+        Return (yPos + thisHeight) <= bottomLine
     End Function
 
     Private Sub FirstPage(ByVal e As Printing.PrintPageEventArgs, ByRef yPos As Single)

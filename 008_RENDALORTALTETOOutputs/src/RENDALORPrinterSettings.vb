@@ -68,7 +68,7 @@ Public Class RENDALORPrinterSettings : Inherits PrinterSettings
             If Terms.Length >= 4 Then Int32.TryParse(Terms(3), Me.MarginRight)
             ' Only "landscape", ignoring case and surrounding spaces, gives landscape; any other
             ' text gives portrait.
-            If Terms.Length >= 5 Then Me.DefaultPageSettings.Landscape = CBool(If(String.Compare(Trim(Terms(4)), "landscape", True) = 0, 1, 0))
+            If Terms.Length >= 5 Then Me.DefaultPageSettings.Landscape = (String.Compare(Trim(Terms(4)), "landscape", True) = 0)
             If Terms.Length >= 6 Then Boolean.TryParse(Terms(5), Me.ConstrainToOneSheetWide)
 
         End Set
