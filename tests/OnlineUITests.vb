@@ -7,7 +7,7 @@ Imports RENDALOR.TALTETO.BL.RENDALORBase
 Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
-''' The online and web-site screens through their own code (jobs 16, 17, 18, 20, 22): the Club Results
+''' The online and web-site screens through their own code: the Club Results
 ''' Service upload screen (expired account blocked; behind the check the worker uploads and the
 ''' officials get their e-mail), Make web site, the SailRacer upload form, a race's upload to RYA PY,
 ''' Send e-mails.
@@ -137,7 +137,7 @@ Public Class OnlineUITests
         Return club
     End Function
 
-    ' ---- Club Results Service (job 16) --------------------------------------------------------
+    ' ---- Club Results Service --------------------------------------------------------
 
     ''' <summary>
     ''' The account has expired (the stand-in's accounts expire on the day they were registered):
@@ -203,7 +203,7 @@ Public Class OnlineUITests
         Assert.Contains("Evening", mail)
     End Sub
 
-    ' ---- Make web site (job 17) ---------------------------------------------------------------
+    ' ---- Make web site ---------------------------------------------------------------
 
     ''' <summary>
     ''' Make web site writes into the chosen folder an index linking every series page, a page per
@@ -266,7 +266,7 @@ Public Class OnlineUITests
         End Using
     End Sub
 
-    ' ---- SailRacer (job 18) --------------------------------------------------------------------
+    ' ---- SailRacer --------------------------------------------------------------------
 
     ''' <summary>
     ''' The SailRacer screen lists the series with results; its Upload button writes the upload form
@@ -306,7 +306,7 @@ Public Class OnlineUITests
         Assert.Contains("1002", html)
     End Sub
 
-    ' ---- RYA PY (job 20) ------------------------------------------------------------------------
+    ' ---- RYA PY ------------------------------------------------------------------------
 
     ''' <summary>
     ''' Analyse handicaps, the race shown sent to RYA PY (as "Send all eligible races" sends each):
@@ -333,7 +333,7 @@ Public Class OnlineUITests
         End Using
     End Sub
 
-    ' ---- E-mails (job 22) -----------------------------------------------------------------------
+    ' ---- E-mails -----------------------------------------------------------------------
 
     ''' <summary>
     ''' Send e-mails: ticking "Copy to officials" adds the officials' addresses to the list and

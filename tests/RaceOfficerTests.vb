@@ -5,7 +5,7 @@ Imports RENDALOR.TALTETO.BL.RENDALORBase
 Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
-''' Job 15: the race officer's results entry. The race officer has chosen the Handicap class's race
+''' The race officer's results entry. The race officer has chosen the Handicap class's race
 ''' of the day (as the choose-races screen leaves it: the ChooseRaces row ticked, the race in the
 ''' state's selection); the tests then drive the results dialogue and the add-boat dialogue through
 ''' their own handlers, as a click or a keystroke would.

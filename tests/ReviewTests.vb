@@ -15,7 +15,7 @@ Public Class ReviewUICollection
 End Class
 
 ''' <summary>
-''' Review by series and Review by date (jobs 12 and 13) through the screens' own code: the series
+''' Review by series and Review by date through the screens' own code: the series
 ''' list opens a series' results table, its Review button opens the race's results, whose Edit
 ''' button opens the result editor; the date list opens the day's races. The club is TestClub. The
 ''' screens' handlers are Private, so they are called by reflection, with the grid cell clicked.

@@ -6,7 +6,7 @@ Imports System.Reflection
 Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
-''' The Race schedule and Tandem series screens (jobs 10 and 11), through the code they call as
+''' The Race schedule and Tandem series screens, through the code they call as
 ''' they call it: AdminScheduleForm (new series, new races, start sequence, pursuit start times,
 ''' copy to another class, spring clean, race list) and AdminTandemForm (tandem series made by
 ''' dragging series and races of other classes). The club is TestClub. The UI's dialogues and

@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
-''' The Setup screen (job 14) through the program's own code: the permission boxes on the Setup
+''' The Setup screen through the program's own code: the permission boxes on the Setup
 ''' screen decide which buttons a user who is not the administrator gets on the main window, the
 ''' default scoring edited there is kept as the data holds it, and the From address is only taken
 ''' with the check code the e-mailer sent to it.

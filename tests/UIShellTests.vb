@@ -4,7 +4,7 @@ Imports RENDALOR.TALTETO.FileInOut
 Imports RENDALOR.TALTETO.UI
 
 ''' <summary>
-''' 007 UI shell (jobs 1-6): the recent-files list kept in the settings, the file named on the
+''' 007 UI shell: the recent-files list kept in the settings, the file named on the
 ''' command line opened at start, the demonstration data and the settings of an older installation.
 ''' </summary>
 Public Class UIShellTests

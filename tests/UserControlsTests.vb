@@ -12,7 +12,7 @@ Public Class UserControlsTests
         Return DirectCast(parent.Controls.Find(name, True)(0), T)
     End Function
 
-    ' ------------------------------------------------------------------ WindControl (job 15)
+    ' ------------------------------------------------------------------ WindControl
 
     <Fact>
     Public Sub WindControl_WindStringRoundTrips()
@@ -27,7 +27,7 @@ Public Class UserControlsTests
         End Using
     End Sub
 
-    ' ------------------------------------------------------------------ ResultControl (job 15)
+    ' ------------------------------------------------------------------ ResultControl
 
     <Fact>
     Public Sub ResultControl_StopWatchEntryGivesFinishTimeFromStart()
@@ -62,7 +62,7 @@ Public Class UserControlsTests
         End Using
     End Sub
 
-    ' ------------------------------------------------------------------ BoatConfigControl (job 9)
+    ' ------------------------------------------------------------------ BoatConfigControl
 
     <Fact>
     Public Sub BoatConfigControl_EditingAPartChangesConfigAndConfigTyped()
