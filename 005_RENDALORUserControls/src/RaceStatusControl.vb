@@ -94,10 +94,10 @@ Public Class RaceStatusControl
         Set(ByVal value As Integer)
             ' Out-of-range values are clamped to the nearest end of -2 to 2, so 7 is handled as 2
             ' and -9 as -2.
-            If value > 2 Then
-                value = 2
-            ElseIf value < -2 Then
-                value = -2
+            If value > RENDALORBase.RaceStatus.Validated Then
+                value = RENDALORBase.RaceStatus.Validated
+            ElseIf value < RENDALORBase.RaceStatus.Abandoned Then
+                value = RENDALORBase.RaceStatus.Abandoned
             End If
 
             ' A value inside the range that matches no case leaves the current selection

@@ -67,7 +67,7 @@ Public Class ExcelRoundSheet
 
         GetBoatList = New List(Of tblBoatsRow)
         For Each rc In RaceList
-            For Each bt In rc.tblSeriesRow.tblClassesRow.GetBoatsInClass(0)
+            For Each bt In rc.tblSeriesRow.tblClassesRow.GetBoatsInClass(Enum_SortBoatsBy.None)
                 If GetBoatList.Contains(bt) = False Then
                     GetBoatList.Add(bt)
                 End If
