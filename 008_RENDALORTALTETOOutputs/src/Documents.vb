@@ -207,7 +207,7 @@ Public Class Documents
                 Case RENDALORBase.HcapTypes.ASY
                     NewRow.Add(New OutputItem("ASY", True, OutputItem.PrintAlignment.centre, Nothing, "ASY"))
                 Case RENDALORBase.HcapTypes.NHC_Reg
-                    ' Town_NHC and Yard_NHC share a single "NHC" column. Whichever comes first
+                    ' NHC_Reg and NHC share a single "NHC" column. Whichever comes first
                     ' in theseHcapTypes creates it, and the other adds nothing, so the header
                     ' has one NHC cell even when both types are present.
                     If Not NHCShown Then
@@ -462,7 +462,7 @@ Public Class Documents
 
             Else
                 ' do multiple classes
-                Dim TheseSwitches As BL.RENDALORBase.SeriesSwitches = BL.RENDALORBase.SeriesSwitches.ShowSelFlags Or BL.RENDALORBase.SeriesSwitches.ShowBoatName Or BL.RENDALORBase.SeriesSwitches.ShowBoatType Or CType(64, BL.RENDALORBase.SeriesSwitches)
+                Dim TheseSwitches As BL.RENDALORBase.SeriesSwitches = BL.RENDALORBase.SeriesSwitches.ShowSelFlags Or BL.RENDALORBase.SeriesSwitches.ShowBoatName Or BL.RENDALORBase.SeriesSwitches.ShowBoatType Or BL.RENDALORBase.SeriesSwitches.ShowFullSailText
                 ' The DataTable is disposed when the block ends. Each cell is copied out with
                 ' ToString, so the document keeps no reference to the table.
                 Using thisDT As DataTable = MyHRRDB.tblClasses.GetCrossTab(TheseSwitches, SelectedClasses)
@@ -1092,7 +1092,7 @@ Public Class Documents
         End If
 
         If oResultsOfSeries.Series.tblClassesRow.HcapType_Typed = BL.RENDALORBase.HcapTypes.NHC Then
-            ' Shown only for Yard_NHC classes. The ratio is formatted to four decimals, so
+            ' Shown only for NHC classes. The ratio is formatted to four decimals, so
             ' 0.98765 prints as "0.9877".
             theseOutputLines.AddBottomRight(String.Format("The handicap realignment ratio at the end of the series is {0:0.0000}", oResultsOfSeries.realignmentRatio))
         End If
@@ -1179,7 +1179,7 @@ Public Class Documents
         theseOutputLines.PrintLogoTopLeft = TopLeftPrintImage
         theseOutputLines.PrintLogoTopRight = TopRightPrintImage
 
-        Dim ButtonName As String = "Race Schedule - "
+        Dim BannerText As String = "Race Schedule - "
 
         Dim theseSeries As List(Of BL.HRRDB.tblSeriesRow) = BL.RENDALORBase.GetSeriesList(RaceList)
         Dim theseClasses As List(Of BL.HRRDB.tblClassesRow) = BL.RENDALORBase.GetClassList(theseSeries)
@@ -1188,17 +1188,17 @@ Public Class Documents
         ' gives zero classes and so reaches "Multiple Classes", with no rows and no count
         ' line.
         If theseClasses.Count = MyHRRDB.tblClasses.Count AndAlso theseClasses.Count > 1 Then
-            ButtonName &= "All Classes"
+            BannerText &= "All Classes"
         ElseIf theseClasses.Count = 1 Then
             If theseSeries.Count = 1 Then
-                ButtonName &= String.Format("Class: {0}, Series {1}", theseClasses(0).Name, theseSeries(0).Name)
+                BannerText &= String.Format("Class: {0}, Series {1}", theseClasses(0).Name, theseSeries(0).Name)
             Else
-                ButtonName &= String.Format("Class: {0}", theseClasses(0).Name)
+                BannerText &= String.Format("Class: {0}", theseClasses(0).Name)
             End If
         Else
-            ButtonName &= "Multiple Classes"
+            BannerText &= "Multiple Classes"
         End If
-        theseOutputLines.AddBanner(ButtonName)
+        theseOutputLines.AddBanner(BannerText)
 
         ' The class column appears only when races span several classes. The series column
         ' also appears when one class has several series. The data rows below test the same
@@ -1934,7 +1934,7 @@ Public Class Documents
         End With
         ' If this is a level rating race, add a line with the race length.
         If rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.Level Then
-            ' Race length is added only for RYALvl classes, with one decimal place in nautical
+            ' Race length is added only for Level classes, with one decimal place in nautical
             ' miles.
             theseOutputLines.AddBottomLeft(String.Format("Race length {0:0.0} nm.", rowRace.Miles))
         End If
@@ -1949,18 +1949,18 @@ Public Class Documents
         If rowRace.tblSeriesRow.IsTandem Then
             ' Notes are gathered only from source races that have them, and are printed after
             ' the list of sources.
-            Dim theseRoceRaceSources As List(Of BL.HRRDB.tblRacesRow) = rowRace.TandemRaceSources
-            Dim theseRace0RaceNotes As New List(Of String)
-            If theseRoceRaceSources.Count >= 1 Then
+            Dim theseSourceRaces As List(Of BL.HRRDB.tblRacesRow) = rowRace.TandemRaceSources
+            Dim theseSourceRaceNotes As New List(Of String)
+            If theseSourceRaces.Count >= 1 Then
                 theseOutputLines.AddBottomLeft("This is a tandem race drawn from the following real race results:")
-                For Each RealRace As BL.HRRDB.tblRacesRow In theseRoceRaceSources
+                For Each RealRace As BL.HRRDB.tblRacesRow In theseSourceRaces
                     theseOutputLines.AddBottomLeft(String.Format("   Class: {0}, Series: {1}, {2}", RealRace.tblSeriesRow.tblClassesRow.Name, RealRace.tblSeriesRow.Name, RealRace.Name))
-                    If Not String.IsNullOrEmpty(RealRace.Notes) Then theseRace0RaceNotes.Add(RealRace.Notes)
+                    If Not String.IsNullOrEmpty(RealRace.Notes) Then theseSourceRaceNotes.Add(RealRace.Notes)
                 Next
             End If
-            If theseRace0RaceNotes.Count > 0 Then
+            If theseSourceRaceNotes.Count > 0 Then
                 theseOutputLines.AddBottomLeft("The following notes come from the real races:")
-                For Each aNote As String In theseRace0RaceNotes
+                For Each aNote As String In theseSourceRaceNotes
                     theseOutputLines.AddBottomLeft(aNote)
                 Next
             End If
@@ -2177,9 +2177,9 @@ Public Class Documents
 
         Dim NewGroup As New OutputGroup
         Dim NewRow As OutputRow = New OutputRow
-        ' A value of 0 is treated like the handicap-range layout but without the boat list
-        ' column, so an unset option still prints the table of starts.
-        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse CInt(PursuitOutputType) = 0 Then
+        ' HandicapRangeOnly (0, also an unset option) gives the handicap-range layout without the
+        ' boat list column, so it still prints the table of starts.
+        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse PursuitOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly Then
             NewRow.Add(New OutputItem("Start", True, OutputItem.PrintAlignment.left, Nothing, "date"))
             NewRow.Add(New OutputItem("Time", True, OutputItem.PrintAlignment.centre, Nothing, "time"))
             NewRow.Add(New OutputItem("Slowest Hcap", True, OutputItem.PrintAlignment.centre, Nothing, "hcap"))
@@ -2199,7 +2199,7 @@ Public Class Documents
 
         ' This test must match the header test above. Any other value except
         ' StartTimeForEachBoat prints the per-boat header with no rows.
-        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse CInt(PursuitOutputType) = 0 Then
+        If PursuitOutputType = Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange OrElse PursuitOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly Then
             Dim PursuitStarts As List(Of BL.PursuitStart) = rowRace.GetPursuitStarts
             ' Starts are numbered from 1 in the order GetPursuitStarts returns them.
             For PursuitStartCounter As Integer = 0 To PursuitStarts.Count - 1
