@@ -59,7 +59,7 @@ Public Class ResultsOfSeries
     End Sub
 
     Private Sub Calculate()
-        'TFS Bug 225 - Realigned handicaps can affect progressive series
+        'Realigned handicaps can affect progressive series
         listRaces = GetRaceList()
         If listRaces.Count > 0 Then
             If Series.tblClassesRow.IsProgressiveHcap Then
@@ -80,7 +80,6 @@ Public Class ResultsOfSeries
                 ' while this race keeps the one it was sailed on.
                 AddNewHandicaps(rowRace)
             Next
-            'TFS Item Number 238
             For Each rowRace In listRaces
                 For Each rowResult In rowRace.GettblResultsRows()
                     ' RDG scoring runs only after every race in the list has been scored, so
@@ -146,8 +145,6 @@ Public Class ResultsOfSeries
     ''' nothing.
     ''' </summary>
     Private Sub AddNewHandicaps(rowRace As tblRacesRow)
-        'TFS Item Numbers 177, 193, 353, 354, 738
-        'TFS Item Number 273, 370, 371
         If Series.tblClassesRow.HcapType_Typed = HcapTypes.NHC_Reg Then
             For Each rowResult In rowRace.GettblResultsRows()
                 If rowResult.NeedsTCFChange Then
@@ -161,7 +158,7 @@ Public Class ResultsOfSeries
                     rowHcap.ClassKey = rowResult.tblHcapsRow.ClassKey
                     rowHcap.ProgressiveSeriesKey = Series.SeriesKey
                     Dim strBuildNotes As String = String.Format("PH after race {0} in {1}", rowRace.RaceNumber, Series.Name)
-                    'TFS Bug 818: Add Name to progressive handicap when sting hits limit.
+                    'Add Name to progressive handicap when sting hits limit.
                     Select Case rowResult.StingType_Typed
                         Case tblResultsRow.Enum_StingType.Down
                             strBuildNotes &= " sting down"
@@ -237,9 +234,8 @@ Public Class ResultsOfSeries
 
     Private Sub AddProgressiveHandicapsForFirstRace(thisRace As tblRacesRow)
         'Creates the progressive handicaps for the first race in the series: happens once only.
-        'TFS Bug 745: thisRace is available so that any time override handicap can be taken into account.
+        'thisRace is available so that any time override handicap can be taken into account.
         For Each rowBoat In Me.BoatsInSeries(tblBoatsDataTable.Enum_SortBoatsBy.None)
-            ' TFS Item Number 273.
 
             Dim rowHcap As tblHcapsRow = oHRRDB.tblHcaps.NewtblHcapsRow
             rowHcap.ProgressiveSeriesKey = Series.SeriesKey
@@ -255,7 +251,6 @@ Public Class ResultsOfSeries
     End Sub
 
     Public Sub AddRealignedHandicaps(startingAt As Date)
-        'TFS Item Numbers 353, 354, 359, 360, 361.
         If Series.tblClassesRow.IsProgressiveHcap Then
             ' Earlier realigned rows are removed and the series is recalculated first, so the
             ' corrected TCFs used below do not already include a previous realignment.
@@ -317,7 +312,6 @@ Public Class ResultsOfSeries
     ''' This returns Nothing when the boat is not in the results or has no result for that race.
     ''' </summary>
     Friend Function FindResult(RaceKey As Integer, BoatKey As Integer) As tblResultsRow
-        'TFS Item Number 365
         Dim rowResultToFind As tblResultsRow = Nothing
         For Each ResultsInSeries As ResultsForOneBoatInOneSeries In Me.ResultsByBoat
             If ResultsInSeries.rowBoat.BoatKey = BoatKey Then
@@ -461,7 +455,6 @@ Public Class ResultsOfSeries
             rowRacesCRS.SeriesKey = rowRace.tblSeriesRow.SeriesKey
             rowRacesCRS.StartTimeDate = rowRace.StartTimeDate
             rowRacesCRS.ROName = TruncateString(rowRace.ROName, 50)
-            'TFS Bug 949
             If rowRace.tblSeriesRow.tblClassesRow.HcapType_Typed = HcapTypes.DH Then
                 rowRacesCRS.RaceNotes = String.Format("Race length {0:0.00}nm{1}{2}", rowRace.Miles, vbCrLf, rowRace.Notes)
             Else
@@ -565,7 +558,7 @@ Public Class ResultsOfSeries
         rowSeriesCRS.ScoringSystem = TruncateString(Series.ScoringSystem_TypeString, 2)
         rowSeriesCRS.TrophyName = TruncateString(Series.TrophyName, 50)
         rowSeriesCRS.TrophyWinner = String.Empty
-        rowSeriesCRS.SeriesNotes = Series.Notes 'TFS Item Number 756. Not truncating notes text - should be stored anyway.
+        rowSeriesCRS.SeriesNotes = Series.Notes 'Not truncating notes text - should be stored anyway.
         rowSeriesCRS.FirstRace = Series.FirstRaceStart(False)
         rowSeriesCRS.SeriesSwitches = Series.SeriesSwitches
         rowSeriesCRS.LastUpdated = Series.LastUpdated
@@ -591,7 +584,7 @@ Public Class ResultsOfSeries
     End Sub
 
     Private Sub FillCRStblSeriesResults(DSKey As Integer, tblSeriesResults As CRSDB.tblSeriesResultsDataTable)
-        'TFS Item Number 759 - First line should not be lined
+        'First line should not be lined
         tblSeriesResults.Clear()
 
         Dim rowSeriesResults As CRSDB.tblSeriesResultsRow = tblSeriesResults.NewtblSeriesResultsRow
@@ -813,7 +806,6 @@ Public Class ResultsOfSeries
     End Property
 
     Private Function GetISAF_BoatAndTeam(dom As Xml.XmlDocument) As List(Of Xml.XmlNode)
-        'TFS Item Number 357
         Dim listBoats As New List(Of Xml.XmlNode)
         For Each SeriesResult As ResultsForOneBoatInOneSeries In ResultsByBoat
             Dim boatElement As Xml.XmlElement = dom.CreateElement("Boat")
@@ -941,7 +933,7 @@ Public Class ResultsOfSeries
                     ' written as 2.5.
                     resultElement.SetAttribute("RacePoints", CDec(ResultInRace.MilliPoints / 1000).ToString)
                     resultElement.SetAttribute("RaceRank", String.Format("{0:0}", ResultInRace.Place))
-                    'TFS Bug 398 Gives compile error if ElapsedTime is specifically requested.
+                    'Gives compile error if ElapsedTime is specifically requested.
                     resultElement.SetAttribute("ElapsedSeconds", String.Format("{0}", ResultInRace(True)))
                     resultElement.SetAttribute("ScoreCode", ResultInRace.StatusString)
                     listNodes.Add(resultElement)
@@ -994,7 +986,6 @@ Public Class ResultsOfSeries
                     For Each xmlNode As Xml.XmlElement In GetISAF_People(document)
                         .AppendChild(xmlNode)
                     Next
-                    'TFS Item Number 356, 357
                     Dim strComment As New Text.StringBuilder
                     strComment.AppendLine("********************** Boats in the series. *********************************************")
                     strComment.AppendLine("NB: Boats are represented in two parts. Details of the boats themselves are in Boat tags.")
