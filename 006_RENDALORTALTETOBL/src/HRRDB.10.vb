@@ -157,11 +157,11 @@ Partial Public Class HRRDB
                 'Boat was accruing points from being ahead of this boat up to the time of their incident and then sinks to the
                 ' bottom of the sequence. This is to be treated as a Place in the Result State with the 'place' determined by the
                 ' StatusSupplement field
-                Score = ScoreSingleFinisher(CInt(rowResult.StatusSupplement >> 8), rowResult.tblRacesRow.tblSeriesRow.ScoringSystem_Typed, rowResult.tblRacesRow.BoatsThatStarted.Count)
+                Score = ScoreSingleFinisher(rowResult.StatusSupplement >> 8, rowResult.tblRacesRow.tblSeriesRow.ScoringSystem_Typed, rowResult.tblRacesRow.BoatsThatStarted.Count)
               Case RDG.RDGTypeList.GivenPoints
                 ' The given value, shifted the same way, is used directly as millipoints. The
                 ' series weight is still applied later in ScoreResult.
-                Score = CInt(rowResult.StatusSupplement >> 8)
+                Score = rowResult.StatusSupplement >> 8
               Case Else
             End Select
           Case Else
@@ -317,7 +317,7 @@ Partial Public Class HRRDB
               ' handicap and 30% that performance.
               Dim di_adjustedCorrectedTime = (oProgRaceStats.Mutc + oProgRaceStats.Sigmatc) / oResult.tblHcapsRow.Handicap
               Dim di_performance_real = oProgRaceStats.sumH1 / (di_adjustedCorrectedTime * oProgRaceStats.sumRecipTe)
-              Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+              Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
               oResult.CorrectedTCF = realPerformance
 
             ElseIf oResult.CorrectedSeconds < oProgRaceStats.ThresholdExtremePerformerFast Then
@@ -326,7 +326,7 @@ Partial Public Class HRRDB
 
               Dim di_adjustedCorrectedTime = (oProgRaceStats.Mutc - oProgRaceStats.Sigmatc) / oResult.tblHcapsRow.Handicap
               Dim di_performance_real = oProgRaceStats.sumH1 / (di_adjustedCorrectedTime * oProgRaceStats.sumRecipTe)
-              Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+              Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
               oResult.CorrectedTCF = realPerformance
 
             Else
@@ -339,12 +339,12 @@ Partial Public Class HRRDB
 
               If di_performance_real > oResult.tblHcapsRow.Handicap Then
                 'Di is worse. use Di
-                Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+                Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
                 oResult.CorrectedTCF = realPerformance
 
               Else
                 'Di is sufficient
-                Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+                Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
                 oResult.CorrectedTCF = realPerformance
 
               End If
@@ -441,7 +441,7 @@ Partial Public Class HRRDB
       Return dResult
     End Function
     Private Shared Function GetNextTCF_ECHO_NonFinisher(ByVal rowResult As tblResultsRow) As Double
-      Return CDbl(rowResult.tblHcapsRow.Handicap)
+      Return rowResult.tblHcapsRow.Handicap
     End Function
     Private Shared Function GetNextTCF_NHCClub_Finisher(ByVal thisResultsOfSeries As ResultsOfSeries, ByVal rowResult As tblResultsRow, ByVal oRaceStats As RaceStats) As Double
 
@@ -560,11 +560,11 @@ Partial Public Class HRRDB
     End Function
 
     Private Shared Function GetNextTCF_NHC2014_NonFinisher(ByVal rowResult As tblResultsRow) As Double
-      Return CDbl(rowResult.tblHcapsRow.Handicap)
+      Return rowResult.tblHcapsRow.Handicap
     End Function
 
     Private Shared Function GetNextTCF_NHC2015_NonFinisher(ByVal rowResult As tblResultsRow) As Double
-      Return CDbl(rowResult.tblHcapsRow.Handicap)
+      Return rowResult.tblHcapsRow.Handicap
     End Function
 
     Private Function GetNextTCF_NHCReg_Finisher(ByVal thisResultsOfSeries As ResultsOfSeries, ByVal rowResult As tblResultsRow, ByVal oRaceStats As RaceStats) As Double
@@ -645,10 +645,10 @@ Partial Public Class HRRDB
       ' non-finisher from the DNF one. Dividing by the current TCF turns it into an elapsed time
       ' for the usual formula. No sting applies here.
       If rowResult.Status_Typed = RENDALORBase.ResultStatus.DNC OrElse rowResult.Status_Typed = RENDALORBase.ResultStatus.DNS Then
-        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNC / CDbl(CurrentTCF))
+        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNC / CurrentTCF)
         Delta = DesiredTCF - CurrentTCF
       Else
-        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNF / CDbl(CurrentTCF))
+        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNF / CurrentTCF)
         Delta = DesiredTCF - CurrentTCF
       End If
 

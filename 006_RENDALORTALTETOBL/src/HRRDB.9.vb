@@ -570,7 +570,7 @@ Partial Public Class HRRDB
                         ' two boats equal at place 3 average the scores for places 3 and 4.
                         ' NumberEqual must be at least 1, because 0 makes the division below fail.
                         For PlaceAddend As Integer = 0 To rowResult.NumberEqual - 1
-                            ScoreFinisher += ScoreSingleFinisher(CInt(rowResult.Place + PlaceAddend), ThisScoringSystem, BaseNumbers.NumberOfStarters)
+                            ScoreFinisher += ScoreSingleFinisher(rowResult.Place + PlaceAddend, ThisScoringSystem, BaseNumbers.NumberOfStarters)
                         Next
                         ScoreFinisher = CInt(ScoreFinisher / rowResult.NumberEqual)
                     End If

@@ -274,9 +274,9 @@ Public Class ResultsOfSeries
                 ' With the 2014 NHC rules the fleet is pulled back to its base TCF total;
                 ' otherwise it is pulled back to the series start total.
                 If Series.UseNHC2014 Then
-                    m_realignmentRatio = CType(dblTotBaseTCF / dblTotCorrectedTCF, Double)
+                    m_realignmentRatio = dblTotBaseTCF / dblTotCorrectedTCF
                 Else
-                    m_realignmentRatio = CType(dblTotStartTCF / dblTotCorrectedTCF, Double)
+                    m_realignmentRatio = dblTotStartTCF / dblTotCorrectedTCF
                 End If
             Else
                 m_realignmentRatio = 1

@@ -51,7 +51,7 @@ Public Class AdminReviewBySeriesForm
     Private Sub AdminReviewBySeriesForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' There is no need to save the CheckState, so reset the "ischanged" flags
-            CType(MyState.MyHRRDB, DataSet).AcceptChanges()
+            MyState.MyHRRDB.AcceptChanges()
             FillDataGrid(MyState.AdminReviewSeriesForm_ShowOnlySelectedClasses)
             MDIform.HelpProvider1.SetHelpKeyword(MDIform, HelpKeyword)
             ' Set last so the filter handler cannot react before the grid is first filled.

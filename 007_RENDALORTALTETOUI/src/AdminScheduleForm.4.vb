@@ -124,7 +124,7 @@ Partial Public Class AdminScheduleForm
                     MyState.MyHRRDB.tblSeries.SpringClean(spf.SpringCleanDate, spf.DeleteSeries)
                     ' Handicaps are pruned after the series and races they belong to.
                     MyState.MyHRRDB.tblHcaps.SpringClean()
-                    DirectCast(MDIform.btnAdminRaceSchedule, Button).PerformClick()
+                    MDIform.btnAdminRaceSchedule.PerformClick()
                 End If
             End Using
         Catch ex As Exception

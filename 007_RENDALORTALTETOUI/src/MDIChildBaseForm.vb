@@ -185,7 +185,7 @@ Public Class MDIChildBaseForm
             ' enlarged 18 it gives 86+10 = 96.
             Dim size As Single = btn.Font.Size * 0.8F * btn.Text.Length
             btn.Width = CInt(size) + 10
-            If btn.Width < CInt(70) Then btn.Width = 70
+            If btn.Width < 70 Then btn.Width = 70
         Else
             ' A hidden button gets zero width so it leaves no gap when the buttons are laid out.
             btn.Width = 0

@@ -71,7 +71,7 @@ Public Class ROAddBoatDialogue
 
         ' The accepted value is rewritten in the display format for the class's handicap type.
         If valid Then
-            Hcap = CDbl(ProposedHcap)
+            Hcap = ProposedHcap
             Me.txtHandicap.Text = RENDALORBase.DisplayHcapString(Hcap, rowClass.HcapType_Typed)
         End If
 
