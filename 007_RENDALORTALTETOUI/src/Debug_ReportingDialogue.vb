@@ -14,7 +14,7 @@ Public Class Debug_ReportingDialogue
 
     Protected Overrides Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The Cancel button is relabelled Print in Load.
-        PrintPage(MakeDocument, MyState, True, CType(0, Enum_DocType), Me)
+        PrintPage(MakeDocument, MyState, True, Enum_DocType.Unknown, Me)
     End Sub
 
     Protected Overrides Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -45,7 +45,7 @@ Public Class Debug_ReportingDialogue
             CellName = String.Format("Column{0:00}", i)
             ' Header cells always pass False here, while data cells pass the inverse of chkWrap,
             ' so the checkbox never changes the header row.
-            HeaderRow.Add(New OutputItem(CellName, False, CType(0, OutputItem.PrintAlignment), Nothing, String.Empty, String.Empty, Color.White, String.Empty))
+            HeaderRow.Add(New OutputItem(CellName, False, OutputItem.PrintAlignment.left, Nothing, String.Empty, String.Empty, Color.White, String.Empty))
         Next
         HeaderGroup.Add(HeaderRow)
         Document.DataHeaderLines = HeaderGroup
@@ -60,7 +60,7 @@ Public Class Debug_ReportingDialogue
                     ' With the default values the last cell is named "ItemG06L02C05"; no separator
                     ' follows the cell text.
                     CellName = String.Format("{0}G{1:00}L{2:00}C{3:00}", txtTableCell.Text, g, l, c)
-                    row.Add(New OutputItem(CellName, Not chkWrap.Checked, CType(0, OutputItem.PrintAlignment), Nothing, String.Empty, String.Empty, Color.White, String.Empty))
+                    row.Add(New OutputItem(CellName, Not chkWrap.Checked, OutputItem.PrintAlignment.left, Nothing, String.Empty, String.Empty, Color.White, String.Empty))
                 Next
                 _group.Add(row)
             Next

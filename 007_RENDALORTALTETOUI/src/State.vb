@@ -652,7 +652,7 @@ Friend Class State
     End Function
 
     Friend Shared Sub ResetDefaultScoring()
-        DefaultScoringSystem = CType(0, RENDALORBase.ScoringSystem)
+        DefaultScoringSystem = RENDALORBase.ScoringSystem.LP
         DefaultStartSequence = "5/4/1"
         DefaultTimeLimit = "120/30"
         DefaultSeriesSwitches = CType(8992, RENDALORBase.SeriesSwitches)
@@ -1136,11 +1136,11 @@ Friend Class State
     End Property
 
     ''' <summary>
-    ''' A stored value outside 0 to 2 falls back to enum value 0.
+    ''' A stored value outside 0 to 2 falls back to HandicapRangeOnly.
     ''' </summary>
     Friend Shared Property PursuitStartTimeOutputType As Enum_PursuitStartTimeOutputType
         Get
-            Dim Res As Enum_PursuitStartTimeOutputType = CType(0, Enum_PursuitStartTimeOutputType)
+            Dim Res As Enum_PursuitStartTimeOutputType = Enum_PursuitStartTimeOutputType.HandicapRangeOnly
             If My.Settings.PrintBoatsInPursuitStartLists >= 0 AndAlso My.Settings.PrintBoatsInPursuitStartLists <= 2 Then
                 Res = CType(My.Settings.PrintBoatsInPursuitStartLists, Enum_PursuitStartTimeOutputType)
             End If
