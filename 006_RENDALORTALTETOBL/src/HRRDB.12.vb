@@ -14,8 +14,7 @@ Partial Public Class HRRDB
                 ' the type sits in the low 7 bits. Bit 7 (value 128) belongs to neither. Example:
                 ' a supplement of 1283 gives place 1283 >> 8 = 5 and type 1283 Mod 128 = 3.
                 If Status_Typed = RENDALORBase.ResultStatus.RDG Then
-                    Dim temp = Me.StatusSupplement >> 8
-                    Return temp 'Shift right 8 bits. 
+                    Return Me.StatusSupplement >> 8 'Shift right 8 bits. 
                 Else
                     ' Nothing in an Integer property returns 0. A non-RDG result therefore reads
                     ' as place 0, so check Status_Typed before trusting this value.
@@ -27,8 +26,7 @@ Partial Public Class HRRDB
         Public ReadOnly Property RDGType As RDG.RDGTypeList
             Get
                 If Status_Typed = RENDALORBase.ResultStatus.RDG Then
-                    Dim temp = CType(Me.StatusSupplement Mod 128, RDG.RDGTypeList)
-                    Return temp
+                    Return CType(Me.StatusSupplement Mod 128, RDG.RDGTypeList)
                 Else
                     ' Nothing converts to the enum member with value 0, so a non-RDG row reads as
                     ' that member.
