@@ -281,12 +281,12 @@ Partial Public Class HRRDB
       Dim bIsNHC As Boolean = (Me.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.NHC AndAlso Me.tblSeriesRow.UseNHC2014)
       ' Each scheme needs at least 3 finishers. With fewer, every boat's TCF stays at its current
       ' handicap and no realignment runs.
-      Dim bGotEnoughFinishersNHC As Boolean = (GetFinishersInOrder.Count >= 3)
+      Dim bGotEnoughFinishersNHC As Boolean = (GetFinishersInOrder.Count >= RENDALORBase.NHC_2014_MinFinishersRequired)
       Dim bIsNHC2015 As Boolean = (Me.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.NHC AndAlso Me.tblSeriesRow.UseNHC2015)
-      Dim bGotEnoughFinishersNHC2015 As Boolean = (GetFinishersInOrder.Count >= 3)
+      Dim bGotEnoughFinishersNHC2015 As Boolean = (GetFinishersInOrder.Count >= RENDALORBase.NHC_2015_MinFinishersRequired)
 
       Dim bIsECHO As Boolean = (Me.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.ECHO)
-      Dim bGotEnoughFinishersECHO As Boolean = (GetFinishersInOrder.Count >= 3)
+      Dim bGotEnoughFinishersECHO As Boolean = (GetFinishersInOrder.Count >= RENDALORBase.ECHO_MinFinishersRequired)
 
       If bIsNHC AndAlso bGotEnoughFinishersNHC = False Then
         For i As Integer = 0 To oRaceStats.ResultsList.Count - 1
@@ -457,10 +457,10 @@ Partial Public Class HRRDB
         'Performance equal to or better than expectation
 
         'How fast can our boat improve?
-        Dim dAfterRaceTCF_UP As Double = CurrentTCF + (dDelta_UP * 0.3)
+        Dim dAfterRaceTCF_UP As Double = CurrentTCF + (dDelta_UP * RENDALORBase.NHC_Club_DampingUp)
 
         'How close is the boat to its original tcf?
-        Dim dRoof As Double = (BornTCF * 1000)
+        Dim dRoof As Double = (BornTCF * RENDALORBase.NHC_Club_ClampingRoof)
 
         ' The roof is 1000 times the series start TCF and the floor is 0. TCFLimitType records
         ' which limit, if any, was applied.
@@ -477,10 +477,10 @@ Partial Public Class HRRDB
         'Performance worse than expectation
 
         'How fast can our boat degrade?
-        Dim dAfterRaceTCF_DOWN As Double = CurrentTCF + (dDelta_UP * 0.15)
+        Dim dAfterRaceTCF_DOWN As Double = CurrentTCF + (dDelta_UP * RENDALORBase.NHC_Club_DampingDown)
 
         'How close is the boat to its real tcf?
-        Dim dFloor As Double = (BornTCF * 0)
+        Dim dFloor As Double = (BornTCF * RENDALORBase.NHC_Club_ClampingFloor)
 
         If dAfterRaceTCF_DOWN < dFloor Then
           'Boat is close to its floor
@@ -508,9 +508,9 @@ Partial Public Class HRRDB
 
         Dim Delta = 6000 * oRaceStats.AdjustmentRatioNonExtremeFinishers / rowResult.ElapsedSecondsForMaxLaps(True) - CurrentTCF
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.3)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingUp)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.15)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingDown)
         End If
       Else
         'ScoredTCF = {(6000 x Adjustment Ratio All Finishers) / TCorr } - TCF
@@ -518,9 +518,9 @@ Partial Public Class HRRDB
 
         Dim Delta = 6000 * oRaceStats.AdjustmentRatioAllFinishers / rowResult.ElapsedSecondsForMaxLaps(True) - CurrentTCF
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.15)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingUpEx)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.075)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingDownEx)
         End If
       End If
       Return NextTCF
@@ -578,23 +578,23 @@ Partial Public Class HRRDB
       If Me.RaceNumber <= 1 Then
 
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp1stRace)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown1stRace)
         End If
 
       Else
 
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp2ndAndSubsequentRaces)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.5)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown2ndAndSubsequentRaces)
         End If
 
         ' A desired TCF more than 10% above current is a sting up. It moves 75% of the gap and
         ' records this race as the boat's last sting.
-        If DesiredTCF / CurrentTCF > 1.1 Then
-          NextTCF = CurrentTCF + (Delta * 0.75)
+        If DesiredTCF / CurrentTCF > RENDALORBase.NHC_Regatta_StingUpFactor Then
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_StingUpPenalty)
           rowResult.StingType_Typed = tblResultsRow.Enum_StingType.Up
           thisResultsOfSeries.NHCValues(BoatKey).RaceNumberLastSting = rowResult.tblRacesRow.RaceNumber
 
@@ -609,7 +609,7 @@ Partial Public Class HRRDB
           ' Down flag is added.
           If iRacesSinceLastSting < 3 Then
             rowResult.StingType_Typed = tblResultsRow.Enum_StingType.Down
-            NextTCF = CurrentTCF + (Delta * 0.5)
+            NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_StingDown)
           End If
         End If
       End If
@@ -622,11 +622,11 @@ Partial Public Class HRRDB
 
       If SwitchControl Then
 
-        If RatioCurrentToBase > 1.1 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 1.1
+        If RatioCurrentToBase > RENDALORBase.NHC_Regatta_Roof Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Roof
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Roof
-        ElseIf RatioCurrentToBase < 0.95 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 0.95
+        ElseIf RatioCurrentToBase < RENDALORBase.NHC_Regatta_Floor Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Floor
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Floor
         Else
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.None
@@ -658,17 +658,17 @@ Partial Public Class HRRDB
 
       If Me.RaceNumber <= 1 Then
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp1stRace)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown1stRace)
         End If
 
       Else
 
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp2ndAndSubsequentRaces)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.5)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown2ndAndSubsequentRaces)
         End If
 
       End If
@@ -679,11 +679,11 @@ Partial Public Class HRRDB
 
       If SwitchControl Then
 
-        If RatioCurrentToBase > 1.1 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 1.1
+        If RatioCurrentToBase > RENDALORBase.NHC_Regatta_Roof Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Roof
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Roof
-        ElseIf RatioCurrentToBase < 0.95 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 0.95
+        ElseIf RatioCurrentToBase < RENDALORBase.NHC_Regatta_Floor Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Floor
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Floor
         Else
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.None

@@ -158,7 +158,7 @@ Partial Public Class HRRDB
             rowNew.ClassKey = Me.ClassKey
             rowNew.Name = "New series"
 
-            rowNew.EchoBlend = 0.25 '0.25 gives a difference between levels 43,44 at 18mins,19min.
+            rowNew.EchoBlend = RENDALORBase.ECHO_DefaultBlend '0.25 gives a difference between levels 43,44 at 18mins,19min.
 
             ' The row is added to the table here, so the caller gets a series that is already part
             ' of the DataSet and does not need to add it again.
