@@ -667,10 +667,10 @@ Partial Public Class HRRDB
             If rowHcap Is Nothing Then Exit Function
             ' The clamp runs after the row is already in tblHcaps, so column change events fire
             ' twice. Example: 0.35 is stored as 0.4, 3.2 as 3.0, and 1.05 unchanged.
-            If thisHandicap < 0.4 Then
-                thisHandicap = 0.4
-            ElseIf thisHandicap > 3.0 Then
-                thisHandicap = 3.0
+            If thisHandicap < RENDALORBase.MinTCF Then
+                thisHandicap = RENDALORBase.MinTCF
+            ElseIf thisHandicap > RENDALORBase.MaxTCF Then
+                thisHandicap = RENDALORBase.MaxTCF
             End If
             rowHcap.Handicap = thisHandicap
             Return rowHcap

@@ -378,10 +378,10 @@ Partial Public Class HRRDB
             If ds Is Nothing OrElse Not ds.AllowEventsToBeRaised Then Exit Sub
             If String.Compare(e.Column.ColumnName, "Handicap", True) = 0 Then
                 Dim Handicap As Double = CDbl(e.ProposedValue)
-                If Handicap < 0.4 Then
-                    Handicap = 0.4
-                ElseIf Handicap > 3.0 Then
-                    Handicap = 3.0
+                If Handicap < RENDALORBase.MinTCF Then
+                    Handicap = RENDALORBase.MinTCF
+                ElseIf Handicap > RENDALORBase.MaxTCF Then
+                    Handicap = RENDALORBase.MaxTCF
                 End If
                 e.ProposedValue = Handicap
             End If

@@ -42,7 +42,7 @@ Public Class ROAddBoatDialogue
         If ProposedHcap < 0.4001 Then
             If MessageBox.Show( _
                     String.Format("WARNING. {0} is a very slow handicap.", txtHandicap.Text) & _
-                    String.Format(" The absolute slowest handicap allowable for handicap type {0} is {1}.", rowClass.HcapTypeString, RENDALORBase.DisplayHcapString(0.4, rowClass.HcapType_Typed)), _
+                    String.Format(" The absolute slowest handicap allowable for handicap type {0} is {1}.", rowClass.HcapTypeString, RENDALORBase.DisplayHcapString(RENDALORBase.MinTCF, rowClass.HcapType_Typed)), _
                     Application.ProductName, _
                     MessageBoxButtons.OKCancel, _
                     MessageBoxIcon.Exclamation, _
@@ -57,7 +57,7 @@ Public Class ROAddBoatDialogue
         ElseIf ProposedHcap > 2.9999 Then
             If MessageBox.Show( _
                     String.Format("WARNING. {0} is a very fast handicap.", txtHandicap.Text) & _
-                    String.Format(" The absolute fastest handicap allowable for handicap type {0} is {1}.", rowClass.HcapTypeString, RENDALORBase.DisplayHcapString(3.0, rowClass.HcapType_Typed)), _
+                    String.Format(" The absolute fastest handicap allowable for handicap type {0} is {1}.", rowClass.HcapTypeString, RENDALORBase.DisplayHcapString(RENDALORBase.MaxTCF, rowClass.HcapType_Typed)), _
                     Application.ProductName, _
                     MessageBoxButtons.OKCancel, _
                     MessageBoxIcon.Exclamation, _
