@@ -101,7 +101,7 @@ Public Class BoatConfiguration
       Dim ss() As String = Config.Split("/"c)
 
       ' Check that the composite string is made up of 6
-      If ss.Length = 6 Then
+      If ss.Length = NumberOfSubstrings Then
          ' -----------------------------------------
          ' get the individual parts of the string
          If String.Compare(ss(iPtn), String.Empty, False) = 0 Then
@@ -429,7 +429,7 @@ Public Class BoatConfiguration
       Dim ss() As String = m_Config.Split("/"c)
 
       ' Check that the composite string is made up of 6
-      If ss.Length = 6 Then
+      If ss.Length = NumberOfSubstrings Then
          ' iptn is not range-checked here; the property callers pass only 0 to 5. If m_Config does
          ' not split into six parts, the value is dropped silently. The whole string is rebuilt,
          ' and the canonical keel, engine, spinnaker, persons and category values map back to
