@@ -157,11 +157,11 @@ Partial Public Class HRRDB
                 'Boat was accruing points from being ahead of this boat up to the time of their incident and then sinks to the
                 ' bottom of the sequence. This is to be treated as a Place in the Result State with the 'place' determined by the
                 ' StatusSupplement field
-                Score = ScoreSingleFinisher(CInt(rowResult.StatusSupplement >> 8), rowResult.tblRacesRow.tblSeriesRow.ScoringSystem_Typed, rowResult.tblRacesRow.BoatsThatStarted.Count)
+                Score = ScoreSingleFinisher(rowResult.StatusSupplement >> 8, rowResult.tblRacesRow.tblSeriesRow.ScoringSystem_Typed, rowResult.tblRacesRow.BoatsThatStarted.Count)
               Case RDG.RDGTypeList.GivenPoints
                 ' The given value, shifted the same way, is used directly as millipoints. The
                 ' series weight is still applied later in ScoreResult.
-                Score = CInt(rowResult.StatusSupplement >> 8)
+                Score = rowResult.StatusSupplement >> 8
               Case Else
             End Select
           Case Else
@@ -281,12 +281,12 @@ Partial Public Class HRRDB
       Dim bIsNHC As Boolean = (Me.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.NHC AndAlso Me.tblSeriesRow.UseNHC2014)
       ' Each scheme needs at least 3 finishers. With fewer, every boat's TCF stays at its current
       ' handicap and no realignment runs.
-      Dim bGotEnoughFinishersNHC As Boolean = (GetFinishersInOrder.Count >= 3)
+      Dim bGotEnoughFinishersNHC As Boolean = (GetFinishersInOrder.Count >= RENDALORBase.NHC_2014_MinFinishersRequired)
       Dim bIsNHC2015 As Boolean = (Me.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.NHC AndAlso Me.tblSeriesRow.UseNHC2015)
-      Dim bGotEnoughFinishersNHC2015 As Boolean = (GetFinishersInOrder.Count >= 3)
+      Dim bGotEnoughFinishersNHC2015 As Boolean = (GetFinishersInOrder.Count >= RENDALORBase.NHC_2015_MinFinishersRequired)
 
       Dim bIsECHO As Boolean = (Me.tblSeriesRow.tblClassesRow.HcapType_Typed = RENDALORBase.HcapTypes.ECHO)
-      Dim bGotEnoughFinishersECHO As Boolean = (GetFinishersInOrder.Count >= 3)
+      Dim bGotEnoughFinishersECHO As Boolean = (GetFinishersInOrder.Count >= RENDALORBase.ECHO_MinFinishersRequired)
 
       If bIsNHC AndAlso bGotEnoughFinishersNHC = False Then
         For i As Integer = 0 To oRaceStats.ResultsList.Count - 1
@@ -317,7 +317,7 @@ Partial Public Class HRRDB
               ' handicap and 30% that performance.
               Dim di_adjustedCorrectedTime = (oProgRaceStats.Mutc + oProgRaceStats.Sigmatc) / oResult.tblHcapsRow.Handicap
               Dim di_performance_real = oProgRaceStats.sumH1 / (di_adjustedCorrectedTime * oProgRaceStats.sumRecipTe)
-              Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+              Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
               oResult.CorrectedTCF = realPerformance
 
             ElseIf oResult.CorrectedSeconds < oProgRaceStats.ThresholdExtremePerformerFast Then
@@ -326,7 +326,7 @@ Partial Public Class HRRDB
 
               Dim di_adjustedCorrectedTime = (oProgRaceStats.Mutc - oProgRaceStats.Sigmatc) / oResult.tblHcapsRow.Handicap
               Dim di_performance_real = oProgRaceStats.sumH1 / (di_adjustedCorrectedTime * oProgRaceStats.sumRecipTe)
-              Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+              Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
               oResult.CorrectedTCF = realPerformance
 
             Else
@@ -339,12 +339,12 @@ Partial Public Class HRRDB
 
               If di_performance_real > oResult.tblHcapsRow.Handicap Then
                 'Di is worse. use Di
-                Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+                Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
                 oResult.CorrectedTCF = realPerformance
 
               Else
                 'Di is sufficient
-                Dim realPerformance As Double = 0.7 * CDbl(oResult.tblHcapsRow.Handicap) + 0.3 * di_performance_real
+                Dim realPerformance As Double = 0.7 * oResult.tblHcapsRow.Handicap + 0.3 * di_performance_real
                 oResult.CorrectedTCF = realPerformance
 
               End If
@@ -441,7 +441,7 @@ Partial Public Class HRRDB
       Return dResult
     End Function
     Private Shared Function GetNextTCF_ECHO_NonFinisher(ByVal rowResult As tblResultsRow) As Double
-      Return CDbl(rowResult.tblHcapsRow.Handicap)
+      Return rowResult.tblHcapsRow.Handicap
     End Function
     Private Shared Function GetNextTCF_NHCClub_Finisher(ByVal thisResultsOfSeries As ResultsOfSeries, ByVal rowResult As tblResultsRow, ByVal oRaceStats As RaceStats) As Double
 
@@ -457,10 +457,10 @@ Partial Public Class HRRDB
         'Performance equal to or better than expectation
 
         'How fast can our boat improve?
-        Dim dAfterRaceTCF_UP As Double = CurrentTCF + (dDelta_UP * 0.3)
+        Dim dAfterRaceTCF_UP As Double = CurrentTCF + (dDelta_UP * RENDALORBase.NHC_Club_DampingUp)
 
         'How close is the boat to its original tcf?
-        Dim dRoof As Double = (BornTCF * 1000)
+        Dim dRoof As Double = (BornTCF * RENDALORBase.NHC_Club_ClampingRoof)
 
         ' The roof is 1000 times the series start TCF and the floor is 0. TCFLimitType records
         ' which limit, if any, was applied.
@@ -477,10 +477,10 @@ Partial Public Class HRRDB
         'Performance worse than expectation
 
         'How fast can our boat degrade?
-        Dim dAfterRaceTCF_DOWN As Double = CurrentTCF + (dDelta_UP * 0.15)
+        Dim dAfterRaceTCF_DOWN As Double = CurrentTCF + (dDelta_UP * RENDALORBase.NHC_Club_DampingDown)
 
         'How close is the boat to its real tcf?
-        Dim dFloor As Double = (BornTCF * 0)
+        Dim dFloor As Double = (BornTCF * RENDALORBase.NHC_Club_ClampingFloor)
 
         If dAfterRaceTCF_DOWN < dFloor Then
           'Boat is close to its floor
@@ -508,9 +508,9 @@ Partial Public Class HRRDB
 
         Dim Delta = 6000 * oRaceStats.AdjustmentRatioNonExtremeFinishers / rowResult.ElapsedSecondsForMaxLaps(True) - CurrentTCF
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.3)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingUp)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.15)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingDown)
         End If
       Else
         'ScoredTCF = {(6000 x Adjustment Ratio All Finishers) / TCorr } - TCF
@@ -518,9 +518,9 @@ Partial Public Class HRRDB
 
         Dim Delta = 6000 * oRaceStats.AdjustmentRatioAllFinishers / rowResult.ElapsedSecondsForMaxLaps(True) - CurrentTCF
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.15)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingUpEx)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.075)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_2014_DampingDownEx)
         End If
       End If
       Return NextTCF
@@ -560,11 +560,11 @@ Partial Public Class HRRDB
     End Function
 
     Private Shared Function GetNextTCF_NHC2014_NonFinisher(ByVal rowResult As tblResultsRow) As Double
-      Return CDbl(rowResult.tblHcapsRow.Handicap)
+      Return rowResult.tblHcapsRow.Handicap
     End Function
 
     Private Shared Function GetNextTCF_NHC2015_NonFinisher(ByVal rowResult As tblResultsRow) As Double
-      Return CDbl(rowResult.tblHcapsRow.Handicap)
+      Return rowResult.tblHcapsRow.Handicap
     End Function
 
     Private Function GetNextTCF_NHCReg_Finisher(ByVal thisResultsOfSeries As ResultsOfSeries, ByVal rowResult As tblResultsRow, ByVal oRaceStats As RaceStats) As Double
@@ -578,23 +578,23 @@ Partial Public Class HRRDB
       If Me.RaceNumber <= 1 Then
 
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp1stRace)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown1stRace)
         End If
 
       Else
 
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp2ndAndSubsequentRaces)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.5)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown2ndAndSubsequentRaces)
         End If
 
         ' A desired TCF more than 10% above current is a sting up. It moves 75% of the gap and
         ' records this race as the boat's last sting.
-        If DesiredTCF / CurrentTCF > 1.1 Then
-          NextTCF = CurrentTCF + (Delta * 0.75)
+        If DesiredTCF / CurrentTCF > RENDALORBase.NHC_Regatta_StingUpFactor Then
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_StingUpPenalty)
           rowResult.StingType_Typed = tblResultsRow.Enum_StingType.Up
           thisResultsOfSeries.NHCValues(BoatKey).RaceNumberLastSting = rowResult.tblRacesRow.RaceNumber
 
@@ -609,7 +609,7 @@ Partial Public Class HRRDB
           ' Down flag is added.
           If iRacesSinceLastSting < 3 Then
             rowResult.StingType_Typed = tblResultsRow.Enum_StingType.Down
-            NextTCF = CurrentTCF + (Delta * 0.5)
+            NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_StingDown)
           End If
         End If
       End If
@@ -622,11 +622,11 @@ Partial Public Class HRRDB
 
       If SwitchControl Then
 
-        If RatioCurrentToBase > 1.1 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 1.1
+        If RatioCurrentToBase > RENDALORBase.NHC_Regatta_Roof Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Roof
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Roof
-        ElseIf RatioCurrentToBase < 0.95 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 0.95
+        ElseIf RatioCurrentToBase < RENDALORBase.NHC_Regatta_Floor Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Floor
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Floor
         Else
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.None
@@ -645,10 +645,10 @@ Partial Public Class HRRDB
       ' non-finisher from the DNF one. Dividing by the current TCF turns it into an elapsed time
       ' for the usual formula. No sting applies here.
       If rowResult.Status_Typed = RENDALORBase.ResultStatus.DNC OrElse rowResult.Status_Typed = RENDALORBase.ResultStatus.DNS Then
-        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNC / CDbl(CurrentTCF))
+        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNC / CurrentTCF)
         Delta = DesiredTCF - CurrentTCF
       Else
-        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNF / CDbl(CurrentTCF))
+        Dim DesiredTCF = 6000 * oRaceStats.AdjustmentRatioAllFinishers / (oRaceStats.CorrectedSecondsNHCRegattaDNF / CurrentTCF)
         Delta = DesiredTCF - CurrentTCF
       End If
 
@@ -658,17 +658,17 @@ Partial Public Class HRRDB
 
       If Me.RaceNumber <= 1 Then
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp1stRace)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown1stRace)
         End If
 
       Else
 
         If Delta >= 0 Then
-          NextTCF = CurrentTCF + (Delta * 0.6)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingUp2ndAndSubsequentRaces)
         Else
-          NextTCF = CurrentTCF + (Delta * 0.5)
+          NextTCF = CurrentTCF + (Delta * RENDALORBase.NHC_Regatta_DampingDown2ndAndSubsequentRaces)
         End If
 
       End If
@@ -679,11 +679,11 @@ Partial Public Class HRRDB
 
       If SwitchControl Then
 
-        If RatioCurrentToBase > 1.1 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 1.1
+        If RatioCurrentToBase > RENDALORBase.NHC_Regatta_Roof Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Roof
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Roof
-        ElseIf RatioCurrentToBase < 0.95 Then
-          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * 0.95
+        ElseIf RatioCurrentToBase < RENDALORBase.NHC_Regatta_Floor Then
+          NextTCF = thisResultsOfSeries.NHCValues(BoatKey).BaseTCF * RENDALORBase.NHC_Regatta_Floor
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.Floor
         Else
           rowResult.TCFLimitType_Typed = tblResultsRow.Enum_TCFLimitType.None
