@@ -83,30 +83,30 @@ Public Class ISAF
     Private Function LoadBoatTable(ByVal docEvent As XmlDocument, ByVal theseTeams As XmlNodeList, ByVal thesePeople As XmlNodeList, ByVal rowSeries As tblSeriesRow) As List(Of tblBoatsRow)
         Dim rtnList As New List(Of tblBoatsRow)
         'Get all the boats.
-        Dim TeamList = docEvent.GetElementsByTagName("Boat")
-        If TeamList.Count > 0 Then
+        Dim BoatList = docEvent.GetElementsByTagName("Boat")
+        If BoatList.Count > 0 Then
             'Add the boats to the DB
-            For Each nodeTeam As XmlNode In TeamList
+            For Each nodeBoat As XmlNode In BoatList
                 Dim rowBoat As tblBoatsRow
                 rowBoat = oHRRDB.tblBoats.NewtblBoatsRow
-                If nodeTeam.Attributes("BoatName") IsNot Nothing AndAlso Not String.IsNullOrEmpty(nodeTeam.Attributes("BoatName").Value) Then
-                    rowBoat.Name = nodeTeam.Attributes("BoatName").Value
+                If nodeBoat.Attributes("BoatName") IsNot Nothing AndAlso Not String.IsNullOrEmpty(nodeBoat.Attributes("BoatName").Value) Then
+                    rowBoat.Name = nodeBoat.Attributes("BoatName").Value
                     rowSeries.ShowBoatName = True
                 End If
-                rowBoat.SailText = nodeTeam.Attributes("SailNumber").Value
+                rowBoat.SailText = nodeBoat.Attributes("SailNumber").Value
                 'Find the associated team
-                For Each nodeCrew As XmlNode In theseTeams
-                    If nodeCrew.Attributes("TeamID") Is Nothing Then
+                For Each nodeTeam As XmlNode In theseTeams
+                    If nodeTeam.Attributes("TeamID") Is Nothing Then
                         Throw New RendalorException("There is a team with no TeamID")
                     End If
                     ' A boat is linked to the Team whose TeamID equals its BoatID. A boat with no
                     ' matching team gets no ISAF_BoatID, so no result can be matched to it.
-                    If String.Compare(nodeCrew.Attributes("TeamID").Value, nodeTeam.Attributes("BoatID").Value) = 0 Then
+                    If String.Compare(nodeTeam.Attributes("TeamID").Value, nodeBoat.Attributes("BoatID").Value) = 0 Then
                         'Find the helm and crew names
                         Dim HelmID As String = String.Empty
                         Dim CrewID As String = String.Empty
-                        If nodeCrew.HasChildNodes Then
-                            For Each nodePerson As XmlNode In nodeCrew.ChildNodes
+                        If nodeTeam.HasChildNodes Then
+                            For Each nodePerson As XmlNode In nodeTeam.ChildNodes
                                 If String.Compare(nodePerson.Name, "Crew") = 0 Then
                                     If Not String.IsNullOrEmpty(nodePerson.Attributes("PersonID").Value) Then
                                         ' Only "S"/"Skipper" and "C"/"Crew" positions are used,
@@ -133,10 +133,10 @@ Public Class ISAF
                                 rowBoat.Crew = String.Format("{0} {1}", nodePerson.Attributes("GivenName").Value, nodePerson.Attributes("FamilyName").Value)
                             End If
                         Next
-                        If nodeCrew.Attributes("TeamID") Is Nothing Then
+                        If nodeTeam.Attributes("TeamID") Is Nothing Then
                             Throw New RendalorException("There is a team with no TeamID")
                         Else
-                            rowBoat.ISAF_BoatID = nodeCrew.Attributes("TeamID").Value
+                            rowBoat.ISAF_BoatID = nodeTeam.Attributes("TeamID").Value
                         End If
                     End If
                 Next
