@@ -1,4 +1,0 @@
-Partial Class AdminSetupForm
-    Inherits MDIChildBaseForm
-
-End Class
