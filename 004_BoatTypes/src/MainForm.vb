@@ -70,7 +70,7 @@ Public Class MainForm
     End Sub
 
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' GOTCHA. Use Load event of the form NOT Shown event whose fridgefreezer behaviour is to occur only once
+        ' GOTCHA. Use Load event of the form NOT Shown event whose documented behaviour is to occur only once
         '  when the form is first shown. On some occasions (certain apps but not others), inadequately explained, the
         '  Shown handles repeats after a messagebox, such as in a CellEndEdit error handler, close leading to repeated
         '  addition of local handicaps and hence duplicates in the dictionary that messes up the saving in the end.
