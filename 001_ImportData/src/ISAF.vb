@@ -133,11 +133,7 @@ Public Class ISAF
                                 rowBoat.Crew = String.Format("{0} {1}", nodePerson.Attributes("GivenName").Value, nodePerson.Attributes("FamilyName").Value)
                             End If
                         Next
-                        If nodeTeam.Attributes("TeamID") Is Nothing Then
-                            Throw New RendalorException("There is a team with no TeamID")
-                        Else
-                            rowBoat.ISAF_BoatID = nodeTeam.Attributes("TeamID").Value
-                        End If
+                        rowBoat.ISAF_BoatID = nodeTeam.Attributes("TeamID").Value
                     End If
                 Next
                 ' The boat row is added before its handicap is created, because the handicap row
