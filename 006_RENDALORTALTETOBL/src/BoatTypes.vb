@@ -115,16 +115,12 @@ Public Class BoatTypeDictionary
   End Function
 
   Public Shared Sub SaveLocalTypesToFile(ByVal localTypes As XmlDocument)
-    Try
-      Dim PathToLocal = PathToLocalTypes()
-      ' An empty path means the folder could not be prepared, so nothing is saved. Save errors are
-      ' passed on to the caller.
-      If PathToLocal <> String.Empty Then
-        localTypes.Save(PathToLocal)
-      End If
-    Catch ex As Exception
-      Throw
-    End Try
+    Dim PathToLocal = PathToLocalTypes()
+    ' An empty path means the folder could not be prepared, so nothing is saved. Save errors are
+    ' passed on to the caller.
+    If PathToLocal <> String.Empty Then
+      localTypes.Save(PathToLocal)
+    End If
   End Sub
   Public Function GetTypesInOrder() As List(Of BoatType)
     Dim LType As New List(Of BoatType)
