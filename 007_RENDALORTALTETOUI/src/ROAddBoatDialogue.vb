@@ -196,7 +196,7 @@ Public Class ROAddBoatDialogue
     ''' <summary>
     ''' This runs once, when the dialogue is first shown, not when SelectBoatDialogue closes.
     ''' </summary>
-    Private Sub ROAddBoatDialogue_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub ROAddBoatDialogue_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         txtSailText.Focus()
     End Sub
 
