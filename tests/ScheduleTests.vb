@@ -141,6 +141,22 @@ Public Class ScheduleTests
     End Sub
 
     ''' <summary>
+    ''' Print pursuit start times (handicap ranges) for a race in a class with no boats yet: the
+    ''' sheet is made, with no starts on it.
+    ''' </summary>
+    <Fact>
+    Public Sub PursuitStartTimes_ClassWithNoBoats_PrintsNoStarts()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.AddClass("Pursuit fleet", HcapTypes.RYA_PY), "Pursuit", TestClub.RaceDay)
+        Dim race = TestClub.Races(series)(0)
+        race.IsPursuit = True
+        race.PursuitDetails = "90/30"
+
+        Dim doc = Documents.GetPursuitStartTimesDoc(race, Enum_PursuitStartTimeOutputType.BoatsInEachHandicapRange, "Club", Nothing, Nothing)
+        Assert.Empty(doc.DataGroups)
+    End Sub
+
+    ''' <summary>
     ''' Series > Scoring defaults: RRS long series (appendix A9) scores a boat that did not finish
     ''' on the boats that came to the start, where RRS scores it on the boats in the class.
     ''' </summary>

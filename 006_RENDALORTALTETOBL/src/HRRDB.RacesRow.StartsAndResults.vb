@@ -209,8 +209,9 @@ Partial Public Class HRRDB
             ' Level classes and non-pursuit races get one start for the whole class.
             If IsPursuit And (Not tblSeriesRow.tblClassesRow.IsLevel) Then
                 Dim HcapLimits As List(Of HRRDB.tblHcapsRow) = GetHcapLimits()
-                ' For a class with no boats GetHcapLimits returns an empty list, and indexing it
-                ' throws. With one boat, both limits are the same row.
+                ' For a class with no boats GetHcapLimits returns an empty list, and there are no
+                ' starts. With one boat, both limits are the same row.
+                If HcapLimits.Count = 0 Then Return New List(Of PursuitStart)
                 Dim SlowestHcap As Double = HcapLimits(0).Handicap
                 Dim FastestHcap As Double = HcapLimits(1).Handicap
                 Dim PursuitStartSecs As Integer = PursuitStartIntervalSecs
