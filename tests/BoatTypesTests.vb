@@ -113,4 +113,20 @@ Public Class BoatTypesTests
         End Using
     End Sub
 
+    ''' <summary>The registry's location of BoatTypes.xml names a file that is not there: that is the error.</summary>
+    <Fact>
+    Public Sub BoatTypesFileFromRegistry_MissingFile_IsAnError()
+        Dim key = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\RENDALOR\StandardHcaps")
+        Dim before = key.GetValue("Location1")
+        key.SetValue("Location1", IO.Path.Combine(IO.Path.GetTempPath(), "BoatTypesTests_NoSuchFolder", "BoatTypes.xml"))
+        Try
+            Dim found = GetType(BoatTypes.SharedMethods).GetMethod("GetBoatTypesFileInfoFromRegistry", Any)
+            Dim ex = Assert.Throws(Of TargetInvocationException)(Function() found.Invoke(Nothing, Nothing))
+            Assert.Equal("The BoatTypes.xml file is not present where it should be.", ex.InnerException.Message)
+        Finally
+            If before Is Nothing Then key.DeleteValue("Location1") Else key.SetValue("Location1", before)
+            key.Close()
+        End Try
+    End Sub
+
 End Class

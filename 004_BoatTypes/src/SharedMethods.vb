@@ -37,7 +37,7 @@ Public Class SharedMethods
       'a location was found in the registry.  But is there a file at this location?
       'pick up the filename, the extension, the directory, and noyt just the extension
       Dim locfi = My.Computer.FileSystem.GetFileInfo(location.ToString)
-      If locfi Is Nothing Then
+      If locfi Is Nothing OrElse Not locfi.Exists Then
         Throw New System.Exception("The BoatTypes.xml file is not present where it should be.")
       Else
         'there is a file is in the location shown in the registry.  Is it the correct one?
