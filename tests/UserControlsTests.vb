@@ -75,6 +75,16 @@ Public Class UserControlsTests
         End Using
     End Sub
 
+    ' ------------------------------------------------------------------ RendalorDateTimePicker
+
+    <Fact>
+    Public Sub RendalorDateTimePicker_BeforeADateIsSetGivesTheDayTheCalendarShows()
+        Using picker As New RendalorDateTimePicker()
+            Dim shown As Date = Part(Of MonthCalendar)(picker, "Calendar").SelectionStart
+            Assert.Equal(shown, picker.DateTime)
+        End Using
+    End Sub
+
     ' ------------------------------------------------------------------ BoatConfigControl
 
     <Fact>

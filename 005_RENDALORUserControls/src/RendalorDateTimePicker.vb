@@ -17,7 +17,7 @@ Public Class RendalorDateTimePicker
     Public Event TimeChanged(ByVal sender As Object, ByVal e As EventArgs)
 
     ''' <summary>
-    ''' Holds the default DateTime value until the user picks a date or DateTime is set.
+    ''' Holds the calendar's first shown day (today) until the user picks a date or DateTime is set.
     ''' </summary>
     Private dDateSelected As DateTime
     Private m_DateTime As DateTime
@@ -29,6 +29,7 @@ Public Class RendalorDateTimePicker
     Public Sub New()
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        dDateSelected = Calendar.SelectionStart
         ' These defaults bypass the property setters, so the calendar keeps its own limits until
         ' MinDateTime or MaxdateTime is assigned.
         m_MinDateTime = #1/1/1900#
