@@ -85,6 +85,23 @@ Public Class UserControlsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RendalorDateTimePicker_DayChangedWithTheKeyboardIsKeptAndRaisesDateChanged()
+        Using picker As New RendalorDateTimePicker()
+            picker.DateTime = New DateTime(2024, 6, 1, 14, 5, 30)
+            Dim changes As Integer = 0
+            AddHandler picker.DateChanged, Sub(s, e) changes += 1
+
+            ' The Right arrow pressed and released on the calendar, as Windows Forms hands it on.
+            Dim cal = Part(Of MonthCalendar)(picker, "Calendar")
+            GetType(Control).GetMethod("OnKeyDown", Any).Invoke(cal, {New KeyEventArgs(Keys.Right)})
+            GetType(Control).GetMethod("OnKeyUp", Any).Invoke(cal, {New KeyEventArgs(Keys.Right)})
+
+            Assert.Equal(New DateTime(2024, 6, 2, 14, 5, 30), picker.DateTime)
+            Assert.Equal(1, changes)
+        End Using
+    End Sub
+
     ' ------------------------------------------------------------------ BoatConfigControl
 
     <Fact>

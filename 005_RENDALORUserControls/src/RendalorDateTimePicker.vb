@@ -43,6 +43,14 @@ Public Class RendalorDateTimePicker
         RaiseEvent DateChanged(Nothing, New EventArgs)
     End Sub
 
+    Private Sub Calendar_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Calendar.KeyUp
+        ' Keys move the selected day without raising DateSelected, so a day changed from the
+        ' keyboard is stored and passed on here.
+        If Calendar.SelectionStart = dDateSelected Then Exit Sub
+        dDateSelected = Calendar.SelectionStart
+        RaiseEvent DateChanged(Nothing, New EventArgs)
+    End Sub
+
     Private Sub Calendar_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Calendar.LostFocus
         Calendar.BackColor = Color.Beige
     End Sub
