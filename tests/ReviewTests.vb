@@ -83,6 +83,47 @@ Public Class ReviewTests
     End Sub
 
     ''' <summary>
+    ''' Review by series, Setup series: a race added in the race schedule one day after the first
+    ''' race renumbers the second (Race_2 becomes Race_3); when the schedule closes, the series'
+    ''' table has its column under the new name, and the wait cursor is gone.
+    ''' </summary>
+    <Fact>
+    Public Sub ReviewBySeries_RaceAddedInScheduleShowsWhenItCloses()
+        Dim club As New TestClub()
+        Dim series = club.AddSeries(club.Handicap, "Summer", TestClub.RaceDay, Day3)
+        For Each r In TestClub.Races(series)
+            club.Finish(r, "1001", TimeSpan.FromSeconds(3600))
+            club.Finish(r, "1002", TimeSpan.FromSeconds(4500))
+        Next
+        Dim race2 = TestClub.Races(series)(1)
+        Sailed(TestClub.Races(series).ToArray())
+        UseClub(club)
+
+        Using review As New AdminReviewBySeriesForm()
+            review.Show()
+            Click(review, "dgvSeries_CellClick", review.dgvSeries, "colReview", 0)
+            Dim seriesForm = DirectCast(Member(review, "frmSeriesResults"), ResultsofSeriesForm)
+            Invoke(seriesForm, "btnBaselineMiddle_Click", seriesForm.btnBaselineMiddle, EventArgs.Empty)
+            Dim schedule = DirectCast(Member(seriesForm, "frmAdminSchedule"), AdminScheduleForm)
+            ' Load collapses the tree, which leaves the class node selected; the series is selected
+            ' again as a click on its node selects it.
+            SetMember(schedule, "rowSeries", series)
+            Dim grid = DirectCast(Member(schedule, "dgvRaces"), DataGridView)
+            grid.CurrentCell = grid.Rows(0).Cells("colStartTimeDate")
+            Handler(schedule, "NewRace", Member(schedule, "cmsiRace_NewRace1Day"), EventArgs.Empty)
+            Assert.Equal("Race_3", race2.Name)
+
+            AnsweringDialogues(Nothing, Nothing, Sub() Invoke(schedule, "btnBaselineRight_Click", schedule.btnBaselineRight, EventArgs.Empty))
+
+            Dim table = seriesForm.dgvResults
+            Assert.Equal({"Race_1", "Race_3"}, table.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Name Like "Race*").Select(Function(c) c.Name).ToArray())
+            Assert.Same(race2, table.Rows(0).Cells("Race_3").Tag)
+            Assert.Equal(Cursors.Default, seriesForm.Cursor)
+            Invoke(seriesForm, "btnBaselineRight_Click", seriesForm.btnBaselineRight, EventArgs.Empty)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The ISAF XRR export of a series, written as the series results screen writes it (with the
     ''' embedded ShowISAFResults.xslt beside it, the paths joined with "\"): the file validates
     ''' against BL's ISAFSchema.xsd, loads back through the ISAF import with the same places, and

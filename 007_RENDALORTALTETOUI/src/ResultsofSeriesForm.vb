@@ -210,17 +210,21 @@ Public Class ResultsofSeriesForm
 
     Private Sub frmAdminSchedule_AdminRaceScheduleFormClosing() Handles frmAdminSchedule.AdminRaceScheduleFormClosing
         'Update the form after a user has edited the Admin Schedule
+        Dim crs = Cursor
         Try
             Cursor = Cursors.WaitCursor
-            'Redisplay the form
+            'Recalculate and redisplay the form
+            If oResultsOfSeries IsNot Nothing Then oResultsOfSeries.Dispose()
+            oResultsOfSeries = rowSeries.GetSeriesResults(Date.MaxValue, False, False)
             DisplayResultsOnScreen()
 
             'raise an event for the calling form
             RaiseEvent SeriesUpdated(Nothing, New EventArgs)
-            Cursor = Cursors.Default
 
         Catch ex As Exception
             Misc.ErrorMessage("SeriesResultsForm - frmAdminSchedule_AdminRaceScheduleFormClosing", ex)
+        Finally
+            Cursor = crs
         End Try
 
     End Sub
