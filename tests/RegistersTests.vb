@@ -193,6 +193,18 @@ Public Class RegistersTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The All boats column choice opened on switches that hold Tandem and CheckedOut, then
+    ''' confirmed as it stands: those two flags come back with the columns.
+    ''' </summary>
+    <Fact>
+    Public Sub AllBoatsColumnChoice_KeepsTandemAndCheckedOut()
+        Dim switches As SeriesSwitches = SeriesSwitches.Tandem Or SeriesSwitches.CheckedOut Or SeriesSwitches.ShowSailNumber Or SeriesSwitches.ShowBoatName
+        Using dlg As New ChooseSettingsDialogue(switches)
+            Assert.Equal(switches, dlg.Switches)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ImportingASpreadsheet_UpdatesExistingBoatsAndAddsNewOnes()
         Dim club As New TestClub()

@@ -5,8 +5,8 @@
 Public Class ChooseSettingsDialogue
     Inherits BaseDialogue
     ''' <summary>
-    ''' Only the Switches setter fills these fields. If the dialog is only constructed, they stay
-    ''' False and Get leaves their flags out.
+    ''' The constructor and the Switches setter fill Tandem and CheckedOut; ShowSailNumber is filled
+    ''' only by the setter and stays False if the dialog is only constructed.
     ''' </summary>
     Private Tandem As Boolean
     Private CheckedOut As Boolean
@@ -22,6 +22,8 @@ Public Class ChooseSettingsDialogue
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        Tandem = theseSwitches And BL.RENDALORBase.SeriesSwitches.Tandem
+        CheckedOut = theseSwitches And BL.RENDALORBase.SeriesSwitches.CheckedOut
         cbShowBoatName.Checked = theseSwitches And BL.RENDALORBase.SeriesSwitches.ShowBoatName
         ' The masked enum converts to Boolean, so any nonzero result ticks the box. For example,
         ' if ShowClub and ShowCrew are set, masking with ShowClub leaves a nonzero value and the
