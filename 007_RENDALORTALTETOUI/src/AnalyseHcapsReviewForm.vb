@@ -406,7 +406,7 @@ Public Class AnalyseHcapsReviewForm
                 'for the bsTypeStats binding source. That way we get all the unsaved changes but with the correct sort order.
                 Dim SortedTypeStats As List(Of tblTypeStatsRow) = Nothing
 
-                Using col As DataGridViewColumn = dgvTypeStats.Columns(e.ColumnIndex)
+                Dim col As DataGridViewColumn = dgvTypeStats.Columns(e.ColumnIndex)
 
                     Select Case col.Name
                         Case "coltypeBoatType"
@@ -513,7 +513,6 @@ Public Class AnalyseHcapsReviewForm
                             TypeStatsSortOrder = tblTypeStatsDataTable.Enum_TypeStatsSortOrder.Type
                             TypeStatsSortReverse = False
                     End Select
-                End Using
 
                 If SortedTypeStats IsNot Nothing Then
                     bsTypeStats.DataSource = SortedTypeStats
