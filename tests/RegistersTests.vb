@@ -282,6 +282,26 @@ Public Class RegistersTests
         Assert.Equal("Newbie", club.Data.tblBoats.Rows.Cast(Of tblBoatsRow)().Single(Function(b) b.SailText = "1005").Name)
     End Sub
 
+    ''' <summary>
+    ''' Headers "Boat name" and "Boat type" both begin with the boat alias: the column map keeps the
+    ''' first for Name, as the boat importer does, and maps the other headers after them.
+    ''' </summary>
+    <Fact>
+    Public Sub SpreadsheetColumnMap_TwoHeadersOfOneAlias_KeepsTheFirst()
+        Dim xls As New FlexCel.XlsAdapter.XlsFile(True)
+        xls.NewFile(1)
+        Dim headers As String() = {"Sail No", "Boat name", "Boat type", "Helm", "Handicap"}
+        For c As Integer = 0 To headers.Length - 1
+            xls.SetCellValue(1, c + 1, headers(c))
+        Next
+
+        Dim getColDictionary As MethodInfo = UIAssembly.GetType("RENDALOR.TALTETO.UI.Misc").GetMethod("GetColDictionary", Any)
+        Dim cols As Specialized.OrderedDictionary = DirectCast(getColDictionary.Invoke(Nothing, {xls}), Specialized.OrderedDictionary)
+
+        Assert.Equal({"SailText", "Name", "Helm", "Handicap"}, cols.Keys.Cast(Of String)().ToArray())
+        Assert.Equal({1, 2, 4, 5}, cols.Values.Cast(Of Integer)().ToArray())
+    End Sub
+
     ' ---- Helpers ---------------------------------------------------------------------------
 
     ''' <summary>Raises a control's event the way Windows Forms does, so every handler runs.</summary>

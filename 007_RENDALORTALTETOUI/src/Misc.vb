@@ -308,25 +308,25 @@ Friend Class Misc
             Dim o As Object = xls.GetCellValue(1, ColNo)
             If o IsNot Nothing Then
                 Dim col As String = LCase(Trim(CType(o, String)))
-                ' Aliases share one key, and OrderedDictionary.Add throws on a duplicate key. So a
-                ' sheet with both "Boat" and "Name" headers, or "Bow" and "Hull", fails. Headers
-                ' "Sail No", "Boat", "Helm" give SailText=1, Name=2, Helm=3.
-                If col.StartsWith("sail") Then dctCols.Add("SailText", ColNo)
-                If col.StartsWith("boat") Then dctCols.Add("Name", ColNo)
-                If col.StartsWith("name") Then dctCols.Add("Name", ColNo)
-                If col.StartsWith("owner") Then dctCols.Add("Owner", ColNo)
-                If col.StartsWith("helm") Then dctCols.Add("Helm", ColNo)
-                If col.StartsWith("crew") Then dctCols.Add("Crew", ColNo)
-                If col.StartsWith("bow") Then dctCols.Add("BowNumber", ColNo)
-                If col.StartsWith("hull") Then dctCols.Add("BowNumber", ColNo)
-                If col.StartsWith("club") Then dctCols.Add("Club", ColNo)
-                If col.StartsWith("type") Then dctCols.Add("Type", ColNo)
-                If col.StartsWith("email") Then dctCols.Add("Email", ColNo)
-                If col.StartsWith("handicap") Then dctCols.Add("Handicap", ColNo)
-                If col.StartsWith("hcap") Then dctCols.Add("Handicap", ColNo)
-                If col.StartsWith("finish") Then dctCols.Add("Finish", ColNo)
-                If col.StartsWith("elapsed") Then dctCols.Add("Elapsed", ColNo)
-                If col.StartsWith("status") Then dctCols.Add("Status", ColNo)
+                ' Aliases share one key, and each key keeps the first column that matches it, so a
+                ' sheet with both "Boat name" and "Boat type" headers, or "Bow" and "Hull", maps the
+                ' first. Headers "Sail No", "Boat", "Helm" give SailText=1, Name=2, Helm=3.
+                If col.StartsWith("sail") AndAlso Not dctCols.Contains("SailText") Then dctCols.Add("SailText", ColNo)
+                If col.StartsWith("boat") AndAlso Not dctCols.Contains("Name") Then dctCols.Add("Name", ColNo)
+                If col.StartsWith("name") AndAlso Not dctCols.Contains("Name") Then dctCols.Add("Name", ColNo)
+                If col.StartsWith("owner") AndAlso Not dctCols.Contains("Owner") Then dctCols.Add("Owner", ColNo)
+                If col.StartsWith("helm") AndAlso Not dctCols.Contains("Helm") Then dctCols.Add("Helm", ColNo)
+                If col.StartsWith("crew") AndAlso Not dctCols.Contains("Crew") Then dctCols.Add("Crew", ColNo)
+                If col.StartsWith("bow") AndAlso Not dctCols.Contains("BowNumber") Then dctCols.Add("BowNumber", ColNo)
+                If col.StartsWith("hull") AndAlso Not dctCols.Contains("BowNumber") Then dctCols.Add("BowNumber", ColNo)
+                If col.StartsWith("club") AndAlso Not dctCols.Contains("Club") Then dctCols.Add("Club", ColNo)
+                If col.StartsWith("type") AndAlso Not dctCols.Contains("Type") Then dctCols.Add("Type", ColNo)
+                If col.StartsWith("email") AndAlso Not dctCols.Contains("Email") Then dctCols.Add("Email", ColNo)
+                If col.StartsWith("handicap") AndAlso Not dctCols.Contains("Handicap") Then dctCols.Add("Handicap", ColNo)
+                If col.StartsWith("hcap") AndAlso Not dctCols.Contains("Handicap") Then dctCols.Add("Handicap", ColNo)
+                If col.StartsWith("finish") AndAlso Not dctCols.Contains("Finish") Then dctCols.Add("Finish", ColNo)
+                If col.StartsWith("elapsed") AndAlso Not dctCols.Contains("Elapsed") Then dctCols.Add("Elapsed", ColNo)
+                If col.StartsWith("status") AndAlso Not dctCols.Contains("Status") Then dctCols.Add("Status", ColNo)
             End If
         Next
         Return dctCols
