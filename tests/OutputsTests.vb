@@ -163,6 +163,52 @@ Public Class OutputsTests
         End Using
     End Sub
 
+    ''' <summary>A document of one table: a header row and a group for each list of rows.</summary>
+    Private Shared Function TableDoc(ByVal header As OutputRow, ByVal ParamArray groups() As List(Of OutputRow)) As OutputDocument
+        Dim doc As New OutputDocument(OutputItem.PrintFontSize.Normal, False)
+        doc.AddBanner("Test SC")
+        doc.DataHeaderLines.Add(header)
+        For Each rows In groups
+            Dim g As New OutputGroup
+            g.AddRange(rows)
+            doc.DataGroups.Add(g)
+        Next
+        Return doc
+    End Function
+
+    Private Shared Function Row(ByVal ParamArray cells() As OutputItem) As OutputRow
+        Dim r As New OutputRow
+        r.AddRange(cells)
+        Return r
+    End Function
+
+    Private Shared Function Cell(ByVal text As String, ByVal noWrap As Boolean) As OutputItem
+        Return New OutputItem(text, noWrap, OutputItem.PrintAlignment.left, Nothing, String.Empty)
+    End Function
+
+    ''' <summary>
+    ''' Fit to one sheet wide, with no-wrap columns wider than the page: they are shrunk, and the
+    ''' wrapping column gets the width that is left, so the table keeps inside the margins.
+    ''' </summary>
+    <Fact>
+    Public Sub FitToOneSheet_ShrunkNoWrapColumns_TableKeepsInsideMargins()
+        Dim day As String = "Saturday 14 September 2024, second start of the autumn pursuit race"
+        Dim doc = TableDoc(Row(Cell("Date", True), Cell("Race", True), Cell("Start", True), Cell("Notes", False)),
+            New List(Of OutputRow) From {Row(Cell(day, True), Cell(day, True), Cell(day, True), Cell("Light winds, the course was shortened at the second mark", False))})
+
+        Using pd As New PrintDocument
+            Using printer As New OutputDocToPrint(doc, pd, True, "2.0")
+                pd.PrintController = New PreviewPrintController
+                Dim pageWidth As Single = 0
+                AddHandler pd.PrintPage, Sub(s, e) pageWidth = e.MarginBounds.Width
+                pd.Print()
+                Dim widths = DirectCast(Member(printer, "ColumnWidths"), Single())
+                Assert.True(widths(0) < pageWidth / 3, String.Format("no-wrap column {0} wide", widths(0)))   ' shrunk
+                Assert.True(widths.Sum <= pageWidth + 0.01F, String.Format("columns {0} wide on a {1} page", widths.Sum, pageWidth))
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>The race officer's round sheet for a race: both sheets of the template filled.</summary>
     <Fact>
     Public Sub RoundSheet_ListsTheClassBoats()

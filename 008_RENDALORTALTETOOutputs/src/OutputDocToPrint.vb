@@ -270,7 +270,7 @@ Public Class OutputDocToPrint
                     ColWidth(iCol) = (MaxWidth(iCol) * ShrinkFactor)
                     RemainingWidth -= ColWidth(iCol)
                 Else
-                    TotalWidthToSplit += (MaxWidth(iCol) * ShrinkFactor)
+                    TotalWidthToSplit += MaxWidth(iCol)
                 End If
             Next
             ShrinkFactor = CSng(ShrinkFactor * 0.95)
@@ -288,7 +288,8 @@ Public Class OutputDocToPrint
                 If NoWrap(iCol) = False Then
                     ' Wrapping columns split what is left in proportion to their widest
                     ' content. For example, 300 left and widths 200 and 400 give 100 and 200.
-                    ' The shrink factor in TotalWidthToSplit cancels out of the ratio.
+                    ' TotalWidthToSplit holds their unshrunk widths, so the shares add up to
+                    ' exactly what is left.
                     ColWidth(iCol) = (RemainingWidth * MaxWidth(iCol)) / TotalWidthToSplit
                 End If
             Next
