@@ -209,6 +209,37 @@ Public Class OutputsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A group taller than a page (a long day's races, say) is drawn from the top of a later page,
+    ''' and the printout ends with every group printed. The test stops the run after 20 pages.
+    ''' </summary>
+    <Fact>
+    Public Sub GroupTallerThanAPage_IsPrintedAndPagesEnd()
+        Dim longDay As New List(Of OutputRow)
+        For i As Integer = 1 To 150
+            longDay.Add(Row(Cell("Race " & i, True), Cell("10:00", True)))
+        Next
+        Dim doc = TableDoc(Row(Cell("Race", True), Cell("Start", True)),
+            New List(Of OutputRow) From {Row(Cell("Race A", True), Cell("09:00", True))},
+            longDay,
+            New List(Of OutputRow) From {Row(Cell("Race B", True), Cell("18:00", True))})
+
+        Using pd As New PrintDocument
+            Using printer As New OutputDocToPrint(doc, pd, False, "2.0")
+                pd.PrintController = New PreviewPrintController
+                Dim pages As Integer = 0
+                AddHandler pd.PrintPage, Sub(s, e)
+                                             pages += 1
+                                             If pages >= 20 Then e.HasMorePages = False
+                                         End Sub
+                pd.Print()
+                Assert.True(pages < 20, String.Format("{0} pages", pages))
+                Assert.True(doc.DataGroups.All(Function(g) g.BeenPrinted))
+                Assert.Equal(pages, printer.PageTotal)
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>The race officer's round sheet for a race: both sheets of the template filled.</summary>
     <Fact>
     Public Sub RoundSheet_ListsTheClassBoats()

@@ -126,13 +126,16 @@ Public Class OutputDocToPrint
                     yPos += PrintDataGroup(New PointF(e.MarginBounds.Left, yPos), CellSizes_HeaderCells, thisOutputDocument.DataHeaderLines, e, DataHeaderFont, TableHeaderBGColour, _
                         IndexOfFirstColumnOnPage(PageThisLap), IndexOfLastColumnOnPage(PageThisLap), Enum_CellBorders.Top Or Enum_CellBorders.Bottom).Height
                 End If
+                Dim yTopOfGroups As Single = yPos
                 For iGroup As Integer = 0 To (thisOutputDocument.DataGroups.Count - 1)
                     If thisOutputDocument.DataGroups(iGroup).BeenPrinted = False Then
                         ' Once one group fails to fit, no later group is tried on this page.
                         ' This keeps groups in order and never lets a smaller later group jump
-                        ' ahead.
+                        ' ahead. A group taller than a page is drawn anyway, running past the
+                        ' bottom, when it comes first on a page after the first lap, where the
+                        ' table starts at the top margin and no later page has more room.
                         If MorePagesToPrint = False Then
-                            If WillFit(GetGroupDimensions(iGroup).Height, yPos, e) Then
+                            If WillFit(GetGroupDimensions(iGroup).Height, yPos, e) OrElse (yPos = yTopOfGroups AndAlso PageNumber > SheetsAcross) Then
                                 Dim c As System.Drawing.Color = Color.White
                                 If thisOutputDocument.UseAltBG = True Then
                                     If drawAltBGColour = True Then c = AltBGColour
